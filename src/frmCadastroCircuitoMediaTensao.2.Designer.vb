@@ -1,0 +1,66 @@
+Partial Class frmCadastroCircuitoMediaTensao
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btNovo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btSalvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btExcluir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btPesquisar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btFechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtPac As System.Windows.Forms.TextBox
+    Friend WithEvents lblPac As System.Windows.Forms.Label
+    Friend WithEvents txtDist As System.Windows.Forms.TextBox
+    Friend WithEvents lblDist As System.Windows.Forms.Label
+    Friend WithEvents lblCod_id As System.Windows.Forms.Label
+    Friend WithEvents txtCod_id As System.Windows.Forms.TextBox
+    Friend WithEvents txtId As System.Windows.Forms.TextBox
+    Friend WithEvents txtNom As System.Windows.Forms.TextBox
+    Friend WithEvents lblNom As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents txtIdBar As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparBarramento As System.Windows.Forms.Button
+    Friend WithEvents lblCodidBar As System.Windows.Forms.Label
+    Friend WithEvents btLocalizaBarramento As System.Windows.Forms.Button
+    Friend WithEvents txtCodidBar As System.Windows.Forms.TextBox
+    Friend WithEvents txtIdSub As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparSubestacao As System.Windows.Forms.Button
+    Friend WithEvents lblNomSub As System.Windows.Forms.Label
+    Friend WithEvents lblCodIdSub As System.Windows.Forms.Label
+    Friend WithEvents txtNomSub As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizaSubestacao As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdSub As System.Windows.Forms.TextBox
+    Friend WithEvents txtIdTten As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparTensao As System.Windows.Forms.Button
+    Friend WithEvents lblDescrTten As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTten As System.Windows.Forms.TextBox
+    Friend WithEvents lblTenTten As System.Windows.Forms.Label
+    Friend WithEvents txtTenTten As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizaTensao As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTten As System.Windows.Forms.TextBox
+    Friend WithEvents lblCodIdTten As System.Windows.Forms.Label
+    Friend WithEvents txtTen_ope As System.Windows.Forms.TextBox
+    Friend WithEvents lblTen_ope As System.Windows.Forms.Label
+    Friend WithEvents chkAtip As System.Windows.Forms.CheckBox
+    Friend WithEvents chkReconfig As System.Windows.Forms.CheckBox
+    Friend WithEvents btLimparTransfSubestacao As System.Windows.Forms.Button
+    Friend WithEvents lblCodIdUntrs As System.Windows.Forms.Label
+    Friend WithEvents btLocalizaTransfSubestacao As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdUntrs As System.Windows.Forms.TextBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents txtEnes_01 As System.Windows.Forms.TextBox
+    Friend WithEvents txtEnes_10 As System.Windows.Forms.TextBox
+    Friend WithEvents lblEnes_09 As System.Windows.Forms.Label
+    Friend WithEvents txtEnes_04 As System.Windows.Forms.TextBox
+    Friend WithEvents lblEnes_08 As System.Windows.Forms.Label
+    Friend WithEvents txtEnes_09 As System.Windows.Forms.TextBox
+    Friend WithEvents lblEnes_04 As System.Windows.Forms.Label
+    Friend WithEvents lblEnes_10 As System.Windows.Forms.Label
+    Friend WithEvents lblEnes_05 As System.Windows.Forms.Label
+    Friend WithEvents txtEnes_03 As System.Windows.Forms.TextBox
+
+End Class

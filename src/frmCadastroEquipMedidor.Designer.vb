@@ -1,0 +1,1039 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmCadastroEquipMedidor
+    Inherits System.Windows.Forms.Form
+
+    'Descartar substituições de formulário para limpar a lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Exigido pelo Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'OBSERVAÇÃO: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCadastroEquipMedidor))
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.btNovo = New System.Windows.Forms.ToolStripButton()
+        Me.btSalvar = New System.Windows.Forms.ToolStripButton()
+        Me.btExcluir = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btPesquisar = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.btFechar = New System.Windows.Forms.ToolStripButton()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.txtIdTsitcont = New System.Windows.Forms.TextBox()
+        Me.txtIdTfascon = New System.Windows.Forms.TextBox()
+        Me.txtIdTuni = New System.Windows.Forms.TextBox()
+        Me.btLimparSituacaoContabil = New System.Windows.Forms.Button()
+        Me.btLimparFasesConexao = New System.Windows.Forms.Button()
+        Me.btLimparTipoUnidade = New System.Windows.Forms.Button()
+        Me.txtDescr = New System.Windows.Forms.TextBox()
+        Me.lblDescr = New System.Windows.Forms.Label()
+        Me.lblDat_imo = New System.Windows.Forms.Label()
+        Me.dtpDat_imo = New System.Windows.Forms.DateTimePicker()
+        Me.lblDescrTsitcont = New System.Windows.Forms.Label()
+        Me.txtDescrTsitcont = New System.Windows.Forms.TextBox()
+        Me.btLocalizaSituacaoContabil = New System.Windows.Forms.Button()
+        Me.txtCodIdTsitcont = New System.Windows.Forms.TextBox()
+        Me.lblCodIdTsitcont = New System.Windows.Forms.Label()
+        Me.lblTipmed = New System.Windows.Forms.Label()
+        Me.txtTipmed = New System.Windows.Forms.TextBox()
+        Me.lblA6 = New System.Windows.Forms.Label()
+        Me.txtA6 = New System.Windows.Forms.TextBox()
+        Me.lblA5 = New System.Windows.Forms.Label()
+        Me.txtA5 = New System.Windows.Forms.TextBox()
+        Me.lblA4 = New System.Windows.Forms.Label()
+        Me.txtA4 = New System.Windows.Forms.TextBox()
+        Me.lblA3 = New System.Windows.Forms.Label()
+        Me.txtA3 = New System.Windows.Forms.TextBox()
+        Me.lblA2 = New System.Windows.Forms.Label()
+        Me.txtA2 = New System.Windows.Forms.TextBox()
+        Me.lblA1 = New System.Windows.Forms.Label()
+        Me.txtA1 = New System.Windows.Forms.TextBox()
+        Me.lblTuc = New System.Windows.Forms.Label()
+        Me.txtTuc = New System.Windows.Forms.TextBox()
+        Me.lblCm = New System.Windows.Forms.Label()
+        Me.txtCm = New System.Windows.Forms.TextBox()
+        Me.lblTi = New System.Windows.Forms.Label()
+        Me.txtTi = New System.Windows.Forms.TextBox()
+        Me.lblOdi = New System.Windows.Forms.Label()
+        Me.txtOdi = New System.Windows.Forms.TextBox()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.lblFasesTfascon = New System.Windows.Forms.Label()
+        Me.txtFasesTfascon = New System.Windows.Forms.TextBox()
+        Me.lblQuant_fiosTfascon = New System.Windows.Forms.Label()
+        Me.lblCodIdTfascon = New System.Windows.Forms.Label()
+        Me.txtQuant_fiosTfascon = New System.Windows.Forms.TextBox()
+        Me.btLocalizaFasesConexao = New System.Windows.Forms.Button()
+        Me.txtCodIdTfascon = New System.Windows.Forms.TextBox()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.lblDescrTuni = New System.Windows.Forms.Label()
+        Me.txtDescrTuni = New System.Windows.Forms.TextBox()
+        Me.lblUnidadeTuni = New System.Windows.Forms.Label()
+        Me.txtUnidadeTuni = New System.Windows.Forms.TextBox()
+        Me.btLocalizaTipoUnidade = New System.Windows.Forms.Button()
+        Me.txtCodIdTuni = New System.Windows.Forms.TextBox()
+        Me.lblCodIdTuni = New System.Windows.Forms.Label()
+        Me.txtPac = New System.Windows.Forms.TextBox()
+        Me.lblPac = New System.Windows.Forms.Label()
+        Me.txtDist = New System.Windows.Forms.TextBox()
+        Me.lblDist = New System.Windows.Forms.Label()
+        Me.lblCod_id = New System.Windows.Forms.Label()
+        Me.txtCod_id = New System.Windows.Forms.TextBox()
+        Me.txtId = New System.Windows.Forms.TextBox()
+        Me.ToolStrip1.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btNovo, Me.btSalvar, Me.btExcluir, Me.ToolStripSeparator1, Me.btPesquisar, Me.ToolStripSeparator2, Me.btFechar})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(1032, 54)
+        Me.ToolStrip1.TabIndex = 1
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'btNovo
+        '
+        Me.btNovo.Image = My.Resources.Resources.add
+        Me.btNovo.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btNovo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btNovo.Name = "btNovo"
+        Me.btNovo.Size = New System.Drawing.Size(40, 51)
+        Me.btNovo.Text = "&Novo"
+        Me.btNovo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'btSalvar
+        '
+        Me.btSalvar.Image = My.Resources.Resources.accept
+        Me.btSalvar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btSalvar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btSalvar.Name = "btSalvar"
+        Me.btSalvar.Size = New System.Drawing.Size(42, 51)
+        Me.btSalvar.Text = "&Salvar"
+        Me.btSalvar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'btExcluir
+        '
+        Me.btExcluir.Image = My.Resources.Resources.remove
+        Me.btExcluir.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btExcluir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btExcluir.Name = "btExcluir"
+        Me.btExcluir.Size = New System.Drawing.Size(45, 51)
+        Me.btExcluir.Text = "&Excluir"
+        Me.btExcluir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 54)
+        '
+        'btPesquisar
+        '
+        Me.btPesquisar.Image = My.Resources.Resources.search
+        Me.btPesquisar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btPesquisar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btPesquisar.Name = "btPesquisar"
+        Me.btPesquisar.Size = New System.Drawing.Size(61, 51)
+        Me.btPesquisar.Text = "&Localizar"
+        Me.btPesquisar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 54)
+        '
+        'btFechar
+        '
+        Me.btFechar.Image = My.Resources.Resources.home
+        Me.btFechar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btFechar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btFechar.Name = "btFechar"
+        Me.btFechar.Size = New System.Drawing.Size(46, 51)
+        Me.btFechar.Text = "&Fechar"
+        Me.btFechar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox1.Controls.Add(Me.txtIdTsitcont)
+        Me.GroupBox1.Controls.Add(Me.txtIdTfascon)
+        Me.GroupBox1.Controls.Add(Me.txtIdTuni)
+        Me.GroupBox1.Controls.Add(Me.btLimparSituacaoContabil)
+        Me.GroupBox1.Controls.Add(Me.btLimparFasesConexao)
+        Me.GroupBox1.Controls.Add(Me.btLimparTipoUnidade)
+        Me.GroupBox1.Controls.Add(Me.txtDescr)
+        Me.GroupBox1.Controls.Add(Me.lblDescr)
+        Me.GroupBox1.Controls.Add(Me.lblDat_imo)
+        Me.GroupBox1.Controls.Add(Me.dtpDat_imo)
+        Me.GroupBox1.Controls.Add(Me.lblDescrTsitcont)
+        Me.GroupBox1.Controls.Add(Me.txtDescrTsitcont)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaSituacaoContabil)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdTsitcont)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdTsitcont)
+        Me.GroupBox1.Controls.Add(Me.lblTipmed)
+        Me.GroupBox1.Controls.Add(Me.txtTipmed)
+        Me.GroupBox1.Controls.Add(Me.lblA6)
+        Me.GroupBox1.Controls.Add(Me.txtA6)
+        Me.GroupBox1.Controls.Add(Me.lblA5)
+        Me.GroupBox1.Controls.Add(Me.txtA5)
+        Me.GroupBox1.Controls.Add(Me.lblA4)
+        Me.GroupBox1.Controls.Add(Me.txtA4)
+        Me.GroupBox1.Controls.Add(Me.lblA3)
+        Me.GroupBox1.Controls.Add(Me.txtA3)
+        Me.GroupBox1.Controls.Add(Me.lblA2)
+        Me.GroupBox1.Controls.Add(Me.txtA2)
+        Me.GroupBox1.Controls.Add(Me.lblA1)
+        Me.GroupBox1.Controls.Add(Me.txtA1)
+        Me.GroupBox1.Controls.Add(Me.lblTuc)
+        Me.GroupBox1.Controls.Add(Me.txtTuc)
+        Me.GroupBox1.Controls.Add(Me.lblCm)
+        Me.GroupBox1.Controls.Add(Me.txtCm)
+        Me.GroupBox1.Controls.Add(Me.lblTi)
+        Me.GroupBox1.Controls.Add(Me.txtTi)
+        Me.GroupBox1.Controls.Add(Me.lblOdi)
+        Me.GroupBox1.Controls.Add(Me.txtOdi)
+        Me.GroupBox1.Controls.Add(Me.Panel2)
+        Me.GroupBox1.Controls.Add(Me.lblFasesTfascon)
+        Me.GroupBox1.Controls.Add(Me.txtFasesTfascon)
+        Me.GroupBox1.Controls.Add(Me.lblQuant_fiosTfascon)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdTfascon)
+        Me.GroupBox1.Controls.Add(Me.txtQuant_fiosTfascon)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaFasesConexao)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdTfascon)
+        Me.GroupBox1.Controls.Add(Me.Panel1)
+        Me.GroupBox1.Controls.Add(Me.lblDescrTuni)
+        Me.GroupBox1.Controls.Add(Me.txtDescrTuni)
+        Me.GroupBox1.Controls.Add(Me.lblUnidadeTuni)
+        Me.GroupBox1.Controls.Add(Me.txtUnidadeTuni)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaTipoUnidade)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdTuni)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdTuni)
+        Me.GroupBox1.Controls.Add(Me.txtPac)
+        Me.GroupBox1.Controls.Add(Me.lblPac)
+        Me.GroupBox1.Controls.Add(Me.txtDist)
+        Me.GroupBox1.Controls.Add(Me.lblDist)
+        Me.GroupBox1.Controls.Add(Me.lblCod_id)
+        Me.GroupBox1.Controls.Add(Me.txtCod_id)
+        Me.GroupBox1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 57)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Padding = New System.Windows.Forms.Padding(15, 3, 15, 7)
+        Me.GroupBox1.Size = New System.Drawing.Size(1008, 274)
+        Me.GroupBox1.TabIndex = 0
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Dados - Equipamento Medidor"
+        '
+        'txtIdTsitcont
+        '
+        Me.txtIdTsitcont.Enabled = False
+        Me.txtIdTsitcont.Location = New System.Drawing.Point(1028, 210)
+        Me.txtIdTsitcont.Name = "txtIdTsitcont"
+        Me.txtIdTsitcont.ReadOnly = True
+        Me.txtIdTsitcont.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdTsitcont.TabIndex = 321
+        Me.txtIdTsitcont.TabStop = False
+        Me.txtIdTsitcont.Visible = False
+        '
+        'txtIdTfascon
+        '
+        Me.txtIdTfascon.Enabled = False
+        Me.txtIdTfascon.Location = New System.Drawing.Point(1028, 87)
+        Me.txtIdTfascon.Name = "txtIdTfascon"
+        Me.txtIdTfascon.ReadOnly = True
+        Me.txtIdTfascon.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdTfascon.TabIndex = 320
+        Me.txtIdTfascon.TabStop = False
+        Me.txtIdTfascon.Visible = False
+        '
+        'txtIdTuni
+        '
+        Me.txtIdTuni.Enabled = False
+        Me.txtIdTuni.Location = New System.Drawing.Point(1028, 57)
+        Me.txtIdTuni.Name = "txtIdTuni"
+        Me.txtIdTuni.ReadOnly = True
+        Me.txtIdTuni.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdTuni.TabIndex = 319
+        Me.txtIdTuni.TabStop = False
+        Me.txtIdTuni.Visible = False
+        '
+        'btLimparSituacaoContabil
+        '
+        Me.btLimparSituacaoContabil.Image = CType(resources.GetObject("btLimparSituacaoContabil.Image"), System.Drawing.Image)
+        Me.btLimparSituacaoContabil.Location = New System.Drawing.Point(308, 209)
+        Me.btLimparSituacaoContabil.Name = "btLimparSituacaoContabil"
+        Me.btLimparSituacaoContabil.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparSituacaoContabil.TabIndex = 23
+        Me.btLimparSituacaoContabil.UseVisualStyleBackColor = True
+        '
+        'btLimparFasesConexao
+        '
+        Me.btLimparFasesConexao.Image = CType(resources.GetObject("btLimparFasesConexao.Image"), System.Drawing.Image)
+        Me.btLimparFasesConexao.Location = New System.Drawing.Point(308, 86)
+        Me.btLimparFasesConexao.Name = "btLimparFasesConexao"
+        Me.btLimparFasesConexao.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparFasesConexao.TabIndex = 9
+        Me.btLimparFasesConexao.UseVisualStyleBackColor = True
+        '
+        'btLimparTipoUnidade
+        '
+        Me.btLimparTipoUnidade.Image = CType(resources.GetObject("btLimparTipoUnidade.Image"), System.Drawing.Image)
+        Me.btLimparTipoUnidade.Location = New System.Drawing.Point(308, 57)
+        Me.btLimparTipoUnidade.Name = "btLimparTipoUnidade"
+        Me.btLimparTipoUnidade.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparTipoUnidade.TabIndex = 6
+        Me.btLimparTipoUnidade.UseVisualStyleBackColor = True
+        '
+        'txtDescr
+        '
+        Me.txtDescr.AccessibleDescription = "Descrição Livre"
+        Me.txtDescr.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescr.Location = New System.Drawing.Point(213, 238)
+        Me.txtDescr.MaxLength = 255
+        Me.txtDescr.Multiline = True
+        Me.txtDescr.Name = "txtDescr"
+        Me.txtDescr.Size = New System.Drawing.Size(784, 22)
+        Me.txtDescr.TabIndex = 25
+        '
+        'lblDescr
+        '
+        Me.lblDescr.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDescr.Location = New System.Drawing.Point(118, 242)
+        Me.lblDescr.Name = "lblDescr"
+        Me.lblDescr.Size = New System.Drawing.Size(89, 15)
+        Me.lblDescr.TabIndex = 315
+        Me.lblDescr.Text = "Descrição Livre:"
+        '
+        'lblDat_imo
+        '
+        Me.lblDat_imo.AutoSize = True
+        Me.lblDat_imo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDat_imo.Location = New System.Drawing.Point(792, 213)
+        Me.lblDat_imo.Name = "lblDat_imo"
+        Me.lblDat_imo.Size = New System.Drawing.Size(104, 15)
+        Me.lblDat_imo.TabIndex = 314
+        Me.lblDat_imo.Text = "Data Imobilização:"
+        '
+        'dtpDat_imo
+        '
+        Me.dtpDat_imo.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dtpDat_imo.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpDat_imo.Location = New System.Drawing.Point(902, 209)
+        Me.dtpDat_imo.Name = "dtpDat_imo"
+        Me.dtpDat_imo.Size = New System.Drawing.Size(95, 23)
+        Me.dtpDat_imo.TabIndex = 24
+        '
+        'lblDescrTsitcont
+        '
+        Me.lblDescrTsitcont.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblDescrTsitcont.AutoSize = True
+        Me.lblDescrTsitcont.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDescrTsitcont.Location = New System.Drawing.Point(340, 213)
+        Me.lblDescrTsitcont.Name = "lblDescrTsitcont"
+        Me.lblDescrTsitcont.Size = New System.Drawing.Size(157, 15)
+        Me.lblDescrTsitcont.TabIndex = 313
+        Me.lblDescrTsitcont.Text = "Descrição Situação Contábil:"
+        Me.lblDescrTsitcont.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtDescrTsitcont
+        '
+        Me.txtDescrTsitcont.AccessibleDescription = "Descrição Situação Contábil"
+        Me.txtDescrTsitcont.BackColor = System.Drawing.SystemColors.Control
+        Me.txtDescrTsitcont.Enabled = False
+        Me.txtDescrTsitcont.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescrTsitcont.Location = New System.Drawing.Point(503, 209)
+        Me.txtDescrTsitcont.Name = "txtDescrTsitcont"
+        Me.txtDescrTsitcont.Size = New System.Drawing.Size(283, 23)
+        Me.txtDescrTsitcont.TabIndex = 311
+        '
+        'btLocalizaSituacaoContabil
+        '
+        Me.btLocalizaSituacaoContabil.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaSituacaoContabil.Image = My.Resources.Resources.search1
+        Me.btLocalizaSituacaoContabil.Location = New System.Drawing.Point(285, 209)
+        Me.btLocalizaSituacaoContabil.Name = "btLocalizaSituacaoContabil"
+        Me.btLocalizaSituacaoContabil.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaSituacaoContabil.TabIndex = 22
+        Me.btLocalizaSituacaoContabil.UseVisualStyleBackColor = True
+        '
+        'txtCodIdTsitcont
+        '
+        Me.txtCodIdTsitcont.AccessibleDescription = "Código Ref. Situação Contábil"
+        Me.txtCodIdTsitcont.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdTsitcont.Location = New System.Drawing.Point(213, 209)
+        Me.txtCodIdTsitcont.MaxLength = 3
+        Me.txtCodIdTsitcont.Name = "txtCodIdTsitcont"
+        Me.txtCodIdTsitcont.Size = New System.Drawing.Size(70, 23)
+        Me.txtCodIdTsitcont.TabIndex = 21
+        '
+        'lblCodIdTsitcont
+        '
+        Me.lblCodIdTsitcont.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdTsitcont.AutoSize = True
+        Me.lblCodIdTsitcont.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdTsitcont.Location = New System.Drawing.Point(39, 213)
+        Me.lblCodIdTsitcont.Name = "lblCodIdTsitcont"
+        Me.lblCodIdTsitcont.Size = New System.Drawing.Size(168, 15)
+        Me.lblCodIdTsitcont.TabIndex = 312
+        Me.lblCodIdTsitcont.Text = "Código Ref. Situação Contábil:" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.lblCodIdTsitcont.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblTipmed
+        '
+        Me.lblTipmed.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblTipmed.AutoSize = True
+        Me.lblTipmed.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTipmed.Location = New System.Drawing.Point(13, 126)
+        Me.lblTipmed.Name = "lblTipmed"
+        Me.lblTipmed.Size = New System.Drawing.Size(194, 15)
+        Me.lblTipmed.TabIndex = 306
+        Me.lblTipmed.Text = "Medição (1=Analógico / 2=Digital):" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10)
+        Me.lblTipmed.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtTipmed
+        '
+        Me.txtTipmed.AccessibleDescription = "Medição"
+        Me.txtTipmed.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtTipmed.Location = New System.Drawing.Point(213, 122)
+        Me.txtTipmed.MaxLength = 1
+        Me.txtTipmed.Name = "txtTipmed"
+        Me.txtTipmed.Size = New System.Drawing.Size(38, 23)
+        Me.txtTipmed.TabIndex = 10
+        Me.txtTipmed.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblA6
+        '
+        Me.lblA6.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblA6.AutoSize = True
+        Me.lblA6.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA6.ImageAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblA6.Location = New System.Drawing.Point(711, 184)
+        Me.lblA6.Name = "lblA6"
+        Me.lblA6.Size = New System.Drawing.Size(113, 15)
+        Me.lblA6.TabIndex = 303
+        Me.lblA6.Text = "Código Atributo A6:"
+        Me.lblA6.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtA6
+        '
+        Me.txtA6.AccessibleDescription = "Código Atributo A6"
+        Me.txtA6.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtA6.Location = New System.Drawing.Point(827, 180)
+        Me.txtA6.MaxLength = 2
+        Me.txtA6.Name = "txtA6"
+        Me.txtA6.Size = New System.Drawing.Size(38, 23)
+        Me.txtA6.TabIndex = 20
+        '
+        'lblA5
+        '
+        Me.lblA5.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblA5.AutoSize = True
+        Me.lblA5.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA5.ImageAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblA5.Location = New System.Drawing.Point(543, 184)
+        Me.lblA5.Name = "lblA5"
+        Me.lblA5.Size = New System.Drawing.Size(113, 15)
+        Me.lblA5.TabIndex = 302
+        Me.lblA5.Text = "Código Atributo A5:"
+        Me.lblA5.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtA5
+        '
+        Me.txtA5.AccessibleDescription = "Código Atributo A5"
+        Me.txtA5.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtA5.Location = New System.Drawing.Point(662, 180)
+        Me.txtA5.MaxLength = 2
+        Me.txtA5.Name = "txtA5"
+        Me.txtA5.Size = New System.Drawing.Size(38, 23)
+        Me.txtA5.TabIndex = 19
+        '
+        'lblA4
+        '
+        Me.lblA4.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblA4.AutoSize = True
+        Me.lblA4.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA4.ImageAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblA4.Location = New System.Drawing.Point(316, 184)
+        Me.lblA4.Name = "lblA4"
+        Me.lblA4.Size = New System.Drawing.Size(113, 15)
+        Me.lblA4.TabIndex = 301
+        Me.lblA4.Text = "Código Atributo A4:"
+        Me.lblA4.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtA4
+        '
+        Me.txtA4.AccessibleDescription = "Código Atributo A4"
+        Me.txtA4.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtA4.Location = New System.Drawing.Point(435, 180)
+        Me.txtA4.MaxLength = 2
+        Me.txtA4.Name = "txtA4"
+        Me.txtA4.Size = New System.Drawing.Size(38, 23)
+        Me.txtA4.TabIndex = 18
+        '
+        'lblA3
+        '
+        Me.lblA3.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblA3.AutoSize = True
+        Me.lblA3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA3.ImageAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblA3.Location = New System.Drawing.Point(88, 184)
+        Me.lblA3.Name = "lblA3"
+        Me.lblA3.Size = New System.Drawing.Size(113, 15)
+        Me.lblA3.TabIndex = 300
+        Me.lblA3.Text = "Código Atributo A3:"
+        Me.lblA3.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtA3
+        '
+        Me.txtA3.AccessibleDescription = "Código Atributo A3"
+        Me.txtA3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtA3.Location = New System.Drawing.Point(213, 180)
+        Me.txtA3.MaxLength = 2
+        Me.txtA3.Name = "txtA3"
+        Me.txtA3.Size = New System.Drawing.Size(38, 23)
+        Me.txtA3.TabIndex = 17
+        '
+        'lblA2
+        '
+        Me.lblA2.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblA2.AutoSize = True
+        Me.lblA2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA2.ImageAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblA2.Location = New System.Drawing.Point(711, 155)
+        Me.lblA2.Name = "lblA2"
+        Me.lblA2.Size = New System.Drawing.Size(113, 15)
+        Me.lblA2.TabIndex = 299
+        Me.lblA2.Text = "Código Atributo A2:"
+        Me.lblA2.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtA2
+        '
+        Me.txtA2.AccessibleDescription = "Código Atributo A2"
+        Me.txtA2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtA2.Location = New System.Drawing.Point(827, 151)
+        Me.txtA2.MaxLength = 2
+        Me.txtA2.Name = "txtA2"
+        Me.txtA2.Size = New System.Drawing.Size(38, 23)
+        Me.txtA2.TabIndex = 16
+        '
+        'lblA1
+        '
+        Me.lblA1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblA1.AutoSize = True
+        Me.lblA1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblA1.ImageAlign = System.Drawing.ContentAlignment.TopRight
+        Me.lblA1.Location = New System.Drawing.Point(490, 155)
+        Me.lblA1.Name = "lblA1"
+        Me.lblA1.Size = New System.Drawing.Size(166, 15)
+        Me.lblA1.TabIndex = 298
+        Me.lblA1.Text = "Código Atributo Tipo de Bem:"
+        Me.lblA1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtA1
+        '
+        Me.txtA1.AccessibleDescription = "Código Atributo Tipo de Bem"
+        Me.txtA1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtA1.Location = New System.Drawing.Point(662, 151)
+        Me.txtA1.MaxLength = 2
+        Me.txtA1.Name = "txtA1"
+        Me.txtA1.Size = New System.Drawing.Size(38, 23)
+        Me.txtA1.TabIndex = 15
+        '
+        'lblTuc
+        '
+        Me.lblTuc.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblTuc.AutoSize = True
+        Me.lblTuc.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTuc.Location = New System.Drawing.Point(282, 155)
+        Me.lblTuc.Name = "lblTuc"
+        Me.lblTuc.Size = New System.Drawing.Size(146, 15)
+        Me.lblTuc.TabIndex = 297
+        Me.lblTuc.Text = "Código Unidade Cadastro:"
+        Me.lblTuc.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtTuc
+        '
+        Me.txtTuc.AccessibleDescription = "Código Unidade Cadastro"
+        Me.txtTuc.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtTuc.Location = New System.Drawing.Point(435, 151)
+        Me.txtTuc.MaxLength = 3
+        Me.txtTuc.Name = "txtTuc"
+        Me.txtTuc.Size = New System.Drawing.Size(38, 23)
+        Me.txtTuc.TabIndex = 14
+        '
+        'lblCm
+        '
+        Me.lblCm.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCm.AutoSize = True
+        Me.lblCm.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCm.Location = New System.Drawing.Point(71, 155)
+        Me.lblCm.Name = "lblCm"
+        Me.lblCm.Size = New System.Drawing.Size(136, 15)
+        Me.lblCm.TabIndex = 296
+        Me.lblCm.Text = "Código Centro Modular:"
+        Me.lblCm.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtCm
+        '
+        Me.txtCm.AccessibleDescription = "Código Centro Modular"
+        Me.txtCm.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCm.Location = New System.Drawing.Point(213, 151)
+        Me.txtCm.MaxLength = 3
+        Me.txtCm.Name = "txtCm"
+        Me.txtCm.Size = New System.Drawing.Size(38, 23)
+        Me.txtCm.TabIndex = 13
+        '
+        'lblTi
+        '
+        Me.lblTi.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblTi.AutoSize = True
+        Me.lblTi.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTi.Location = New System.Drawing.Point(673, 126)
+        Me.lblTi.Name = "lblTi"
+        Me.lblTi.Size = New System.Drawing.Size(148, 15)
+        Me.lblTi.TabIndex = 295
+        Me.lblTi.Text = "Código Tipo de Instalação:"
+        Me.lblTi.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtTi
+        '
+        Me.txtTi.AccessibleDescription = "Código Tipo de Instalação"
+        Me.txtTi.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtTi.Location = New System.Drawing.Point(827, 122)
+        Me.txtTi.MaxLength = 2
+        Me.txtTi.Name = "txtTi"
+        Me.txtTi.Size = New System.Drawing.Size(38, 23)
+        Me.txtTi.TabIndex = 12
+        '
+        'lblOdi
+        '
+        Me.lblOdi.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblOdi.AutoSize = True
+        Me.lblOdi.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblOdi.Location = New System.Drawing.Point(269, 126)
+        Me.lblOdi.Name = "lblOdi"
+        Me.lblOdi.Size = New System.Drawing.Size(159, 15)
+        Me.lblOdi.TabIndex = 294
+        Me.lblOdi.Text = "Código Ordem Imobilização:"
+        Me.lblOdi.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtOdi
+        '
+        Me.txtOdi.AccessibleDescription = "Código Ordem Imobilização"
+        Me.txtOdi.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtOdi.Location = New System.Drawing.Point(434, 122)
+        Me.txtOdi.MaxLength = 99
+        Me.txtOdi.Name = "txtOdi"
+        Me.txtOdi.Size = New System.Drawing.Size(213, 23)
+        Me.txtOdi.TabIndex = 11
+        '
+        'Panel2
+        '
+        Me.Panel2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Panel2.BackColor = System.Drawing.Color.Silver
+        Me.Panel2.Location = New System.Drawing.Point(16, 115)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(982, 1)
+        Me.Panel2.TabIndex = 282
+        '
+        'lblFasesTfascon
+        '
+        Me.lblFasesTfascon.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblFasesTfascon.AutoSize = True
+        Me.lblFasesTfascon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblFasesTfascon.Location = New System.Drawing.Point(693, 89)
+        Me.lblFasesTfascon.Name = "lblFasesTfascon"
+        Me.lblFasesTfascon.Size = New System.Drawing.Size(131, 15)
+        Me.lblFasesTfascon.TabIndex = 281
+        Me.lblFasesTfascon.Text = "Descrição Quant. Fases:"
+        Me.lblFasesTfascon.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtFasesTfascon
+        '
+        Me.txtFasesTfascon.AccessibleDescription = "Descrição Quant. Fases"
+        Me.txtFasesTfascon.BackColor = System.Drawing.SystemColors.Control
+        Me.txtFasesTfascon.Enabled = False
+        Me.txtFasesTfascon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtFasesTfascon.Location = New System.Drawing.Point(827, 86)
+        Me.txtFasesTfascon.MaxLength = 11
+        Me.txtFasesTfascon.Name = "txtFasesTfascon"
+        Me.txtFasesTfascon.Size = New System.Drawing.Size(170, 23)
+        Me.txtFasesTfascon.TabIndex = 280
+        Me.txtFasesTfascon.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblQuant_fiosTfascon
+        '
+        Me.lblQuant_fiosTfascon.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblQuant_fiosTfascon.AutoSize = True
+        Me.lblQuant_fiosTfascon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblQuant_fiosTfascon.Location = New System.Drawing.Point(340, 89)
+        Me.lblQuant_fiosTfascon.Name = "lblQuant_fiosTfascon"
+        Me.lblQuant_fiosTfascon.Size = New System.Drawing.Size(124, 15)
+        Me.lblQuant_fiosTfascon.TabIndex = 279
+        Me.lblQuant_fiosTfascon.Text = "Descrição Quant. Fios:"
+        Me.lblQuant_fiosTfascon.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCodIdTfascon
+        '
+        Me.lblCodIdTfascon.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdTfascon.AutoSize = True
+        Me.lblCodIdTfascon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdTfascon.Location = New System.Drawing.Point(62, 89)
+        Me.lblCodIdTfascon.Name = "lblCodIdTfascon"
+        Me.lblCodIdTfascon.Size = New System.Drawing.Size(145, 15)
+        Me.lblCodIdTfascon.TabIndex = 278
+        Me.lblCodIdTfascon.Text = "Código Fases de Conexão:"
+        Me.lblCodIdTfascon.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtQuant_fiosTfascon
+        '
+        Me.txtQuant_fiosTfascon.AccessibleDescription = "Descrição Quant. Fios"
+        Me.txtQuant_fiosTfascon.BackColor = System.Drawing.SystemColors.Control
+        Me.txtQuant_fiosTfascon.Enabled = False
+        Me.txtQuant_fiosTfascon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtQuant_fiosTfascon.Location = New System.Drawing.Point(470, 86)
+        Me.txtQuant_fiosTfascon.MaxLength = 11
+        Me.txtQuant_fiosTfascon.Name = "txtQuant_fiosTfascon"
+        Me.txtQuant_fiosTfascon.Size = New System.Drawing.Size(177, 23)
+        Me.txtQuant_fiosTfascon.TabIndex = 277
+        Me.txtQuant_fiosTfascon.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'btLocalizaFasesConexao
+        '
+        Me.btLocalizaFasesConexao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaFasesConexao.Image = My.Resources.Resources.search1
+        Me.btLocalizaFasesConexao.Location = New System.Drawing.Point(285, 86)
+        Me.btLocalizaFasesConexao.Name = "btLocalizaFasesConexao"
+        Me.btLocalizaFasesConexao.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaFasesConexao.TabIndex = 8
+        Me.btLocalizaFasesConexao.UseVisualStyleBackColor = True
+        '
+        'txtCodIdTfascon
+        '
+        Me.txtCodIdTfascon.AccessibleDescription = "Código Fases de Conexão"
+        Me.txtCodIdTfascon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdTfascon.Location = New System.Drawing.Point(213, 86)
+        Me.txtCodIdTfascon.MaxLength = 4
+        Me.txtCodIdTfascon.Name = "txtCodIdTfascon"
+        Me.txtCodIdTfascon.Size = New System.Drawing.Size(70, 23)
+        Me.txtCodIdTfascon.TabIndex = 7
+        '
+        'Panel1
+        '
+        Me.Panel1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Panel1.BackColor = System.Drawing.Color.Silver
+        Me.Panel1.Location = New System.Drawing.Point(16, 50)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(982, 1)
+        Me.Panel1.TabIndex = 274
+        '
+        'lblDescrTuni
+        '
+        Me.lblDescrTuni.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblDescrTuni.AutoSize = True
+        Me.lblDescrTuni.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDescrTuni.Location = New System.Drawing.Point(686, 60)
+        Me.lblDescrTuni.Name = "lblDescrTuni"
+        Me.lblDescrTuni.Size = New System.Drawing.Size(135, 15)
+        Me.lblDescrTuni.TabIndex = 179
+        Me.lblDescrTuni.Text = "Descrição Tipo Unidade:"
+        Me.lblDescrTuni.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtDescrTuni
+        '
+        Me.txtDescrTuni.AccessibleDescription = "Descrição Tipo Unidade"
+        Me.txtDescrTuni.BackColor = System.Drawing.SystemColors.Control
+        Me.txtDescrTuni.Enabled = False
+        Me.txtDescrTuni.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescrTuni.Location = New System.Drawing.Point(827, 57)
+        Me.txtDescrTuni.MaxLength = 255
+        Me.txtDescrTuni.Name = "txtDescrTuni"
+        Me.txtDescrTuni.Size = New System.Drawing.Size(170, 23)
+        Me.txtDescrTuni.TabIndex = 176
+        '
+        'lblUnidadeTuni
+        '
+        Me.lblUnidadeTuni.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblUnidadeTuni.AutoSize = True
+        Me.lblUnidadeTuni.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblUnidadeTuni.Location = New System.Drawing.Point(367, 60)
+        Me.lblUnidadeTuni.Name = "lblUnidadeTuni"
+        Me.lblUnidadeTuni.Size = New System.Drawing.Size(97, 15)
+        Me.lblUnidadeTuni.TabIndex = 178
+        Me.lblUnidadeTuni.Text = "Tipo da Unidade:"
+        Me.lblUnidadeTuni.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtUnidadeTuni
+        '
+        Me.txtUnidadeTuni.AccessibleDescription = "Tipo da Unidade"
+        Me.txtUnidadeTuni.BackColor = System.Drawing.SystemColors.Control
+        Me.txtUnidadeTuni.Enabled = False
+        Me.txtUnidadeTuni.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtUnidadeTuni.Location = New System.Drawing.Point(470, 57)
+        Me.txtUnidadeTuni.MaxLength = 11
+        Me.txtUnidadeTuni.Name = "txtUnidadeTuni"
+        Me.txtUnidadeTuni.Size = New System.Drawing.Size(177, 23)
+        Me.txtUnidadeTuni.TabIndex = 174
+        '
+        'btLocalizaTipoUnidade
+        '
+        Me.btLocalizaTipoUnidade.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaTipoUnidade.Image = My.Resources.Resources.search1
+        Me.btLocalizaTipoUnidade.Location = New System.Drawing.Point(285, 57)
+        Me.btLocalizaTipoUnidade.Name = "btLocalizaTipoUnidade"
+        Me.btLocalizaTipoUnidade.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaTipoUnidade.TabIndex = 5
+        Me.btLocalizaTipoUnidade.UseVisualStyleBackColor = True
+        '
+        'txtCodIdTuni
+        '
+        Me.txtCodIdTuni.AccessibleDescription = "Código Tipo Unidade"
+        Me.txtCodIdTuni.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdTuni.Location = New System.Drawing.Point(213, 57)
+        Me.txtCodIdTuni.MaxLength = 3
+        Me.txtCodIdTuni.Name = "txtCodIdTuni"
+        Me.txtCodIdTuni.Size = New System.Drawing.Size(70, 23)
+        Me.txtCodIdTuni.TabIndex = 4
+        '
+        'lblCodIdTuni
+        '
+        Me.lblCodIdTuni.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdTuni.AutoSize = True
+        Me.lblCodIdTuni.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdTuni.Location = New System.Drawing.Point(84, 61)
+        Me.lblCodIdTuni.Name = "lblCodIdTuni"
+        Me.lblCodIdTuni.Size = New System.Drawing.Size(123, 15)
+        Me.lblCodIdTuni.TabIndex = 177
+        Me.lblCodIdTuni.Text = "Código Tipo Unidade:"
+        Me.lblCodIdTuni.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtPac
+        '
+        Me.txtPac.AccessibleDescription = "Ponto Acopl. Comum Elétrico"
+        Me.txtPac.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtPac.Location = New System.Drawing.Point(827, 21)
+        Me.txtPac.MaxLength = 20
+        Me.txtPac.Name = "txtPac"
+        Me.txtPac.Size = New System.Drawing.Size(170, 23)
+        Me.txtPac.TabIndex = 3
+        '
+        'lblPac
+        '
+        Me.lblPac.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblPac.AutoSize = True
+        Me.lblPac.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPac.Location = New System.Drawing.Point(653, 25)
+        Me.lblPac.Name = "lblPac"
+        Me.lblPac.Size = New System.Drawing.Size(168, 15)
+        Me.lblPac.TabIndex = 30
+        Me.lblPac.Text = "Ponto Acopl. Comum Elétrico:"
+        Me.lblPac.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtDist
+        '
+        Me.txtDist.AccessibleDescription = "Código da Distr. ANEEL"
+        Me.txtDist.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDist.Location = New System.Drawing.Point(447, 21)
+        Me.txtDist.MaxLength = 255
+        Me.txtDist.Name = "txtDist"
+        Me.txtDist.Size = New System.Drawing.Size(200, 23)
+        Me.txtDist.TabIndex = 2
+        '
+        'lblDist
+        '
+        Me.lblDist.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblDist.AutoSize = True
+        Me.lblDist.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDist.Location = New System.Drawing.Point(308, 25)
+        Me.lblDist.Name = "lblDist"
+        Me.lblDist.Size = New System.Drawing.Size(133, 15)
+        Me.lblDist.TabIndex = 29
+        Me.lblDist.Text = "Código da Distr. ANEEL:"
+        Me.lblDist.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCod_id
+        '
+        Me.lblCod_id.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCod_id.AutoSize = True
+        Me.lblCod_id.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCod_id.Location = New System.Drawing.Point(88, 25)
+        Me.lblCod_id.Name = "lblCod_id"
+        Me.lblCod_id.Size = New System.Drawing.Size(119, 15)
+        Me.lblCod_id.TabIndex = 28
+        Me.lblCod_id.Text = "Código Identificador:"
+        Me.lblCod_id.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtCod_id
+        '
+        Me.txtCod_id.AccessibleDescription = "Código Identificador"
+        Me.txtCod_id.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCod_id.Location = New System.Drawing.Point(213, 21)
+        Me.txtCod_id.MaxLength = 20
+        Me.txtCod_id.Name = "txtCod_id"
+        Me.txtCod_id.Size = New System.Drawing.Size(70, 23)
+        Me.txtCod_id.TabIndex = 1
+        '
+        'txtId
+        '
+        Me.txtId.Location = New System.Drawing.Point(959, 28)
+        Me.txtId.Name = "txtId"
+        Me.txtId.ReadOnly = True
+        Me.txtId.Size = New System.Drawing.Size(50, 23)
+        Me.txtId.TabIndex = 277
+        Me.txtId.TabStop = False
+        '
+        'frmCadastroEquipMedidor
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1032, 343)
+        Me.Controls.Add(Me.txtId)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmCadastroEquipMedidor"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Cadastro - Equipamento Medidor"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents btNovo As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btSalvar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btExcluir As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btPesquisar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents btFechar As System.Windows.Forms.ToolStripButton
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents txtId As System.Windows.Forms.TextBox
+    Friend WithEvents txtPac As System.Windows.Forms.TextBox
+    Friend WithEvents lblPac As System.Windows.Forms.Label
+    Friend WithEvents txtDist As System.Windows.Forms.TextBox
+    Friend WithEvents lblDist As System.Windows.Forms.Label
+    Friend WithEvents lblCod_id As System.Windows.Forms.Label
+    Friend WithEvents txtCod_id As System.Windows.Forms.TextBox
+    Friend WithEvents lblDescrTuni As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTuni As System.Windows.Forms.TextBox
+    Friend WithEvents lblUnidadeTuni As System.Windows.Forms.Label
+    Friend WithEvents txtUnidadeTuni As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizaTipoUnidade As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTuni As System.Windows.Forms.TextBox
+    Friend WithEvents lblCodIdTuni As System.Windows.Forms.Label
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents lblFasesTfascon As System.Windows.Forms.Label
+    Friend WithEvents txtFasesTfascon As System.Windows.Forms.TextBox
+    Friend WithEvents lblQuant_fiosTfascon As System.Windows.Forms.Label
+    Friend WithEvents lblCodIdTfascon As System.Windows.Forms.Label
+    Friend WithEvents txtQuant_fiosTfascon As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizaFasesConexao As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTfascon As System.Windows.Forms.TextBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents lblTipmed As System.Windows.Forms.Label
+    Friend WithEvents txtTipmed As System.Windows.Forms.TextBox
+    Friend WithEvents lblA6 As System.Windows.Forms.Label
+    Friend WithEvents txtA6 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA5 As System.Windows.Forms.Label
+    Friend WithEvents txtA5 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA4 As System.Windows.Forms.Label
+    Friend WithEvents txtA4 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA3 As System.Windows.Forms.Label
+    Friend WithEvents txtA3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA2 As System.Windows.Forms.Label
+    Friend WithEvents txtA2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblA1 As System.Windows.Forms.Label
+    Friend WithEvents txtA1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblTuc As System.Windows.Forms.Label
+    Friend WithEvents txtTuc As System.Windows.Forms.TextBox
+    Friend WithEvents lblCm As System.Windows.Forms.Label
+    Friend WithEvents txtCm As System.Windows.Forms.TextBox
+    Friend WithEvents lblTi As System.Windows.Forms.Label
+    Friend WithEvents txtTi As System.Windows.Forms.TextBox
+    Friend WithEvents lblOdi As System.Windows.Forms.Label
+    Friend WithEvents txtOdi As System.Windows.Forms.TextBox
+    Friend WithEvents txtDescr As System.Windows.Forms.TextBox
+    Friend WithEvents lblDescr As System.Windows.Forms.Label
+    Friend WithEvents lblDat_imo As System.Windows.Forms.Label
+    Friend WithEvents dtpDat_imo As System.Windows.Forms.DateTimePicker
+    Friend WithEvents lblDescrTsitcont As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTsitcont As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizaSituacaoContabil As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTsitcont As System.Windows.Forms.TextBox
+    Friend WithEvents lblCodIdTsitcont As System.Windows.Forms.Label
+    Friend WithEvents btLimparSituacaoContabil As Button
+    Friend WithEvents btLimparFasesConexao As Button
+    Friend WithEvents btLimparTipoUnidade As Button
+    Friend WithEvents txtIdTuni As TextBox
+    Friend WithEvents txtIdTfascon As TextBox
+    Friend WithEvents txtIdTsitcont As TextBox
+End Class

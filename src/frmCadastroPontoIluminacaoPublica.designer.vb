@@ -1,0 +1,2042 @@
+Partial Class frmCadastroPontoIluminacaoPublica
+    Inherits System.Windows.Forms.Form
+
+    'NOTA: o procedimento a seguir é exigido pelo Windows Form Designer
+    'Pode ser modificado usando o Windows Form Designer.  
+    'Não o modifique usando o editor de códigos.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmCadastroPontoIluminacaoPublica))
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
+        Me.GroupBox1 = New System.Windows.Forms.GroupBox()
+        Me.txtIdTare = New System.Windows.Forms.TextBox()
+        Me.txtIdTsitati = New System.Windows.Forms.TextBox()
+        Me.txtIdTgrutar = New System.Windows.Forms.TextBox()
+        Me.txtIdTten = New System.Windows.Forms.TextBox()
+        Me.txtIdTgruten = New System.Windows.Forms.TextBox()
+        Me.txtIdTfascon = New System.Windows.Forms.TextBox()
+        Me.txtIdPonnot = New System.Windows.Forms.TextBox()
+        Me.txtIdTclasubcla = New System.Windows.Forms.TextBox()
+        Me.txtIdUntrd = New System.Windows.Forms.TextBox()
+        Me.txtIdCtmt = New System.Windows.Forms.TextBox()
+        Me.txtIdUntrs = New System.Windows.Forms.TextBox()
+        Me.txtIdSub = New System.Windows.Forms.TextBox()
+        Me.txtIdConj = New System.Windows.Forms.TextBox()
+        Me.txtDescr = New System.Windows.Forms.TextBox()
+        Me.lblDescr = New System.Windows.Forms.Label()
+        Me.lblDat_con = New System.Windows.Forms.Label()
+        Me.dtpDat_con = New System.Windows.Forms.DateTimePicker()
+        Me.chkLiv = New System.Windows.Forms.CheckBox()
+        Me.chkSemred = New System.Windows.Forms.CheckBox()
+        Me.lblFic = New System.Windows.Forms.Label()
+        Me.txtFic = New System.Windows.Forms.TextBox()
+        Me.Panel3 = New System.Windows.Forms.Panel()
+        Me.lblDic = New System.Windows.Forms.Label()
+        Me.txtDic = New System.Windows.Forms.TextBox()
+        Me.lblEne_12 = New System.Windows.Forms.Label()
+        Me.txtEne_12 = New System.Windows.Forms.TextBox()
+        Me.lblEne_11 = New System.Windows.Forms.Label()
+        Me.txtEne_11 = New System.Windows.Forms.TextBox()
+        Me.lblEne_10 = New System.Windows.Forms.Label()
+        Me.txtEne_10 = New System.Windows.Forms.TextBox()
+        Me.lblEne_09 = New System.Windows.Forms.Label()
+        Me.txtEne_09 = New System.Windows.Forms.TextBox()
+        Me.lblEne_06 = New System.Windows.Forms.Label()
+        Me.txtEne_06 = New System.Windows.Forms.TextBox()
+        Me.lblEne_03 = New System.Windows.Forms.Label()
+        Me.txtEne_03 = New System.Windows.Forms.TextBox()
+        Me.lblEne_08 = New System.Windows.Forms.Label()
+        Me.txtEne_08 = New System.Windows.Forms.TextBox()
+        Me.lblEne_05 = New System.Windows.Forms.Label()
+        Me.txtEne_05 = New System.Windows.Forms.TextBox()
+        Me.lblEne_02 = New System.Windows.Forms.Label()
+        Me.txtEne_02 = New System.Windows.Forms.TextBox()
+        Me.lblEne_07 = New System.Windows.Forms.Label()
+        Me.txtEne_07 = New System.Windows.Forms.TextBox()
+        Me.lblEne_04 = New System.Windows.Forms.Label()
+        Me.txtEne_04 = New System.Windows.Forms.TextBox()
+        Me.lblEne_01 = New System.Windows.Forms.Label()
+        Me.txtEne_01 = New System.Windows.Forms.TextBox()
+        Me.lblCar_inst = New System.Windows.Forms.Label()
+        Me.txtCar_inst = New System.Windows.Forms.TextBox()
+        Me.lblTip_cc = New System.Windows.Forms.Label()
+        Me.txtTip_cc = New System.Windows.Forms.TextBox()
+        Me.Panel2 = New System.Windows.Forms.Panel()
+        Me.lblPac = New System.Windows.Forms.Label()
+        Me.txtPac = New System.Windows.Forms.TextBox()
+        Me.lblDescrTare = New System.Windows.Forms.Label()
+        Me.lblCodIdTare = New System.Windows.Forms.Label()
+        Me.txtDescrTare = New System.Windows.Forms.TextBox()
+        Me.txtCodIdTare = New System.Windows.Forms.TextBox()
+        Me.lblDescrTsitati = New System.Windows.Forms.Label()
+        Me.lblCodIdTsitati = New System.Windows.Forms.Label()
+        Me.txtDescrTsitati = New System.Windows.Forms.TextBox()
+        Me.txtCodIdTsitati = New System.Windows.Forms.TextBox()
+        Me.lblDescrTgrutar = New System.Windows.Forms.Label()
+        Me.lblCodIdTgrutar = New System.Windows.Forms.Label()
+        Me.txtDescrTgrutar = New System.Windows.Forms.TextBox()
+        Me.txtCodIdTgrutar = New System.Windows.Forms.TextBox()
+        Me.lblDescrTten = New System.Windows.Forms.Label()
+        Me.txtDescrTten = New System.Windows.Forms.TextBox()
+        Me.lblTenTten = New System.Windows.Forms.Label()
+        Me.txtTenTten = New System.Windows.Forms.TextBox()
+        Me.txtCodIdTten = New System.Windows.Forms.TextBox()
+        Me.lblCodIdTten = New System.Windows.Forms.Label()
+        Me.lblDescrTgruten = New System.Windows.Forms.Label()
+        Me.lblCodIdTgruten = New System.Windows.Forms.Label()
+        Me.txtDescrTgruten = New System.Windows.Forms.TextBox()
+        Me.txtCodIdTgruten = New System.Windows.Forms.TextBox()
+        Me.lblFasesTfascon = New System.Windows.Forms.Label()
+        Me.txtFasesTfascon = New System.Windows.Forms.TextBox()
+        Me.lblQuantFiosTfascon = New System.Windows.Forms.Label()
+        Me.lblCodIdTfascon = New System.Windows.Forms.Label()
+        Me.txtQuantFiosTfascon = New System.Windows.Forms.TextBox()
+        Me.txtCodIdTfascon = New System.Windows.Forms.TextBox()
+        Me.lblDescrTclasubcla = New System.Windows.Forms.Label()
+        Me.lblCodIdTclasubcla = New System.Windows.Forms.Label()
+        Me.txtDescrTclasubcla = New System.Windows.Forms.TextBox()
+        Me.txtCodIdTclasubcla = New System.Windows.Forms.TextBox()
+        Me.lblCodIdPonnot = New System.Windows.Forms.Label()
+        Me.txtCodIdPonnot = New System.Windows.Forms.TextBox()
+        Me.lblCodIdUntrd = New System.Windows.Forms.Label()
+        Me.txtCodIdUntrd = New System.Windows.Forms.TextBox()
+        Me.lblNomCtmt = New System.Windows.Forms.Label()
+        Me.lblCodIdCtmt = New System.Windows.Forms.Label()
+        Me.txtNomCtmt = New System.Windows.Forms.TextBox()
+        Me.txtCodIdCtmt = New System.Windows.Forms.TextBox()
+        Me.lblCodIdUntrs = New System.Windows.Forms.Label()
+        Me.txtCodIdUntrs = New System.Windows.Forms.TextBox()
+        Me.lblNomSub = New System.Windows.Forms.Label()
+        Me.lblCodIdSub = New System.Windows.Forms.Label()
+        Me.txtNomSub = New System.Windows.Forms.TextBox()
+        Me.txtCodIdSub = New System.Windows.Forms.TextBox()
+        Me.Panel1 = New System.Windows.Forms.Panel()
+        Me.chkSistInteConj = New System.Windows.Forms.CheckBox()
+        Me.chkSistSsubtConj = New System.Windows.Forms.CheckBox()
+        Me.lblNomConj = New System.Windows.Forms.Label()
+        Me.lblCodIdConj = New System.Windows.Forms.Label()
+        Me.txtNomConj = New System.Windows.Forms.TextBox()
+        Me.txtCodIdConj = New System.Windows.Forms.TextBox()
+        Me.lblMun = New System.Windows.Forms.Label()
+        Me.txtMun = New System.Windows.Forms.TextBox()
+        Me.txtDist = New System.Windows.Forms.TextBox()
+        Me.lblDist = New System.Windows.Forms.Label()
+        Me.lblCod_id = New System.Windows.Forms.Label()
+        Me.txtCod_id = New System.Windows.Forms.TextBox()
+        Me.txtId = New System.Windows.Forms.TextBox()
+        Me.btLimparAreaLocalizacao = New System.Windows.Forms.Button()
+        Me.btLimparSituacaoAtivacao = New System.Windows.Forms.Button()
+        Me.btLimparGrupoTarifario = New System.Windows.Forms.Button()
+        Me.btLimparTensao = New System.Windows.Forms.Button()
+        Me.btLimparGrupoTensao = New System.Windows.Forms.Button()
+        Me.btLimparFasesConexao = New System.Windows.Forms.Button()
+        Me.btLimparPontoNotavel = New System.Windows.Forms.Button()
+        Me.btLimparTransformadoraDistribuicao = New System.Windows.Forms.Button()
+        Me.btLimparClasse_Subclasse = New System.Windows.Forms.Button()
+        Me.btLimparMediaTensao = New System.Windows.Forms.Button()
+        Me.btLimparTransformadoraSubestacao = New System.Windows.Forms.Button()
+        Me.btLimparSubestacao = New System.Windows.Forms.Button()
+        Me.btLimparConjunto = New System.Windows.Forms.Button()
+        Me.btLocalizaAreaLocalizacao = New System.Windows.Forms.Button()
+        Me.btLocalizaSituacaoAtivacao = New System.Windows.Forms.Button()
+        Me.btLocalizaGrupoTarifario = New System.Windows.Forms.Button()
+        Me.btLocalizaTensao = New System.Windows.Forms.Button()
+        Me.btLocalizaGrupoTensao = New System.Windows.Forms.Button()
+        Me.btLocalizaFasesConexao = New System.Windows.Forms.Button()
+        Me.btLocalizaClasse_Subclasse = New System.Windows.Forms.Button()
+        Me.btLocalizaPontoNotavel = New System.Windows.Forms.Button()
+        Me.btLocalizaTransformadoraDistribuicao = New System.Windows.Forms.Button()
+        Me.btLocalizaMediaTensao = New System.Windows.Forms.Button()
+        Me.btLocalizaTransformadoraSubestacao = New System.Windows.Forms.Button()
+        Me.btLocalizaSubestacao = New System.Windows.Forms.Button()
+        Me.btLocalizaConjunto = New System.Windows.Forms.Button()
+        Me.btNovo = New System.Windows.Forms.ToolStripButton()
+        Me.btSalvar = New System.Windows.Forms.ToolStripButton()
+        Me.btExcluir = New System.Windows.Forms.ToolStripButton()
+        Me.btPesquisar = New System.Windows.Forms.ToolStripButton()
+        Me.btFechar = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStrip1.SuspendLayout()
+        Me.GroupBox1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.btNovo, Me.btSalvar, Me.btExcluir, Me.ToolStripSeparator1, Me.btPesquisar, Me.ToolStripSeparator2, Me.btFechar})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(1013, 54)
+        Me.ToolStrip1.TabIndex = 1
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 54)
+        '
+        'ToolStripSeparator2
+        '
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(6, 54)
+        '
+        'GroupBox1
+        '
+        Me.GroupBox1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.GroupBox1.Controls.Add(Me.txtIdTare)
+        Me.GroupBox1.Controls.Add(Me.txtIdTsitati)
+        Me.GroupBox1.Controls.Add(Me.txtIdTgrutar)
+        Me.GroupBox1.Controls.Add(Me.txtIdTten)
+        Me.GroupBox1.Controls.Add(Me.txtIdTgruten)
+        Me.GroupBox1.Controls.Add(Me.txtIdTfascon)
+        Me.GroupBox1.Controls.Add(Me.txtIdPonnot)
+        Me.GroupBox1.Controls.Add(Me.txtIdTclasubcla)
+        Me.GroupBox1.Controls.Add(Me.txtIdUntrd)
+        Me.GroupBox1.Controls.Add(Me.txtIdCtmt)
+        Me.GroupBox1.Controls.Add(Me.txtIdUntrs)
+        Me.GroupBox1.Controls.Add(Me.txtIdSub)
+        Me.GroupBox1.Controls.Add(Me.txtIdConj)
+        Me.GroupBox1.Controls.Add(Me.btLimparAreaLocalizacao)
+        Me.GroupBox1.Controls.Add(Me.btLimparSituacaoAtivacao)
+        Me.GroupBox1.Controls.Add(Me.btLimparGrupoTarifario)
+        Me.GroupBox1.Controls.Add(Me.btLimparTensao)
+        Me.GroupBox1.Controls.Add(Me.btLimparGrupoTensao)
+        Me.GroupBox1.Controls.Add(Me.btLimparFasesConexao)
+        Me.GroupBox1.Controls.Add(Me.btLimparPontoNotavel)
+        Me.GroupBox1.Controls.Add(Me.btLimparTransformadoraDistribuicao)
+        Me.GroupBox1.Controls.Add(Me.btLimparClasse_Subclasse)
+        Me.GroupBox1.Controls.Add(Me.btLimparMediaTensao)
+        Me.GroupBox1.Controls.Add(Me.btLimparTransformadoraSubestacao)
+        Me.GroupBox1.Controls.Add(Me.btLimparSubestacao)
+        Me.GroupBox1.Controls.Add(Me.btLimparConjunto)
+        Me.GroupBox1.Controls.Add(Me.txtDescr)
+        Me.GroupBox1.Controls.Add(Me.lblDescr)
+        Me.GroupBox1.Controls.Add(Me.lblDat_con)
+        Me.GroupBox1.Controls.Add(Me.dtpDat_con)
+        Me.GroupBox1.Controls.Add(Me.chkLiv)
+        Me.GroupBox1.Controls.Add(Me.chkSemred)
+        Me.GroupBox1.Controls.Add(Me.lblFic)
+        Me.GroupBox1.Controls.Add(Me.txtFic)
+        Me.GroupBox1.Controls.Add(Me.Panel3)
+        Me.GroupBox1.Controls.Add(Me.lblDic)
+        Me.GroupBox1.Controls.Add(Me.txtDic)
+        Me.GroupBox1.Controls.Add(Me.lblEne_12)
+        Me.GroupBox1.Controls.Add(Me.txtEne_12)
+        Me.GroupBox1.Controls.Add(Me.lblEne_11)
+        Me.GroupBox1.Controls.Add(Me.txtEne_11)
+        Me.GroupBox1.Controls.Add(Me.lblEne_10)
+        Me.GroupBox1.Controls.Add(Me.txtEne_10)
+        Me.GroupBox1.Controls.Add(Me.lblEne_09)
+        Me.GroupBox1.Controls.Add(Me.txtEne_09)
+        Me.GroupBox1.Controls.Add(Me.lblEne_06)
+        Me.GroupBox1.Controls.Add(Me.txtEne_06)
+        Me.GroupBox1.Controls.Add(Me.lblEne_03)
+        Me.GroupBox1.Controls.Add(Me.txtEne_03)
+        Me.GroupBox1.Controls.Add(Me.lblEne_08)
+        Me.GroupBox1.Controls.Add(Me.txtEne_08)
+        Me.GroupBox1.Controls.Add(Me.lblEne_05)
+        Me.GroupBox1.Controls.Add(Me.txtEne_05)
+        Me.GroupBox1.Controls.Add(Me.lblEne_02)
+        Me.GroupBox1.Controls.Add(Me.txtEne_02)
+        Me.GroupBox1.Controls.Add(Me.lblEne_07)
+        Me.GroupBox1.Controls.Add(Me.txtEne_07)
+        Me.GroupBox1.Controls.Add(Me.lblEne_04)
+        Me.GroupBox1.Controls.Add(Me.txtEne_04)
+        Me.GroupBox1.Controls.Add(Me.lblEne_01)
+        Me.GroupBox1.Controls.Add(Me.txtEne_01)
+        Me.GroupBox1.Controls.Add(Me.lblCar_inst)
+        Me.GroupBox1.Controls.Add(Me.txtCar_inst)
+        Me.GroupBox1.Controls.Add(Me.lblTip_cc)
+        Me.GroupBox1.Controls.Add(Me.txtTip_cc)
+        Me.GroupBox1.Controls.Add(Me.Panel2)
+        Me.GroupBox1.Controls.Add(Me.lblPac)
+        Me.GroupBox1.Controls.Add(Me.txtPac)
+        Me.GroupBox1.Controls.Add(Me.lblDescrTare)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdTare)
+        Me.GroupBox1.Controls.Add(Me.txtDescrTare)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaAreaLocalizacao)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdTare)
+        Me.GroupBox1.Controls.Add(Me.lblDescrTsitati)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdTsitati)
+        Me.GroupBox1.Controls.Add(Me.txtDescrTsitati)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaSituacaoAtivacao)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdTsitati)
+        Me.GroupBox1.Controls.Add(Me.lblDescrTgrutar)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdTgrutar)
+        Me.GroupBox1.Controls.Add(Me.txtDescrTgrutar)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaGrupoTarifario)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdTgrutar)
+        Me.GroupBox1.Controls.Add(Me.lblDescrTten)
+        Me.GroupBox1.Controls.Add(Me.txtDescrTten)
+        Me.GroupBox1.Controls.Add(Me.lblTenTten)
+        Me.GroupBox1.Controls.Add(Me.txtTenTten)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaTensao)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdTten)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdTten)
+        Me.GroupBox1.Controls.Add(Me.lblDescrTgruten)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdTgruten)
+        Me.GroupBox1.Controls.Add(Me.txtDescrTgruten)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaGrupoTensao)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdTgruten)
+        Me.GroupBox1.Controls.Add(Me.lblFasesTfascon)
+        Me.GroupBox1.Controls.Add(Me.txtFasesTfascon)
+        Me.GroupBox1.Controls.Add(Me.lblQuantFiosTfascon)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdTfascon)
+        Me.GroupBox1.Controls.Add(Me.txtQuantFiosTfascon)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaFasesConexao)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdTfascon)
+        Me.GroupBox1.Controls.Add(Me.lblDescrTclasubcla)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdTclasubcla)
+        Me.GroupBox1.Controls.Add(Me.txtDescrTclasubcla)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaClasse_Subclasse)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdTclasubcla)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdPonnot)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaPontoNotavel)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdPonnot)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdUntrd)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaTransformadoraDistribuicao)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdUntrd)
+        Me.GroupBox1.Controls.Add(Me.lblNomCtmt)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdCtmt)
+        Me.GroupBox1.Controls.Add(Me.txtNomCtmt)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaMediaTensao)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdCtmt)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdUntrs)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaTransformadoraSubestacao)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdUntrs)
+        Me.GroupBox1.Controls.Add(Me.lblNomSub)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdSub)
+        Me.GroupBox1.Controls.Add(Me.txtNomSub)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaSubestacao)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdSub)
+        Me.GroupBox1.Controls.Add(Me.Panel1)
+        Me.GroupBox1.Controls.Add(Me.chkSistInteConj)
+        Me.GroupBox1.Controls.Add(Me.chkSistSsubtConj)
+        Me.GroupBox1.Controls.Add(Me.lblNomConj)
+        Me.GroupBox1.Controls.Add(Me.lblCodIdConj)
+        Me.GroupBox1.Controls.Add(Me.txtNomConj)
+        Me.GroupBox1.Controls.Add(Me.btLocalizaConjunto)
+        Me.GroupBox1.Controls.Add(Me.txtCodIdConj)
+        Me.GroupBox1.Controls.Add(Me.lblMun)
+        Me.GroupBox1.Controls.Add(Me.txtMun)
+        Me.GroupBox1.Controls.Add(Me.txtDist)
+        Me.GroupBox1.Controls.Add(Me.lblDist)
+        Me.GroupBox1.Controls.Add(Me.lblCod_id)
+        Me.GroupBox1.Controls.Add(Me.txtCod_id)
+        Me.GroupBox1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.GroupBox1.Location = New System.Drawing.Point(12, 57)
+        Me.GroupBox1.Name = "GroupBox1"
+        Me.GroupBox1.Padding = New System.Windows.Forms.Padding(15, 3, 15, 7)
+        Me.GroupBox1.Size = New System.Drawing.Size(989, 538)
+        Me.GroupBox1.TabIndex = 0
+        Me.GroupBox1.TabStop = False
+        Me.GroupBox1.Text = "Dados - Ponto de Iluminação Pública"
+        '
+        'txtIdTare
+        '
+        Me.txtIdTare.Enabled = False
+        Me.txtIdTare.Location = New System.Drawing.Point(1012, 313)
+        Me.txtIdTare.Name = "txtIdTare"
+        Me.txtIdTare.ReadOnly = True
+        Me.txtIdTare.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdTare.TabIndex = 228
+        Me.txtIdTare.TabStop = False
+        Me.txtIdTare.Visible = False
+        '
+        'txtIdTsitati
+        '
+        Me.txtIdTsitati.Enabled = False
+        Me.txtIdTsitati.Location = New System.Drawing.Point(1012, 284)
+        Me.txtIdTsitati.Name = "txtIdTsitati"
+        Me.txtIdTsitati.ReadOnly = True
+        Me.txtIdTsitati.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdTsitati.TabIndex = 227
+        Me.txtIdTsitati.TabStop = False
+        Me.txtIdTsitati.Visible = False
+        '
+        'txtIdTgrutar
+        '
+        Me.txtIdTgrutar.Enabled = False
+        Me.txtIdTgrutar.Location = New System.Drawing.Point(1012, 256)
+        Me.txtIdTgrutar.Name = "txtIdTgrutar"
+        Me.txtIdTgrutar.ReadOnly = True
+        Me.txtIdTgrutar.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdTgrutar.TabIndex = 226
+        Me.txtIdTgrutar.TabStop = False
+        Me.txtIdTgrutar.Visible = False
+        '
+        'txtIdTten
+        '
+        Me.txtIdTten.Enabled = False
+        Me.txtIdTten.Location = New System.Drawing.Point(1012, 229)
+        Me.txtIdTten.Name = "txtIdTten"
+        Me.txtIdTten.ReadOnly = True
+        Me.txtIdTten.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdTten.TabIndex = 225
+        Me.txtIdTten.TabStop = False
+        Me.txtIdTten.Visible = False
+        '
+        'txtIdTgruten
+        '
+        Me.txtIdTgruten.Enabled = False
+        Me.txtIdTgruten.Location = New System.Drawing.Point(1012, 200)
+        Me.txtIdTgruten.Name = "txtIdTgruten"
+        Me.txtIdTgruten.ReadOnly = True
+        Me.txtIdTgruten.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdTgruten.TabIndex = 224
+        Me.txtIdTgruten.TabStop = False
+        Me.txtIdTgruten.Visible = False
+        '
+        'txtIdTfascon
+        '
+        Me.txtIdTfascon.Enabled = False
+        Me.txtIdTfascon.Location = New System.Drawing.Point(1012, 171)
+        Me.txtIdTfascon.Name = "txtIdTfascon"
+        Me.txtIdTfascon.ReadOnly = True
+        Me.txtIdTfascon.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdTfascon.TabIndex = 223
+        Me.txtIdTfascon.TabStop = False
+        Me.txtIdTfascon.Visible = False
+        '
+        'txtIdPonnot
+        '
+        Me.txtIdPonnot.Enabled = False
+        Me.txtIdPonnot.Location = New System.Drawing.Point(1068, 142)
+        Me.txtIdPonnot.Name = "txtIdPonnot"
+        Me.txtIdPonnot.ReadOnly = True
+        Me.txtIdPonnot.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdPonnot.TabIndex = 222
+        Me.txtIdPonnot.TabStop = False
+        Me.txtIdPonnot.Visible = False
+        '
+        'txtIdTclasubcla
+        '
+        Me.txtIdTclasubcla.Enabled = False
+        Me.txtIdTclasubcla.Location = New System.Drawing.Point(1012, 142)
+        Me.txtIdTclasubcla.Name = "txtIdTclasubcla"
+        Me.txtIdTclasubcla.ReadOnly = True
+        Me.txtIdTclasubcla.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdTclasubcla.TabIndex = 221
+        Me.txtIdTclasubcla.TabStop = False
+        Me.txtIdTclasubcla.Visible = False
+        '
+        'txtIdUntrd
+        '
+        Me.txtIdUntrd.Enabled = False
+        Me.txtIdUntrd.Location = New System.Drawing.Point(1068, 115)
+        Me.txtIdUntrd.Name = "txtIdUntrd"
+        Me.txtIdUntrd.ReadOnly = True
+        Me.txtIdUntrd.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdUntrd.TabIndex = 220
+        Me.txtIdUntrd.TabStop = False
+        Me.txtIdUntrd.Visible = False
+        '
+        'txtIdCtmt
+        '
+        Me.txtIdCtmt.Enabled = False
+        Me.txtIdCtmt.Location = New System.Drawing.Point(1012, 115)
+        Me.txtIdCtmt.Name = "txtIdCtmt"
+        Me.txtIdCtmt.ReadOnly = True
+        Me.txtIdCtmt.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdCtmt.TabIndex = 219
+        Me.txtIdCtmt.TabStop = False
+        Me.txtIdCtmt.Visible = False
+        '
+        'txtIdUntrs
+        '
+        Me.txtIdUntrs.Enabled = False
+        Me.txtIdUntrs.Location = New System.Drawing.Point(1068, 90)
+        Me.txtIdUntrs.Name = "txtIdUntrs"
+        Me.txtIdUntrs.ReadOnly = True
+        Me.txtIdUntrs.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdUntrs.TabIndex = 218
+        Me.txtIdUntrs.TabStop = False
+        Me.txtIdUntrs.Visible = False
+        '
+        'txtIdSub
+        '
+        Me.txtIdSub.Enabled = False
+        Me.txtIdSub.Location = New System.Drawing.Point(1012, 90)
+        Me.txtIdSub.Name = "txtIdSub"
+        Me.txtIdSub.ReadOnly = True
+        Me.txtIdSub.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdSub.TabIndex = 217
+        Me.txtIdSub.TabStop = False
+        Me.txtIdSub.Visible = False
+        '
+        'txtIdConj
+        '
+        Me.txtIdConj.Enabled = False
+        Me.txtIdConj.Location = New System.Drawing.Point(1012, 58)
+        Me.txtIdConj.Name = "txtIdConj"
+        Me.txtIdConj.ReadOnly = True
+        Me.txtIdConj.Size = New System.Drawing.Size(50, 23)
+        Me.txtIdConj.TabIndex = 216
+        Me.txtIdConj.TabStop = False
+        Me.txtIdConj.Visible = False
+        '
+        'txtDescr
+        '
+        Me.txtDescr.AccessibleDescription = "Descrição Livre"
+        Me.txtDescr.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescr.Location = New System.Drawing.Point(385, 500)
+        Me.txtDescr.MaxLength = 255
+        Me.txtDescr.Multiline = True
+        Me.txtDescr.Name = "txtDescr"
+        Me.txtDescr.Size = New System.Drawing.Size(590, 22)
+        Me.txtDescr.TabIndex = 63
+        '
+        'lblDescr
+        '
+        Me.lblDescr.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDescr.Location = New System.Drawing.Point(290, 504)
+        Me.lblDescr.Name = "lblDescr"
+        Me.lblDescr.Size = New System.Drawing.Size(89, 15)
+        Me.lblDescr.TabIndex = 215
+        Me.lblDescr.Text = "Descrição Livre:"
+        '
+        'lblDat_con
+        '
+        Me.lblDat_con.AutoSize = True
+        Me.lblDat_con.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDat_con.Location = New System.Drawing.Point(84, 504)
+        Me.lblDat_con.Name = "lblDat_con"
+        Me.lblDat_con.Size = New System.Drawing.Size(83, 15)
+        Me.lblDat_con.TabIndex = 212
+        Me.lblDat_con.Text = "Data Conexão:"
+        '
+        'dtpDat_con
+        '
+        Me.dtpDat_con.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.dtpDat_con.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
+        Me.dtpDat_con.Location = New System.Drawing.Point(173, 500)
+        Me.dtpDat_con.Name = "dtpDat_con"
+        Me.dtpDat_con.Size = New System.Drawing.Size(95, 23)
+        Me.dtpDat_con.TabIndex = 62
+        '
+        'chkLiv
+        '
+        Me.chkLiv.AutoSize = True
+        Me.chkLiv.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkLiv.Location = New System.Drawing.Point(714, 471)
+        Me.chkLiv.Name = "chkLiv"
+        Me.chkLiv.Size = New System.Drawing.Size(237, 19)
+        Me.chkLiv.TabIndex = 61
+        Me.chkLiv.Text = "Consumidor Livre ou Parcialmente Livre"
+        '
+        'chkSemred
+        '
+        Me.chkSemred.AutoSize = True
+        Me.chkSemred.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkSemred.Location = New System.Drawing.Point(324, 471)
+        Me.chkSemred.Name = "chkSemred"
+        Me.chkSemred.Size = New System.Drawing.Size(324, 19)
+        Me.chkSemred.TabIndex = 60
+        Me.chkSemred.Text = "Consumidor não Possui Rede Associada de Baixa Tensão"
+        '
+        'lblFic
+        '
+        Me.lblFic.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblFic.AutoSize = True
+        Me.lblFic.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblFic.Location = New System.Drawing.Point(770, 445)
+        Me.lblFic.Name = "lblFic"
+        Me.lblFic.Size = New System.Drawing.Size(120, 15)
+        Me.lblFic.TabIndex = 209
+        Me.lblFic.Text = "FIC Apurado Período:"
+        Me.lblFic.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtFic
+        '
+        Me.txtFic.AccessibleDescription = "FIC Apurado  Período"
+        Me.txtFic.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtFic.Location = New System.Drawing.Point(891, 441)
+        Me.txtFic.MaxLength = 14
+        Me.txtFic.Name = "txtFic"
+        Me.txtFic.Size = New System.Drawing.Size(84, 23)
+        Me.txtFic.TabIndex = 58
+        Me.txtFic.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'Panel3
+        '
+        Me.Panel3.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Panel3.BackColor = System.Drawing.Color.Silver
+        Me.Panel3.Location = New System.Drawing.Point(12, 434)
+        Me.Panel3.Name = "Panel3"
+        Me.Panel3.Size = New System.Drawing.Size(961, 1)
+        Me.Panel3.TabIndex = 207
+        '
+        'lblDic
+        '
+        Me.lblDic.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblDic.AutoSize = True
+        Me.lblDic.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDic.Location = New System.Drawing.Point(529, 445)
+        Me.lblDic.Name = "lblDic"
+        Me.lblDic.Size = New System.Drawing.Size(145, 15)
+        Me.lblDic.TabIndex = 206
+        Me.lblDic.Text = "DIC Apur. Período (horas):"
+        Me.lblDic.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtDic
+        '
+        Me.txtDic.AccessibleDescription = "DIC Apur. Período (horas)"
+        Me.txtDic.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDic.Location = New System.Drawing.Point(680, 441)
+        Me.txtDic.MaxLength = 14
+        Me.txtDic.Name = "txtDic"
+        Me.txtDic.Size = New System.Drawing.Size(84, 23)
+        Me.txtDic.TabIndex = 57
+        Me.txtDic.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblEne_12
+        '
+        Me.lblEne_12.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblEne_12.AutoSize = True
+        Me.lblEne_12.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEne_12.Location = New System.Drawing.Point(752, 409)
+        Me.lblEne_12.Name = "lblEne_12"
+        Me.lblEne_12.Size = New System.Drawing.Size(133, 15)
+        Me.lblEne_12.TabIndex = 204
+        Me.lblEne_12.Text = "kWh Estim. 12º Período:"
+        Me.lblEne_12.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtEne_12
+        '
+        Me.txtEne_12.AccessibleDescription = "kWh Estim. 12º Período"
+        Me.txtEne_12.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtEne_12.Location = New System.Drawing.Point(891, 405)
+        Me.txtEne_12.MaxLength = 14
+        Me.txtEne_12.Name = "txtEne_12"
+        Me.txtEne_12.Size = New System.Drawing.Size(84, 23)
+        Me.txtEne_12.TabIndex = 54
+        Me.txtEne_12.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblEne_11
+        '
+        Me.lblEne_11.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblEne_11.AutoSize = True
+        Me.lblEne_11.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEne_11.Location = New System.Drawing.Point(515, 409)
+        Me.lblEne_11.Name = "lblEne_11"
+        Me.lblEne_11.Size = New System.Drawing.Size(133, 15)
+        Me.lblEne_11.TabIndex = 203
+        Me.lblEne_11.Text = "kWh Estim. 11º Período:"
+        Me.lblEne_11.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtEne_11
+        '
+        Me.txtEne_11.AccessibleDescription = "kWh Estim. 11º Período"
+        Me.txtEne_11.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtEne_11.Location = New System.Drawing.Point(650, 405)
+        Me.txtEne_11.MaxLength = 14
+        Me.txtEne_11.Name = "txtEne_11"
+        Me.txtEne_11.Size = New System.Drawing.Size(84, 23)
+        Me.txtEne_11.TabIndex = 53
+        Me.txtEne_11.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblEne_10
+        '
+        Me.lblEne_10.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblEne_10.AutoSize = True
+        Me.lblEne_10.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEne_10.Location = New System.Drawing.Point(275, 409)
+        Me.lblEne_10.Name = "lblEne_10"
+        Me.lblEne_10.Size = New System.Drawing.Size(133, 15)
+        Me.lblEne_10.TabIndex = 202
+        Me.lblEne_10.Text = "kWh Estim. 10º Período:"
+        Me.lblEne_10.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtEne_10
+        '
+        Me.txtEne_10.AccessibleDescription = "kWh Estim. 10º Período"
+        Me.txtEne_10.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtEne_10.Location = New System.Drawing.Point(414, 405)
+        Me.txtEne_10.MaxLength = 14
+        Me.txtEne_10.Name = "txtEne_10"
+        Me.txtEne_10.Size = New System.Drawing.Size(84, 23)
+        Me.txtEne_10.TabIndex = 52
+        Me.txtEne_10.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblEne_09
+        '
+        Me.lblEne_09.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblEne_09.AutoSize = True
+        Me.lblEne_09.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEne_09.Location = New System.Drawing.Point(42, 409)
+        Me.lblEne_09.Name = "lblEne_09"
+        Me.lblEne_09.Size = New System.Drawing.Size(127, 15)
+        Me.lblEne_09.TabIndex = 201
+        Me.lblEne_09.Text = "kWh Estim. 9º Período:"
+        Me.lblEne_09.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtEne_09
+        '
+        Me.txtEne_09.AccessibleDescription = "kWh Estim. 9º Período"
+        Me.txtEne_09.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtEne_09.Location = New System.Drawing.Point(173, 405)
+        Me.txtEne_09.MaxLength = 14
+        Me.txtEne_09.Name = "txtEne_09"
+        Me.txtEne_09.Size = New System.Drawing.Size(84, 23)
+        Me.txtEne_09.TabIndex = 51
+        Me.txtEne_09.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblEne_06
+        '
+        Me.lblEne_06.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblEne_06.AutoSize = True
+        Me.lblEne_06.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEne_06.Location = New System.Drawing.Point(281, 380)
+        Me.lblEne_06.Name = "lblEne_06"
+        Me.lblEne_06.Size = New System.Drawing.Size(127, 15)
+        Me.lblEne_06.TabIndex = 200
+        Me.lblEne_06.Text = "kWh Estim. 6º Período:"
+        Me.lblEne_06.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtEne_06
+        '
+        Me.txtEne_06.AccessibleDescription = "kWh Estim. 6º Período"
+        Me.txtEne_06.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtEne_06.Location = New System.Drawing.Point(414, 376)
+        Me.txtEne_06.MaxLength = 14
+        Me.txtEne_06.Name = "txtEne_06"
+        Me.txtEne_06.Size = New System.Drawing.Size(84, 23)
+        Me.txtEne_06.TabIndex = 48
+        Me.txtEne_06.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblEne_03
+        '
+        Me.lblEne_03.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblEne_03.AutoSize = True
+        Me.lblEne_03.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEne_03.Location = New System.Drawing.Point(521, 352)
+        Me.lblEne_03.Name = "lblEne_03"
+        Me.lblEne_03.Size = New System.Drawing.Size(127, 15)
+        Me.lblEne_03.TabIndex = 199
+        Me.lblEne_03.Text = "kWh Estim. 3º Período:"
+        Me.lblEne_03.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtEne_03
+        '
+        Me.txtEne_03.AccessibleDescription = "kWh Estim. 3º Período"
+        Me.txtEne_03.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtEne_03.Location = New System.Drawing.Point(650, 348)
+        Me.txtEne_03.MaxLength = 14
+        Me.txtEne_03.Name = "txtEne_03"
+        Me.txtEne_03.Size = New System.Drawing.Size(84, 23)
+        Me.txtEne_03.TabIndex = 45
+        Me.txtEne_03.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblEne_08
+        '
+        Me.lblEne_08.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblEne_08.AutoSize = True
+        Me.lblEne_08.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEne_08.Location = New System.Drawing.Point(758, 380)
+        Me.lblEne_08.Name = "lblEne_08"
+        Me.lblEne_08.Size = New System.Drawing.Size(127, 15)
+        Me.lblEne_08.TabIndex = 198
+        Me.lblEne_08.Text = "kWh Estim. 8º Período:"
+        Me.lblEne_08.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtEne_08
+        '
+        Me.txtEne_08.AccessibleDescription = "kWh Estim. 8º Período"
+        Me.txtEne_08.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtEne_08.Location = New System.Drawing.Point(891, 376)
+        Me.txtEne_08.MaxLength = 14
+        Me.txtEne_08.Name = "txtEne_08"
+        Me.txtEne_08.Size = New System.Drawing.Size(84, 23)
+        Me.txtEne_08.TabIndex = 50
+        Me.txtEne_08.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblEne_05
+        '
+        Me.lblEne_05.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblEne_05.AutoSize = True
+        Me.lblEne_05.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEne_05.Location = New System.Drawing.Point(42, 380)
+        Me.lblEne_05.Name = "lblEne_05"
+        Me.lblEne_05.Size = New System.Drawing.Size(127, 15)
+        Me.lblEne_05.TabIndex = 197
+        Me.lblEne_05.Text = "kWh Estim. 5º Período:"
+        Me.lblEne_05.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtEne_05
+        '
+        Me.txtEne_05.AccessibleDescription = "kWh Estim. 5º Período"
+        Me.txtEne_05.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtEne_05.Location = New System.Drawing.Point(173, 376)
+        Me.txtEne_05.MaxLength = 14
+        Me.txtEne_05.Name = "txtEne_05"
+        Me.txtEne_05.Size = New System.Drawing.Size(84, 23)
+        Me.txtEne_05.TabIndex = 47
+        Me.txtEne_05.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblEne_02
+        '
+        Me.lblEne_02.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblEne_02.AutoSize = True
+        Me.lblEne_02.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEne_02.Location = New System.Drawing.Point(281, 352)
+        Me.lblEne_02.Name = "lblEne_02"
+        Me.lblEne_02.Size = New System.Drawing.Size(127, 15)
+        Me.lblEne_02.TabIndex = 196
+        Me.lblEne_02.Text = "kWh Estim. 2º Período:"
+        Me.lblEne_02.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtEne_02
+        '
+        Me.txtEne_02.AccessibleDescription = "kWh Estim. 2º Período"
+        Me.txtEne_02.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtEne_02.Location = New System.Drawing.Point(414, 348)
+        Me.txtEne_02.MaxLength = 14
+        Me.txtEne_02.Name = "txtEne_02"
+        Me.txtEne_02.Size = New System.Drawing.Size(84, 23)
+        Me.txtEne_02.TabIndex = 44
+        Me.txtEne_02.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblEne_07
+        '
+        Me.lblEne_07.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblEne_07.AutoSize = True
+        Me.lblEne_07.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEne_07.Location = New System.Drawing.Point(521, 380)
+        Me.lblEne_07.Name = "lblEne_07"
+        Me.lblEne_07.Size = New System.Drawing.Size(127, 15)
+        Me.lblEne_07.TabIndex = 195
+        Me.lblEne_07.Text = "kWh Estim. 7º Período:"
+        Me.lblEne_07.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtEne_07
+        '
+        Me.txtEne_07.AccessibleDescription = "kWh Estim. 7º Período"
+        Me.txtEne_07.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtEne_07.Location = New System.Drawing.Point(650, 376)
+        Me.txtEne_07.MaxLength = 14
+        Me.txtEne_07.Name = "txtEne_07"
+        Me.txtEne_07.Size = New System.Drawing.Size(84, 23)
+        Me.txtEne_07.TabIndex = 49
+        Me.txtEne_07.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblEne_04
+        '
+        Me.lblEne_04.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblEne_04.AutoSize = True
+        Me.lblEne_04.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEne_04.Location = New System.Drawing.Point(758, 352)
+        Me.lblEne_04.Name = "lblEne_04"
+        Me.lblEne_04.Size = New System.Drawing.Size(127, 15)
+        Me.lblEne_04.TabIndex = 194
+        Me.lblEne_04.Text = "kWh Estim. 4º Período:"
+        Me.lblEne_04.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtEne_04
+        '
+        Me.txtEne_04.AccessibleDescription = "kWh Estim. 4º Período"
+        Me.txtEne_04.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtEne_04.Location = New System.Drawing.Point(891, 348)
+        Me.txtEne_04.MaxLength = 14
+        Me.txtEne_04.Name = "txtEne_04"
+        Me.txtEne_04.Size = New System.Drawing.Size(84, 23)
+        Me.txtEne_04.TabIndex = 46
+        Me.txtEne_04.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblEne_01
+        '
+        Me.lblEne_01.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblEne_01.AutoSize = True
+        Me.lblEne_01.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblEne_01.Location = New System.Drawing.Point(42, 352)
+        Me.lblEne_01.Name = "lblEne_01"
+        Me.lblEne_01.Size = New System.Drawing.Size(127, 15)
+        Me.lblEne_01.TabIndex = 193
+        Me.lblEne_01.Text = "kWh Estim. 1º Período:"
+        Me.lblEne_01.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtEne_01
+        '
+        Me.txtEne_01.AccessibleDescription = "kWh Estim. 1º Período:"
+        Me.txtEne_01.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtEne_01.Location = New System.Drawing.Point(173, 348)
+        Me.txtEne_01.MaxLength = 14
+        Me.txtEne_01.Name = "txtEne_01"
+        Me.txtEne_01.Size = New System.Drawing.Size(84, 23)
+        Me.txtEne_01.TabIndex = 43
+        Me.txtEne_01.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblCar_inst
+        '
+        Me.lblCar_inst.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCar_inst.AutoSize = True
+        Me.lblCar_inst.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCar_inst.Location = New System.Drawing.Point(50, 473)
+        Me.lblCar_inst.Name = "lblCar_inst"
+        Me.lblCar_inst.Size = New System.Drawing.Size(119, 15)
+        Me.lblCar_inst.TabIndex = 180
+        Me.lblCar_inst.Text = "Carga Instalada (kW):"
+        Me.lblCar_inst.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtCar_inst
+        '
+        Me.txtCar_inst.AccessibleDescription = "Carga Instalada (kW)"
+        Me.txtCar_inst.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCar_inst.Location = New System.Drawing.Point(173, 469)
+        Me.txtCar_inst.MaxLength = 14
+        Me.txtCar_inst.Name = "txtCar_inst"
+        Me.txtCar_inst.Size = New System.Drawing.Size(84, 23)
+        Me.txtCar_inst.TabIndex = 59
+        Me.txtCar_inst.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'lblTip_cc
+        '
+        Me.lblTip_cc.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblTip_cc.AutoSize = True
+        Me.lblTip_cc.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTip_cc.Location = New System.Drawing.Point(261, 445)
+        Me.lblTip_cc.Name = "lblTip_cc"
+        Me.lblTip_cc.Size = New System.Drawing.Size(172, 15)
+        Me.lblTip_cc.TabIndex = 178
+        Me.lblTip_cc.Text = "Código Tipol. Curva Associada:"
+        Me.lblTip_cc.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtTip_cc
+        '
+        Me.txtTip_cc.AccessibleDescription = "Código Tipol. Curva Carga Associada"
+        Me.txtTip_cc.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtTip_cc.Location = New System.Drawing.Point(439, 441)
+        Me.txtTip_cc.MaxLength = 20
+        Me.txtTip_cc.Name = "txtTip_cc"
+        Me.txtTip_cc.Size = New System.Drawing.Size(84, 23)
+        Me.txtTip_cc.TabIndex = 56
+        '
+        'Panel2
+        '
+        Me.Panel2.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Panel2.BackColor = System.Drawing.Color.Silver
+        Me.Panel2.Location = New System.Drawing.Point(12, 341)
+        Me.Panel2.Name = "Panel2"
+        Me.Panel2.Size = New System.Drawing.Size(962, 1)
+        Me.Panel2.TabIndex = 176
+        '
+        'lblPac
+        '
+        Me.lblPac.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblPac.AutoSize = True
+        Me.lblPac.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblPac.Location = New System.Drawing.Point(14, 445)
+        Me.lblPac.Name = "lblPac"
+        Me.lblPac.Size = New System.Drawing.Size(155, 15)
+        Me.lblPac.TabIndex = 175
+        Me.lblPac.Text = "Ponto Acopl. Comum Elétr.:"
+        Me.lblPac.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtPac
+        '
+        Me.txtPac.AccessibleDescription = "Ponto Acoplam. Comum Elétr."
+        Me.txtPac.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtPac.Location = New System.Drawing.Point(173, 441)
+        Me.txtPac.MaxLength = 20
+        Me.txtPac.Name = "txtPac"
+        Me.txtPac.Size = New System.Drawing.Size(84, 23)
+        Me.txtPac.TabIndex = 55
+        '
+        'lblDescrTare
+        '
+        Me.lblDescrTare.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblDescrTare.AutoSize = True
+        Me.lblDescrTare.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDescrTare.Location = New System.Drawing.Point(319, 315)
+        Me.lblDescrTare.Name = "lblDescrTare"
+        Me.lblDescrTare.Size = New System.Drawing.Size(152, 15)
+        Me.lblDescrTare.TabIndex = 173
+        Me.lblDescrTare.Text = "Descrição Área Localização:"
+        Me.lblDescrTare.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCodIdTare
+        '
+        Me.lblCodIdTare.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdTare.AutoSize = True
+        Me.lblCodIdTare.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdTare.Location = New System.Drawing.Point(13, 316)
+        Me.lblCodIdTare.Name = "lblCodIdTare"
+        Me.lblCodIdTare.Size = New System.Drawing.Size(156, 15)
+        Me.lblCodIdTare.TabIndex = 172
+        Me.lblCodIdTare.Text = "Código Área de Localização:"
+        Me.lblCodIdTare.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtDescrTare
+        '
+        Me.txtDescrTare.AccessibleDescription = "Descrição Área de Localização"
+        Me.txtDescrTare.BackColor = System.Drawing.SystemColors.Control
+        Me.txtDescrTare.Enabled = False
+        Me.txtDescrTare.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescrTare.Location = New System.Drawing.Point(476, 312)
+        Me.txtDescrTare.MaxLength = 255
+        Me.txtDescrTare.Name = "txtDescrTare"
+        Me.txtDescrTare.Size = New System.Drawing.Size(499, 23)
+        Me.txtDescrTare.TabIndex = 171
+        '
+        'txtCodIdTare
+        '
+        Me.txtCodIdTare.AccessibleDescription = "Código Área de Localização"
+        Me.txtCodIdTare.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdTare.Location = New System.Drawing.Point(173, 312)
+        Me.txtCodIdTare.MaxLength = 2
+        Me.txtCodIdTare.Name = "txtCodIdTare"
+        Me.txtCodIdTare.Size = New System.Drawing.Size(84, 23)
+        Me.txtCodIdTare.TabIndex = 40
+        '
+        'lblDescrTsitati
+        '
+        Me.lblDescrTsitati.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblDescrTsitati.AutoSize = True
+        Me.lblDescrTsitati.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDescrTsitati.Location = New System.Drawing.Point(313, 288)
+        Me.lblDescrTsitati.Name = "lblDescrTsitati"
+        Me.lblDescrTsitati.Size = New System.Drawing.Size(158, 15)
+        Me.lblDescrTsitati.TabIndex = 168
+        Me.lblDescrTsitati.Text = "Descrição Situação Ativação:"
+        Me.lblDescrTsitati.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCodIdTsitati
+        '
+        Me.lblCodIdTsitati.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdTsitati.AutoSize = True
+        Me.lblCodIdTsitati.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdTsitati.Location = New System.Drawing.Point(23, 288)
+        Me.lblCodIdTsitati.Name = "lblCodIdTsitati"
+        Me.lblCodIdTsitati.Size = New System.Drawing.Size(146, 15)
+        Me.lblCodIdTsitati.TabIndex = 167
+        Me.lblCodIdTsitati.Text = "Código Situação Ativação:"
+        Me.lblCodIdTsitati.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtDescrTsitati
+        '
+        Me.txtDescrTsitati.AccessibleDescription = "Descrição Situação Ativação"
+        Me.txtDescrTsitati.BackColor = System.Drawing.SystemColors.Control
+        Me.txtDescrTsitati.Enabled = False
+        Me.txtDescrTsitati.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescrTsitati.Location = New System.Drawing.Point(476, 284)
+        Me.txtDescrTsitati.MaxLength = 255
+        Me.txtDescrTsitati.Name = "txtDescrTsitati"
+        Me.txtDescrTsitati.Size = New System.Drawing.Size(499, 23)
+        Me.txtDescrTsitati.TabIndex = 166
+        '
+        'txtCodIdTsitati
+        '
+        Me.txtCodIdTsitati.AccessibleDescription = "Código Situação Ativação"
+        Me.txtCodIdTsitati.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdTsitati.Location = New System.Drawing.Point(173, 284)
+        Me.txtCodIdTsitati.MaxLength = 2
+        Me.txtCodIdTsitati.Name = "txtCodIdTsitati"
+        Me.txtCodIdTsitati.Size = New System.Drawing.Size(84, 23)
+        Me.txtCodIdTsitati.TabIndex = 37
+        '
+        'lblDescrTgrutar
+        '
+        Me.lblDescrTgrutar.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblDescrTgrutar.AutoSize = True
+        Me.lblDescrTgrutar.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDescrTgrutar.Location = New System.Drawing.Point(327, 260)
+        Me.lblDescrTgrutar.Name = "lblDescrTgrutar"
+        Me.lblDescrTgrutar.Size = New System.Drawing.Size(144, 15)
+        Me.lblDescrTgrutar.TabIndex = 163
+        Me.lblDescrTgrutar.Text = "Descrição Grupo Tarifário:"
+        Me.lblDescrTgrutar.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCodIdTgrutar
+        '
+        Me.lblCodIdTgrutar.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdTgrutar.AutoSize = True
+        Me.lblCodIdTgrutar.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdTgrutar.Location = New System.Drawing.Point(37, 260)
+        Me.lblCodIdTgrutar.Name = "lblCodIdTgrutar"
+        Me.lblCodIdTgrutar.Size = New System.Drawing.Size(132, 15)
+        Me.lblCodIdTgrutar.TabIndex = 162
+        Me.lblCodIdTgrutar.Text = "Código Grupo Tarifário:"
+        Me.lblCodIdTgrutar.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtDescrTgrutar
+        '
+        Me.txtDescrTgrutar.AccessibleDescription = "Descrição Grupo Tarifário"
+        Me.txtDescrTgrutar.BackColor = System.Drawing.SystemColors.Control
+        Me.txtDescrTgrutar.Enabled = False
+        Me.txtDescrTgrutar.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescrTgrutar.Location = New System.Drawing.Point(476, 256)
+        Me.txtDescrTgrutar.MaxLength = 50
+        Me.txtDescrTgrutar.Name = "txtDescrTgrutar"
+        Me.txtDescrTgrutar.Size = New System.Drawing.Size(499, 23)
+        Me.txtDescrTgrutar.TabIndex = 161
+        '
+        'txtCodIdTgrutar
+        '
+        Me.txtCodIdTgrutar.AccessibleDescription = "Código Grupo Tarifário"
+        Me.txtCodIdTgrutar.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdTgrutar.Location = New System.Drawing.Point(173, 256)
+        Me.txtCodIdTgrutar.MaxLength = 4
+        Me.txtCodIdTgrutar.Name = "txtCodIdTgrutar"
+        Me.txtCodIdTgrutar.Size = New System.Drawing.Size(84, 23)
+        Me.txtCodIdTgrutar.TabIndex = 34
+        '
+        'lblDescrTten
+        '
+        Me.lblDescrTten.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblDescrTten.AutoSize = True
+        Me.lblDescrTten.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDescrTten.Location = New System.Drawing.Point(485, 232)
+        Me.lblDescrTten.Name = "lblDescrTten"
+        Me.lblDescrTten.Size = New System.Drawing.Size(118, 15)
+        Me.lblDescrTten.TabIndex = 158
+        Me.lblDescrTten.Text = "Descrição da Tensão:"
+        Me.lblDescrTten.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtDescrTten
+        '
+        Me.txtDescrTten.AccessibleDescription = "Descrição da Tensão"
+        Me.txtDescrTten.BackColor = System.Drawing.SystemColors.Control
+        Me.txtDescrTten.Enabled = False
+        Me.txtDescrTten.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescrTten.Location = New System.Drawing.Point(609, 228)
+        Me.txtDescrTten.MaxLength = 255
+        Me.txtDescrTten.Name = "txtDescrTten"
+        Me.txtDescrTten.Size = New System.Drawing.Size(366, 23)
+        Me.txtDescrTten.TabIndex = 155
+        '
+        'lblTenTten
+        '
+        Me.lblTenTten.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblTenTten.AutoSize = True
+        Me.lblTenTten.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblTenTten.Location = New System.Drawing.Point(313, 232)
+        Me.lblTenTten.Name = "lblTenTten"
+        Me.lblTenTten.Size = New System.Drawing.Size(66, 15)
+        Me.lblTenTten.TabIndex = 157
+        Me.lblTenTten.Text = "Tensão (V):"
+        Me.lblTenTten.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtTenTten
+        '
+        Me.txtTenTten.AccessibleDescription = "Tensão (V)"
+        Me.txtTenTten.BackColor = System.Drawing.SystemColors.Control
+        Me.txtTenTten.Enabled = False
+        Me.txtTenTten.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtTenTten.Location = New System.Drawing.Point(389, 228)
+        Me.txtTenTten.MaxLength = 11
+        Me.txtTenTten.Name = "txtTenTten"
+        Me.txtTenTten.Size = New System.Drawing.Size(87, 23)
+        Me.txtTenTten.TabIndex = 154
+        '
+        'txtCodIdTten
+        '
+        Me.txtCodIdTten.AccessibleDescription = "Código Tensão de Fornec."
+        Me.txtCodIdTten.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdTten.Location = New System.Drawing.Point(173, 228)
+        Me.txtCodIdTten.MaxLength = 3
+        Me.txtCodIdTten.Name = "txtCodIdTten"
+        Me.txtCodIdTten.Size = New System.Drawing.Size(84, 23)
+        Me.txtCodIdTten.TabIndex = 31
+        '
+        'lblCodIdTten
+        '
+        Me.lblCodIdTten.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdTten.AutoSize = True
+        Me.lblCodIdTten.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdTten.Location = New System.Drawing.Point(21, 232)
+        Me.lblCodIdTten.Name = "lblCodIdTten"
+        Me.lblCodIdTten.Size = New System.Drawing.Size(148, 15)
+        Me.lblCodIdTten.TabIndex = 156
+        Me.lblCodIdTten.Text = "Código Tensão de Fornec.:"
+        Me.lblCodIdTten.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblDescrTgruten
+        '
+        Me.lblDescrTgruten.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblDescrTgruten.AutoSize = True
+        Me.lblDescrTgruten.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDescrTgruten.Location = New System.Drawing.Point(313, 203)
+        Me.lblDescrTgruten.Name = "lblDescrTgruten"
+        Me.lblDescrTgruten.Size = New System.Drawing.Size(154, 15)
+        Me.lblDescrTgruten.TabIndex = 151
+        Me.lblDescrTgruten.Text = "Descrição Grupo de Tensão:"
+        Me.lblDescrTgruten.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCodIdTgruten
+        '
+        Me.lblCodIdTgruten.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdTgruten.AutoSize = True
+        Me.lblCodIdTgruten.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdTgruten.Location = New System.Drawing.Point(27, 203)
+        Me.lblCodIdTgruten.Name = "lblCodIdTgruten"
+        Me.lblCodIdTgruten.Size = New System.Drawing.Size(142, 15)
+        Me.lblCodIdTgruten.TabIndex = 150
+        Me.lblCodIdTgruten.Text = "Código Grupo de Tensão:"
+        Me.lblCodIdTgruten.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtDescrTgruten
+        '
+        Me.txtDescrTgruten.AccessibleDescription = "Descrição Classe e Subclasse"
+        Me.txtDescrTgruten.BackColor = System.Drawing.SystemColors.Control
+        Me.txtDescrTgruten.Enabled = False
+        Me.txtDescrTgruten.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescrTgruten.Location = New System.Drawing.Point(476, 199)
+        Me.txtDescrTgruten.MaxLength = 255
+        Me.txtDescrTgruten.Name = "txtDescrTgruten"
+        Me.txtDescrTgruten.Size = New System.Drawing.Size(499, 23)
+        Me.txtDescrTgruten.TabIndex = 149
+        '
+        'txtCodIdTgruten
+        '
+        Me.txtCodIdTgruten.AccessibleDescription = "Código Grupo de Tensão"
+        Me.txtCodIdTgruten.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdTgruten.Location = New System.Drawing.Point(173, 199)
+        Me.txtCodIdTgruten.MaxLength = 2
+        Me.txtCodIdTgruten.Name = "txtCodIdTgruten"
+        Me.txtCodIdTgruten.Size = New System.Drawing.Size(84, 23)
+        Me.txtCodIdTgruten.TabIndex = 28
+        '
+        'lblFasesTfascon
+        '
+        Me.lblFasesTfascon.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblFasesTfascon.AutoSize = True
+        Me.lblFasesTfascon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblFasesTfascon.Location = New System.Drawing.Point(648, 174)
+        Me.lblFasesTfascon.Name = "lblFasesTfascon"
+        Me.lblFasesTfascon.Size = New System.Drawing.Size(131, 15)
+        Me.lblFasesTfascon.TabIndex = 146
+        Me.lblFasesTfascon.Text = "Descrição Quant. Fases:"
+        Me.lblFasesTfascon.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtFasesTfascon
+        '
+        Me.txtFasesTfascon.AccessibleDescription = "Descrição Quant. Fases"
+        Me.txtFasesTfascon.BackColor = System.Drawing.SystemColors.Control
+        Me.txtFasesTfascon.Enabled = False
+        Me.txtFasesTfascon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtFasesTfascon.Location = New System.Drawing.Point(784, 170)
+        Me.txtFasesTfascon.MaxLength = 11
+        Me.txtFasesTfascon.Name = "txtFasesTfascon"
+        Me.txtFasesTfascon.Size = New System.Drawing.Size(191, 23)
+        Me.txtFasesTfascon.TabIndex = 145
+        '
+        'lblQuantFiosTfascon
+        '
+        Me.lblQuantFiosTfascon.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblQuantFiosTfascon.AutoSize = True
+        Me.lblQuantFiosTfascon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblQuantFiosTfascon.Location = New System.Drawing.Point(313, 174)
+        Me.lblQuantFiosTfascon.Name = "lblQuantFiosTfascon"
+        Me.lblQuantFiosTfascon.Size = New System.Drawing.Size(124, 15)
+        Me.lblQuantFiosTfascon.TabIndex = 144
+        Me.lblQuantFiosTfascon.Text = "Descrição Quant. Fios:"
+        Me.lblQuantFiosTfascon.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCodIdTfascon
+        '
+        Me.lblCodIdTfascon.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdTfascon.AutoSize = True
+        Me.lblCodIdTfascon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdTfascon.Location = New System.Drawing.Point(24, 174)
+        Me.lblCodIdTfascon.Name = "lblCodIdTfascon"
+        Me.lblCodIdTfascon.Size = New System.Drawing.Size(145, 15)
+        Me.lblCodIdTfascon.TabIndex = 143
+        Me.lblCodIdTfascon.Text = "Código Fases de Conexão:"
+        Me.lblCodIdTfascon.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtQuantFiosTfascon
+        '
+        Me.txtQuantFiosTfascon.AccessibleDescription = "Descrição Quant. Fios"
+        Me.txtQuantFiosTfascon.BackColor = System.Drawing.SystemColors.Control
+        Me.txtQuantFiosTfascon.Enabled = False
+        Me.txtQuantFiosTfascon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtQuantFiosTfascon.Location = New System.Drawing.Point(439, 170)
+        Me.txtQuantFiosTfascon.MaxLength = 11
+        Me.txtQuantFiosTfascon.Name = "txtQuantFiosTfascon"
+        Me.txtQuantFiosTfascon.Size = New System.Drawing.Size(164, 23)
+        Me.txtQuantFiosTfascon.TabIndex = 142
+        '
+        'txtCodIdTfascon
+        '
+        Me.txtCodIdTfascon.AccessibleDescription = "Código Fases de Conexão"
+        Me.txtCodIdTfascon.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdTfascon.Location = New System.Drawing.Point(173, 170)
+        Me.txtCodIdTfascon.MaxLength = 4
+        Me.txtCodIdTfascon.Name = "txtCodIdTfascon"
+        Me.txtCodIdTfascon.Size = New System.Drawing.Size(84, 23)
+        Me.txtCodIdTfascon.TabIndex = 25
+        '
+        'lblDescrTclasubcla
+        '
+        Me.lblDescrTclasubcla.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblDescrTclasubcla.AutoSize = True
+        Me.lblDescrTclasubcla.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDescrTclasubcla.Location = New System.Drawing.Point(313, 146)
+        Me.lblDescrTclasubcla.Name = "lblDescrTclasubcla"
+        Me.lblDescrTclasubcla.Size = New System.Drawing.Size(124, 15)
+        Me.lblDescrTclasubcla.TabIndex = 139
+        Me.lblDescrTclasubcla.Text = "Descrição Clas. e Sub.:"
+        Me.lblDescrTclasubcla.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCodIdTclasubcla
+        '
+        Me.lblCodIdTclasubcla.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdTclasubcla.AutoSize = True
+        Me.lblCodIdTclasubcla.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdTclasubcla.Location = New System.Drawing.Point(21, 146)
+        Me.lblCodIdTclasubcla.Name = "lblCodIdTclasubcla"
+        Me.lblCodIdTclasubcla.Size = New System.Drawing.Size(148, 15)
+        Me.lblCodIdTclasubcla.TabIndex = 138
+        Me.lblCodIdTclasubcla.Text = "Código Classe e Subclasse:"
+        Me.lblCodIdTclasubcla.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtDescrTclasubcla
+        '
+        Me.txtDescrTclasubcla.AccessibleDescription = "Descrição Classe e Subclasse"
+        Me.txtDescrTclasubcla.BackColor = System.Drawing.SystemColors.Control
+        Me.txtDescrTclasubcla.Enabled = False
+        Me.txtDescrTclasubcla.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDescrTclasubcla.Location = New System.Drawing.Point(439, 142)
+        Me.txtDescrTclasubcla.MaxLength = 255
+        Me.txtDescrTclasubcla.Name = "txtDescrTclasubcla"
+        Me.txtDescrTclasubcla.Size = New System.Drawing.Size(164, 23)
+        Me.txtDescrTclasubcla.TabIndex = 137
+        '
+        'txtCodIdTclasubcla
+        '
+        Me.txtCodIdTclasubcla.AccessibleDescription = "Código Classe e Subclasse"
+        Me.txtCodIdTclasubcla.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdTclasubcla.Location = New System.Drawing.Point(173, 142)
+        Me.txtCodIdTclasubcla.MaxLength = 4
+        Me.txtCodIdTclasubcla.Name = "txtCodIdTclasubcla"
+        Me.txtCodIdTclasubcla.Size = New System.Drawing.Size(84, 23)
+        Me.txtCodIdTclasubcla.TabIndex = 19
+        '
+        'lblCodIdPonnot
+        '
+        Me.lblCodIdPonnot.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdPonnot.AutoSize = True
+        Me.lblCodIdPonnot.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdPonnot.Location = New System.Drawing.Point(651, 146)
+        Me.lblCodIdPonnot.Name = "lblCodIdPonnot"
+        Me.lblCodIdPonnot.Size = New System.Drawing.Size(128, 15)
+        Me.lblCodIdPonnot.TabIndex = 134
+        Me.lblCodIdPonnot.Text = "Código Ponto Notável:"
+        Me.lblCodIdPonnot.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtCodIdPonnot
+        '
+        Me.txtCodIdPonnot.AccessibleDescription = "Código Ponto Notável"
+        Me.txtCodIdPonnot.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdPonnot.Location = New System.Drawing.Point(784, 142)
+        Me.txtCodIdPonnot.MaxLength = 20
+        Me.txtCodIdPonnot.Name = "txtCodIdPonnot"
+        Me.txtCodIdPonnot.Size = New System.Drawing.Size(142, 23)
+        Me.txtCodIdPonnot.TabIndex = 22
+        '
+        'lblCodIdUntrd
+        '
+        Me.lblCodIdUntrd.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdUntrd.AutoSize = True
+        Me.lblCodIdUntrd.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdUntrd.Location = New System.Drawing.Point(609, 118)
+        Me.lblCodIdUntrd.Name = "lblCodIdUntrd"
+        Me.lblCodIdUntrd.Size = New System.Drawing.Size(170, 15)
+        Me.lblCodIdUntrd.TabIndex = 131
+        Me.lblCodIdUntrd.Text = "Código Transf. de Distribuição:"
+        Me.lblCodIdUntrd.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtCodIdUntrd
+        '
+        Me.txtCodIdUntrd.AccessibleDescription = "Código Transf. de Distribuição"
+        Me.txtCodIdUntrd.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdUntrd.Location = New System.Drawing.Point(784, 114)
+        Me.txtCodIdUntrd.MaxLength = 20
+        Me.txtCodIdUntrd.Name = "txtCodIdUntrd"
+        Me.txtCodIdUntrd.Size = New System.Drawing.Size(142, 23)
+        Me.txtCodIdUntrd.TabIndex = 16
+        '
+        'lblNomCtmt
+        '
+        Me.lblNomCtmt.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblNomCtmt.AutoSize = True
+        Me.lblNomCtmt.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblNomCtmt.Location = New System.Drawing.Point(313, 118)
+        Me.lblNomCtmt.Name = "lblNomCtmt"
+        Me.lblNomCtmt.Size = New System.Drawing.Size(120, 15)
+        Me.lblNomCtmt.TabIndex = 128
+        Me.lblNomCtmt.Text = "Nome Média Tensão:"
+        Me.lblNomCtmt.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCodIdCtmt
+        '
+        Me.lblCodIdCtmt.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdCtmt.AutoSize = True
+        Me.lblCodIdCtmt.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdCtmt.Location = New System.Drawing.Point(43, 118)
+        Me.lblCodIdCtmt.Name = "lblCodIdCtmt"
+        Me.lblCodIdCtmt.Size = New System.Drawing.Size(126, 15)
+        Me.lblCodIdCtmt.TabIndex = 127
+        Me.lblCodIdCtmt.Text = "Código Média Tensão:"
+        Me.lblCodIdCtmt.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtNomCtmt
+        '
+        Me.txtNomCtmt.AccessibleDescription = "Nome Média Tensão"
+        Me.txtNomCtmt.BackColor = System.Drawing.SystemColors.Control
+        Me.txtNomCtmt.Enabled = False
+        Me.txtNomCtmt.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtNomCtmt.Location = New System.Drawing.Point(439, 114)
+        Me.txtNomCtmt.MaxLength = 255
+        Me.txtNomCtmt.Name = "txtNomCtmt"
+        Me.txtNomCtmt.Size = New System.Drawing.Size(164, 23)
+        Me.txtNomCtmt.TabIndex = 126
+        '
+        'txtCodIdCtmt
+        '
+        Me.txtCodIdCtmt.AccessibleDescription = "Código Média Tensão"
+        Me.txtCodIdCtmt.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdCtmt.Location = New System.Drawing.Point(173, 114)
+        Me.txtCodIdCtmt.MaxLength = 20
+        Me.txtCodIdCtmt.Name = "txtCodIdCtmt"
+        Me.txtCodIdCtmt.Size = New System.Drawing.Size(84, 23)
+        Me.txtCodIdCtmt.TabIndex = 13
+        '
+        'lblCodIdUntrs
+        '
+        Me.lblCodIdUntrs.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdUntrs.AutoSize = True
+        Me.lblCodIdUntrs.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdUntrs.Location = New System.Drawing.Point(612, 90)
+        Me.lblCodIdUntrs.Name = "lblCodIdUntrs"
+        Me.lblCodIdUntrs.Size = New System.Drawing.Size(167, 15)
+        Me.lblCodIdUntrs.TabIndex = 123
+        Me.lblCodIdUntrs.Text = "Código Transf. de Subestação:"
+        Me.lblCodIdUntrs.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtCodIdUntrs
+        '
+        Me.txtCodIdUntrs.AccessibleDescription = "Código Transf. de Subestação"
+        Me.txtCodIdUntrs.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdUntrs.Location = New System.Drawing.Point(784, 86)
+        Me.txtCodIdUntrs.MaxLength = 20
+        Me.txtCodIdUntrs.Name = "txtCodIdUntrs"
+        Me.txtCodIdUntrs.Size = New System.Drawing.Size(142, 23)
+        Me.txtCodIdUntrs.TabIndex = 10
+        '
+        'lblNomSub
+        '
+        Me.lblNomSub.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblNomSub.AutoSize = True
+        Me.lblNomSub.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblNomSub.Location = New System.Drawing.Point(313, 90)
+        Me.lblNomSub.Name = "lblNomSub"
+        Me.lblNomSub.Size = New System.Drawing.Size(122, 15)
+        Me.lblNomSub.TabIndex = 103
+        Me.lblNomSub.Text = "Nome da Subestação:"
+        Me.lblNomSub.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCodIdSub
+        '
+        Me.lblCodIdSub.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdSub.AutoSize = True
+        Me.lblCodIdSub.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdSub.Location = New System.Drawing.Point(41, 90)
+        Me.lblCodIdSub.Name = "lblCodIdSub"
+        Me.lblCodIdSub.Size = New System.Drawing.Size(128, 15)
+        Me.lblCodIdSub.TabIndex = 102
+        Me.lblCodIdSub.Text = "Código da Subestação:"
+        Me.lblCodIdSub.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtNomSub
+        '
+        Me.txtNomSub.AccessibleDescription = "Nome da Subestação"
+        Me.txtNomSub.BackColor = System.Drawing.SystemColors.Control
+        Me.txtNomSub.Enabled = False
+        Me.txtNomSub.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtNomSub.Location = New System.Drawing.Point(439, 86)
+        Me.txtNomSub.MaxLength = 50
+        Me.txtNomSub.Name = "txtNomSub"
+        Me.txtNomSub.Size = New System.Drawing.Size(164, 23)
+        Me.txtNomSub.TabIndex = 101
+        '
+        'txtCodIdSub
+        '
+        Me.txtCodIdSub.AccessibleDescription = "Código da Subestação"
+        Me.txtCodIdSub.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdSub.Location = New System.Drawing.Point(173, 86)
+        Me.txtCodIdSub.MaxLength = 20
+        Me.txtCodIdSub.Name = "txtCodIdSub"
+        Me.txtCodIdSub.Size = New System.Drawing.Size(84, 23)
+        Me.txtCodIdSub.TabIndex = 7
+        '
+        'Panel1
+        '
+        Me.Panel1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.Panel1.BackColor = System.Drawing.Color.Silver
+        Me.Panel1.Location = New System.Drawing.Point(12, 51)
+        Me.Panel1.Name = "Panel1"
+        Me.Panel1.Size = New System.Drawing.Size(961, 1)
+        Me.Panel1.TabIndex = 98
+        '
+        'chkSistInteConj
+        '
+        Me.chkSistInteConj.AutoSize = True
+        Me.chkSistInteConj.Enabled = False
+        Me.chkSistInteConj.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkSistInteConj.Location = New System.Drawing.Point(615, 59)
+        Me.chkSistInteConj.Name = "chkSistInteConj"
+        Me.chkSistInteConj.Size = New System.Drawing.Size(192, 19)
+        Me.chkSistInteConj.TabIndex = 81
+        Me.chkSistInteConj.Text = "Pertence ao Sistema Interligado"
+        '
+        'chkSistSsubtConj
+        '
+        Me.chkSistSsubtConj.AutoSize = True
+        Me.chkSistSsubtConj.Enabled = False
+        Me.chkSistSsubtConj.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.chkSistSsubtConj.Location = New System.Drawing.Point(813, 59)
+        Me.chkSistSsubtConj.Name = "chkSistSsubtConj"
+        Me.chkSistSsubtConj.Size = New System.Drawing.Size(143, 19)
+        Me.chkSistSsubtConj.TabIndex = 82
+        Me.chkSistSsubtConj.Text = "Conjunto Subterrâneo"
+        '
+        'lblNomConj
+        '
+        Me.lblNomConj.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblNomConj.AutoSize = True
+        Me.lblNomConj.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblNomConj.Location = New System.Drawing.Point(313, 61)
+        Me.lblNomConj.Name = "lblNomConj"
+        Me.lblNomConj.Size = New System.Drawing.Size(113, 15)
+        Me.lblNomConj.TabIndex = 80
+        Me.lblNomConj.Text = "Nome do Conjunto:"
+        Me.lblNomConj.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCodIdConj
+        '
+        Me.lblCodIdConj.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCodIdConj.AutoSize = True
+        Me.lblCodIdConj.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCodIdConj.Location = New System.Drawing.Point(50, 61)
+        Me.lblCodIdConj.Name = "lblCodIdConj"
+        Me.lblCodIdConj.Size = New System.Drawing.Size(119, 15)
+        Me.lblCodIdConj.TabIndex = 79
+        Me.lblCodIdConj.Text = "Código do Conjunto:"
+        Me.lblCodIdConj.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtNomConj
+        '
+        Me.txtNomConj.AccessibleDescription = "Nome do Conjunto"
+        Me.txtNomConj.BackColor = System.Drawing.SystemColors.Control
+        Me.txtNomConj.Enabled = False
+        Me.txtNomConj.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtNomConj.Location = New System.Drawing.Point(439, 57)
+        Me.txtNomConj.MaxLength = 255
+        Me.txtNomConj.Name = "txtNomConj"
+        Me.txtNomConj.Size = New System.Drawing.Size(164, 23)
+        Me.txtNomConj.TabIndex = 78
+        '
+        'txtCodIdConj
+        '
+        Me.txtCodIdConj.AccessibleDescription = "Código do Conjunto"
+        Me.txtCodIdConj.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCodIdConj.Location = New System.Drawing.Point(173, 57)
+        Me.txtCodIdConj.MaxLength = 2
+        Me.txtCodIdConj.Name = "txtCodIdConj"
+        Me.txtCodIdConj.Size = New System.Drawing.Size(84, 23)
+        Me.txtCodIdConj.TabIndex = 4
+        '
+        'lblMun
+        '
+        Me.lblMun.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblMun.AutoSize = True
+        Me.lblMun.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblMun.Location = New System.Drawing.Point(689, 26)
+        Me.lblMun.Name = "lblMun"
+        Me.lblMun.Size = New System.Drawing.Size(142, 15)
+        Me.lblMun.TabIndex = 75
+        Me.lblMun.Text = "Código Municipal Digital:"
+        Me.lblMun.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtMun
+        '
+        Me.txtMun.AccessibleDescription = "Código Municipal Digital"
+        Me.txtMun.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtMun.Location = New System.Drawing.Point(837, 22)
+        Me.txtMun.MaxLength = 11
+        Me.txtMun.Name = "txtMun"
+        Me.txtMun.Size = New System.Drawing.Size(138, 23)
+        Me.txtMun.TabIndex = 3
+        Me.txtMun.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
+        '
+        'txtDist
+        '
+        Me.txtDist.AccessibleDescription = "Código da Distr. ANEEL"
+        Me.txtDist.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtDist.Location = New System.Drawing.Point(451, 22)
+        Me.txtDist.MaxLength = 255
+        Me.txtDist.Name = "txtDist"
+        Me.txtDist.Size = New System.Drawing.Size(232, 23)
+        Me.txtDist.TabIndex = 2
+        '
+        'lblDist
+        '
+        Me.lblDist.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblDist.AutoSize = True
+        Me.lblDist.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblDist.Location = New System.Drawing.Point(313, 26)
+        Me.lblDist.Name = "lblDist"
+        Me.lblDist.Size = New System.Drawing.Size(133, 15)
+        Me.lblDist.TabIndex = 74
+        Me.lblDist.Text = "Código da Distr. ANEEL:"
+        Me.lblDist.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'lblCod_id
+        '
+        Me.lblCod_id.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+            Or System.Windows.Forms.AnchorStyles.Left) _
+            Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.lblCod_id.AutoSize = True
+        Me.lblCod_id.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblCod_id.Location = New System.Drawing.Point(50, 26)
+        Me.lblCod_id.Name = "lblCod_id"
+        Me.lblCod_id.Size = New System.Drawing.Size(119, 15)
+        Me.lblCod_id.TabIndex = 73
+        Me.lblCod_id.Text = "Código Identificador:"
+        Me.lblCod_id.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtCod_id
+        '
+        Me.txtCod_id.AccessibleDescription = "Código Identificador"
+        Me.txtCod_id.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.txtCod_id.Location = New System.Drawing.Point(175, 22)
+        Me.txtCod_id.MaxLength = 20
+        Me.txtCod_id.Name = "txtCod_id"
+        Me.txtCod_id.Size = New System.Drawing.Size(132, 23)
+        Me.txtCod_id.TabIndex = 1
+        '
+        'txtId
+        '
+        Me.txtId.Location = New System.Drawing.Point(936, 28)
+        Me.txtId.Name = "txtId"
+        Me.txtId.ReadOnly = True
+        Me.txtId.Size = New System.Drawing.Size(50, 23)
+        Me.txtId.TabIndex = 7
+        Me.txtId.TabStop = False
+        '
+        'btLimparAreaLocalizacao
+        '
+        Me.btLimparAreaLocalizacao.Image = CType(resources.GetObject("btLimparAreaLocalizacao.Image"), System.Drawing.Image)
+        Me.btLimparAreaLocalizacao.Location = New System.Drawing.Point(284, 312)
+        Me.btLimparAreaLocalizacao.Name = "btLimparAreaLocalizacao"
+        Me.btLimparAreaLocalizacao.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparAreaLocalizacao.TabIndex = 42
+        Me.btLimparAreaLocalizacao.UseVisualStyleBackColor = True
+        '
+        'btLimparSituacaoAtivacao
+        '
+        Me.btLimparSituacaoAtivacao.Image = CType(resources.GetObject("btLimparSituacaoAtivacao.Image"), System.Drawing.Image)
+        Me.btLimparSituacaoAtivacao.Location = New System.Drawing.Point(284, 284)
+        Me.btLimparSituacaoAtivacao.Name = "btLimparSituacaoAtivacao"
+        Me.btLimparSituacaoAtivacao.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparSituacaoAtivacao.TabIndex = 39
+        Me.btLimparSituacaoAtivacao.UseVisualStyleBackColor = True
+        '
+        'btLimparGrupoTarifario
+        '
+        Me.btLimparGrupoTarifario.Image = CType(resources.GetObject("btLimparGrupoTarifario.Image"), System.Drawing.Image)
+        Me.btLimparGrupoTarifario.Location = New System.Drawing.Point(284, 256)
+        Me.btLimparGrupoTarifario.Name = "btLimparGrupoTarifario"
+        Me.btLimparGrupoTarifario.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparGrupoTarifario.TabIndex = 36
+        Me.btLimparGrupoTarifario.UseVisualStyleBackColor = True
+        '
+        'btLimparTensao
+        '
+        Me.btLimparTensao.Image = CType(resources.GetObject("btLimparTensao.Image"), System.Drawing.Image)
+        Me.btLimparTensao.Location = New System.Drawing.Point(284, 228)
+        Me.btLimparTensao.Name = "btLimparTensao"
+        Me.btLimparTensao.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparTensao.TabIndex = 33
+        Me.btLimparTensao.UseVisualStyleBackColor = True
+        '
+        'btLimparGrupoTensao
+        '
+        Me.btLimparGrupoTensao.Image = CType(resources.GetObject("btLimparGrupoTensao.Image"), System.Drawing.Image)
+        Me.btLimparGrupoTensao.Location = New System.Drawing.Point(284, 199)
+        Me.btLimparGrupoTensao.Name = "btLimparGrupoTensao"
+        Me.btLimparGrupoTensao.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparGrupoTensao.TabIndex = 30
+        Me.btLimparGrupoTensao.UseVisualStyleBackColor = True
+        '
+        'btLimparFasesConexao
+        '
+        Me.btLimparFasesConexao.Image = CType(resources.GetObject("btLimparFasesConexao.Image"), System.Drawing.Image)
+        Me.btLimparFasesConexao.Location = New System.Drawing.Point(284, 170)
+        Me.btLimparFasesConexao.Name = "btLimparFasesConexao"
+        Me.btLimparFasesConexao.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparFasesConexao.TabIndex = 27
+        Me.btLimparFasesConexao.UseVisualStyleBackColor = True
+        '
+        'btLimparPontoNotavel
+        '
+        Me.btLimparPontoNotavel.Image = CType(resources.GetObject("btLimparPontoNotavel.Image"), System.Drawing.Image)
+        Me.btLimparPontoNotavel.Location = New System.Drawing.Point(952, 142)
+        Me.btLimparPontoNotavel.Name = "btLimparPontoNotavel"
+        Me.btLimparPontoNotavel.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparPontoNotavel.TabIndex = 24
+        Me.btLimparPontoNotavel.UseVisualStyleBackColor = True
+        '
+        'btLimparTransformadoraDistribuicao
+        '
+        Me.btLimparTransformadoraDistribuicao.Image = CType(resources.GetObject("btLimparTransformadoraDistribuicao.Image"), System.Drawing.Image)
+        Me.btLimparTransformadoraDistribuicao.Location = New System.Drawing.Point(952, 114)
+        Me.btLimparTransformadoraDistribuicao.Name = "btLimparTransformadoraDistribuicao"
+        Me.btLimparTransformadoraDistribuicao.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparTransformadoraDistribuicao.TabIndex = 18
+        Me.btLimparTransformadoraDistribuicao.UseVisualStyleBackColor = True
+        '
+        'btLimparClasse_Subclasse
+        '
+        Me.btLimparClasse_Subclasse.Image = CType(resources.GetObject("btLimparClasse_Subclasse.Image"), System.Drawing.Image)
+        Me.btLimparClasse_Subclasse.Location = New System.Drawing.Point(284, 142)
+        Me.btLimparClasse_Subclasse.Name = "btLimparClasse_Subclasse"
+        Me.btLimparClasse_Subclasse.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparClasse_Subclasse.TabIndex = 21
+        Me.btLimparClasse_Subclasse.UseVisualStyleBackColor = True
+        '
+        'btLimparMediaTensao
+        '
+        Me.btLimparMediaTensao.Image = CType(resources.GetObject("btLimparMediaTensao.Image"), System.Drawing.Image)
+        Me.btLimparMediaTensao.Location = New System.Drawing.Point(284, 114)
+        Me.btLimparMediaTensao.Name = "btLimparMediaTensao"
+        Me.btLimparMediaTensao.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparMediaTensao.TabIndex = 15
+        Me.btLimparMediaTensao.UseVisualStyleBackColor = True
+        '
+        'btLimparTransformadoraSubestacao
+        '
+        Me.btLimparTransformadoraSubestacao.Image = CType(resources.GetObject("btLimparTransformadoraSubestacao.Image"), System.Drawing.Image)
+        Me.btLimparTransformadoraSubestacao.Location = New System.Drawing.Point(952, 86)
+        Me.btLimparTransformadoraSubestacao.Name = "btLimparTransformadoraSubestacao"
+        Me.btLimparTransformadoraSubestacao.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparTransformadoraSubestacao.TabIndex = 12
+        Me.btLimparTransformadoraSubestacao.UseVisualStyleBackColor = True
+        '
+        'btLimparSubestacao
+        '
+        Me.btLimparSubestacao.Image = CType(resources.GetObject("btLimparSubestacao.Image"), System.Drawing.Image)
+        Me.btLimparSubestacao.Location = New System.Drawing.Point(284, 86)
+        Me.btLimparSubestacao.Name = "btLimparSubestacao"
+        Me.btLimparSubestacao.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparSubestacao.TabIndex = 9
+        Me.btLimparSubestacao.UseVisualStyleBackColor = True
+        '
+        'btLimparConjunto
+        '
+        Me.btLimparConjunto.Image = CType(resources.GetObject("btLimparConjunto.Image"), System.Drawing.Image)
+        Me.btLimparConjunto.Location = New System.Drawing.Point(284, 57)
+        Me.btLimparConjunto.Name = "btLimparConjunto"
+        Me.btLimparConjunto.Size = New System.Drawing.Size(23, 23)
+        Me.btLimparConjunto.TabIndex = 6
+        Me.btLimparConjunto.UseVisualStyleBackColor = True
+        '
+        'btLocalizaAreaLocalizacao
+        '
+        Me.btLocalizaAreaLocalizacao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaAreaLocalizacao.Image = My.Resources.Resources.search1
+        Me.btLocalizaAreaLocalizacao.Location = New System.Drawing.Point(260, 312)
+        Me.btLocalizaAreaLocalizacao.Name = "btLocalizaAreaLocalizacao"
+        Me.btLocalizaAreaLocalizacao.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaAreaLocalizacao.TabIndex = 41
+        Me.btLocalizaAreaLocalizacao.UseVisualStyleBackColor = True
+        '
+        'btLocalizaSituacaoAtivacao
+        '
+        Me.btLocalizaSituacaoAtivacao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaSituacaoAtivacao.Image = My.Resources.Resources.search1
+        Me.btLocalizaSituacaoAtivacao.Location = New System.Drawing.Point(260, 284)
+        Me.btLocalizaSituacaoAtivacao.Name = "btLocalizaSituacaoAtivacao"
+        Me.btLocalizaSituacaoAtivacao.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaSituacaoAtivacao.TabIndex = 38
+        Me.btLocalizaSituacaoAtivacao.UseVisualStyleBackColor = True
+        '
+        'btLocalizaGrupoTarifario
+        '
+        Me.btLocalizaGrupoTarifario.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaGrupoTarifario.Image = My.Resources.Resources.search1
+        Me.btLocalizaGrupoTarifario.Location = New System.Drawing.Point(260, 256)
+        Me.btLocalizaGrupoTarifario.Name = "btLocalizaGrupoTarifario"
+        Me.btLocalizaGrupoTarifario.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaGrupoTarifario.TabIndex = 35
+        Me.btLocalizaGrupoTarifario.UseVisualStyleBackColor = True
+        '
+        'btLocalizaTensao
+        '
+        Me.btLocalizaTensao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaTensao.Image = My.Resources.Resources.search1
+        Me.btLocalizaTensao.Location = New System.Drawing.Point(260, 228)
+        Me.btLocalizaTensao.Name = "btLocalizaTensao"
+        Me.btLocalizaTensao.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaTensao.TabIndex = 32
+        Me.btLocalizaTensao.UseVisualStyleBackColor = True
+        '
+        'btLocalizaGrupoTensao
+        '
+        Me.btLocalizaGrupoTensao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaGrupoTensao.Image = My.Resources.Resources.search1
+        Me.btLocalizaGrupoTensao.Location = New System.Drawing.Point(260, 199)
+        Me.btLocalizaGrupoTensao.Name = "btLocalizaGrupoTensao"
+        Me.btLocalizaGrupoTensao.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaGrupoTensao.TabIndex = 29
+        Me.btLocalizaGrupoTensao.UseVisualStyleBackColor = True
+        '
+        'btLocalizaFasesConexao
+        '
+        Me.btLocalizaFasesConexao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaFasesConexao.Image = My.Resources.Resources.search1
+        Me.btLocalizaFasesConexao.Location = New System.Drawing.Point(260, 170)
+        Me.btLocalizaFasesConexao.Name = "btLocalizaFasesConexao"
+        Me.btLocalizaFasesConexao.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaFasesConexao.TabIndex = 26
+        Me.btLocalizaFasesConexao.UseVisualStyleBackColor = True
+        '
+        'btLocalizaClasse_Subclasse
+        '
+        Me.btLocalizaClasse_Subclasse.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaClasse_Subclasse.Image = My.Resources.Resources.search1
+        Me.btLocalizaClasse_Subclasse.Location = New System.Drawing.Point(260, 142)
+        Me.btLocalizaClasse_Subclasse.Name = "btLocalizaClasse_Subclasse"
+        Me.btLocalizaClasse_Subclasse.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaClasse_Subclasse.TabIndex = 20
+        Me.btLocalizaClasse_Subclasse.UseVisualStyleBackColor = True
+        '
+        'btLocalizaPontoNotavel
+        '
+        Me.btLocalizaPontoNotavel.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaPontoNotavel.Image = My.Resources.Resources.search1
+        Me.btLocalizaPontoNotavel.Location = New System.Drawing.Point(928, 142)
+        Me.btLocalizaPontoNotavel.Name = "btLocalizaPontoNotavel"
+        Me.btLocalizaPontoNotavel.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaPontoNotavel.TabIndex = 23
+        Me.btLocalizaPontoNotavel.UseVisualStyleBackColor = True
+        '
+        'btLocalizaTransformadoraDistribuicao
+        '
+        Me.btLocalizaTransformadoraDistribuicao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaTransformadoraDistribuicao.Image = My.Resources.Resources.search1
+        Me.btLocalizaTransformadoraDistribuicao.Location = New System.Drawing.Point(928, 114)
+        Me.btLocalizaTransformadoraDistribuicao.Name = "btLocalizaTransformadoraDistribuicao"
+        Me.btLocalizaTransformadoraDistribuicao.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaTransformadoraDistribuicao.TabIndex = 17
+        Me.btLocalizaTransformadoraDistribuicao.UseVisualStyleBackColor = True
+        '
+        'btLocalizaMediaTensao
+        '
+        Me.btLocalizaMediaTensao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaMediaTensao.Image = My.Resources.Resources.search1
+        Me.btLocalizaMediaTensao.Location = New System.Drawing.Point(260, 114)
+        Me.btLocalizaMediaTensao.Name = "btLocalizaMediaTensao"
+        Me.btLocalizaMediaTensao.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaMediaTensao.TabIndex = 14
+        Me.btLocalizaMediaTensao.UseVisualStyleBackColor = True
+        '
+        'btLocalizaTransformadoraSubestacao
+        '
+        Me.btLocalizaTransformadoraSubestacao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaTransformadoraSubestacao.Image = My.Resources.Resources.search1
+        Me.btLocalizaTransformadoraSubestacao.Location = New System.Drawing.Point(928, 86)
+        Me.btLocalizaTransformadoraSubestacao.Name = "btLocalizaTransformadoraSubestacao"
+        Me.btLocalizaTransformadoraSubestacao.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaTransformadoraSubestacao.TabIndex = 11
+        Me.btLocalizaTransformadoraSubestacao.UseVisualStyleBackColor = True
+        '
+        'btLocalizaSubestacao
+        '
+        Me.btLocalizaSubestacao.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaSubestacao.Image = My.Resources.Resources.search1
+        Me.btLocalizaSubestacao.Location = New System.Drawing.Point(260, 86)
+        Me.btLocalizaSubestacao.Name = "btLocalizaSubestacao"
+        Me.btLocalizaSubestacao.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaSubestacao.TabIndex = 8
+        Me.btLocalizaSubestacao.UseVisualStyleBackColor = True
+        '
+        'btLocalizaConjunto
+        '
+        Me.btLocalizaConjunto.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btLocalizaConjunto.Image = My.Resources.Resources.search1
+        Me.btLocalizaConjunto.Location = New System.Drawing.Point(260, 57)
+        Me.btLocalizaConjunto.Name = "btLocalizaConjunto"
+        Me.btLocalizaConjunto.Size = New System.Drawing.Size(23, 23)
+        Me.btLocalizaConjunto.TabIndex = 5
+        Me.btLocalizaConjunto.UseVisualStyleBackColor = True
+        '
+        'btNovo
+        '
+        Me.btNovo.Image = My.Resources.Resources.add
+        Me.btNovo.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btNovo.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btNovo.Name = "btNovo"
+        Me.btNovo.Size = New System.Drawing.Size(40, 51)
+        Me.btNovo.Text = "&Novo"
+        Me.btNovo.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'btSalvar
+        '
+        Me.btSalvar.Image = My.Resources.Resources.accept
+        Me.btSalvar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btSalvar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btSalvar.Name = "btSalvar"
+        Me.btSalvar.Size = New System.Drawing.Size(42, 51)
+        Me.btSalvar.Text = "&Salvar"
+        Me.btSalvar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'btExcluir
+        '
+        Me.btExcluir.Image = My.Resources.Resources.remove
+        Me.btExcluir.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btExcluir.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btExcluir.Name = "btExcluir"
+        Me.btExcluir.Size = New System.Drawing.Size(45, 51)
+        Me.btExcluir.Text = "&Excluir"
+        Me.btExcluir.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'btPesquisar
+        '
+        Me.btPesquisar.Image = My.Resources.Resources.search
+        Me.btPesquisar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btPesquisar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btPesquisar.Name = "btPesquisar"
+        Me.btPesquisar.Size = New System.Drawing.Size(61, 51)
+        Me.btPesquisar.Text = "&Localizar"
+        Me.btPesquisar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'btFechar
+        '
+        Me.btFechar.Image = My.Resources.Resources.home
+        Me.btFechar.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.btFechar.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.btFechar.Name = "btFechar"
+        Me.btFechar.Size = New System.Drawing.Size(46, 51)
+        Me.btFechar.Text = "&Fechar"
+        Me.btFechar.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'frmCadastroPontoIluminacaoPublica
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1013, 607)
+        Me.Controls.Add(Me.txtId)
+        Me.Controls.Add(Me.GroupBox1)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.KeyPreview = True
+        Me.MaximizeBox = False
+        Me.MinimizeBox = False
+        Me.Name = "frmCadastroPontoIluminacaoPublica"
+        Me.ShowInTaskbar = False
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Cadastro Ponto de Iluminação Pública"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.GroupBox1.ResumeLayout(False)
+        Me.GroupBox1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+End Class

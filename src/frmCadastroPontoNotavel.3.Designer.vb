@@ -1,0 +1,4 @@
+Partial Class frmCadastroPontoNotavel
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,57 @@
+Partial Class frmCadastroSegCondutor
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents btLocalizarTipoMaterialFase3 As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTcabomat_3 As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparTipoMaterialFase2 As System.Windows.Forms.Button
+    Friend WithEvents lblCodIdTcabomat_2 As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTcabomat_2 As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizarTipoMaterialFase2 As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTcabomat_2 As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btLimparTipoMaterialNeutro As System.Windows.Forms.Button
+    Friend WithEvents lblCodIdTcabomat_neu As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTcabomat_neu As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizarTipoMaterialNeutro As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTcabomat_neu As System.Windows.Forms.TextBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents btLimparTipoIsolacaoNeutro As System.Windows.Forms.Button
+    Friend WithEvents lblCodIdTcaboiso_neu As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTcaboiso_neu As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizarTipoIsolacaoNeutro As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTcaboiso_neu As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparTipoIsolacaoFase1 As System.Windows.Forms.Button
+    Friend WithEvents lblCodIdTcaboiso_1 As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTcaboiso_1 As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizarTipoIsolacaoFase1 As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTcaboiso_1 As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparTipoIsolacaoFase2 As System.Windows.Forms.Button
+    Friend WithEvents lblCodIdTcaboiso_2 As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTcaboiso_2 As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizarTipoIsolacaoFase2 As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTcaboiso_2 As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparTipoIsolacaoFase3 As System.Windows.Forms.Button
+    Friend WithEvents lblCodIdTcaboiso_3 As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTcaboiso_3 As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizarTipoIsolacaoFase3 As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTcaboiso_3 As System.Windows.Forms.TextBox
+    Friend WithEvents lblX1 As System.Windows.Forms.Label
+    Friend WithEvents txtX1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblR1 As System.Windows.Forms.Label
+    Friend WithEvents txtR1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblCnd_fas As System.Windows.Forms.Label
+    Friend WithEvents txtCnd_fas As System.Windows.Forms.TextBox
+    Friend WithEvents lblCmax As System.Windows.Forms.Label
+    Friend WithEvents txtCmax As System.Windows.Forms.TextBox
+    Friend WithEvents lblCnom As System.Windows.Forms.Label
+    Friend WithEvents txtCnom As System.Windows.Forms.TextBox
+    Friend WithEvents lblFtrcnv As System.Windows.Forms.Label
+    Friend WithEvents txtFtrcnv As System.Windows.Forms.TextBox
+    Friend WithEvents lblTuc_fas As System.Windows.Forms.Label
+    Friend WithEvents txtTuc_fas As System.Windows.Forms.TextBox
+    Friend WithEvents lblCm_fas As System.Windows.Forms.Label
+    Friend WithEvents txtCm_fas As System.Windows.Forms.TextBox
+    Friend WithEvents Panel5 As System.Windows.Forms.Panel
+End Class

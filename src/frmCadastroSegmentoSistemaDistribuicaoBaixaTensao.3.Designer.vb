@@ -1,0 +1,53 @@
+Partial Class frmCadastroSegmentoSistemaDistribuicaoBaixaTensao
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtId_segcon As System.Windows.Forms.TextBox
+    Friend WithEvents lblId_segcon As System.Windows.Forms.Label
+    Friend WithEvents lblId_conj As System.Windows.Forms.Label
+    Friend WithEvents txtConj As System.Windows.Forms.TextBox
+    Friend WithEvents txtPac_2 As System.Windows.Forms.TextBox
+    Friend WithEvents lblPac_2 As System.Windows.Forms.Label
+    Friend WithEvents txtDs_conj As System.Windows.Forms.TextBox
+    Friend WithEvents txtPac_1 As System.Windows.Forms.TextBox
+    Friend WithEvents lblPac_1 As System.Windows.Forms.Label
+    Friend WithEvents txtDist As System.Windows.Forms.TextBox
+    Friend WithEvents lblDist As System.Windows.Forms.Label
+    Friend WithEvents txtId_tare As System.Windows.Forms.TextBox
+    Friend WithEvents txtFases_tfascon As System.Windows.Forms.TextBox
+    Friend WithEvents lblFases_tfascon As System.Windows.Forms.Label
+    Friend WithEvents lblId_tare As System.Windows.Forms.Label
+    Friend WithEvents txtAre_loc As System.Windows.Forms.TextBox
+    Friend WithEvents txtQuant_fios_tfascon As System.Windows.Forms.TextBox
+    Friend WithEvents lblQuant_fios_tfascon As System.Windows.Forms.Label
+    Friend WithEvents txtDs_tare As System.Windows.Forms.TextBox
+    Friend WithEvents txtFas_con As System.Windows.Forms.TextBox
+    Friend WithEvents txtId_tfascon As System.Windows.Forms.TextBox
+    Friend WithEvents lblId_tfascon As System.Windows.Forms.Label
+    Friend WithEvents txtId As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparPONNOT2 As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarPONNOT2 As System.Windows.Forms.Button
+    Friend WithEvents btLimparPONNOT1 As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarPONNOT1 As System.Windows.Forms.Button
+    Friend WithEvents btLimparUNTRD As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarUNTRD As System.Windows.Forms.Button
+    Friend WithEvents btLimparCTMT As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarCTMT As System.Windows.Forms.Button
+    Friend WithEvents btLimparUNTRS As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarUNTRS As System.Windows.Forms.Button
+    Friend WithEvents btLimparSUB As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarSUB As System.Windows.Forms.Button
+    Friend WithEvents btLimparTPOS As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarTPOS As System.Windows.Forms.Button
+    Friend WithEvents btLimparTARE As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarTARE As System.Windows.Forms.Button
+    Friend WithEvents btLimparCONJ As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarCONJ As System.Windows.Forms.Button
+    Friend WithEvents btLimparTFASCON As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarTFASCON As System.Windows.Forms.Button
+    Friend WithEvents btLimparTSITCONT_NEU As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarTSITCONT_NEU As System.Windows.Forms.Button
+    Friend WithEvents btLimparTSITCONT_FAS As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarTSITCONT_FAS As System.Windows.Forms.Button
+    Friend WithEvents btLimparSEGCON As System.Windows.Forms.Button
+    Friend WithEvents btPesquisarSEGCON As System.Windows.Forms.Button
+End Class

@@ -1,0 +1,444 @@
+Imports ADODB
+Imports Falcon_Sup.Clas_Main
+Imports Falcon_Sup.Clas_MySQL
+Imports Falcon_Sup.Mod_Head
+
+Partial Public Class frmCadastroSegmentoSistemaDistribuicaoBaixaTensao
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Holds the table name ("ssdbt", "ssdmt" or "ssdat"). It picks the form title, the search
+    ''' routine and the table that Localizar reads. Any other value leaves the title unchanged and
+    ''' makes the search button do nothing.
+    ''' </summary>
+    Dim tabela As String = ""
+
+    Public Sub New(ByVal pTabela As String)
+        Me.InitializeComponent()
+        tabela = pTabela
+        ' The designer title contains the placeholder "[tensao]". It is replaced once with the
+        ' voltage word for the chosen table.
+        Select Case tabela
+            Case "ssdbt"
+                Me.Text = Replace(Me.Text, "[tensao]", "Baixa")
+                ' Me.Text has already been replaced on the line above, so GroupBox1 ends up with
+                ' the same title as the form.
+                Me.GroupBox1.Text = Replace(Me.Text, "[tensao]", "Baixa")
+            Case "ssdmt"
+                Me.Text = Replace(Me.Text, "[tensao]", "Média")
+                Me.GroupBox1.Text = Replace(Me.Text, "[tensao]", "Média")
+            Case "ssdat"
+                Me.Text = Replace(Me.Text, "[tensao]", "Alta")
+                Me.GroupBox1.Text = Replace(Me.Text, "[tensao]", "Alta")
+        End Select
+    End Sub
+
+    Private Sub btNovo_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btNovo.Click
+        Form_Clear(Me)
+        'Foca no controle
+        txtCod_id.Select()
+    End Sub
+
+    ''' <summary>
+    ''' Only the first empty field is reported and focused, so the order of these checks sets which
+    ''' message the user sees. Free-text fields are trimmed before the check. The id boxes are
+    ''' compared as they stand, because the lookup methods below fill them.
+    ''' </summary>
+    Private Sub btSalvar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btSalvar.Click
+        If Trim(txtCod_id.Text) = "" Then
+            MsgBox("O campo ""Código Identificador"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtCod_id.Select()
+        ElseIf Trim(txtDist.Text) = "" Then
+            MsgBox("O campo ""Código da Distribuidora"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtDist.Select()
+        ElseIf Trim(txtComp.Text) = "" Then
+            MsgBox("O campo ""Comp. Segmento de Rede (m)"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtComp.Select()
+        ElseIf txtId_ponnot_1.Text = "" Then
+            MsgBox("O campo ""Ponto Notável Conectado 1"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_ponnot_1.Select()
+        ElseIf txtId_ponnot_2.Text = "" Then
+            MsgBox("O campo ""Ponto Notável Conectado 2"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_ponnot_2.Select()
+        ElseIf txtId_untrd.Text = "" Then
+            MsgBox("O campo ""Transformador de Distribuição"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_untrd.Select()
+        ElseIf txtId_ctmt.Text = "" Then
+            MsgBox("O campo ""Circuito de Média Tensão"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_ctmt.Select()
+        ElseIf txtId_untrs.Text = "" Then
+            MsgBox("O campo ""Transformador de Subestação"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_untrs.Select()
+        ElseIf txtId_sub.Text = "" Then
+            MsgBox("O campo ""Subestação"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_sub.Select()
+        ElseIf txtId_conj.Text = "" Then
+            MsgBox("O campo ""Conjunto"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_conj.Select()
+        ElseIf txtId_tare.Text = "" Then
+            MsgBox("O campo ""Área de Localização"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_tare.Select()
+        ElseIf txtId_tfascon.Text = "" Then
+            MsgBox("O campo ""Fases de Conexão"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_tfascon.Select()
+        ElseIf Trim(txtPac_1.Text) = "" Then
+            MsgBox("O campo ""Ponto Acopl. Comum Elétr. 1"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtPac_1.Select()
+        ElseIf Trim(txtPac_2.Text) = "" Then
+            MsgBox("O campo ""Ponto Acopl. Comum Elétr. 2"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtPac_2.Select()
+        ElseIf txtId_segcon.Text = "" Then
+            MsgBox("O campo ""Tipo de Segmento Condutor"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_segcon.Select()
+        ElseIf txtId_tpos.Text = "" Then
+            MsgBox("O campo ""Propriedade (Posse)"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_tpos.Select()
+        ElseIf Trim(txtTi_fas.Text) = "" Then
+            MsgBox("O campo ""TI Fase"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtTi_fas.Select()
+        ElseIf txtId_tsitcont_fas.Text = "" Then
+            MsgBox("O campo ""Sit. Contábil do Ativo (Fase)"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_tsitcont_fas.Select()
+        ElseIf Trim(txtTi_neu.Text) = "" Then
+            MsgBox("O campo ""TI Neutro"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtTi_neu.Select()
+        ElseIf txtId_tsitcont_neu.Text = "" Then
+            MsgBox("O campo ""Sit. Contábil do Ativo (Neutro)"" precisa ser preenchido!", MsgBoxStyle.Exclamation)
+            txtId_tsitcont_neu.Select()
+        Else
+            ' Saving is reached only after every required field above is non-empty.
+            Salvar()
+        End If
+    End Sub
+
+    Private Sub btExcluir_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btExcluir.Click
+        Excluir()
+    End Sub
+
+    Private Sub btPesquisar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisar.Click
+        ' The string "Localizar" matches the name of the method below that loads a record by id.
+        ' An unknown table value falls through with no search.
+        Select Case tabela
+            Case "ssdbt"
+                PesquisarSSDBT(Me, "Localizar", "")
+            Case "ssdmt"
+                PesquisarSSDMT(Me, "Localizar", "")
+            Case "ssdat"
+                PesquisarSSDAT(Me, "Localizar", "")
+        End Select
+    End Sub
+
+    Private Sub btFechar_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btFechar.Click
+        Me.Close()
+    End Sub
+
+    ''' <summary>
+    ''' Loads one record from the current table into the form. The form is cleared first, so a
+    ''' missing record or a failed query leaves no values from the previously shown record.
+    ''' </summary>
+    Sub Localizar(ByVal pId As Integer)
+        Dim sql As String = ""
+        Dim rs As New Recordset
+
+        Form_Clear(Me)
+
+        sql = "SELECT * "
+        ' The table name comes from the constructor argument. pId is an Integer, so the WHERE
+        ' clause always holds a plain number.
+        sql += "FROM " & Integracao.BD_Bdgd & "." & tabela & " "
+        sql += "WHERE `id` = " & pId & " "
+
+        If Query_Consult(sql, rs, True, True) Then
+            If rs.RecordCount > 0 Then
+                ' Ids are padded to five digits, e.g. 42 shows as "00042". Values above 99999 show
+                ' all their digits.
+                txtId.Text = Format(pId, "00000")
+                txtCod_id.Text = rs.Fields("cod_id").Value.ToString
+                txtId_ponnot_1.Text = Format(rs.Fields("id_ponnot_1").Value, "00000")
+                txtPn_con_1.Text = rs.Fields("pn_con_1").Value.ToString
+                txtId_ponnot_2.Text = Format(rs.Fields("id_ponnot_2").Value, "00000")
+                txtPn_con_2.Text = rs.Fields("pn_con_2").Value.ToString
+                txtId_untrd.Text = Format(rs.Fields("id_untrd").Value, "00000")
+                txtUni_tr_d.Text = rs.Fields("uni_tr_d").Value.ToString
+                txtId_ctmt.Text = Format(rs.Fields("id_ctmt").Value, "00000")
+                txtCtmt.Text = rs.Fields("ctmt").Value.ToString
+                txtDs_ctmt.Text = rs.Fields("ds_ctmt").Value.ToString
+                txtId_untrs.Text = Format(rs.Fields("id_untrs").Value, "00000")
+                txtUni_tr_s.Text = rs.Fields("uni_tr_s").Value.ToString
+                txtId_sub.Text = Format(rs.Fields("id_sub").Value, "00000")
+                txtSub.Text = rs.Fields("sub").Value.ToString
+                txtDs_sub.Text = rs.Fields("ds_sub").Value.ToString
+                txtId_conj.Text = Format(rs.Fields("id_conj").Value, "00000")
+                txtConj.Text = rs.Fields("conj").Value.ToString
+                txtDs_conj.Text = rs.Fields("ds_conj").Value.ToString
+                txtId_tare.Text = Format(rs.Fields("id_tare").Value, "00000")
+                txtAre_loc.Text = rs.Fields("are_loc").Value.ToString
+                txtDs_tare.Text = rs.Fields("ds_tare").Value.ToString
+                txtId_tfascon.Text = Format(rs.Fields("id_tfascon").Value, "00000")
+                txtFas_con.Text = rs.Fields("fas_con").Value.ToString
+                txtQuant_fios_tfascon.Text = rs.Fields("quant_fios_tfascon").Value
+                txtFases_tfascon.Text = rs.Fields("fases_tfascon").Value
+                txtDist.Text = rs.Fields("dist").Value.ToString
+                txtPac_1.Text = rs.Fields("pac_1").Value.ToString
+                txtPac_2.Text = rs.Fields("pac_2").Value.ToString
+                txtId_segcon.Text = Format(rs.Fields("id_segcon").Value, "00000")
+                txtTip_cnd.Text = rs.Fields("tip_cnd").Value.ToString
+                txtId_tpos.Text = Format(rs.Fields("id_tpos").Value, "00000")
+                txtPos.Text = rs.Fields("pos").Value.ToString
+                txtDs_tpos.Text = rs.Fields("ds_tpos").Value.ToString
+                txtOdi_fas.Text = rs.Fields("odi_fas").Value.ToString
+                txtTi_fas.Text = rs.Fields("ti_fas").Value.ToString
+                txtId_tsitcont_fas.Text = Format(rs.Fields("id_tsitcont_fas").Value, "00000")
+                txtSitcont_fas.Text = rs.Fields("sitcont_fas").Value.ToString
+                txtDs_tsitcont_fas.Text = rs.Fields("ds_tsitcont_fas").Value.ToString
+                txtOdi_neu.Text = rs.Fields("odi_neu").Value.ToString
+                txtTi_neu.Text = rs.Fields("ti_neu").Value.ToString
+                txtId_tsitcont_neu.Text = Format(rs.Fields("id_tsitcont_neu").Value, "00000")
+                txtSitcont_neu.Text = rs.Fields("sitcont_neu").Value.ToString
+                txtDs_tsitcont_neu.Text = rs.Fields("ds_tsitcont_neu").Value.ToString
+                txtComp.Text = rs.Fields("comp").Value.ToString
+                txtDescr.Text = rs.Fields("descr").Value.ToString
+            Else
+                ' A query that fails makes Query_Consult return False. That skips this message
+                ' too, leaving the form empty with no message from this method.
+                MsgBox("Registro não encontrado!", MsgBoxStyle.Exclamation)
+            End If
+        End If
+
+        ' Focus returns to the code field with its text selected, so the user can type over it at
+        ' once.
+        txtCod_id.Select()
+        txtCod_id.SelectAll()
+    End Sub
+
+    ''' <summary>
+    ''' Fixes the index to the first connected point so a caller only has to pass the id.
+    ''' </summary>
+    Sub LocalizarPONNOT1(ByVal pIdPONNOT As Integer)
+        LocalizarPONNOT(1, pIdPONNOT)
+    End Sub
+
+    Sub LocalizarPONNOT2(ByVal pIdPONNOT As Integer)
+        LocalizarPONNOT(2, pIdPONNOT)
+    End Sub
+
+    ''' <summary>
+    ''' pIndex 1 fills the first point's boxes; any other value fills the second point's boxes.
+    ''' </summary>
+    Private Sub LocalizarPONNOT(ByVal pIndex As Integer, ByVal pId As Integer)
+        Dim sql As String = ""
+        Dim rs As New Recordset
+
+        ' Both boxes for the chosen point are cleared before the query. An id that is not found
+        ' therefore leaves them empty, and btSalvar_Click then refuses to save until a valid point
+        ' is chosen.
+        If pIndex = 1 Then
+            txtId_ponnot_1.Clear()
+            txtPn_con_1.Clear()
+        Else
+            txtId_ponnot_2.Clear()
+            txtPn_con_2.Clear()
+        End If
+
+        sql = "SELECT `cod_id` "
+        sql += "FROM " & Integracao.BD_Bdgd & ".`ponnot` "
+        sql += "WHERE `id` = " & pId & " "
+
+        ' When Query_Consult returns False, the boxes stay cleared and this method shows no
+        ' message of its own.
+        If Query_Consult(sql, rs, True, True) Then
+            If rs.RecordCount > 0 Then
+                If pIndex = 1 Then
+                    txtId_ponnot_1.Text = Format(pId, "00000")
+                    txtPn_con_1.Text = rs.Fields("cod_id").Value.ToString
+                Else
+                    txtId_ponnot_2.Text = Format(pId, "00000")
+                    txtPn_con_2.Text = rs.Fields("cod_id").Value.ToString
+                End If
+            Else
+                MsgBox("Ponto Notável não encontrado!", MsgBoxStyle.Exclamation)
+            End If
+        End If
+
+        ' Focus goes back to the id box of the same point whether or not the lookup succeeded, so
+        ' a wrong id can be retyped.
+        If pIndex = 1 Then
+            txtId_ponnot_1.Select()
+            txtId_ponnot_1.SelectAll()
+        Else
+            txtId_ponnot_2.Select()
+            txtId_ponnot_2.SelectAll()
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Same pattern as the other lookups: clear the boxes, query by numeric id, fill them, then
+    ''' reselect the id box. A not-found id leaves them empty, and saving is blocked.
+    ''' </summary>
+    Sub LocalizarUNTRD(ByVal pId As Integer)
+        Dim sql As String = ""
+        Dim rs As New Recordset
+
+        txtId_untrd.Clear()
+        txtUni_tr_d.Clear()
+
+        sql = "SELECT `cod_id` "
+        sql += "FROM " & Integracao.BD_Bdgd & ".`untrd` "
+        sql += "WHERE `id` = " & pId & " "
+
+        If Query_Consult(sql, rs, True, True) Then
+            If rs.RecordCount > 0 Then
+                txtId_untrd.Text = Format(pId, "00000")
+                txtUni_tr_d.Text = rs.Fields("cod_id").Value.ToString
+            Else
+                MsgBox("Transformador de Distribuição não encontrado!", MsgBoxStyle.Exclamation)
+            End If
+        End If
+
+        txtId_untrd.Select()
+        txtId_untrd.SelectAll()
+    End Sub
+
+    ''' <summary>
+    ''' Fills both the circuit code and its name (`nom`) into separate boxes. All three boxes are
+    ''' cleared together, so none keeps a stale value.
+    ''' </summary>
+    Sub LocalizarCTMT(ByVal pId As Integer)
+        Dim sql As String = ""
+        Dim rs As New Recordset
+
+        txtId_ctmt.Clear()
+        txtCtmt.Clear()
+        txtDs_ctmt.Clear()
+
+        sql = "SELECT `cod_id`, `nom` "
+        sql += "FROM " & Integracao.BD_Bdgd & ".`ctmt` "
+        sql += "WHERE `id` = " & pId & " "
+
+        If Query_Consult(sql, rs, True, True) Then
+            If rs.RecordCount > 0 Then
+                txtId_ctmt.Text = Format(pId, "00000")
+                txtCtmt.Text = rs.Fields("cod_id").Value.ToString
+                txtDs_ctmt.Text = rs.Fields("nom").Value.ToString
+            Else
+                MsgBox("Circuito de Média Tensão não encontrado!", MsgBoxStyle.Exclamation)
+            End If
+        End If
+
+        txtId_ctmt.Select()
+        txtId_ctmt.SelectAll()
+    End Sub
+
+    Sub LocalizarUNTRS(ByVal pId As Integer)
+        Dim sql As String = ""
+        Dim rs As New Recordset
+
+        txtId_untrs.Clear()
+        txtUni_tr_s.Clear()
+
+        sql = "SELECT `cod_id` "
+        sql += "FROM " & Integracao.BD_Bdgd & ".`untrs` "
+        sql += "WHERE `id` = " & pId & " "
+
+        If Query_Consult(sql, rs, True, True) Then
+            If rs.RecordCount > 0 Then
+                txtId_untrs.Text = Format(pId, "00000")
+                txtUni_tr_s.Text = rs.Fields("cod_id").Value.ToString
+            Else
+                MsgBox("Transformador de Subestação não encontrado!", MsgBoxStyle.Exclamation)
+            End If
+        End If
+
+        txtId_untrs.Select()
+        txtId_untrs.SelectAll()
+    End Sub
+
+    ''' <summary>
+    ''' Substation lookup. The code and name come from `sub` in the Bdgd database.
+    ''' </summary>
+    Sub LocalizarSUB(ByVal pId As Integer)
+        Dim sql As String = ""
+        Dim rs As New Recordset
+
+        txtId_sub.Clear()
+        txtSub.Clear()
+        txtDs_sub.Clear()
+
+        sql = "SELECT `cod_id`, `nom` "
+        sql += "FROM " & Integracao.BD_Bdgd & ".`sub` "
+        sql += "WHERE `id` = " & pId & " "
+
+        If Query_Consult(sql, rs, True, True) Then
+            If rs.RecordCount > 0 Then
+                txtId_sub.Text = Format(pId, "00000")
+                txtSub.Text = rs.Fields("cod_id").Value.ToString
+                txtDs_sub.Text = rs.Fields("nom").Value.ToString
+            Else
+                MsgBox("Subestação não encontrada!", MsgBoxStyle.Exclamation)
+            End If
+        End If
+
+        txtId_sub.Select()
+        txtId_sub.SelectAll()
+    End Sub
+
+    ''' <summary>
+    ''' Consumer-set lookup. The code and name come from `conj` in the Bdgd database.
+    ''' </summary>
+    Sub LocalizarCONJ(ByVal pId As Integer)
+        Dim sql As String = ""
+        Dim rs As New Recordset
+
+        txtId_conj.Clear()
+        txtConj.Clear()
+        txtDs_conj.Clear()
+
+        sql = "SELECT `cod_id`, `nom` "
+        sql += "FROM " & Integracao.BD_Bdgd & ".`conj` "
+        sql += "WHERE `id` = " & pId & " "
+
+        If Query_Consult(sql, rs, True, True) Then
+            If rs.RecordCount > 0 Then
+                txtId_conj.Text = Format(pId, "00000")
+                txtConj.Text = rs.Fields("cod_id").Value.ToString
+                txtDs_conj.Text = rs.Fields("nom").Value.ToString
+            Else
+                MsgBox("Conjunto não encontrado!", MsgBoxStyle.Exclamation)
+            End If
+        End If
+
+        txtId_conj.Select()
+        txtId_conj.SelectAll()
+    End Sub
+
+    ''' <summary>
+    ''' The area table is read from Integracao.BD_Dda_Nss, not BD_Bdgd like the other lookups. The
+    ''' description column here is `descr` rather than `nom`.
+    ''' </summary>
+    Sub LocalizarTARE(ByVal pId As Integer)
+        Dim sql As String = ""
+        Dim rs As New Recordset
+
+        txtId_tare.Clear()
+        txtAre_loc.Clear()
+        txtDs_tare.Clear()
+
+        sql = "SELECT `cod_id`, `descr` "
+        sql += "FROM " & Integracao.BD_Dda_Nss & ".`tare` "
+        sql += "WHERE `id` = " & pId & " "
+
+        If Query_Consult(sql, rs, True, True) Then
+            If rs.RecordCount > 0 Then
+                txtId_tare.Text = Format(pId, "00000")
+                txtAre_loc.Text = rs.Fields("cod_id").Value.ToString
+                txtDs_tare.Text = rs.Fields("descr").Value.ToString
+            Else
+                MsgBox("Área não encontrada!", MsgBoxStyle.Exclamation)
+            End If
+        End If
+
+        txtId_tare.Select()
+        txtId_tare.SelectAll()
+    End Sub
+
+End Class

@@ -1,0 +1,65 @@
+Partial Class frmCadastroUnidadeConsumidoraBaixaTensao
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtBrr As System.Windows.Forms.TextBox
+    Friend WithEvents lblBrr As System.Windows.Forms.Label
+    Friend WithEvents txtLgrd As System.Windows.Forms.TextBox
+    Friend WithEvents txtMun As System.Windows.Forms.TextBox
+    Friend WithEvents lblMun As System.Windows.Forms.Label
+    Friend WithEvents lblLgrd As System.Windows.Forms.Label
+    Friend WithEvents txtTip_cc As System.Windows.Forms.TextBox
+    Friend WithEvents lblTip_cc As System.Windows.Forms.Label
+    Friend WithEvents btLimparAtividadeEconomica As System.Windows.Forms.Button
+    Friend WithEvents lblDescricaoCnae As System.Windows.Forms.Label
+    Friend WithEvents lblCodigoCnae As System.Windows.Forms.Label
+    Friend WithEvents txtDescricaoCnae As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizaAtividadeEconomica As System.Windows.Forms.Button
+    Friend WithEvents txtCodigoCnae As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparClasse_Subclasse As System.Windows.Forms.Button
+    Friend WithEvents lblDescrTclasubcla As System.Windows.Forms.Label
+    Friend WithEvents lblCodIdTclasubcla As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTclasubcla As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizaClasse_Subclasse As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTclasubcla As System.Windows.Forms.TextBox
+    Friend WithEvents txtIdTclasubcla As System.Windows.Forms.TextBox
+    Friend WithEvents txtIdCnae As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparGrupoTensao As System.Windows.Forms.Button
+    Friend WithEvents lblDescrTgruten As System.Windows.Forms.Label
+    Friend WithEvents lblCodIdTgruten As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTgruten As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizaGrupoTensao As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTgruten As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparFasesConexao As System.Windows.Forms.Button
+    Friend WithEvents lblFasesTfascon As System.Windows.Forms.Label
+    Friend WithEvents txtFasesTfascon As System.Windows.Forms.TextBox
+    Friend WithEvents lblQuantFiosTfascon As System.Windows.Forms.Label
+    Friend WithEvents lblCodIdTfascon As System.Windows.Forms.Label
+    Friend WithEvents txtQuantFiosTfascon As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizaFasesConexao As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTfascon As System.Windows.Forms.TextBox
+    Friend WithEvents txtIdTgruten As System.Windows.Forms.TextBox
+    Friend WithEvents txtIdTfascon As System.Windows.Forms.TextBox
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents txtIdTten As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparGrupoTarifario As System.Windows.Forms.Button
+    Friend WithEvents lblDescrTgrutar As System.Windows.Forms.Label
+    Friend WithEvents lblCodIdTgrutar As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTgrutar As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizaGrupoTarifario As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTgrutar As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparTensao As System.Windows.Forms.Button
+    Friend WithEvents lblDescrTten As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTten As System.Windows.Forms.TextBox
+    Friend WithEvents lblTenTten As System.Windows.Forms.Label
+    Friend WithEvents txtTenTten As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizaTensao As System.Windows.Forms.Button
+    Friend WithEvents txtCodIdTten As System.Windows.Forms.TextBox
+    Friend WithEvents lblCodIdTten As System.Windows.Forms.Label
+    Friend WithEvents txtIdTgrutar As System.Windows.Forms.TextBox
+    Friend WithEvents btLimparAreaLocalizacao As System.Windows.Forms.Button
+    Friend WithEvents lblDescrTare As System.Windows.Forms.Label
+    Friend WithEvents lblCodIdTare As System.Windows.Forms.Label
+    Friend WithEvents txtDescrTare As System.Windows.Forms.TextBox
+    Friend WithEvents btLocalizaAreaLocalizacao As System.Windows.Forms.Button
+
+End Class

@@ -1,0 +1,5 @@
+Partial Class frmCadastroUnidadeConsumidoraMediaTensao
+    Inherits System.Windows.Forms.Form
+
+
+End Class

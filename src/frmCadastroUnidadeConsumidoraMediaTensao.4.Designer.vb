@@ -1,0 +1,4 @@
+Partial Class frmCadastroUnidadeConsumidoraMediaTensao
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmCadastroUnidadeGeradoraAltaTensao
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmCadastroUnidadeGeradoraMediaTensao
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmCadastroUnidadeSeccionadoraBaixaTensao
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmCadastroUnidadeSeccionadoraMediaTensao
+    Inherits System.Windows.Forms.Form
+
+End Class
