@@ -185,7 +185,15 @@ Partial Public Class frmCadastroIndicadoresGerenciais
         txtCod_id.Focus()
     End Sub
 
-    Private Sub txtSomenteDouble_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub txtSomenteDouble_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtNcm.KeyPress, txtNfemc.KeyPress, txtNfecdcl.KeyPress, txtNfecdsl.KeyPress, txtNfe.KeyPress, txtNfeau.KeyPress, _
+            txtNfear.KeyPress, txtNlsbr.KeyPress, txtNlebr.KeyPress, txtNlsbu.KeyPress, txtNlebu.KeyPress, txtNlsga.KeyPress, _
+            txtNlega.KeyPress, txtNvlbu.KeyPress, txtNvlbr.KeyPress, txtNvlbup.KeyPress, txtNvlbrp.KeyPress, txtNrusar.KeyPress, _
+            txtNruedpar.KeyPress, txtNrusau.KeyPress, txtNruedpau.KeyPress, txtNrnsar.KeyPress, txtNrnedpar.KeyPress, txtNrnsau.KeyPress, _
+            txtNrnedpau.KeyPress, txtNcr.KeyPress, txtNcres.KeyPress, txtNcind.KeyPress, txtNcsp.KeyPress, txtNcpp.KeyPress, _
+            txtNcip.KeyPress, txtNcco.KeyPress, txtNccp.KeyPress, txtNcsde.KeyPress, txtNcrde.KeyPress, txtMinvc.KeyPress, _
+            txtMaxvc.KeyPress, txtVmc.KeyPress, txtVtp.KeyPress, txtNsa.KeyPress, txtNea.KeyPress, txtNimp.KeyPress, _
+            txtNsm.KeyPress, txtNpad.KeyPress, txtNii.KeyPress, txtNtoi.KeyPress, txtNacdfpr.KeyPress, txtNmorfpr.KeyPress, _
+            txtNacdftr.KeyPress, txtNmorftr.KeyPress, txtNacdpop.KeyPress, txtNmorpop.KeyPress
         SomenteDouble(e.KeyChar, sender, False)
     End Sub
 
@@ -200,7 +208,7 @@ Partial Public Class frmCadastroIndicadoresGerenciais
     ''' Ctrl+N new, Ctrl+S save, Ctrl+L search, Ctrl+E delete and Esc close all go through the
     ''' toolbar buttons. Each action therefore runs the same click handler as the mouse.
     ''' </summary>
-    Private Sub frmCadastroIndicadoresGerenciais_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmCadastroIndicadoresGerenciais_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Esc closes only when Ctrl is not held. Ctrl with any other key does nothing.
         If e.Control = True Then
             Select Case e.KeyCode
@@ -230,7 +238,7 @@ Partial Public Class frmCadastroIndicadoresGerenciais
     ''' <summary>
     ''' The form must be shown with an owner, because a Nothing Owner makes this line throw.
     ''' </summary>
-    Private Sub frmCadastroIndicadoresGerenciais_Load(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmCadastroIndicadoresGerenciais_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.Icon = Owner.Icon
     End Sub
 

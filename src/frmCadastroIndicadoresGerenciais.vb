@@ -72,9 +72,8 @@ Partial Public Class frmCadastroIndicadoresGerenciais
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     ''' <summary>
     ''' Dim at class level makes this a private field of the form, shared by every method in all
-    ''' parts of this partial class. It holds Nothing until some member assigns it, so any use must
-    ''' come after that assignment.
+    ''' parts of this partial class.
     ''' </summary>
-    Dim tabela As String
+    Dim tabela As String = "indger"
 
 End Class

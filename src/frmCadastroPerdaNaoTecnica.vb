@@ -209,6 +209,7 @@ Public Class frmCadastroPerdaNaoTecnica
 #Region " Subgrupos "
 
     Private Sub btLimparSubgrupo_Click(sender As Object, e As EventArgs) Handles btLimparSubgrupo.Click
+        txtIdTsubgrp.Clear()
         txtCodIdTsubgrp.Clear()
         txtDescrTsubgrp.Clear()
         txtCodIdTsubgrp.Focus()

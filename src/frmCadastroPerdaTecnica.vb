@@ -224,6 +224,7 @@ Public Class frmCadastroPerdaTecnica
     End Sub
 
     Private Sub btLimparCategoria_Click(sender As Object, e As EventArgs) Handles btLimparCategoria.Click
+        txtIdTcatpt.Clear()
         txtCodIdTcatpt.Clear()
         txtDescrTcatpt.Clear()
         txtCodIdTcatpt.Focus()

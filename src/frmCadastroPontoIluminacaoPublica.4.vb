@@ -299,6 +299,7 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
     ''' save does not keep flags from the previous Conjunto.
     ''' </summary>
     Private Sub btLimparConjunto_Click(sender As Object, e As EventArgs) Handles btLimparConjunto.Click
+        txtIdConj.Clear()
         txtCodIdConj.Clear()
         txtNomConj.Clear()
         chkSistInteConj.Checked = False
@@ -307,36 +308,42 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
     End Sub
 
     Private Sub btLimparSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparSubestacao.Click
+        txtIdSub.Clear()
         txtCodIdSub.Clear()
         txtNomSub.Clear()
         txtCodIdSub.Focus()
     End Sub
 
     ''' <summary>
-    ''' This lookup has no description field, so only the code is cleared.
+    ''' This lookup has no description field, so only the code and its id are cleared.
     ''' </summary>
     Private Sub btLimparTransformadoraSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparTransformadoraSubestacao.Click
+        txtIdUntrs.Clear()
         txtCodIdUntrs.Clear()
         txtCodIdUntrs.Focus()
     End Sub
 
     Private Sub btLimparMediaTensao_Click(sender As Object, e As EventArgs) Handles btLimparMediaTensao.Click
+        txtIdCtmt.Clear()
         txtCodIdCtmt.Clear()
         txtNomCtmt.Clear()
         txtCodIdCtmt.Focus()
     End Sub
 
     Private Sub btLimparTransformadoraDistribuicao_Click(sender As Object, e As EventArgs) Handles btLimparTransformadoraDistribuicao.Click
+        txtIdUntrd.Clear()
         txtCodIdUntrd.Clear()
         txtCodIdUntrd.Focus()
     End Sub
 
     Private Sub btLimparPontoNotavel_Click(sender As Object, e As EventArgs) Handles btLimparPontoNotavel.Click
+        txtIdPonnot.Clear()
         txtCodIdPonnot.Clear()
         txtCodIdPonnot.Focus()
     End Sub
 
     Private Sub btLimparClasse_Subclasse_Click(sender As Object, e As EventArgs) Handles btLimparClasse_Subclasse.Click
+        txtIdTclasubcla.Clear()
         txtCodIdTclasubcla.Clear()
         txtDescrTclasubcla.Clear()
         txtCodIdTclasubcla.Focus()
@@ -347,6 +354,7 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
     ''' wire and phase counts are not saved.
     ''' </summary>
     Private Sub btLimparFasesConexao_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao.Click
+        txtIdTfascon.Clear()
         txtCodIdTfascon.Clear()
         txtQuantFiosTfascon.Clear()
         txtFasesTfascon.Clear()
@@ -354,6 +362,7 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
     End Sub
 
     Private Sub btLimparGrupoTensao_Click(sender As Object, e As EventArgs) Handles btLimparGrupoTensao.Click
+        txtIdTgruten.Clear()
         txtCodIdTgruten.Clear()
         txtDescrTgruten.Clear()
         txtCodIdTgruten.Focus()
@@ -364,6 +373,7 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
     ''' code.
     ''' </summary>
     Private Sub btLimparTensao_Click(sender As Object, e As EventArgs) Handles btLimparTensao.Click
+        txtIdTten.Clear()
         txtCodIdTten.Clear()
         txtTenTten.Clear()
         txtDescrTten.Clear()
@@ -371,18 +381,21 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
     End Sub
 
     Private Sub btLimparGrupoTarifario_Click(sender As Object, e As EventArgs) Handles btLimparGrupoTarifario.Click
+        txtIdTgrutar.Clear()
         txtCodIdTgrutar.Clear()
         txtDescrTgrutar.Clear()
         txtCodIdTgrutar.Focus()
     End Sub
 
     Private Sub btLimparSituacaoAtivacao_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoAtivacao.Click
+        txtIdTsitati.Clear()
         txtCodIdTsitati.Clear()
         txtDescrTsitati.Clear()
         txtCodIdTsitati.Focus()
     End Sub
 
     Private Sub btLimparAreaLocalizacao_Click(sender As Object, e As EventArgs) Handles btLimparAreaLocalizacao.Click
+        txtIdTare.Clear()
         txtCodIdTare.Clear()
         txtDescrTare.Clear()
         txtCodIdTare.Focus()
@@ -394,7 +407,7 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
     ''' any disabled-button behaviour. The form gets these keys before its child controls only when
     ''' KeyPreview is on.
     ''' </summary>
-    Private Sub frmCadastroPontoIluminacaoPublica_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub frmCadastroPontoIluminacaoPublica_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         ' Escape is handled only without Ctrl. Ctrl with any other key falls through and does
         ' nothing.
         If e.Control Then
@@ -421,7 +434,7 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
         End If
     End Sub
 
-    Private Sub frmCadastroPontoIluminacaoPublica_Load(sender As Object, e As EventArgs)
+    Private Sub frmCadastroPontoIluminacaoPublica_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Takes its icon from the owning form, so this form is expected to be shown with an owner.
         Me.Icon = Owner.Icon
     End Sub

@@ -52,6 +52,6 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
     ''' This field is private to the class but shared by all of its partial parts. It is the only
     ''' member here that is not a designer control.
     ''' </summary>
-    Private tabela As String
+    Private tabela As String = "pip"
 
 End Class

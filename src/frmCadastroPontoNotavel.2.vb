@@ -297,5 +297,180 @@ Partial Public Class frmCadastroPontoNotavel
         End If
     End Sub
 
+    ' Botao Novo, botoes Limpar e teclas dos campos de codigo
+    Private Sub btNovo_Click(sender As Object, e As EventArgs) Handles btNovo.Click
+        Form_Clear(Me)
+        txtCod_id.Focus()
+    End Sub
+
+    Private Sub btLimparTipoPontoNotavel_Click(sender As Object, e As EventArgs) Handles btLimparTipoPontoNotavel.Click
+        txtIdTponnot.Clear()
+        txtCodIdTponnot.Clear()
+        txtDescrTponnot.Clear()
+        txtCodIdTponnot.Focus()
+    End Sub
+
+    Private Sub btLimparPosse_Click(sender As Object, e As EventArgs) Handles btLimparPosse.Click
+        txtIdTpos.Clear()
+        txtCodIdTpos.Clear()
+        txtDescrTpos.Clear()
+        txtCodIdTpos.Focus()
+    End Sub
+
+    Private Sub btLimparTipoEstrutura_Click(sender As Object, e As EventArgs) Handles btLimparTipoEstrutura.Click
+        txtIdTestr.Clear()
+        txCodIdTestr.Clear()
+        txtDescrTestr.Clear()
+        txCodIdTestr.Focus()
+    End Sub
+
+    Private Sub btLimparMaterialEstrutura_Click(sender As Object, e As EventArgs) Handles btLimparMaterialEstrutura.Click
+        txtIdTestmat.Clear()
+        txtCodIdTestmat.Clear()
+        txtDescrTestmat.Clear()
+        txtCodIdTestmat.Focus()
+    End Sub
+
+    Private Sub btLimparEsforcoEstrutura_Click(sender As Object, e As EventArgs) Handles btLimparEsforcoEstrutura.Click
+        txtIdTestesf.Clear()
+        txtCodIdTestesf.Clear()
+        txtEsfTestesf.Clear()
+        txtDescrTestesf.Clear()
+        txtCodIdTestesf.Focus()
+    End Sub
+
+    Private Sub btLimparAlturaEstrutura_Click(sender As Object, e As EventArgs) Handles btLimparAlturaEstrutura.Click
+        txtIdTestalt.Clear()
+        txtCodIdTestalt.Clear()
+        txtAltTestalt.Clear()
+        txtDescrTestalt.Clear()
+        txtCodIdTestalt.Focus()
+    End Sub
+
+    Private Sub btLimparAreaLocalizacao_Click(sender As Object, e As EventArgs) Handles btLimparAreaLocalizacao.Click
+        txtIdTare.Clear()
+        txtCodIdTare.Clear()
+        txtDescrTare.Clear()
+        txtCodIdTare.Focus()
+    End Sub
+
+    Private Sub btLimparConjunto_Click(sender As Object, e As EventArgs) Handles btLimparConjunto.Click
+        txtIdConj.Clear()
+        txtCodIdConj.Clear()
+        txtNomConj.Clear()
+        chkSistInteConj.Checked = False
+        chkSistSubtConj.Checked = False
+        txtCodIdConj.Focus()
+    End Sub
+
+    Private Sub btLimparSituacaoContabil_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoContabil.Click
+        txtIdTsitcont.Clear()
+        txtCodIdTsitcont.Clear()
+        txtDescrTsitcont.Clear()
+        txtCodIdTsitcont.Focus()
+    End Sub
+
+    Private Sub txtCodIdTponnot_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTponnot.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            PesquisarTipoPontoNotavel(Me, "LocalizarTipoPontoNotavel", "")
+        End If
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTponnot.Text <> "" Then LocalizarTipoPontoNotavel(txtCodIdTponnot.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTpos_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTpos.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            PesquisarPosse(Me, "LocalizarPosse", "")
+        End If
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTpos.Text <> "" Then LocalizarPosse(txtCodIdTpos.Text)
+        End If
+    End Sub
+
+    Private Sub txCodIdTestr_KeyDown(sender As Object, e As KeyEventArgs) Handles txCodIdTestr.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            PesquisarTipoEstrutura(Me, "LocalizarTipoEstrutura", "")
+        End If
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txCodIdTestr.Text <> "" Then LocalizarTipoEstrutura(txCodIdTestr.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTestmat_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTestmat.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            PesquisarMaterialEstrutura(Me, "LocalizarMaterialEstrutura", "")
+        End If
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTestmat.Text <> "" Then LocalizarMaterialEstrutura(txtCodIdTestmat.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTestesf_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTestesf.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            PesquisarEsforcoEstrutura(Me, "LocalizarEsforcoEstrutura", "")
+        End If
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTestesf.Text <> "" Then LocalizarEsforcoEstrutura(txtCodIdTestesf.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTestalt_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTestalt.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            PesquisarAlturaEstrutura(Me, "LocalizarAlturaEstrutura", "")
+        End If
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTestalt.Text <> "" Then LocalizarAlturaEstrutura(txtCodIdTestalt.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTare_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTare.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            PesquisarAreaLocalizacao(Me, "LocalizarAreaLocalizacao", "")
+        End If
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTare.Text <> "" Then LocalizarAreaLocalizacao(txtCodIdTare.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdConj_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdConj.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            PesquisarConjunto1(Me, "LocalizarConjunto", "")
+        End If
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdConj.Text <> "" Then LocalizarConjunto(txtCodIdConj.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTsitcont_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTsitcont.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            PesquisarSituacaoContabil(Me, "LocalizarSituacaoContabil", "")
+        End If
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTsitcont.Text <> "" Then LocalizarSituacaoContabil(txtCodIdTsitcont.Text)
+        End If
+    End Sub
+
+    Private Sub txtMun_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMun.KeyPress
+        Clas_Main.SomenteInteger(e.KeyChar, sender, False)
+    End Sub
 
 End Class

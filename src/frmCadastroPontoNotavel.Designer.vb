@@ -115,5 +115,5 @@ Partial Class frmCadastroPontoNotavel
   Friend WithEvents txtIdTpos As TextBox
   Friend WithEvents txtIdConj As TextBox
 
-  Private tabela As String
+  Private tabela As String = "ponnot"
 End Class
