@@ -27,14 +27,18 @@ Module modPesquisa
     Public p7_arat() As String = {"`id`",
                                       "`cod_id`",
                                       "dist",
+                                      "fun_pr",
+                                      "fun_te",
                                       "descr"}
     ''' <summary>
-    ''' Holds the same four names in the same order as p7_arat. When one of the two lists changes,
+    ''' Holds the same six names in the same order as p7_arat. When one of the two lists changes,
     ''' the other has to change the same way at the same index.
     ''' </summary>
     Public p8_arat() As String = {"`id`",
                                      "`cod_id`",
                                      "dist",
+                                     "fun_pr",
+                                     "fun_te",
                                      "descr"}
     '----------------
     '-- Parametros Subestacao
@@ -310,7 +314,7 @@ Module modPesquisa
     ''' Three entries, one per caption row of p6_EsfEst, in the order code, esforço, description.
     ''' </summary>
     Public p8_EsfEst() As String = {"`cod_id`",
-                                     "'esf'",
+                                     "`esf`",
                                      "descr"}
     '----------------
     '-- Parametros AltEst
@@ -330,7 +334,7 @@ Module modPesquisa
     ''' Three entries, one per caption row of p6_AltEst, in the order code, altura, description.
     ''' </summary>
     Public p8_AltEst() As String = {"`cod_id`",
-                                     "'alt'",
+                                     "`alt`",
                                      "descr"}
     '----------------
     '-- Parametros AreaLoc
@@ -383,8 +387,7 @@ Module modPesquisa
                                         {"Código Atributo A3", "E"},
                                         {"Código Atributo A4", "E"},
                                         {"Código Atributo A5", "E"},
-                                        {"Código Atributo A5", "E"},
-                                        {"Código Individualizador", "E"},
+                                        {"Código Atributo A6", "E"},
                                         {"Código Situação Contábil", "E"},
                                         {"Descrição Situação Contábil", "E"},
                                         {"Descrição Livre", "E"}}
@@ -838,7 +841,6 @@ Module modPesquisa
                                         {"Fase-Unidade Atrib. A4", "E"},
                                         {"Fase-Unidade Atrib. A5", "E"},
                                         {"Fase-Unidade Atrib. A6", "E"},
-                                        {"Fase-Unidade Atrib. A6", "E"},
                                         {"Neutro-Centro Modular", "E"},
                                         {"Neutro-Tipo Unid. Cadastro", "E"},
                                         {"Neutro-Unidade Atrib. A1", "E"},
@@ -906,7 +908,8 @@ Module modPesquisa
 "`a3_neu`",
 "`a4_neu`",
 "`a5_neu`",
-"`a6_neu`"}
+"`a6_neu`",
+"`descr`"}
 
     ''' <summary>
     ''' Holds the same names in the same order as p7_SegCondutor.
@@ -962,7 +965,8 @@ Module modPesquisa
 "`a3_neu`",
 "`a4_neu`",
 "`a5_neu`",
-"`a6_neu`"}
+"`a6_neu`",
+"`descr`"}
 
     '----------------
     '-- Parametros Ramalligacao
@@ -986,7 +990,6 @@ Module modPesquisa
                                         {"Nome Conjunto", "E"},
                                         {"Pert. Sistema Interligado", "E"},
                                         {"Pert. Sistema Subterrâneo", "E"},
-                                        {"Conjunto Subterrâneo", "E"},
                                         {"Código de Localização", "E"},
                                         {"Descrição de Localização", "E"},
                                         {"Código Segmento Condutor", "E"},
@@ -1377,7 +1380,6 @@ Module modPesquisa
                         "ds_tsitati",
                         "ds_tare",
                         "car_inst",
-                        "car_inst",
                         "`ene_01`",
                         "`ene_02`",
                         "`ene_03`",
@@ -1414,7 +1416,6 @@ Module modPesquisa
                         "ds_tgrutar",
                         "ds_tsitati",
                         "ds_tare",
-                        "car_inst",
                         "car_inst",
                         "`ene_01`",
                         "`ene_02`",
@@ -2540,6 +2541,7 @@ Module modPesquisa
                                               "`fases_tfascon_p`",
                                               "`lig_fas_s`",
                                               "`quant_fios_tfascon_s`",
+                                              "`fases_tfascon_s`",
                                               "`cor_nom`",
                                               "`corr_tcor`",
                                               "`ds_tcor`",
@@ -2597,6 +2599,7 @@ Module modPesquisa
                                               "`fases_tfascon_p`",
                                               "`lig_fas_s`",
                                               "`quant_fios_tfascon_s`",
+                                              "`fases_tfascon_s`",
                                               "`cor_nom`",
                                               "`corr_tcor`",
                                               "`ds_tcor`",
@@ -3746,6 +3749,440 @@ Module modPesquisa
     Public p8_PostoTransf() As String = {"`cod_id`",
                                         "descr"}
 
+    ' Conjuntos das pesquisas que devolvem o id ou que não tinham conjunto
+    '----------------
+    '-- Parametros Base
+    '----------------
+    Public p6_Base(,) As String = {{"Código", "D"},
+                                   {"Código Distr. ANEEL", "E"},
+                                   {"Data Inicial", "C"},
+                                   {"Data Final", "C"},
+                                   {"Data da Extração", "C"},
+                                   {"Descrição Livre", "E"}}
+
+    Public p7_Base() As String = {"`id`",
+                                  "dist",
+                                  "dat_inc",
+                                  "dat_fnl",
+                                  "dat_ext",
+                                  "descr"}
+    Public p8_Base() As String = {"`id`",
+                                  "dist",
+                                  "dat_inc",
+                                  "dat_fnl",
+                                  "dat_ext",
+                                  "descr"}
+    '----------------
+    '-- Parametros BalEnergia
+    '----------------
+    Public p6_BalEnergia(,) As String = {{"Código", "D"},
+                                         {"Código Ident.", "E"},
+                                         {"Código Distr. ANEEL", "E"},
+                                         {"Código Subgrupo", "E"},
+                                         {"Descrição Subgrupo", "E"},
+                                         {"Código Origem Energia", "E"},
+                                         {"Descrição Origem Energia", "E"},
+                                         {"Descrição Livre", "E"}}
+
+    Public p7_BalEnergia() As String = {"`id`",
+                                        "`cod_id`",
+                                        "dist",
+                                        "sub_grp",
+                                        "ds_tsubgrp",
+                                        "org_ener",
+                                        "ds_torgener",
+                                        "descr"}
+    Public p8_BalEnergia() As String = {"`id`",
+                                        "`cod_id`",
+                                        "dist",
+                                        "sub_grp",
+                                        "ds_tsubgrp",
+                                        "org_ener",
+                                        "ds_torgener",
+                                        "descr"}
+    '----------------
+    '-- Parametros EnerPassante
+    '----------------
+    Public p6_EnerPassante(,) As String = {{"Código", "D"},
+                                           {"Código Ident.", "E"},
+                                           {"Código Distr. ANEEL", "E"},
+                                           {"Código Subgrupo Primário", "E"},
+                                           {"Descrição Subgrupo Primário", "E"},
+                                           {"Código Subgrupo Secundário", "E"},
+                                           {"Descrição Subgrupo Secundário", "E"},
+                                           {"Descrição Livre", "E"}}
+
+    Public p7_EnerPassante() As String = {"`id`",
+                                          "`cod_id`",
+                                          "dist",
+                                          "sub_grp_pri",
+                                          "ds_tsubgrp_pri",
+                                          "sub_grp_sec",
+                                          "ds_tsubgrp_sec",
+                                          "descr"}
+    Public p8_EnerPassante() As String = {"`id`",
+                                          "`cod_id`",
+                                          "dist",
+                                          "sub_grp_pri",
+                                          "ds_tsubgrp_pri",
+                                          "sub_grp_sec",
+                                          "ds_tsubgrp_sec",
+                                          "descr"}
+    '----------------
+    '-- Parametros Conj
+    '----------------
+    Public p6_Conj(,) As String = {{"Código Conjunto", "E"},
+                                   {"Código Distr. ANEEL", "E"},
+                                   {"Nome Conjunto", "E"},
+                                   {"Descrição Livre", "E"}}
+
+    Public p7_Conj() As String = {"`cod_id`",
+                                  "dist",
+                                  "nom",
+                                  "descr"}
+    Public p8_Conj() As String = {"`cod_id`",
+                                  "dist",
+                                  "nom",
+                                  "descr"}
+    '----------------
+    '-- Parametros ConjId
+    '----------------
+    Public p6_ConjId(,) As String = {{"Código", "D"},
+                                     {"Código Conjunto", "E"},
+                                     {"Código Distr. ANEEL", "E"},
+                                     {"Nome Conjunto", "E"},
+                                     {"Descrição Livre", "E"}}
+
+    Public p7_ConjId() As String = {"`id`",
+                                    "`cod_id`",
+                                    "dist",
+                                    "nom",
+                                    "descr"}
+    Public p8_ConjId() As String = {"`id`",
+                                    "`cod_id`",
+                                    "dist",
+                                    "nom",
+                                    "descr"}
+    '----------------
+    '-- Parametros Cnae
+    '----------------
+    Public p6_Cnae(,) As String = {{"Código CNAE", "E"},
+                                   {"Descrição", "E"},
+                                   {"Situação", "E"}}
+
+    Public p7_Cnae() As String = {"`codigo`",
+                                  "descricao",
+                                  "situacao"}
+    Public p8_Cnae() As String = {"`codigo`",
+                                  "descricao",
+                                  "situacao"}
+    '----------------
+    '-- Parametros CnaeId
+    '----------------
+    Public p6_CnaeId(,) As String = {{"Código", "D"},
+                                     {"Código CNAE", "E"},
+                                     {"Descrição", "E"},
+                                     {"Situação", "E"}}
+
+    Public p7_CnaeId() As String = {"`id`",
+                                    "`codigo`",
+                                    "descricao",
+                                    "situacao"}
+    Public p8_CnaeId() As String = {"`id`",
+                                    "`codigo`",
+                                    "descricao",
+                                    "situacao"}
+    '----------------
+    '-- Parametros Ctat
+    '----------------
+    Public p6_Ctat(,) As String = {{"Código Circuito Alta Tensão", "E"},
+                                   {"Nome", "E"},
+                                   {"Código Tensão Fornecimento", "E"},
+                                   {"Descrição Tensão", "E"},
+                                   {"Código Distr. ANEEL", "E"},
+                                   {"Descrição Livre", "E"}}
+
+    Public p7_Ctat() As String = {"`cod_id`",
+                                  "nom",
+                                  "ten_forn",
+                                  "ds_tten",
+                                  "dist",
+                                  "descr"}
+    Public p8_Ctat() As String = {"`cod_id`",
+                                  "nom",
+                                  "ten_forn",
+                                  "ds_tten",
+                                  "dist",
+                                  "descr"}
+    '----------------
+    '-- Parametros CtatId
+    '----------------
+    Public p6_CtatId(,) As String = {{"Código", "D"},
+                                     {"Código Circuito Alta Tensão", "E"},
+                                     {"Nome", "E"},
+                                     {"Código Tensão Fornecimento", "E"},
+                                     {"Descrição Tensão", "E"},
+                                     {"Código Distr. ANEEL", "E"},
+                                     {"Descrição Livre", "E"}}
+
+    Public p7_CtatId() As String = {"`id`",
+                                    "`cod_id`",
+                                    "nom",
+                                    "ten_forn",
+                                    "ds_tten",
+                                    "dist",
+                                    "descr"}
+    Public p8_CtatId() As String = {"`id`",
+                                    "`cod_id`",
+                                    "nom",
+                                    "ten_forn",
+                                    "ds_tten",
+                                    "dist",
+                                    "descr"}
+    '----------------
+    '-- Parametros Subgrupo
+    '----------------
+    Public p6_Subgrupo(,) As String = {{"Código Subgrupo", "E"},
+                                       {"Descrição", "E"}}
+
+    Public p7_Subgrupo() As String = {"`cod_id`",
+                                      "descr"}
+    Public p8_Subgrupo() As String = {"`cod_id`",
+                                      "descr"}
+    '----------------
+    '-- Parametros SegSisDist
+    '----------------
+    Public p6_SegSisDist(,) As String = {{"Código", "D"},
+                                         {"Código Ident.", "E"},
+                                         {"Ponto Notável Conec. 1", "E"},
+                                         {"Ponto Notável Conec. 2", "E"},
+                                         {"Código Distr. ANEEL", "E"},
+                                         {"Código Média Tensão", "E"},
+                                         {"Código Ident. Subestação", "E"},
+                                         {"Código Conjunto", "E"},
+                                         {"Código Fases Conexão", "E"},
+                                         {"Código Segmento Condutor", "E"},
+                                         {"Comprimento (m)", "D"},
+                                         {"Descrição Livre", "E"}}
+
+    Public p7_SegSisDist() As String = {"`id`",
+                                        "`cod_id`",
+                                        "pn_con_1",
+                                        "pn_con_2",
+                                        "dist",
+                                        "ctmt",
+                                        "sub",
+                                        "conj",
+                                        "fas_con",
+                                        "tip_cnd",
+                                        "comp",
+                                        "descr"}
+    Public p8_SegSisDist() As String = {"`id`",
+                                        "`cod_id`",
+                                        "pn_con_1",
+                                        "pn_con_2",
+                                        "dist",
+                                        "ctmt",
+                                        "sub",
+                                        "conj",
+                                        "fas_con",
+                                        "tip_cnd",
+                                        "comp",
+                                        "descr"}
+    '----------------
+    '-- Parametros UniGeradora
+    '----------------
+    Public p6_UniGeradora(,) As String = {{"Código", "D"},
+                                          {"Código Ident.", "E"},
+                                          {"Ponto Notável Conec.", "E"},
+                                          {"Código Distr. ANEEL", "E"},
+                                          {"Ponto Acopl. Comum", "E"},
+                                          {"Código CEG", "E"},
+                                          {"Código Ident. Subestação", "E"},
+                                          {"Nome Subestação", "E"},
+                                          {"Código Conjunto", "E"},
+                                          {"Nome Conjunto", "E"},
+                                          {"Código CNAE", "E"},
+                                          {"Código Fases Conexão", "E"},
+                                          {"Código Grupo Tensão", "E"},
+                                          {"Código Tensão Fornecimento", "E"},
+                                          {"Código Situação Ativação", "E"},
+                                          {"Potência Instalada (kW)", "D"},
+                                          {"Descrição Livre", "E"}}
+
+    Public p7_UniGeradora() As String = {"`id`",
+                                         "`cod_id`",
+                                         "pn_con_1",
+                                         "dist",
+                                         "pac",
+                                         "ceg",
+                                         "sub",
+                                         "ds_sub",
+                                         "conj",
+                                         "ds_conj",
+                                         "cnae",
+                                         "fas_con",
+                                         "gru_ten",
+                                         "ten_forn",
+                                         "sit_ativ",
+                                         "pot_inst",
+                                         "descr"}
+    Public p8_UniGeradora() As String = {"`id`",
+                                         "`cod_id`",
+                                         "pn_con_1",
+                                         "dist",
+                                         "pac",
+                                         "ceg",
+                                         "sub",
+                                         "ds_sub",
+                                         "conj",
+                                         "ds_conj",
+                                         "cnae",
+                                         "fas_con",
+                                         "gru_ten",
+                                         "ten_forn",
+                                         "sit_ativ",
+                                         "pot_inst",
+                                         "descr"}
+    '----------------
+    '-- Parametros PontoNotId
+    '----------------
+    Public p6_PontoNotId(,) As String = {{"Código", "D"},
+                                         {"Código Ident.", "E"},
+                                         {"Código Distrib. ANEEL", "E"},
+                                         {"Código Tipo Ponto Notável", "E"},
+                                         {"Descrição Tipo Ponto Notável", "E"},
+                                         {"Descrição Livre", "E"}}
+
+    Public p7_PontoNotId() As String = {"`id`",
+                                        "`cod_id`",
+                                        "dist",
+                                        "tip_pn",
+                                        "ds_tponnot",
+                                        "descr"}
+    Public p8_PontoNotId() As String = {"`id`",
+                                        "`cod_id`",
+                                        "dist",
+                                        "tip_pn",
+                                        "ds_tponnot",
+                                        "descr"}
+    '----------------
+    '-- Parametros MedTensaoId
+    '----------------
+    Public p6_MedTensaoId(,) As String = {{"Código", "D"},
+                                          {"Código Média Tensão", "E"},
+                                          {"Nome Média Tensão", "E"},
+                                          {"Código Ident. Subestação", "E"},
+                                          {"Nome Subestação", "E"},
+                                          {"Código Distr. ANEEL", "E"},
+                                          {"Descrição Livre", "E"}}
+
+    Public p7_MedTensaoId() As String = {"`id`",
+                                         "`cod_id`",
+                                         "nom",
+                                         "sub",
+                                         "ds_sub",
+                                         "dist",
+                                         "descr"}
+    Public p8_MedTensaoId() As String = {"`id`",
+                                         "`cod_id`",
+                                         "nom",
+                                         "sub",
+                                         "ds_sub",
+                                         "dist",
+                                         "descr"}
+    '----------------
+    '-- Parametros SubId
+    '----------------
+    Public p6_SubId(,) As String = {{"Código", "D"},
+                                    {"Código Ident.", "E"},
+                                    {"Nome da Subestação", "E"},
+                                    {"Código ANEEL", "E"},
+                                    {"Descrição Livre", "E"}}
+
+    Public p7_SubId() As String = {"`id`",
+                                   "`cod_id`",
+                                   "nom",
+                                   "dist",
+                                   "descr"}
+    Public p8_SubId() As String = {"`id`",
+                                   "`cod_id`",
+                                   "nom",
+                                   "dist",
+                                   "descr"}
+    '----------------
+    '-- Parametros TransDistId
+    '----------------
+    Public p6_TransDistId(,) As String = {{"Código", "D"},
+                                          {"Código Transf. de Distribuição", "E"},
+                                          {"Código Distr. ANEEL", "E"},
+                                          {"Código Ident. Subestação", "E"},
+                                          {"Nome Subestação", "E"},
+                                          {"Descrição Livre", "E"}}
+
+    Public p7_TransDistId() As String = {"`id`",
+                                         "`cod_id`",
+                                         "dist",
+                                         "sub",
+                                         "ds_sub",
+                                         "descr"}
+    Public p8_TransDistId() As String = {"`id`",
+                                         "`cod_id`",
+                                         "dist",
+                                         "sub",
+                                         "ds_sub",
+                                         "descr"}
+    '----------------
+    '-- Parametros TransSubId
+    '----------------
+    Public p6_TransSubId(,) As String = {{"Código", "D"},
+                                         {"Código Transf. de Subestação", "E"},
+                                         {"Código Ident. Subestação", "E"},
+                                         {"Nome Subestação", "E"},
+                                         {"Código Distr. ANEEL", "E"},
+                                         {"Descrição Livre", "E"}}
+
+    Public p7_TransSubId() As String = {"`id`",
+                                        "`cod_id`",
+                                        "sub",
+                                        "ds_sub",
+                                        "dist",
+                                        "descr"}
+    Public p8_TransSubId() As String = {"`id`",
+                                        "`cod_id`",
+                                        "sub",
+                                        "ds_sub",
+                                        "dist",
+                                        "descr"}
+    '----------------
+    '-- Parametros SegCondutorId
+    '----------------
+    Public p6_SegCondutorId(,) As String = {{"Código", "D"},
+                                            {"Código Segmento Condutor", "E"},
+                                            {"Código Distr. ANEEL", "E"},
+                                            {"Código Geometria Cabo", "E"},
+                                            {"Descrição Geometria Cabo", "E"},
+                                            {"Código Formação Cabo", "E"},
+                                            {"Descrição Formação Cabo", "E"},
+                                            {"Descrição Livre", "E"}}
+
+    Public p7_SegCondutorId() As String = {"`id`",
+                                           "`cod_id`",
+                                           "dist",
+                                           "geom_cab",
+                                           "ds_tcabogeom",
+                                           "form_cab",
+                                           "ds_tcabofor",
+                                           "descr"}
+    Public p8_SegCondutorId() As String = {"`id`",
+                                           "`cod_id`",
+                                           "dist",
+                                           "geom_cab",
+                                           "ds_tcabogeom",
+                                           "form_cab",
+                                           "ds_tcabofor",
+                                           "descr"}
+
 #End Region
 
 #Region "Tabelas DDA"
@@ -3988,12 +4425,20 @@ Module modPesquisa
 #End Region
 #Region "Modulos da Pesquisa"
 
+    '-- Abre a janela de pesquisa e entrega ao formulario de origem o primeiro campo da linha escolhida
+    Private Sub AbrirPesquisa(pFormOrigem As Form, pMetodoOrigem As String, pTitulo As String, pBanco As String, pTabela As String, pCriterioOpcional As String, p6(,) As String, p7() As String, p8() As String)
+        Using frm As New frmPesquisa(pTitulo, pBanco, pTabela, pCriterioOpcional, p6, p7, p8)
+            If frm.ShowDialog(pFormOrigem) = DialogResult.OK Then CallByName(pFormOrigem, pMetodoOrigem, CallType.Method, frm.Valor)
+        End Using
+    End Sub
+
 #Region "ESTRUTURA PADRAO 1"
 
     '(padrao 1) =================================================================================
     '   Tabelas desse grupo DEVEM POSSUIR apenas SELECTOR codigo/aneel e DESCRIÇÃO
     '============================================================================================
     Public Sub Pesquisar_DDA_Tabela_Padrao_1(pFormOrigem As Form, ByVal pMetodoOrigem As String, ByVal pTabela As String, Optional pCriterioOpcional As String = "", Optional pTituloPesquisa As String = "", Optional pParametroOpcional As Object = Nothing)
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, If(pTituloPesquisa <> "", pTituloPesquisa, "Pesquisar " & pTabela), Integracao.BD_Dda_Nss, pTabela, pCriterioOpcional, p6_dda_colunas_padrao_1, p7_dda_colunas_padrao_1, p8_dda_colunas_padrao_1)
     End Sub
 
     '-- Metodos Oficiais Tabela DDA que usam o Padrao 1
@@ -4052,6 +4497,7 @@ Module modPesquisa
     ''' tclaten set uses.
     ''' </summary>
     Public Sub Pesquisar_DDA_Tabela_tten(pFormOrigem As Form, ByVal pMetodoOrigem As String, ByVal pTabela As String, Optional pCriterioOpcional As String = "", Optional pTituloPesquisa As String = "", Optional pParametroOpcional As Object = Nothing)
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, If(pTituloPesquisa <> "", pTituloPesquisa, "Pesquisar " & pTabela), Integracao.BD_Dda_Nss, pTabela, pCriterioOpcional, p6_dda_colunas_tten, p7_dda_colunas_tten, p8_dda_colunas_tten)
     End Sub
     ''' <summary>
     ''' pTituloPesquisa defaults to "" when a caller leaves it out. The arrays named for this suffix
@@ -4066,310 +4512,372 @@ Module modPesquisa
     '-- PESQUISAR POSTO TRANSFORMACAO
     '--------------------------------
     Public Sub PesquisarPostoTransformacao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Posto de Transformação", Integracao.BD_Dda_Nss, "tpostotran", pCriterioOpcional, p6_PostoTransf, p7_PostoTransf, p8_PostoTransf)
     End Sub
 
     '-- PESQUISAR CONFIGURACAO CIRCUITO
     '----------------------------------
     Public Sub PesquisarConfiguracaoCircuito(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Configuração do Circuito", Integracao.BD_Dda_Nss, "tconfig", pCriterioOpcional, p6_ConfCircuito, p7_ConfCircuito, p8_ConfCircuito)
     End Sub
 
     '-- PESQUISAR NIVEL ALOCACAO PERDAS
     '----------------------------------
     Public Sub PesquisarNivelAlocacaoPerdas(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Nível de Alocação de Perdas", Integracao.BD_Dda_Nss, "talcprd", pCriterioOpcional, p6_NivelAlocPerdas, p7_NivelAlocPerdas, p8_NivelAlocPerdas)
     End Sub
 
     '-- PESQUISAR TIPO TRANSFORMADOR
     '-------------------------------
     Public Sub PesquisarTipoTransformador(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Tipo de Transformador", Integracao.BD_Dda_Nss, "ttranf", pCriterioOpcional, p6_TipoTransf, p7_TipoTransf, p8_TipoTransf)
     End Sub
 
     '-- PESQUISAR SECCIONADOR MEDIA TENSAO
     '-------------------------------------
     Public Sub PesquisarSeccioMediaTensao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Seccionadora de Média Tensão", Integracao.BD_Bdgd, "unsemt", pCriterioOpcional, p6_UniSeccioMediaTensao, p7_UniSeccioMediaTensao, p8_UniSeccioMediaTensao)
     End Sub
 
     '-- PESQUISAR SECCIONADOR BAIXA TENSAO
     '----------------------------------------
     Public Sub PesquisarSeccioBaixaTensao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Seccionadora de Baixa Tensão", Integracao.BD_Bdgd, "unsebt", pCriterioOpcional, p6_UniSeccioBaixaTensao, p7_UniSeccioBaixaTensao, p8_UniSeccioBaixaTensao)
     End Sub
 
     '-- PESQUISAR SECCIONADOR ALTA TENSAO
     '----------------------------------------
     Public Sub PesquisarSeccioAltaTensao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Seccionadora de Alta Tensão", Integracao.BD_Bdgd, "unseat", pCriterioOpcional, p6_UniSeccioAltaTensao, p7_UniSeccioAltaTensao, p8_UniSeccioAltaTensao)
     End Sub
 
     '-- PESQUISAR POSICAO NORMAL DE OPERACAO
     '----------------------------------------
     Public Sub PesquisarPosicaoNormalOperacao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Posição Normal de Operação", Integracao.BD_Dda_Nss, "tnorope", pCriterioOpcional, p6_PosNorOper, p7_PosNorOper, p8_PosNorOper)
     End Sub
 
     '-- PESQUISAR UNIDADE CONSUMIDOR MEDIA TENSAO
     '--------------------------------------------
     Public Sub PesquisarUniConsumMediaTensao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Consumidora de Média Tensão", Integracao.BD_Bdgd, "ucmt", pCriterioOpcional, p6_UniConsumMediaTensao, p7_UniConsumMediaTensao, p8_UniConsumMediaTensao)
     End Sub
 
     '-- PESQUISAR UNIDADE CONSUMIDOR BAIXA TENSAO
     '--------------------------------------------
     Public Sub PesquisarUniConsumBaixaTensao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Consumidora de Baixa Tensão", Integracao.BD_Bdgd, "ucbt", pCriterioOpcional, p6_UniConsumBaixaTensao, p7_UniConsumBaixaTensao, p8_UniConsumBaixaTensao)
     End Sub
 
     '-- PESQUISAR UNIDADE CONSUMIDOR ALTA TENSAO
     '-------------------------------------------
     Public Sub PesquisarUniConsumAltaTensao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Consumidora de Alta Tensão", Integracao.BD_Bdgd, "ucat", pCriterioOpcional, p6_UniConsumAltaTensao, p7_UniConsumAltaTensao, p8_UniConsumAltaTensao)
     End Sub
 
     '-- PESQUISAR TIPO ISOLACAO FASE
     '-------------------------------
     Public Sub PesquisarTipoIsolacaoFase(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Tipo de Isolação", Integracao.BD_Dda_Nss, "tcaboiso", pCriterioOpcional, p6_TipoIsolacaoFase, p7_TipoIsolacaoFase, p8_TipoIsolacaoFase)
     End Sub
 
     '-- PESQUISAR TIPO MATERIAL FASE
     '-------------------------------
     Public Sub PesquisarTipoMaterialFase(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Tipo de Material", Integracao.BD_Dda_Nss, "tcabomat", pCriterioOpcional, p6_TipoMaterialFase, p7_TipoMaterialFase, p8_TipoMaterialFase)
     End Sub
 
     '-- PESQUISAR TIPO BITOLA FASE
     '----------------------------
     Public Sub PesquisarTipoBitolaFase(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Tipo de Bitola", Integracao.BD_Dda_Nss, "tcabobit", pCriterioOpcional, p6_TipoBitolaFase, p7_TipoBitolaFase, p8_TipoBitolaFase)
     End Sub
 
     '-- PESQUISAR TIPO FORMACAO CABO
     '------------------------------
     Public Sub PesquisarTipoFormacaoCabo(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Tipo de Formação do Cabo", Integracao.BD_Dda_Nss, "tcabofor", pCriterioOpcional, p6_TipoFormaCabo, p7_TipoFormaCabo, p8_TipoFormaCabo)
     End Sub
 
     '-- PESQUISAR TIPO GEOMETRIA CABO
     '--------------------------------
     Public Sub PesquisarTipoGeometriaCabo(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Tipo de Geometria do Cabo", Integracao.BD_Dda_Nss, "tcabogeom", pCriterioOpcional, p6_TipoGeomeCabo, p7_TipoGeomeCabo, p8_TipoGeomeCabo)
     End Sub
 
     '-- PESQUISAR EQUIP REGULADOR
     '----------------------------
     Public Sub PesquisarEquipRegulador(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Equipamento Regulador", Integracao.BD_Bdgd, "eqre", pCriterioOpcional, p6_EsquipRegulador, p7_EsquipRegulador, p8_EsquipRegulador)
     End Sub
 
     '-- PESQUISAR TRANSFORMADOR CORRENTE
     '--------------------------------
     Public Sub PesquisarTransformadorCorrente(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Relação do Transformador de Corrente", Integracao.BD_Dda_Nss, "treltc", pCriterioOpcional, p6_TransCorre, p7_TransCorre, p8_TransCorre)
     End Sub
 
     '-- PESQUISAR TRANSFORMADOR POTENCIAL
     '--------------------------------
     Public Sub PesquisarTransformadorPotencial(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Relação do Transformador de Potencial", Integracao.BD_Dda_Nss, "treltp", pCriterioOpcional, p6_TransPoten, p7_TransPoten, p8_TransPoten)
     End Sub
 
     '-- PESQUISAR TIPO REGULADOR
     '----------------------------
     Public Sub PesquisarTipoRegulador(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Tipo de Regulador", Integracao.BD_Dda_Nss, "tregu", pCriterioOpcional, p6_TipoReg, p7_TipoReg, p8_TipoReg)
     End Sub
 
     '-- PESQUISAR EQUIP MEDIDOR
     '----------------------------
     Public Sub PesquisarEquipMedidor(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Equipamento Medidor", Integracao.BD_Bdgd, "eqme", pCriterioOpcional, p6_EquipMed, p7_EquipMed, p8_EquipMed)
     End Sub
 
     '-- PESQUISAR EQUIP SECCIONADOR
     '----------------------------
     Public Sub PesquisarEquipSeccionador(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Equipamento Seccionador", Integracao.BD_Bdgd, "eqse", pCriterioOpcional, p6_EquipSecc, p7_EquipSecc, p8_EquipSecc)
     End Sub
 
     '-- PESQUISAR CORRENTE NOMINAL
     '----------------------------
     Public Sub PesquisarCorrenteNominal(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Corrente Nominal", Integracao.BD_Dda_Nss, "tcor", pCriterioOpcional, p6_CorreNomi, p7_CorreNomi, p8_CorreNomi)
     End Sub
 
     '-- PESQUISAR MEIO ISOLANTE
     '----------------------------
     Public Sub PesquisarMeioIsolante(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Meio Isolante", Integracao.BD_Dda_Nss, "tmeiiso", pCriterioOpcional, p6_MeioIsola, p7_MeioIsola, p8_MeioIsola)
     End Sub
 
     '-- PESQUISAR ELO FUSIVEL
     '----------------------------
     Public Sub PesquisarEloFusivel(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Elo Fusível", Integracao.BD_Dda_Nss, "tcapelfu", pCriterioOpcional, p6_EloFus, p7_EloFus, p8_EloFus)
     End Sub
 
     '-- PESQUISAR EQUIP SISTEMA ATERRAMENTO
     '--------------------------------------
     Public Sub PesquisarEquipSistAterramento(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Equipamento Sistema de Aterramento", Integracao.BD_Bdgd, "eqsiat", pCriterioOpcional, p6_EsquipSistAter, p7_EsquipSistAter, p8_EsquipSistAter)
     End Sub
 
     '-- PESQUISAR EQUIP COMPENSADOR REATIVIDADE
     '--------------------------------
     Public Sub PesquisarEquipCompReativo(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Equipamento Compensador de Reativo", Integracao.BD_Bdgd, "eqcr", pCriterioOpcional, p6_EsquipCompReativo, p7_EsquipCompReativo, p8_EsquipCompReativo)
     End Sub
 
     '-- PESQUISAR EQUIP TRANSF SERV AUX
     '-----------------------------------
     Public Sub PesquisarEquipTransfServAux(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Equipamento Transformador de Serviço Auxiliar", Integracao.BD_Bdgd, "eqtrsx", pCriterioOpcional, p6_EsquipTransfServAux, p7_EsquipTransfServAux, p8_EsquipTransfServAux)
     End Sub
 
     '-- PESQUISAR EQUIP TRANSF MEDIDA
     '--------------------------------
     Public Sub PesquisarEquipTransfMedida(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Equipamento Transformador de Medida", Integracao.BD_Bdgd, "eqtrm", pCriterioOpcional, p6_EsquipTransfMedida, p7_EsquipTransfMedida, p8_EsquipTransfMedida)
     End Sub
 
     '-- PESQUISAR TIPO UNIDADE
     '--------------------------
     Public Sub PesquisarTipoUnidade(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Tipo de Unidade", Integracao.BD_Dda_Nss, "tuni", pCriterioOpcional, p6_TipoUnid, p7_TipoUnid, p8_TipoUnid)
     End Sub
 
     '-- PESQUISAR EQUIP TRANFS SUBEST
     '---------------------------------
     Public Sub PesquisarEquipTransfSubest(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Equipamento Transformador de Subestação", Integracao.BD_Bdgd, "eqtrs", pCriterioOpcional, p6_EsquipTransfSubest, p7_EsquipTransfSubest, p8_EsquipTransfSubest)
     End Sub
 
     '-- PESQUISAR EQUIP TRANSF DISTRIBUICAO
     '---------------------------------------
     Public Sub PesquisarEquipTransfDistr(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Equipamento Transformador de Distribuição", Integracao.BD_Bdgd, "eqtrd", pCriterioOpcional, p6_EsquipTransfDistr, p7_EsquipTransfDistr, p8_EsquipTransfDistr)
     End Sub
 
     '-- PESQUISAR ESQUEMA LIGACAO
     '----------------------------
     Public Sub PesquisarEsquemaLigacao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Esquema de Ligação", Integracao.BD_Dda_Nss, "tlig", pCriterioOpcional, p6_EsqLig, p7_EsqLig, p8_EsqLig)
     End Sub
 
     '-- PESQUISAR POTENCIA NOMINAL
     '-----------------------------
     Public Sub PesquisarPotenciaNominal(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Potência Nominal", Integracao.BD_Dda_Nss, "tpotaprt", pCriterioOpcional, p6_PotNom, p7_PotNom, p8_PotNom)
     End Sub
 
     '-- PESQUISAR CLASSE TENSAO
     '----------------------------
     Public Sub PesquisarClasseTensao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Classe de Tensão", Integracao.BD_Dda_Nss, "tclaten", pCriterioOpcional, p6_ClasTen, p7_ClasTen, p8_ClasTen)
     End Sub
 
     '-- PESQUISAR PONTO ILUMINACAO PUBLICA
     '-------------------------------------
     Public Sub PesquisarPontoIlumincaoPublica(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Ponto de Iluminação Pública", Integracao.BD_Bdgd, "pip", pCriterioOpcional, p6_PontIlumPub, p7_PontIlumPub, p8_PontIlumPub)
     End Sub
 
     '-- PESQUISAR SITUACAO ATIVACAO
     '---------------------------
     Public Sub PesquisarSituacaoAtivacao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Situação de Ativação", Integracao.BD_Dda_Nss, "tsitati", pCriterioOpcional, p6_SitAtiv, p7_SitAtiv, p8_SitAtiv)
     End Sub
 
     '-- PESQUISAR GRUPO TARIFARIO
     '----------------------------
     Public Sub PesquisarGrupoTarifario(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Grupo Tarifário", Integracao.BD_Dda_Nss, "tgrutar", pCriterioOpcional, p6_GrupTari, p7_GrupTari, p8_GrupTari)
     End Sub
 
     '-- PESQUISAR GRUPO TENSAO
     '-------------------------
     Public Sub PesquisarGrupoTensao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Grupo de Tensão", Integracao.BD_Dda_Nss, "tgruten", pCriterioOpcional, p6_GrupTensao, p7_GrupTensao, p8_GrupTensao)
     End Sub
 
     '-- PESQUISAR CLASSE SUBCLASSE
     '-----------------------------
     Public Sub PesquisarClasse_Subclasse(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Classe e Subclasse", Integracao.BD_Dda_Nss, "tclasubcla", pCriterioOpcional, p6_ClaSubcla, p7_ClaSubcla, p8_ClaSubcla)
     End Sub
 
     '-- PESQUISAR PERDA TECNICA
     '-----------------------------
     Public Sub PesquisarPerdaTecnica(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Perda Técnica", Integracao.BD_Bdgd, "pt", pCriterioOpcional, p6_PerTec, p7_PerTec, p8_PerTec)
     End Sub
 
     '-- PESQUISAR CATEGORIA PERDA TECNICA
     '-------------------------------------
     Public Sub PesquisarCategoriaPerdaTecnica(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Categoria de Perda Técnica", Integracao.BD_Dda_Nss, "tcatpt", pCriterioOpcional, p6_CatPerTec, p7_CatPerTec, p8_CatPerTec)
     End Sub
 
     '-- PESQUISAR PERDA NAO TECNICA
     '---------------------------------------
     Public Sub PesquisarPerdaNaoTecnica(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Perda Não Técnica", Integracao.BD_Bdgd, "pnt", pCriterioOpcional, p6_PerNTec, p7_PerNTec, p8_PerNTec)
     End Sub
 
     '-- PESQUISAR INDICADORES GERENCIAIS
     '------------------------------------
     Public Sub PesquisarIndicadoresGerenciais(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Indicadores Gerenciais", Integracao.BD_Bdgd, "indger", pCriterioOpcional, p6_IndicaGerencial, p7_IndicaGerencial, p8_IndicaGerencial)
     End Sub
 
     '-- PESQUISAR RAMAL LIGACAO
     '-------------------------------------
     Public Sub PesquisarRamalLigacao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Ramal de Ligação", Integracao.BD_Bdgd, "ramlig", pCriterioOpcional, p6_Ramalligacao, p7_Ramalligacao, p8_Ramalligacao)
     End Sub
 
     '-- PESQUISAR SEGMENTO CONDUTOR
     '------------------------------------
     Public Sub PesquisarSegmentoCondutor(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Segmento Condutor", Integracao.BD_Bdgd, "segcon", pCriterioOpcional, p6_SegCondutor, p7_SegCondutor, p8_SegCondutor)
     End Sub
 
     '-- PESQUISAR FASES CONEXAO
     '----------------------------
     Public Sub PesquisarFasesConexao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Fases de Conexão", Integracao.BD_Dda_Nss, "tfascon", pCriterioOpcional, p6_FaseConexao, p7_FaseConexao, p8_FaseConexao)
     End Sub
 
     '-- PESQUISAR MEDIA TENSAO
     '------------------------------
     Public Sub PesquisarMediaTensao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Circuito de Média Tensão", Integracao.BD_Bdgd, "ctmt", pCriterioOpcional, p6_MedTensao, p7_MedTensao, p8_MedTensao)
     End Sub
 
     '-- PESQUISAR TRANSFORMADORAS DISTRIBUICAO
     '------------------------------------------
     Public Sub PesquisarTransformadoraDistribuicao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Transformadora de Distribuição", Integracao.BD_Bdgd, "untrd", pCriterioOpcional, p6_TransDist, p7_TransDist, p8_TransDist)
     End Sub
 
     '-- PESQUISAR TRANSFORMADORAS SUBESTACAO
     '------------------------------------------
     Public Sub PesquisarTransformadoraSubestacao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Transformadora de Subestação", Integracao.BD_Bdgd, "untrs", pCriterioOpcional, p6_TransSub, p7_TransSub, p8_TransSub)
     End Sub
 
     '-- PESQUISAR AREA DE ATUACAO
     '--------------------------------
     Public Sub PesquisarAreaAtuacao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Área de Atuação", Integracao.BD_Bdgd, "arat", pCriterioOpcional, p6_arat, p7_arat, p8_arat)
     End Sub
 
     '-- PESQUISAR SUBESTACAO
     '---------------------------
     Public Sub PesquisarSubestacao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Subestação", Integracao.BD_Bdgd, "sub", pCriterioOpcional, p6_sub, p7_sub, p8_sub)
     End Sub
 
     '-- PESQUISAR POSSE
     '---------------------------
     Public Sub PesquisarPosse(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Posse", Integracao.BD_Dda_Nss, "tpos", pCriterioOpcional, p6_posse, p7_posse, p8_posse)
     End Sub
 
     '-- PESQUISAR TENSAO
     '------------------------
     Public Sub PesquisarTensao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Tensão", Integracao.BD_Dda_Nss, "tten", pCriterioOpcional, p6_tensao, p7_tensao, p8_tensao)
     End Sub
 
     '-- PESQUISAR SITUACAO CONTABIL
     '------------------------------
     Public Sub PesquisarSituacaoContabil(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Situação Contábil", Integracao.BD_Dda_Nss, "tsitcont", pCriterioOpcional, p6_SitContab, p7_SitContab, p8_SitContab)
     End Sub
 
     '-- PESQUISAR CONJUNTO
     '------------------------
     Public Sub PesquisarConjunto1(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Conjunto", Integracao.BD_Bdgd, "conj", pCriterioOpcional, p6_Conj, p7_Conj, p8_Conj)
     End Sub
     '-- PESQUISAR CONJUNTO
     '------------------------
     Public Sub PesquisarCONJ(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Conjunto", Integracao.BD_Bdgd, "conj", pCriterioOpcional, p6_ConjId, p7_ConjId, p8_ConjId)
     End Sub
 
     '-- PESQUISAR BASE
     '---------------------
     Public Sub PesquisarBase(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Base", Integracao.BD_Bdgd, "base", pCriterioOpcional, p6_Base, p7_Base, p8_Base)
     End Sub
 
     '-- PESQUISAR BARRAMENTO
     '-------------------------
     Public Sub PesquisarBarramento(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Barramento", Integracao.BD_Bdgd, "bar", pCriterioOpcional, p6_bar, p7_bar, p8_bar)
     End Sub
 
     '-- PESQUISAR BAY
     '---------------------------
     Public Sub PesquisarBay(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Bay", Integracao.BD_Bdgd, "bay", pCriterioOpcional, p6_bay, p7_bay, p8_bay)
     End Sub
 
     '-- PESQUISAR BALANCO DE ENERGIA
     '-------------------------------
     Public Sub PesquisarBalancoEnergia(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Balanço de Energia", Integracao.BD_Bdgd, "be", pCriterioOpcional, p6_BalEnergia, p7_BalEnergia, p8_BalEnergia)
     End Sub
 
     '-- PESQUISAR SUBGRUPO
     '----------------------
     Public Sub PesquisarSubgrupo1(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Subgrupo", Integracao.BD_Dda_Nss, "tsubgrp", pCriterioOpcional, p6_Subgrupo, p7_Subgrupo, p8_Subgrupo)
     End Sub
 
     ''' <summary>
@@ -4378,61 +4886,78 @@ Module modPesquisa
     ''' that name, so merging or renaming either one needs every caller of that name changed.
     ''' </summary>
     Public Sub PesquisarSubgrupo(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Subgrupo", Integracao.BD_Dda_Nss, "tsubgrp", pCriterioOpcional, p6_dda_colunas_padrao_1, p7_dda_colunas_padrao_1, p8_dda_colunas_padrao_1)
     End Sub
 
     '-- PESQUISAR ORIGEM DA ENERGIA
     '------------------------------------------------------------------------------------------------------------
     Public Sub PesquisarOrigemEnergia(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Origem da Energia", Integracao.BD_Dda_Nss, "torgener", pCriterioOpcional, p6_dda_colunas_padrao_1, p7_dda_colunas_padrao_1, p8_dda_colunas_padrao_1)
     End Sub
 
     '-- PESQUISAR Tipo Ponto Notavel
     '--------------------------------
     Public Sub PesquisarTipoPontoNotavel(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Tipo de Ponto Notável", Integracao.BD_Dda_Nss, "tponnot", pCriterioOpcional, p6_TipoPontoNot, p7_TipoPontoNot, p8_TipoPontoNot)
     End Sub
 
     '-- PESQUISAR Tipo Estrutura
     '------------------------------------------
     Public Sub PesquisarTipoEstrutura(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Tipo de Estrutura", Integracao.BD_Dda_Nss, "testr", pCriterioOpcional, p6_TipoEst, p7_TipoEst, p8_TipoEst)
     End Sub
 
     '-- PESQUISAR Material Estrutura
     '-------------------------------------------
     Public Sub PesquisarMaterialEstrutura(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Material da Estrutura", Integracao.BD_Dda_Nss, "testmat", pCriterioOpcional, p6_MatEst, p7_MatEst, p8_MatEst)
     End Sub
 
     '-- PESQUISAR Esforco Estrutura
     '------------------------------------------
     Public Sub PesquisarEsforcoEstrutura(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Esforço da Estrutura", Integracao.BD_Dda_Nss, "testesf", pCriterioOpcional, p6_EsfEst, p7_EsfEst, p8_EsfEst)
     End Sub
 
     '-- PESQUISAR Altura Estrutura
     '----------------------------
     Public Sub PesquisarAlturaEstrutura(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Altura da Estrutura", Integracao.BD_Dda_Nss, "testalt", pCriterioOpcional, p6_AltEst, p7_AltEst, p8_AltEst)
     End Sub
 
     '-- PESQUISAR Area Localicacao
     '----------------------------------
     Public Sub PesquisarAreaLocalizacao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Área de Localização", Integracao.BD_Dda_Nss, "tare", pCriterioOpcional, p6_AreaLoc, p7_AreaLoc, p8_AreaLoc)
     End Sub
 
     '-- PESQUISAR Ponto Notavel
     '------------------------------------------------------------------------------------------------------------
     Public Sub PesquisarPontoNotavel(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Ponto Notável", Integracao.BD_Bdgd, "ponnot", pCriterioOpcional, p6_PontoNot, p7_PontoNot, p8_PontoNot)
     End Sub
 
     '-- PESQUISAR Todos Atributos
     '------------------------------------------------------------------------------------------------------------
     Public Sub PesquisarAuxiliares(pFormOrigem As Form, ByVal pMetodoOrigem As String, pTabela As String, Optional pCriterioOpcional As String = "")
+        ' tten tem conjunto proprio; as demais tabelas DDA so tem codigo e descricao
+        If pTabela = "tten" Then
+            Pesquisar_DDA_Tabela_tten(pFormOrigem, pMetodoOrigem, pTabela, pCriterioOpcional, "Pesquisar Tensão")
+        Else
+            Pesquisar_DDA_Tabela_Padrao_1(pFormOrigem, pMetodoOrigem, pTabela, pCriterioOpcional)
+        End If
     End Sub
 
     '-- PESQUISAR Energia Passante no Ponto de Conexao
     '------------------------------------------------------------------------------------------------------------
     Public Sub PesquisarEnergiaPassante(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Energia Passante", Integracao.BD_Bdgd, "ep", pCriterioOpcional, p6_EnerPassante, p7_EnerPassante, p8_EnerPassante)
     End Sub
 
     '-- PESQUISAR CNAE
     '-----------------------
     Public Sub PesquisarCnae1(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar CNAE", Integracao.BD_Bdgd, "cnae", pCriterioOpcional, p6_Cnae, p7_Cnae, p8_Cnae)
     End Sub
 
     ''' <summary>
@@ -4440,6 +4965,7 @@ Module modPesquisa
     ''' only by name, so keep both names stable while any screen still calls them.
     ''' </summary>
     Public Sub PesquisarCnae(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar CNAE", Integracao.BD_Bdgd, "cnae", pCriterioOpcional, p6_CnaeId, p7_CnaeId, p8_CnaeId)
     End Sub
 #End Region
 
@@ -4447,31 +4973,37 @@ Module modPesquisa
     '-- PESQUISAR SUBESTACAO DE DISTRIBUICAO BAIXA TENSAO
     '------------------------------
     Public Sub PesquisarSSDBT(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Segmento do Sistema de Distribuição de Baixa Tensão", Integracao.BD_Bdgd, "ssdbt", pCriterioOpcional, p6_SegSisDist, p7_SegSisDist, p8_SegSisDist)
     End Sub
 
     '-- PESQUISAR SUBESTACAO DE DISTRIBUICAO MEDIA TENSAO
     '------------------------------
     Public Sub PesquisarSSDMT(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Segmento do Sistema de Distribuição de Média Tensão", Integracao.BD_Bdgd, "ssdmt", pCriterioOpcional, p6_SegSisDist, p7_SegSisDist, p8_SegSisDist)
     End Sub
 
     '-- PESQUISAR SUBESTACAO DE DISTRIBUICAO ALTA TENSAO
     '------------------------------
     Public Sub PesquisarSSDAT(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Segmento do Sistema de Distribuição de Alta Tensão", Integracao.BD_Bdgd, "ssdat", pCriterioOpcional, p6_SegSisDist, p7_SegSisDist, p8_SegSisDist)
     End Sub
 
     '-- PESQUISAR PONTO NOTAVEL
     '------------------------------
     Public Sub PesquisarPONNOT(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Ponto Notável", Integracao.BD_Bdgd, "ponnot", pCriterioOpcional, p6_PontoNotId, p7_PontoNotId, p8_PontoNotId)
     End Sub
 
     '-- PESQUISAR CIRCUITO DE MEDIA TENSAO
     '------------------------------
     Public Sub PesquisarCTMT(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Circuito de Média Tensão", Integracao.BD_Bdgd, "ctmt", pCriterioOpcional, p6_MedTensaoId, p7_MedTensaoId, p8_MedTensaoId)
     End Sub
 
     '-- PESQUISAR CIRCUITO DE ALTA TENSAO
     '------------------------------
     Public Sub PesquisarCircuitoAltaTensao1(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Circuito de Alta Tensão", Integracao.BD_Bdgd, "ctat", pCriterioOpcional, p6_Ctat, p7_Ctat, p8_Ctat)
     End Sub
     ''' <summary>
     ''' PesquisarCircuitoAltaTensao and PesquisarCircuitoAltaTensao1 take identical parameters.
@@ -4479,21 +5011,25 @@ Module modPesquisa
     ''' to the exact name it was written with.
     ''' </summary>
     Public Sub PesquisarCircuitoAltaTensao(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Circuito de Alta Tensão", Integracao.BD_Bdgd, "ctat", pCriterioOpcional, p6_CtatId, p7_CtatId, p8_CtatId)
     End Sub
 
     '-- PESQUISAR UC DE BAIXA TENSAO
     '---------------------------------------------------------------------
     Public Sub PesquisarUGBT(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Geradora de Baixa Tensão", Integracao.BD_Bdgd, "ugbt", pCriterioOpcional, p6_UniGeradora, p7_UniGeradora, p8_UniGeradora)
     End Sub
 
     '-- PESQUISAR UC DE MEDIA TENSAO
     '---------------------------------------------------------------------
     Public Sub PesquisarUGMT(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Geradora de Média Tensão", Integracao.BD_Bdgd, "ugmt", pCriterioOpcional, p6_UniGeradora, p7_UniGeradora, p8_UniGeradora)
     End Sub
 
     '-- PESQUISAR UC DE ALTA TENSAO
     '---------------------------------------------------------------------
     Public Sub PesquisarUGAT(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Geradora de Alta Tensão", Integracao.BD_Bdgd, "ugat", pCriterioOpcional, p6_UniGeradora, p7_UniGeradora, p8_UniGeradora)
     End Sub
 
 #End Region
@@ -4517,11 +5053,13 @@ Module modPesquisa
     '-- PESQUISAR TIPO NUMERO FASE DE CONEXAO
     '------------------------------
     Public Sub PesquisarTFASCON(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Fases de Conexão", Integracao.BD_Dda_Nss, "tfascon", pCriterioOpcional, p6_dda_colunas_tfascon, p7_dda_colunas_tfascon, p8_dda_colunas_tfascon)
     End Sub
 
     '-- PESQUISAR TIPO SITUACAO DE ATIVACAO GERACAO
     '------------------------------
     Public Sub PesquisarTSITATI(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Situação de Ativação", Integracao.BD_Dda_Nss, "tsitati", pCriterioOpcional, p6_dda_colunas_padrao_1, p7_dda_colunas_padrao_1, p8_dda_colunas_padrao_1)
     End Sub
 
     '-- PESQUISAR TIPO UNIDADE
@@ -4537,23 +5075,33 @@ Module modPesquisa
     '-- PESQUISAR UNIDADE TRANSFORMADORA DE DISTRIBUICAO
     '------------------------------
     Public Sub PesquisarUNTRD(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Transformadora de Distribuição", Integracao.BD_Bdgd, "untrd", pCriterioOpcional, p6_TransDistId, p7_TransDistId, p8_TransDistId)
     End Sub
 
     '-- PESQUISAR UNIDADE TRANSFORMADORA DE SUBESTACAO
     '------------------------------
     Public Sub PesquisarUNTRS(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Unidade Transformadora de Subestação", Integracao.BD_Bdgd, "untrs", pCriterioOpcional, p6_TransSubId, p7_TransSubId, p8_TransSubId)
     End Sub
     '-- PESQUISAR SUB
     '------------------------------
     Public Sub PesquisarSUB(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Subestação", Integracao.BD_Bdgd, "sub", pCriterioOpcional, p6_SubId, p7_SubId, p8_SubId)
     End Sub
     '-- PESQUISAR TARE
     '------------------------------
     Public Sub PesquisarTARE(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Área de Localização", Integracao.BD_Dda_Nss, "tare", pCriterioOpcional, p6_dda_colunas_padrao_1, p7_dda_colunas_padrao_1, p8_dda_colunas_padrao_1)
     End Sub
     '-- PESQUISAR TPOS
     '------------------------------
     Public Sub PesquisarTPOS(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Posse", Integracao.BD_Dda_Nss, "tpos", pCriterioOpcional, p6_dda_colunas_padrao_1, p7_dda_colunas_padrao_1, p8_dda_colunas_padrao_1)
+    End Sub
+    '-- PESQUISAR SEGCON
+    '------------------------------
+    Public Sub PesquisarSEGCON(pFormOrigem As Form, ByVal pMetodoOrigem As String, Optional pCriterioOpcional As String = "")
+        AbrirPesquisa(pFormOrigem, pMetodoOrigem, "Pesquisar Segmento Condutor", Integracao.BD_Bdgd, "segcon", pCriterioOpcional, p6_SegCondutorId, p7_SegCondutorId, p8_SegCondutorId)
     End Sub
 #End Region
 
