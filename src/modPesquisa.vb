@@ -146,7 +146,7 @@ Module modPesquisa
                                         {"Código Atributo A3", "E"},
                                         {"Código Atributo A4", "E"},
                                         {"Código Atributo A5", "E"},
-                                        {"Código Atributo A5", "E"},
+                                        {"Código Atributo A6", "E"},
                                         {"Código Individualizador", "E"},
                                         {"Código Situação Contábil", "E"},
                                         {"Descrição Situação Contábil", "E"},
