@@ -121,7 +121,7 @@ Public Class Telas8Tests
 
         Tecla(tela, Keys.Control Or Keys.N)
         Assert.All(campos, Sub(c) Assert.Equal("", c.Text))
-        tela.Localizar("T8IG")
+        Assert.Equal(1, Ui.Pesquisar("T8IG", Sub() Tecla(tela, Keys.Control Or Keys.L)))
         Assert.Equal(id, CLng(tela.txtId.Text))
         Assert.Equal(valores, campos.Select(Function(c) c.Text).ToList())
 
@@ -156,7 +156,7 @@ Public Class Telas8Tests
 
         tela.btNovo.PerformClick()
         Assert.Equal("", tela.txtId.Text)
-        tela.Localizar("T8PNT")
+        Assert.Equal(1, Ui.Pesquisar("T8PNT", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal(id, CLng(tela.txtId.Text))
         Assert.Equal({"T8PNT", "Distribuidora Q8", "Perda Q8", subgrupo.ToString(), "Q8S", "Subgrupo Q8", "1", CStr(12.5)},
                      {tela.txtCod_id.Text, tela.txtDist.Text, tela.txtDescr.Text, tela.txtIdTsubgrp.Text, tela.txtCodIdTsubgrp.Text, tela.txtDescrTsubgrp.Text, tela.txtEne_01.Text, tela.txtEne_12.Text})
@@ -190,7 +190,7 @@ Public Class Telas8Tests
 
         tela.btNovo.PerformClick()
         Assert.Equal("", tela.txtId.Text)
-        tela.Localizar("T8PT")
+        Assert.Equal(1, Ui.Pesquisar("T8PT", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal(id, CLng(tela.txtId.Text))
         Assert.Equal({"T8PT", "Distribuidora Q8", "Perda técnica Q8", categoria.ToString(), "Q8CAT", "Categoria Q8", "1", "120"},
                      {tela.txtCod_id.Text, tela.txtDist.Text, tela.txtDescr.Text, tela.txtIdTcatpt.Text, tela.txtCodIdTcatpt.Text, tela.txtDescrTcatpt.Text, tela.txtEne_01.Text, tela.txtEne_12.Text})
@@ -234,7 +234,7 @@ Public Class Telas8Tests
 
         Tecla(tela, Keys.Control Or Keys.N)
         Assert.Equal("", tela.txtId.Text)
-        tela.Localizar("T8PIP")
+        Assert.Equal(1, Ui.Pesquisar("T8PIP", Sub() Tecla(tela, Keys.Control Or Keys.L)))
         Assert.Equal(id, CLng(tela.txtId.Text))
         Assert.Equal(buscas.Select(Function(b) b.Cod & "/" & b.Linha), buscas.Select(Function(b) b.Codigo.Text & "/" & b.Id.Text))
         Assert.Equal({"T8PIP", "Distribuidora Q8", "Poste Q8", "3550308", "Conjunto Q8", "Subestação Q8", "Circuito Q8", "3", "2", CStr(0.22), "Área Q8", "PAC Q8", "IP-Q8", "1", CStr(0.25)},
@@ -251,7 +251,7 @@ Public Class Telas8Tests
         principal.Close()
     End Sub
 
-    ''' <summary>Ponto notável's lookups are filled by Enter in their code boxes.</summary>
+    ''' <summary>Ponto notável's lookups are filled by Enter in their code boxes, the first by F3 and its search.</summary>
     <Fact>
     Public Sub Ponto_notavel_salva_acha_e_exclui()
         Apagar("bdgd.ponnot", "T8PN")
@@ -260,9 +260,10 @@ Public Class Telas8Tests
         tela.txtCod_id.Text = "T8PN"
         tela.txtDist.Text = "Distribuidora Q8"
         tela.txtDescr.Text = "Ponto Q8"
-        For Each b In buscas
+        For Each b In buscas.Skip(1)
             Buscar(b.Codigo, b.Cod)
         Next
+        Assert.Equal(1, Ui.Pesquisar("Tipo Q8", Sub() Tecla(tela.txtCodIdTponnot, Keys.F3)))
         tela.txtMun.Text = "3550308"
         tela.txtTi.Text = "T1"
         tela.txtCm.Text = "CM1"
@@ -277,7 +278,7 @@ Public Class Telas8Tests
 
         tela.btNovo.PerformClick()
         Assert.Equal("", tela.txtId.Text)
-        tela.Localizar("T8PN")
+        Assert.Equal(1, Ui.Pesquisar("T8PN", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal(id, CLng(tela.txtId.Text))
         Assert.Equal(buscas.Select(Function(b) b.Cod & "/" & b.Linha), buscas.Select(Function(b) b.Codigo.Text & "/" & b.Id.Text))
         Assert.Equal({"T8PN", "Distribuidora Q8", "Ponto Q8", "Tipo Q8", "Posse Q8", "Estrutura Q8", "Material Q8", "300", "Esforço Q8", "11", "Altura Q8", "Área Q8", "Conjunto Q8", "Situação Q8", "3550308", "T1", "CM1", "TU1", "A1", "A2"},
