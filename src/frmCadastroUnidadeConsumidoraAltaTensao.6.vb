@@ -362,4 +362,105 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
         End If
     End Sub
 
+    Private Sub txtCodIdTsitati_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTsitati.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            PesquisarSituacaoAtivacao(Me, "LocalizarSituacaoAtivacao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTsitati.Text <> "" Then LocalizarSituacaoAtivacao(txtCodIdTsitati.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTare_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTare.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            PesquisarAreaLocalizacao(Me, "LocalizarAreaLocalizacao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTare.Text <> "" Then LocalizarAreaLocalizacao(txtCodIdTare.Text)
+        End If
+    End Sub
+
+    ' Botoes Limpar: cada um limpa o codigo, o que o seu Localizar preenche e o id oculto
+    Private Sub btLimparPontoNotavel_Click(sender As Object, e As EventArgs) Handles btLimparPontoNotavel.Click
+        txtIdPonnot.Clear()
+        txtCodidPonnot.Clear()
+        txtCodidPonnot.Focus()
+    End Sub
+    Private Sub btLimparSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparSubestacao.Click
+        txtIdSub.Clear()
+        txtCodIdSub.Clear()
+        txtNomSub.Clear()
+        txtCodIdSub.Focus()
+    End Sub
+    Private Sub btLimparConjunto_Click(sender As Object, e As EventArgs) Handles btLimparConjunto.Click
+        txtIdConj.Clear()
+        txtCodIdConj.Clear()
+        txtNomConj.Clear()
+        chkSistInteConj.Checked = False
+        chkSistSsubtConj.Checked = False
+        txtCodIdConj.Focus()
+    End Sub
+    Private Sub btLimparClasse_Subclasse_Click(sender As Object, e As EventArgs) Handles btLimparClasse_Subclasse.Click
+        txtIdTclasubcla.Clear()
+        txtCodIdTclasubcla.Clear()
+        txtDescrTclasubcla.Clear()
+        txtCodIdTclasubcla.Focus()
+    End Sub
+    Private Sub btLimparAtividadeEconomica_Click(sender As Object, e As EventArgs) Handles btLimparAtividadeEconomica.Click
+        txtIdCnae.Clear()
+        txtCodigoCnae.Clear()
+        txtDescricaoCnae.Clear()
+        txtCodigoCnae.Focus()
+    End Sub
+    Private Sub btLimparFasesConexao_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao.Click
+        txtIdTfascon.Clear()
+        txtCodIdTfascon.Clear()
+        txtQuantFiosTfascon.Clear()
+        txtFasesTfascon.Clear()
+        txtCodIdTfascon.Focus()
+    End Sub
+    Private Sub btLimparGrupoTensao_Click(sender As Object, e As EventArgs) Handles btLimparGrupoTensao.Click
+        txtIdTgruten.Clear()
+        txtCodIdTgruten.Clear()
+        txtDescrTgruten.Clear()
+        txtCodIdTgruten.Focus()
+    End Sub
+    Private Sub btLimparTensao_Click(sender As Object, e As EventArgs) Handles btLimparTensao.Click
+        txtIdTten.Clear()
+        txtCodIdTten.Clear()
+        txtTenTten.Clear()
+        txtDescrTten.Clear()
+        txtCodIdTten.Focus()
+    End Sub
+    Private Sub btLimparGrupoTarifario_Click(sender As Object, e As EventArgs) Handles btLimparGrupoTarifario.Click
+        txtIdTgrutar.Clear()
+        txtCodIdTgrutar.Clear()
+        txtDescrTgrutar.Clear()
+        txtCodIdTgrutar.Focus()
+    End Sub
+    Private Sub btLimparSituacaoAtivacao_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoAtivacao.Click
+        txtIdTsitati.Clear()
+        txtCodIdTsitati.Clear()
+        txtDescrTsitati.Clear()
+        txtCodIdTsitati.Focus()
+    End Sub
+    Private Sub btLimparAreaLocalizacao_Click(sender As Object, e As EventArgs) Handles btLimparAreaLocalizacao.Click
+        txtIdTare.Clear()
+        txtCodIdTare.Clear()
+        txtDescrTare.Clear()
+        txtCodIdTare.Focus()
+    End Sub
+    Private Sub btLimparCircuitoAltaTensa_Click(sender As Object, e As EventArgs) Handles btLimparCircuitoAltaTensa.Click
+        txtIdCtat.Clear()
+        txtCodIdCtat.Clear()
+        txtNomCtat.Clear()
+        txtCodIdCtat.Focus()
+    End Sub
+
 End Class

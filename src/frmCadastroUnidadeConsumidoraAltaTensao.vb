@@ -147,10 +147,7 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
     Friend WithEvents lblDescr As System.Windows.Forms.Label
 
 #Region "Atributos"
-    ''' <summary>
-    ''' It starts as Nothing, not an empty string, until something assigns it.
-    ''' </summary>
-    Private tabela As String
+    Private tabela As String = "ucat"
 
 #End Region
 

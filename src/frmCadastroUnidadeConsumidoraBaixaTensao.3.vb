@@ -259,4 +259,259 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
         End If
     End Sub
 
+    Private Sub txtCodidPonnot_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodidPonnot.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarPontoNotavel(Me, "LocalizarPontoNotavel", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodidPonnot.Text <> "" Then LocalizarPontoNotavel(txtCodidPonnot.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdUntrd_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdUntrd.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarTransformadoraDistribuicao(Me, "LocalizarTransformadoraDistribuicao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdUntrd.Text <> "" Then LocalizarTransformadoraDistribuicao(txtCodIdUntrd.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdUntrs_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdUntrs.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarTransformadoraSubestacao(Me, "LocalizarTransformadoraSubestacao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdUntrs.Text <> "" Then LocalizarTransformadoraSubestacao(txtCodIdUntrs.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdCtmt_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdCtmt.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarMediaTensao(Me, "LocalizarMediaTensao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdCtmt.Text <> "" Then LocalizarMediaTensao(txtCodIdCtmt.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdSub_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdSub.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarSubestacao(Me, "LocalizarSubestacao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdSub.Text <> "" Then LocalizarSubestacao(txtCodIdSub.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdConj_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdConj.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarConjunto1(Me, "LocalizarConjunto", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdConj.Text <> "" Then LocalizarConjunto(txtCodIdConj.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTclasubcla_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTclasubcla.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarClasse_Subclasse(Me, "LocalizarClasse_Subclasse", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTclasubcla.Text <> "" Then LocalizarClasse_Subclasse(txtCodIdTclasubcla.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodigoCnae_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodigoCnae.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarCnae1(Me, "LocalizarAtividadeEconomica", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodigoCnae.Text <> "" Then LocalizarAtividadeEconomica(txtCodigoCnae.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTfascon_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTfascon.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarFasesConexao(Me, "LocalizarFasesConexao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTfascon.Text <> "" Then LocalizarFasesConexao(txtCodIdTfascon.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTgruten_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTgruten.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarGrupoTensao(Me, "LocalizarGrupoTensao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTgruten.Text <> "" Then LocalizarGrupoTensao(txtCodIdTgruten.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTten_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTten.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarTensao(Me, "LocalizarTensao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTten.Text <> "" Then LocalizarTensao(txtCodIdTten.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTgrutar_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTgrutar.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarGrupoTarifario(Me, "LocalizarGrupoTarifario", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTgrutar.Text <> "" Then LocalizarGrupoTarifario(txtCodIdTgrutar.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTsitati_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTsitati.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarSituacaoAtivacao(Me, "LocalizarSituacaoAtivacao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTsitati.Text <> "" Then LocalizarSituacaoAtivacao(txtCodIdTsitati.Text)
+        End If
+    End Sub
+
+    Private Sub txtCodIdTare_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTare.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            modPesquisa.PesquisarAreaLocalizacao(Me, "LocalizarAreaLocalizacao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+            If txtCodIdTare.Text <> "" Then LocalizarAreaLocalizacao(txtCodIdTare.Text)
+        End If
+    End Sub
+
+    ' Botoes Limpar: cada um limpa o codigo, o que o seu Localizar preenche e o id oculto
+    Private Sub btLimparPontoNotavel_Click(sender As Object, e As EventArgs) Handles btLimparPontoNotavel.Click
+        txtIdPonnot.Clear()
+        txtCodidPonnot.Clear()
+        txtCodidPonnot.Focus()
+    End Sub
+    Private Sub btLimparTransformadoraDistribuicao_Click(sender As Object, e As EventArgs) Handles btLimparTransformadoraDistribuicao.Click
+        txtIdUntrd.Clear()
+        txtCodIdUntrd.Clear()
+        txtCodIdUntrd.Focus()
+    End Sub
+    Private Sub btLimparTransformadoraSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparTransformadoraSubestacao.Click
+        txtIdUntrs.Clear()
+        txtCodIdUntrs.Clear()
+        txtCodIdUntrs.Focus()
+    End Sub
+    Private Sub btLimparMediaTensao_Click(sender As Object, e As EventArgs) Handles btLimparMediaTensao.Click
+        txtIdCtmt.Clear()
+        txtCodIdCtmt.Clear()
+        txtNomCtmt.Clear()
+        txtCodIdCtmt.Focus()
+    End Sub
+    Private Sub btLimparSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparSubestacao.Click
+        txtIdSub.Clear()
+        txtCodIdSub.Clear()
+        txtNomSub.Clear()
+        txtCodIdSub.Focus()
+    End Sub
+    Private Sub btLimparConjunto_Click(sender As Object, e As EventArgs) Handles btLimparConjunto.Click
+        txtIdConj.Clear()
+        txtCodIdConj.Clear()
+        txtNomConj.Clear()
+        chkSistInteConj.Checked = False
+        chkSistSsubtConj.Checked = False
+        txtCodIdConj.Focus()
+    End Sub
+    Private Sub btLimparClasse_Subclasse_Click(sender As Object, e As EventArgs) Handles btLimparClasse_Subclasse.Click
+        txtIdTclasubcla.Clear()
+        txtCodIdTclasubcla.Clear()
+        txtDescrTclasubcla.Clear()
+        txtCodIdTclasubcla.Focus()
+    End Sub
+    Private Sub btLimparAtividadeEconomica_Click(sender As Object, e As EventArgs) Handles btLimparAtividadeEconomica.Click
+        txtIdCnae.Clear()
+        txtCodigoCnae.Clear()
+        txtDescricaoCnae.Clear()
+        txtCodigoCnae.Focus()
+    End Sub
+    Private Sub btLimparFasesConexao_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao.Click
+        txtIdTfascon.Clear()
+        txtCodIdTfascon.Clear()
+        txtQuantFiosTfascon.Clear()
+        txtFasesTfascon.Clear()
+        txtCodIdTfascon.Focus()
+    End Sub
+    Private Sub btLimparGrupoTensao_Click(sender As Object, e As EventArgs) Handles btLimparGrupoTensao.Click
+        txtIdTgruten.Clear()
+        txtCodIdTgruten.Clear()
+        txtDescrTgruten.Clear()
+        txtCodIdTgruten.Focus()
+    End Sub
+    Private Sub btLimparTensao_Click(sender As Object, e As EventArgs) Handles btLimparTensao.Click
+        txtIdTten.Clear()
+        txtCodIdTten.Clear()
+        txtTenTten.Clear()
+        txtDescrTten.Clear()
+        txtCodIdTten.Focus()
+    End Sub
+    Private Sub btLimparGrupoTarifario_Click(sender As Object, e As EventArgs) Handles btLimparGrupoTarifario.Click
+        txtIdTgrutar.Clear()
+        txtCodIdTgrutar.Clear()
+        txtDescrTgrutar.Clear()
+        txtCodIdTgrutar.Focus()
+    End Sub
+    Private Sub btLimparSituacaoAtivacao_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoAtivacao.Click
+        txtIdTsitati.Clear()
+        txtCodIdTsitati.Clear()
+        txtDescrTsitati.Clear()
+        txtCodIdTsitati.Focus()
+    End Sub
+    Private Sub btLimparAreaLocalizacao_Click(sender As Object, e As EventArgs) Handles btLimparAreaLocalizacao.Click
+        txtIdTare.Clear()
+        txtCodIdTare.Clear()
+        txtDescrTare.Clear()
+        txtCodIdTare.Focus()
+    End Sub
+
 End Class

@@ -70,9 +70,8 @@ Partial Class frmCadastroUnidadeConsumidoraBaixaTensao
     Friend WithEvents lblDescr As System.Windows.Forms.Label
 
     ''' <summary>
-    ''' This is a plain field, not a control, and is not declared WithEvents. It starts as Nothing,
-    ''' so any code that reads it before it is assigned gets Nothing rather than a string value.
+    ''' This is a plain field, not a control, and is not declared WithEvents.
     ''' </summary>
-    Private tabela As String
+    Private tabela As String = "ucbt"
 
 End Class

@@ -138,4 +138,130 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
         Salvar()
     End Sub
 
+    ''' <summary>
+    ''' Grava a unidade: insert quando txtId esta vazio, senao update desse id.
+    ''' </summary>
+    Private Sub Salvar()
+
+        Dim c() As Control = {txtCod_id,
+          txtCodidPonnot, txtDist, txtPac, txtCodIdCtmt, txtCodIdUntrs, txtCodIdSub, txtCodIdConj, txtMun, txtLgrd, txtBrr, txtCep, txtCodIdTclasubcla, txtCodigoCnae, txtTip_cc, txtCodIdTfascon, txtCodIdTgruten, txtCodIdTten, txtCodIdTgrutar, txtCodIdTsitati, txtCar_inst, txtCodIdTare,
+          txtDem_01, txtDem_02, txtDem_03, txtDem_04, txtDem_05, txtDem_06, txtDem_07, txtDem_08, txtDem_09, txtDem_10, txtDem_11, txtDem_12,
+          txtEne_01, txtEne_02, txtEne_03, txtEne_04, txtEne_05, txtEne_06, txtEne_07, txtEne_08, txtEne_09, txtEne_10, txtEne_11, txtEne_12, txtDic, txtFic}
+        Dim strCnt As String = TestarCampos(c)
+
+        If strCnt.Length > 0 Then
+            MsgBox(strCnt, MsgBoxStyle.Exclamation, "Atenção")
+            Exit Sub
+        End If
+
+        Dim ins = "insert into " & Integracao.BD_Bdgd & ".`" & tabela & "` set "
+
+        If txtId.Text.Length > 0 Then
+            ins = "update " & Integracao.BD_Bdgd & ".`" & tabela & "` set "
+        End If
+
+        ins += "`cod_id`='" & Set_String_MySql(txtCod_id.Text, True) & "',"
+        ins += "`id_ponnot`=" & Set_Double_MySql(txtIdPonnot.Text) & ","
+        ins += "`pn_con`='" & Set_String_MySql(txtCodidPonnot.Text, True) & "',"
+        ins += "`dist`='" & Set_String_MySql(txtDist.Text, True) & "',"
+        ins += "`pac`='" & Set_String_MySql(txtPac.Text, True) & "',"
+        ins += "`ceg`='" & Set_String_MySql(txtCeg.Text, True) & "',"
+        ins += "`id_ctmt`=" & Set_Double_MySql(txtidCtmt.Text) & ","
+        ins += "`ctmt`='" & Set_String_MySql(txtCodIdCtmt.Text, True) & "',"
+        ins += "`ds_ctmt`='" & Set_String_MySql(txtNomCtmt.Text, True) & "',"
+        ins += "`id_untrs`=" & Set_Double_MySql(txtIdUntrs.Text) & ","
+        ins += "`uni_tr_s`='" & Set_String_MySql(txtCodIdUntrs.Text, True) & "',"
+        ins += "`id_sub`=" & Set_Double_MySql(txtIdSub.Text) & ","
+        ins += "`sub`='" & Set_String_MySql(txtCodIdSub.Text, True) & "',"
+        ins += "`ds_sub`='" & Set_String_MySql(txtNomSub.Text, True) & "',"
+        ins += "`id_conj`=" & Set_Double_MySql(txtIdConj.Text) & ","
+        ins += "`conj`='" & Set_String_MySql(txtCodIdConj.Text, True) & "',"
+        ins += "`ds_conj`='" & Set_String_MySql(txtNomConj.Text, True) & "',"
+        ins += "`sist_inte_conj` = " & chkSistInteConj.Checked & ", "
+        ins += "`sist_subt_conj` = " & chkSistSsubtConj.Checked & ", "
+        ins += "`mun`=" & Set_Double_MySql(txtMun.Text) & ","
+        ins += "`lgrd`='" & Set_String_MySql(txtLgrd.Text, True) & "',"
+        ins += "`brr`='" & Set_String_MySql(txtBrr.Text, True) & "',"
+        ins += "`cep`='" & Set_String_MySql(txtCep.Text, True) & "',"
+        ins += "`id_tclasubcla`=" & Set_Double_MySql(txtIdTclasubcla.Text) & ","
+        ins += "`clas_sub`='" & Set_String_MySql(txtCodIdTclasubcla.Text, True) & "',"
+        ins += "`ds_tclasubcla`='" & Set_String_MySql(txtDescrTclasubcla.Text, True) & "',"
+        ins += "`id_cnae`=" & Set_Double_MySql(txtIdCnae.Text) & ","
+        ins += "`cnae`='" & Set_String_MySql(txtCodigoCnae.Text, True) & "',"
+        ins += "`ds_cnae`='" & Set_String_MySql(txtDescricaoCnae.Text, True) & "',"
+        ins += "`tip_cc`='" & Set_String_MySql(txtTip_cc.Text, True) & "',"
+        ins += "`id_tfascon`=" & Set_Double_MySql(txtIdTfascon.Text) & ","
+        ins += "`fas_con`='" & Set_String_MySql(txtCodIdTfascon.Text, True) & "',"
+        ins += "`quant_fios_tfascon`=" & Set_Double_MySql(txtQuantFiosTfascon.Text) & ","
+        ins += "`fases_tfascon`=" & Set_Double_MySql(txtFasesTfascon.Text) & ","
+        ins += "`id_tgruten`=" & Set_Double_MySql(txtIdTgruten.Text) & ","
+        ins += "`gru_ten`='" & Set_String_MySql(txtCodIdTgruten.Text, True) & "',"
+        ins += "`ds_tgruten`='" & Set_String_MySql(txtDescrTgruten.Text, True) & "',"
+        ins += "`id_tten`=" & Set_Double_MySql(txtIdTten.Text) & ","
+        ins += "`ten_forn`='" & Set_String_MySql(txtCodIdTten.Text, True) & "',"
+        ins += "`ten_tten`=" & Set_Double_MySql(txtTenTten.Text) & ","
+        ins += "`ds_tten`='" & Set_String_MySql(txtDescrTten.Text, True) & "',"
+        ins += "`id_tgrutar`=" & Set_Double_MySql(txtIdTgrutar.Text) & ","
+        ins += "`gru_tar`='" & Set_String_MySql(txtCodIdTgrutar.Text, True) & "',"
+        ins += "`ds_tgrutar`='" & Set_String_MySql(txtDescrTgrutar.Text, True) & "',"
+        ins += "`id_tsitati`=" & Set_Double_MySql(txtIdTsitati.Text) & ","
+        ins += "`sit_ativ`='" & Set_String_MySql(txtCodIdTsitati.Text, True) & "',"
+        ins += "`ds_tsitati`='" & Set_String_MySql(txtDescrTsitati.Text, True) & "',"
+        ins += "`dat_con`='" & Format(dtpDat_con.Value, "yyyy-MM-dd") & "',"
+        ins += "`car_inst`=" & Set_Double_MySql(txtCar_inst.Text) & ","
+        ins += "`liv` = " & chkLiv.Checked & ", "
+        ins += "`id_tare`=" & Set_Double_MySql(txtIdTare.Text) & ","
+        ins += "`are_loc`='" & Set_String_MySql(txtCodIdTare.Text, True) & "',"
+        ins += "`ds_tare`='" & Set_String_MySql(txtDescrTare.Text, True) & "',"
+        ins += "`dem_01`=" & Set_Double_MySql(txtDem_01.Text) & ","
+        ins += "`dem_02`=" & Set_Double_MySql(txtDem_02.Text) & ","
+        ins += "`dem_03`=" & Set_Double_MySql(txtDem_03.Text) & ","
+        ins += "`dem_04`=" & Set_Double_MySql(txtDem_04.Text) & ","
+        ins += "`dem_05`=" & Set_Double_MySql(txtDem_05.Text) & ","
+        ins += "`dem_06`=" & Set_Double_MySql(txtDem_06.Text) & ","
+        ins += "`dem_07`=" & Set_Double_MySql(txtDem_07.Text) & ","
+        ins += "`dem_08`=" & Set_Double_MySql(txtDem_08.Text) & ","
+        ins += "`dem_09`=" & Set_Double_MySql(txtDem_09.Text) & ","
+        ins += "`dem_10`=" & Set_Double_MySql(txtDem_10.Text) & ","
+        ins += "`dem_11`=" & Set_Double_MySql(txtDem_11.Text) & ","
+        ins += "`dem_12`=" & Set_Double_MySql(txtDem_12.Text) & ","
+        ins += "`ene_01`=" & Set_Double_MySql(txtEne_01.Text) & ","
+        ins += "`ene_02`=" & Set_Double_MySql(txtEne_02.Text) & ","
+        ins += "`ene_03`=" & Set_Double_MySql(txtEne_03.Text) & ","
+        ins += "`ene_04`=" & Set_Double_MySql(txtEne_04.Text) & ","
+        ins += "`ene_05`=" & Set_Double_MySql(txtEne_05.Text) & ","
+        ins += "`ene_06`=" & Set_Double_MySql(txtEne_06.Text) & ","
+        ins += "`ene_07`=" & Set_Double_MySql(txtEne_07.Text) & ","
+        ins += "`ene_08`=" & Set_Double_MySql(txtEne_08.Text) & ","
+        ins += "`ene_09`=" & Set_Double_MySql(txtEne_09.Text) & ","
+        ins += "`ene_10`=" & Set_Double_MySql(txtEne_10.Text) & ","
+        ins += "`ene_11`=" & Set_Double_MySql(txtEne_11.Text) & ","
+        ins += "`ene_12`=" & Set_Double_MySql(txtEne_12.Text) & ","
+        ins += "`dic`=" & Set_Double_MySql(txtDic.Text) & ","
+        ins += "`fic`=" & Set_Double_MySql(txtFic.Text) & ","
+        ins += "`semred` = " & chkSemred.Checked & ", "
+        ins += "`descr`='" & Set_String_MySql(txtDescr.Text, True) & "'"
+
+        If txtId.Text.Length > 0 Then
+            ins += " where `id` ='" & Set_String_MySql(txtId.Text, True) & "'"
+        End If
+
+        If Clas_MySQL.Execute(ins, True, True, 0) Then
+            If txtId.Text.Length = 0 Then
+                txtId.Text = Get_Last_Insert_ID(tabela, "")
+            End If
+
+            MsgBox("Registro salvo com sucesso.", MsgBoxStyle.Information, "Salvo.")
+        End If
+
+    End Sub
+
+    Private Sub txtSomenteDouble_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCar_inst.KeyPress, txtDem_01.KeyPress, txtDem_02.KeyPress, txtDem_03.KeyPress, txtDem_04.KeyPress, txtDem_05.KeyPress, txtDem_06.KeyPress, txtDem_07.KeyPress, txtDem_08.KeyPress, txtDem_09.KeyPress, txtDem_10.KeyPress, txtDem_11.KeyPress, txtDem_12.KeyPress, txtDic.KeyPress, txtEne_01.KeyPress, txtEne_02.KeyPress, txtEne_03.KeyPress, txtEne_04.KeyPress, txtEne_05.KeyPress, txtEne_06.KeyPress, txtEne_07.KeyPress, txtEne_08.KeyPress, txtEne_09.KeyPress, txtEne_10.KeyPress, txtEne_11.KeyPress, txtEne_12.KeyPress, txtFic.KeyPress
+        SomenteDouble(e.KeyChar, sender, False)
+    End Sub
+
+    Private Sub txtSomenteInteger_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtMun.KeyPress
+        SomenteInteger(e.KeyChar, sender, False)
+    End Sub
+
 End Class

@@ -194,5 +194,5 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
     Friend WithEvents txtDescr As System.Windows.Forms.TextBox
     Friend WithEvents lblDescr As System.Windows.Forms.Label
 
-    Dim tabela As String
+    Dim tabela As String = "ucmt"
 End Class
