@@ -102,7 +102,7 @@ Public Class Telas10Tests
     End Function
 
     ''' <summary>New, Save (insert), Search and choose, Save (update), Delete.</summary>
-    Private Sub Trabalho(Of T As Form)(menu As String, tabela As String, pesquisar As Action(Of T))
+    Private Sub Trabalho(Of T As Form)(menu As String, tabela As String)
         Dim tela = Ui.Abrir(Of T)(menu)
         Try
             Clicar(tela, "btNovo")
@@ -115,7 +115,7 @@ Public Class Telas10Tests
 
             Clicar(tela, "btNovo")
             Assert.Equal("", Caixa(tela, "txtId").Text)
-            pesquisar(tela)
+            Assert.Equal(1, Ui.Pesquisar(COD, Sub() Clicar(tela, "btPesquisar")))
             Dim depois = Textos(tela)
             Assert.Equal(Format(id, "00000"), depois("txtId"))
             antes.Remove("txtId")
@@ -141,17 +141,17 @@ Public Class Telas10Tests
 
     <Fact>
     Public Sub Alta_tensao_grava_localiza_altera_e_exclui()
-        Trabalho(Of frmCadastroUnidadeConsumidoraAltaTensao)("Unidade Consumidora de Alta Tensão", "ucat", Sub(t) t.Localizar(COD))
+        Trabalho(Of frmCadastroUnidadeConsumidoraAltaTensao)("Unidade Consumidora de Alta Tensão", "ucat")
     End Sub
 
     <Fact>
     Public Sub Baixa_tensao_grava_localiza_altera_e_exclui()
-        Trabalho(Of frmCadastroUnidadeConsumidoraBaixaTensao)("Unidade Consumidora de Baixa Tensão", "ucbt", Sub(t) t.Localizar(COD))
+        Trabalho(Of frmCadastroUnidadeConsumidoraBaixaTensao)("Unidade Consumidora de Baixa Tensão", "ucbt")
     End Sub
 
     <Fact>
     Public Sub Media_tensao_grava_localiza_altera_e_exclui()
-        Trabalho(Of frmCadastroUnidadeConsumidoraMediaTensao)("Unidade Consumidora de Média Tensão", "ucmt", Sub(t) t.Localizar(COD))
+        Trabalho(Of frmCadastroUnidadeConsumidoraMediaTensao)("Unidade Consumidora de Média Tensão", "ucmt")
     End Sub
 
     Private Shared ReadOnly Telas As (Menu As String, Tabela As String)() = {
@@ -179,11 +179,11 @@ Public Class Telas10Tests
     End Sub
 
     ''' <summary>
-    ''' Enter in each lookup's code box looks the code up as its Localizar does; the number boxes
-    ''' refuse letters and the municipality a decimal comma.
+    ''' Enter in each lookup's code box, and F3 there choosing it in the search, fill what its
+    ''' Localizar fills; the number boxes refuse letters and the municipality a decimal comma.
     ''' </summary>
     <Fact>
-    Public Sub Enter_nas_caixas_de_codigo_localiza_e_as_caixas_numericas_recusam_letras()
+    Public Sub Enter_e_F3_nas_caixas_de_codigo_localizam_e_as_caixas_numericas_recusam_letras()
         For Each t In Telas
             Dim tela = Ui.Abrir(Of Form)(t.Menu)
             Try
@@ -191,14 +191,21 @@ Public Class Telas10Tests
                 Dim esperado = Textos(tela)
                 Dim codigos = esperado.Where(Function(p) p.Value <> "" AndAlso (p.Key Like "txtCod[Ii]d?*" OrElse p.Key = "txtCodigoCnae")).ToList()
                 Assert.True(codigos.Count >= 12, t.Menu)
-                Mod_Head.Form_Clear(tela)
-                For Each p In codigos
-                    Dim c = Caixa(tela, p.Key)
-                    c.Text = p.Value
-                    Tecla(c, Keys.Enter)
+                For Each k In {Keys.Enter, Keys.F3}
+                    Mod_Head.Form_Clear(tela)
+                    For Each p In codigos
+                        Dim c = Caixa(tela, p.Key)
+                        If k = Keys.Enter Then
+                            c.Text = p.Value
+                            Tecla(c, k)
+                        Else
+                            Assert.True(Ui.Pesquisar(p.Value, Sub() Tecla(c, k)) > 0, p.Key)
+                        End If
+                    Next
+                    Dim lidas = Textos(tela)
+                    Assert.Empty(esperado.Where(Function(p) lidas(p.Key) <> p.Value))
+                    Assert.True(Marcada(tela, "chkSistInteConj"), t.Menu)
                 Next
-                Assert.Equal(esperado, Textos(tela))
-                Assert.True(Marcada(tela, "chkSistInteConj"), t.Menu)
 
                 For Each c In Caixas(tela).Where(Function(x) x.Name Like "txt*_##" OrElse {"txtCar_inst", "txtDic", "txtFic"}.Contains(x.Name))
                     Assert.Equal(ChrW(0), Digitar(c, "a"c))
