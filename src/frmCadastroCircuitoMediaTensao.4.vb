@@ -238,9 +238,10 @@ Partial Public Class frmCadastroCircuitoMediaTensao
     End Sub
 
     ''' <summary>
-    ''' Clears only the visible transformer unit code, then returns focus to it.
+    ''' Clears the transformer unit code and its hidden id, then returns focus to the code box.
     ''' </summary>
     Private Sub btLimparTransfSubestacao_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btLimparTransfSubestacao.Click
+        txtIdUntrs.Clear()
         txtCodIdUntrs.Clear()
         txtCodIdUntrs.Focus()
     End Sub
@@ -250,7 +251,7 @@ Partial Public Class frmCadastroCircuitoMediaTensao
     ''' <summary>
     ''' Protocolos default dos formulários de cadastro do navegador
     ''' </summary>
-    Private Sub frmCadastroCircuitoMediaTensao_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmCadastroCircuitoMediaTensao_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' Ctrl shortcuts go through PerformClick, so they run exactly the same handlers as the
         ' toolbar buttons. That includes any checks those handlers make.
         If e.Control = True Then
@@ -284,7 +285,7 @@ Partial Public Class frmCadastroCircuitoMediaTensao
     End Sub
 #End Region
 
-    Private Sub frmCadastroCircuitoMediaTensao_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmCadastroCircuitoMediaTensao_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The form must be shown with an owner. If Owner is Nothing, reading Owner.Icon throws a
         ' NullReferenceException.
         Me.Icon = Owner.Icon

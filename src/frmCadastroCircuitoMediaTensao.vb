@@ -51,8 +51,8 @@ Partial Public Class frmCadastroCircuitoMediaTensao
 	Friend WithEvents txtIdUntrs As System.Windows.Forms.TextBox
 	''' <summary>
 	''' Dim at class level declares a Private field, so it is visible only inside this class, across
-	''' its partial files. It holds Nothing until something assigns it.
+	''' its partial files. It names the medium-voltage circuit table.
 	''' </summary>
-	Dim tabela As String
+	Dim tabela As String = "ctmt"
 
 End Class
