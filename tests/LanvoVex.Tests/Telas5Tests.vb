@@ -21,11 +21,6 @@ Public Class Telas5Tests
         Return id
     End Function
 
-    ''' <summary>Finds the record through the screen's search, as a user would.</summary>
-    Private Sub Achar(tela As Object, filtro As String, localizar As Action)
-        localizar()
-    End Sub
-
     Private Function Campo(tela As Form, nome As String) As Control
         Return tela.Controls.Find(nome, True).Single()
     End Function
@@ -47,7 +42,7 @@ Public Class Telas5Tests
         Dim id = CLng(tela.txtCodigoPrincipal.Text)
 
         tela.btNovo.PerformClick()
-        Achar(tela, "T5ARAT", Sub() tela.Localizar(id))
+        Assert.Equal(1, Ui.Pesquisar("T5ARAT", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal({"T5ARAT", "5555", "12", "3", "Área T5"}, {tela.txtCod_ID.Text, tela.txtDist.Text, tela.txtFun_PR.Text, tela.txtFun_TE.Text, tela.txtDescr.Text})
         tela.txtDescr.Text = "Área T5 alterada"
         tela.btSalvar.PerformClick()
@@ -86,7 +81,7 @@ Public Class Telas5Tests
         Dim id = CLng(tela.txtId.Text)
 
         tela.btNovo.PerformClick()
-        Achar(tela, "T5BE", Sub() tela.Localizar(id))
+        Assert.Equal(1, Ui.Pesquisar("T5BE", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal({"T5BE", "5555", subgrupo.ToString("00000"), "5Q", "Subgrupo T5", origem.ToString("00000"), "5Q", "Origem T5", "1", "12", "Balanço T5"},
                      {tela.txtCod_id.Text, tela.txtDist.Text, tela.txtId_tsubgrp.Text, tela.txtSub_grp.Text, tela.txtDs_tsubgrp.Text, tela.txtId_torgener.Text, tela.txtOrg_ener.Text, tela.txtDs_torgener.Text, tela.txtEne_01.Text, tela.txtEne_12.Text, tela.txtDescr.Text})
         tela.txtEne_12.Text = "120"
@@ -123,7 +118,7 @@ Public Class Telas5Tests
         Dim id = CLng(tela.txtId.Text)
 
         tela.btNovo.PerformClick()
-        Achar(tela, "T5BAR", Sub() tela.Localizar("T5BAR"))
+        Assert.Equal(1, Ui.Pesquisar("T5BAR", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal({CStr(subestacao), "T5SUB", "Subestação T5", "5QT", "13800", "Tensão T5", "5Q", "Posse T5", "5QS", "Situação T5", "PAC5", "15", "CM5", "TU5", "A5", "Barramento T5"},
                      {tela.txtIdSub.Text, tela.txtCodIdSub.Text, tela.txtNomSub.Text, tela.txtCodIdTten.Text, tela.txtTen.Text, tela.txtDescrTten.Text, tela.txtCodIdTpos.Text, tela.txtDescrTpos.Text, tela.txtCodIdTsitcont.Text, tela.txtDescrTsitcont.Text, tela.txtPac.Text, tela.txtTi.Text, tela.txtCm.Text, tela.txtTuc.Text, tela.txtA1.Text, tela.txtDescr.Text})
         tela.txtDescr.Text = "Barramento T5 alterado"
@@ -149,7 +144,7 @@ Public Class Telas5Tests
         Dim id = CLng(tela.txtId.Text)
 
         tela.btNovo.PerformClick()
-        Achar(tela, "Base T5", Sub() tela.Localizar(id))
+        Assert.Equal(1, Ui.Pesquisar("Base T5", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal("5555", tela.txtDist.Text)
         Assert.Equal({#2020-01-31#, #2020-12-31#, #2021-02-15#}, {tela.dtpDat_inc.Value.Date, tela.dtpDat_fnl.Value.Date, tela.dtpDat_ext.Value.Date})
         Assert.Equal("Base T5", tela.txtDescr.Text)
@@ -180,7 +175,7 @@ Public Class Telas5Tests
         Dim id = CLng(tela.txtId.Text)
 
         tela.btNovo.PerformClick()
-        Achar(tela, "T5BAY", Sub() tela.Localizar("T5BAY"))
+        Assert.Equal(1, Ui.Pesquisar("T5BAY", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal({"5555", CStr(subgrupo), "5QB", "Subgrupo T5", CStr(posse), "5Q", "Posse T5", CStr(subestacao), "T5SUB", "Subestação T5", "Bay T5"},
                      {tela.txtDist.Text, tela.txtIdTsubgrp.Text, tela.txtCodIdTsubgrp.Text, tela.txtDescrTsubgrp.Text, tela.txtIdTpos.Text, tela.txtCodIdTpos.Text, tela.txtDescrTpos.Text, tela.txtIdSub.Text, tela.txtCodIdSub.Text, tela.txtNomSub.Text, tela.txtDescr.Text})
         tela.txtDescr.Text = "Bay T5 alterado"
@@ -207,7 +202,7 @@ Public Class Telas5Tests
         Dim id = CLng(tela.txtId.Text)
 
         tela.btNovo.PerformClick()
-        Achar(tela, "T5CTAT", Sub() tela.Localizar(CStr(id)))
+        Assert.Equal(1, Ui.Pesquisar("T5CTAT", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal({"T5CTAT", "Circuito AT T5", CStr(tensao), "5QA", "138000", "Tensão T5", "5555", "Circuito T5"},
                      {tela.txtCod_id.Text, tela.txtNome.Text, tela.txtTten.Text, tela.txtRefTensao.Text, tela.txtTensao.Text, tela.txtDescTensao.Text, tela.txtDist.Text, tela.txtDescr.Text})
         tela.txtDescr.Text = "Circuito T5 alterado"
@@ -264,7 +259,7 @@ Public Class Telas5Tests
         Dim id = CLng(tela.txtId.Text)
 
         tela.btNovo.PerformClick()
-        Achar(tela, "T5CTMT", Sub() tela.Localizar("T5CTMT"))
+        Assert.Equal(1, Ui.Pesquisar("T5CTMT", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal({"Circuito MT T5", "PAC5", "5555", "1", CStr(barramento), "T5BR1", CStr(subestacao), "T5SUB", "Subestação T5", CStr(tensao), "5QM", "13800", "Tensão T5", CStr(transformador), "T5UT1", "12", "12", "12", "2", "Circuito T5"},
                      {tela.txtNom.Text, tela.txtPac.Text, tela.txtDist.Text, tela.txtTen_ope.Text, tela.txtIdBar.Text, tela.txtCodidBar.Text, tela.txtIdSub.Text, tela.txtCodIdSub.Text, tela.txtNomSub.Text, tela.txtIdTten.Text, tela.txtCodIdTten.Text, tela.txtTenTten.Text, tela.txtDescrTten.Text, tela.txtIdUntrs.Text, tela.txtCodIdUntrs.Text, tela.txtEnes_12.Text, tela.txtPntmt_12.Text, tela.txtPntbt_12.Text, tela.txtPerd_b_a4.Text, tela.txtDescr.Text})
         Assert.False(tela.chkAtip.Checked)
@@ -313,7 +308,7 @@ Public Class Telas5Tests
         Dim id = CLng(tela.txtId.Text)
 
         tela.btNovo.PerformClick()
-        Achar(tela, "T5CNAE01", Sub() tela.Localizar(id))
+        Assert.Equal(1, Ui.Pesquisar("T5CNAE01", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal({"T5CNAE01", "CNAE T5"}, {tela.txtCodigoCnae.Text, tela.txtDescricaoCnae.Text})
         Assert.True(tela.chkAtivo.Checked)
         tela.chkAtivo.Checked = False
@@ -339,7 +334,7 @@ Public Class Telas5Tests
         Dim id = CLng(tela.txtId.Text)
 
         tela.btNovo.PerformClick()
-        Achar(tela, "Conjunto T5", Sub() tela.Localizar(id))
+        Assert.Equal(1, Ui.Pesquisar("Conjunto T5", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal({"5Q", "5555", "Conjunto T5", "Conjunto T5 livre"}, {tela.txtCod_id.Text, tela.txtDist.Text, tela.txtNom.Text, tela.txtDescr.Text})
         Assert.True(tela.chkSist_inte.Checked)
         Assert.False(tela.chkSist_subt.Checked)
@@ -371,7 +366,7 @@ Public Class Telas5Tests
         Dim id = CLng(tela.txtId.Text)
 
         tela.btNovo.PerformClick()
-        Achar(tela, "T5EP", Sub() tela.Localizar(id))
+        Assert.Equal(1, Ui.Pesquisar("T5EP", Sub() tela.btPesquisar.PerformClick()))
         Assert.Equal({"T5EP", "5555", primario.ToString("00000"), "5QP", "Primário T5", secundario.ToString("00000"), "5QS", "Secundário T5", "1", "12", "Energia T5"},
                      {tela.txtCod_id.Text, tela.txtDist.Text, tela.txtId_tsubgrp1.Text, tela.txtSub_grp1.Text, tela.txtDs_tsubgrp1.Text, tela.txtId_tsubgrp2.Text, tela.txtSub_grp2.Text, tela.txtDs_tsubgrp2.Text, tela.txtEne_01.Text, tela.txtEne_12.Text, tela.txtDescr.Text})
         tela.txtEne_12.Text = "120"
