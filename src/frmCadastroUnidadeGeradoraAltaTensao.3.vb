@@ -24,6 +24,221 @@ Partial Public Class frmCadastroUnidadeGeradoraAltaTensao
         Me.Close()
 
     End Sub
+
+    ' Lookups: the search button, F3 and Enter in the id box, and Limpar.
+    Private Sub btPesquisarPONNOT1_Click(sender As Object, e As EventArgs) Handles btPesquisarPONNOT1.Click
+        Call modPesquisa.PesquisarPONNOT(Me, "LocalizarPONNOT", "")
+    End Sub
+
+    Private Sub btLimparPONNOT1_Click(sender As Object, e As EventArgs) Handles btLimparPONNOT1.Click
+        Me.txtId_ponnot.Clear()
+        Me.txtPn_con.Clear()
+        Me.txtId_ponnot.Select()
+    End Sub
+
+    Private Sub txtId_ponnot_KeyDown(sender As Object, e As KeyEventArgs) Handles txtId_ponnot.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Me.btPesquisarPONNOT1.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(Me.txtId_ponnot.Text) Then
+            e.SuppressKeyPress = True
+            Call Me.LocalizarPONNOT(CInt(Me.txtId_ponnot.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarCTAT_Click(sender As Object, e As EventArgs) Handles btPesquisarCTAT.Click
+        Call modPesquisa.PesquisarCircuitoAltaTensao(Me, "LocalizarCTAT", "")
+    End Sub
+
+    Private Sub btLimparCTAT_Click(sender As Object, e As EventArgs) Handles btLimparCTAT.Click
+        Me.txtId_ctat.Clear()
+        Me.txtCtat.Clear()
+        Me.txtDs_ctat.Clear()
+        Me.txtId_ctat.Select()
+    End Sub
+
+    Private Sub txtId_ctat_KeyDown(sender As Object, e As KeyEventArgs) Handles txtId_ctat.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Me.btPesquisarCTAT.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(Me.txtId_ctat.Text) Then
+            e.SuppressKeyPress = True
+            Call Me.LocalizarCTAT(CInt(Me.txtId_ctat.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarSUB_Click(sender As Object, e As EventArgs) Handles btPesquisarSUB.Click
+        Call modPesquisa.PesquisarSUB(Me, "LocalizarSUB", "")
+    End Sub
+
+    Private Sub btLimparSUB_Click(sender As Object, e As EventArgs) Handles btLimparSUB.Click
+        Me.txtId_sub.Clear()
+        Me.txtSub.Clear()
+        Me.txtDs_sub.Clear()
+        Me.txtId_sub.Select()
+    End Sub
+
+    Private Sub txtId_sub_KeyDown(sender As Object, e As KeyEventArgs) Handles txtId_sub.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Me.btPesquisarSUB.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(Me.txtId_sub.Text) Then
+            e.SuppressKeyPress = True
+            Call Me.LocalizarSUB(CInt(Me.txtId_sub.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarCONJ_Click(sender As Object, e As EventArgs) Handles btPesquisarCONJ.Click
+        Call modPesquisa.PesquisarCONJ(Me, "LocalizarCONJ", "")
+    End Sub
+
+    Private Sub btLimparCONJ_Click(sender As Object, e As EventArgs) Handles btLimparCONJ.Click
+        Me.txtId_conj.Clear()
+        Me.txtConj.Clear()
+        Me.txtDs_conj.Clear()
+        Me.txtId_conj.Select()
+    End Sub
+
+    Private Sub txtId_conj_KeyDown(sender As Object, e As KeyEventArgs) Handles txtId_conj.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Me.btPesquisarCONJ.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(Me.txtId_conj.Text) Then
+            e.SuppressKeyPress = True
+            Call Me.LocalizarCONJ(CInt(Me.txtId_conj.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarCnae_Click(sender As Object, e As EventArgs) Handles btPesquisarCnae.Click
+        Call modPesquisa.PesquisarCnae(Me, "LocalizarCNAE", "")
+    End Sub
+
+    Private Sub btLimparCnae_Click(sender As Object, e As EventArgs) Handles btLimparCnae.Click
+        Me.txtId_cnae.Clear()
+        Me.txtCnae.Clear()
+        Me.txtDs_cnae.Clear()
+        Me.txtId_cnae.Select()
+    End Sub
+
+    Private Sub txtId_cnae_KeyDown(sender As Object, e As KeyEventArgs) Handles txtId_cnae.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Me.btPesquisarCnae.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(Me.txtId_cnae.Text) Then
+            e.SuppressKeyPress = True
+            Call Me.LocalizarCNAE(CInt(Me.txtId_cnae.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarTFASCON_Click(sender As Object, e As EventArgs) Handles btPesquisarTFASCON.Click
+        Call modPesquisa.PesquisarTFASCON(Me, "LocalizarTFASCON", "")
+    End Sub
+
+    Private Sub btLimparTFASCON_Click(sender As Object, e As EventArgs) Handles btLimparTFASCON.Click
+        Me.txtId_tfascon.Clear()
+        Me.txtFas_con.Clear()
+        Me.txtQuant_fios_tfascon.Clear()
+        Me.txtFases_tfascon.Clear()
+        Me.txtId_tfascon.Select()
+    End Sub
+
+    Private Sub txtId_tfascon_KeyDown(sender As Object, e As KeyEventArgs) Handles txtId_tfascon.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Me.btPesquisarTFASCON.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(Me.txtId_tfascon.Text) Then
+            e.SuppressKeyPress = True
+            Call Me.LocalizarTFASCON(CInt(Me.txtId_tfascon.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarGrupoTensao_Click(sender As Object, e As EventArgs) Handles btPesquisarGrupoTensao.Click
+        Call modPesquisa.Pesquisar_DDA_Tabela_Padrao_1(Me, "LocalizarTGRUTEN", "tgruten")
+    End Sub
+
+    Private Sub btLimparGrupoTensao_Click(sender As Object, e As EventArgs) Handles btLimparGrupoTensao.Click
+        Me.txtId_tgruten.Clear()
+        Me.txtGru_ten.Clear()
+        Me.txtDs_tgruten.Clear()
+        Me.txtId_tgruten.Select()
+    End Sub
+
+    Private Sub txtId_tgruten_KeyDown(sender As Object, e As KeyEventArgs) Handles txtId_tgruten.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Me.btPesquisarGrupoTensao.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(Me.txtId_tgruten.Text) Then
+            e.SuppressKeyPress = True
+            Call Me.LocalizarTGRUTEN(CInt(Me.txtId_tgruten.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarTensaoFornecimento_Click(sender As Object, e As EventArgs) Handles btPesquisarTensaoFornecimento.Click
+        Call modPesquisa.Pesquisar_DDA_Tabela_tten(Me, "LocalizarTTEN", "tten")
+    End Sub
+
+    Private Sub btLimparTensaoFornecimento_Click(sender As Object, e As EventArgs) Handles btLimparTensaoFornecimento.Click
+        Me.txtId_tten.Clear()
+        Me.txtTen_tten.Clear()
+        Me.txtTen_forn.Clear()
+        Me.txtDs_tten.Clear()
+        Me.txtId_tten.Select()
+    End Sub
+
+    Private Sub txtId_tten_KeyDown(sender As Object, e As KeyEventArgs) Handles txtId_tten.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Me.btPesquisarTensaoFornecimento.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(Me.txtId_tten.Text) Then
+            e.SuppressKeyPress = True
+            Call Me.LocalizarTTEN(CInt(Me.txtId_tten.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarTSITATI_Click(sender As Object, e As EventArgs) Handles btPesquisarTSITATI.Click
+        Call modPesquisa.PesquisarTSITATI(Me, "LocalizarTSITATI", "")
+    End Sub
+
+    Private Sub btLimparTSITATI_Click(sender As Object, e As EventArgs) Handles btLimparTSITATI.Click
+        Me.txtId_tsitati.Clear()
+        Me.txtSit_ativ.Clear()
+        Me.txtDs_tsitati.Clear()
+        Me.txtId_tsitati.Select()
+    End Sub
+
+    Private Sub txtId_tsitati_KeyDown(sender As Object, e As KeyEventArgs) Handles txtId_tsitati.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Me.btPesquisarTSITATI.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(Me.txtId_tsitati.Text) Then
+            e.SuppressKeyPress = True
+            Call Me.LocalizarTSITATI(CInt(Me.txtId_tsitati.Text))
+        End If
+    End Sub
+
+    Private Sub txtSomenteInteger_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtId_ponnot.KeyPress, txtId_ctat.KeyPress, txtId_sub.KeyPress, txtId_conj.KeyPress,
+            txtId_tfascon.KeyPress
+        Call SomenteInteger(e.KeyChar, sender, False)
+    End Sub
+
+    Private Sub txtSomenteDouble_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDem_p_01.KeyPress, txtDem_p_02.KeyPress, txtDem_p_03.KeyPress, txtDem_p_04.KeyPress,
+            txtDem_p_05.KeyPress, txtDem_p_06.KeyPress, txtDem_p_07.KeyPress, txtDem_p_08.KeyPress,
+            txtDem_p_09.KeyPress, txtDem_p_10.KeyPress, txtDem_p_11.KeyPress, txtDem_p_12.KeyPress,
+            txtDem_f_01.KeyPress, txtDem_f_02.KeyPress, txtDem_f_03.KeyPress, txtDem_f_04.KeyPress,
+            txtDem_f_05.KeyPress, txtDem_f_06.KeyPress, txtDem_f_07.KeyPress, txtDem_f_08.KeyPress,
+            txtDem_f_09.KeyPress, txtDem_f_10.KeyPress, txtDem_f_11.KeyPress, txtDem_f_12.KeyPress,
+            txtEne_p_01.KeyPress, txtEne_p_02.KeyPress, txtEne_p_03.KeyPress, txtEne_p_04.KeyPress,
+            txtEne_p_05.KeyPress, txtEne_p_06.KeyPress, txtEne_p_07.KeyPress, txtEne_p_08.KeyPress,
+            txtEne_p_09.KeyPress, txtEne_p_10.KeyPress, txtEne_p_11.KeyPress, txtEne_p_12.KeyPress,
+            txtEne_f_01.KeyPress, txtEne_f_02.KeyPress, txtEne_f_03.KeyPress, txtEne_f_04.KeyPress,
+            txtEne_f_05.KeyPress, txtEne_f_06.KeyPress, txtEne_f_07.KeyPress, txtEne_f_08.KeyPress,
+            txtEne_f_09.KeyPress, txtEne_f_10.KeyPress, txtEne_f_11.KeyPress, txtEne_f_12.KeyPress
+        Call SomenteDouble(e.KeyChar, sender, False)
+    End Sub
+
+    Private Sub txtCod_id_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtCod_id.KeyPress, txtDist.KeyPress, txtPac.KeyPress
+        Clas_Main.TrataCampoCodIdModulo10(e.KeyChar, sender)
+    End Sub
 #End Region
 
 #Region "Funções"
@@ -476,6 +691,125 @@ Partial Public Class frmCadastroUnidadeGeradoraAltaTensao
                 Me.txtDist.Select()
             End If
 
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Inserts a new unit when txtId is empty, otherwise updates the loaded one.
+    ''' </summary>
+    Private Sub Salvar()
+        Dim strSQL As String = ""
+        Dim bolNovo As Boolean = (Me.txtId.Text = "")
+
+        If bolNovo Then
+            strSQL = "INSERT INTO " & Clas_Main.Integracao.BD_Bdgd & ".`" & Me.tabela & "` SET "
+        Else
+            strSQL = "UPDATE " & Clas_Main.Integracao.BD_Bdgd & ".`" & Me.tabela & "` SET "
+        End If
+
+        strSQL = strSQL & "`cod_id` = '" & Set_String_MySql(Me.txtCod_id.Text, True) & "', "
+        strSQL = strSQL & "`id_ponnot_1` = " & Val(Me.txtId_ponnot.Text) & ", "
+        strSQL = strSQL & "`pn_con_1` = '" & Set_String_MySql(Me.txtPn_con.Text, True) & "', "
+        strSQL = strSQL & "`dist` = '" & Set_String_MySql(Me.txtDist.Text, True) & "', "
+        strSQL = strSQL & "`pac` = '" & Set_String_MySql(Me.txtPac.Text, True) & "', "
+        strSQL = strSQL & "`ceg` = '" & Set_String_MySql(Me.txtCeg.Text, True) & "', "
+        strSQL = strSQL & "`id_ctat` = " & Val(Me.txtId_ctat.Text) & ", "
+        strSQL = strSQL & "`ctat` = '" & Set_String_MySql(Me.txtCtat.Text, True) & "', "
+        strSQL = strSQL & "`ds_ctat` = '" & Set_String_MySql(Me.txtDs_ctat.Text, True) & "', "
+        strSQL = strSQL & "`id_sub` = " & Val(Me.txtId_sub.Text) & ", "
+        strSQL = strSQL & "`sub` = '" & Set_String_MySql(Me.txtSub.Text, True) & "', "
+        strSQL = strSQL & "`ds_sub` = '" & Set_String_MySql(Me.txtDs_sub.Text, True) & "', "
+        strSQL = strSQL & "`id_conj` = " & Val(Me.txtId_conj.Text) & ", "
+        strSQL = strSQL & "`conj` = '" & Set_String_MySql(Me.txtConj.Text, True) & "', "
+        strSQL = strSQL & "`ds_conj` = '" & Set_String_MySql(Me.txtDs_conj.Text, True) & "', "
+        strSQL = strSQL & "`mun` = " & Set_Double_MySql(Me.txtMun.Text) & ", "
+        strSQL = strSQL & "`lgrd` = '" & Set_String_MySql(Me.txtLgrd.Text, True) & "', "
+        strSQL = strSQL & "`brr` = '" & Set_String_MySql(Me.txtBrr.Text, True) & "', "
+        strSQL = strSQL & "`cep` = '" & Set_String_MySql(Me.txtCep.Text, True) & "', "
+        strSQL = strSQL & "`id_cnae` = " & Val(Me.txtId_cnae.Text) & ", "
+        strSQL = strSQL & "`cnae` = '" & Set_String_MySql(Me.txtCnae.Text, True) & "', "
+        strSQL = strSQL & "`ds_cnae` = '" & Set_String_MySql(Me.txtDs_cnae.Text, True) & "', "
+        strSQL = strSQL & "`id_tfascon` = " & Val(Me.txtId_tfascon.Text) & ", "
+        strSQL = strSQL & "`fas_con` = '" & Set_String_MySql(Me.txtFas_con.Text, True) & "', "
+        strSQL = strSQL & "`quant_fios_tfascon` = " & Set_Double_MySql(Me.txtQuant_fios_tfascon.Text) & ", "
+        strSQL = strSQL & "`fases_tfascon` = " & Set_Double_MySql(Me.txtFases_tfascon.Text) & ", "
+        strSQL = strSQL & "`id_tgruten` = " & Val(Me.txtId_tgruten.Text) & ", "
+        strSQL = strSQL & "`gru_ten` = '" & Set_String_MySql(Me.txtGru_ten.Text, True) & "', "
+        strSQL = strSQL & "`ds_tgruten` = '" & Set_String_MySql(Me.txtDs_tgruten.Text, True) & "', "
+        strSQL = strSQL & "`id_tten` = " & Val(Me.txtId_tten.Text) & ", "
+        strSQL = strSQL & "`ten_forn` = '" & Set_String_MySql(Me.txtTen_tten.Text, True) & "', "
+        strSQL = strSQL & "`ten_tten` = " & Set_Double_MySql(Me.txtTen_forn.Text) & ", "
+        strSQL = strSQL & "`ds_tten` = '" & Set_String_MySql(Me.txtDs_tten.Text, True) & "', "
+        strSQL = strSQL & "`id_tsitati` = " & Val(Me.txtId_tsitati.Text) & ", "
+        strSQL = strSQL & "`sit_ativ` = '" & Set_String_MySql(Me.txtSit_ativ.Text, True) & "', "
+        strSQL = strSQL & "`ds_tsitati` = '" & Set_String_MySql(Me.txtDs_tsitati.Text, True) & "', "
+        ' btSalvar has rewritten the date box as dd/MM/yyyy.
+        strSQL = strSQL & "`dat_con` = '" & VB.Format(Date.ParseExact(Me.txtDat_con.Text, "dd/MM/yyyy", Nothing), "yyyy-MM-dd") & "', "
+        strSQL = strSQL & "`pot_inst` = " & Set_Double_MySql(Me.txtPot_inst.Text) & ", "
+        strSQL = strSQL & "`pot_cont` = " & Set_Double_MySql(Me.txtPot_cont.Text) & ", "
+        strSQL = strSQL & "`dem_p_01` = " & Set_Double_MySql(Me.txtDem_p_01.Text) & ", "
+        strSQL = strSQL & "`dem_p_02` = " & Set_Double_MySql(Me.txtDem_p_02.Text) & ", "
+        strSQL = strSQL & "`dem_p_03` = " & Set_Double_MySql(Me.txtDem_p_03.Text) & ", "
+        strSQL = strSQL & "`dem_p_04` = " & Set_Double_MySql(Me.txtDem_p_04.Text) & ", "
+        strSQL = strSQL & "`dem_p_05` = " & Set_Double_MySql(Me.txtDem_p_05.Text) & ", "
+        strSQL = strSQL & "`dem_p_06` = " & Set_Double_MySql(Me.txtDem_p_06.Text) & ", "
+        strSQL = strSQL & "`dem_p_07` = " & Set_Double_MySql(Me.txtDem_p_07.Text) & ", "
+        strSQL = strSQL & "`dem_p_08` = " & Set_Double_MySql(Me.txtDem_p_08.Text) & ", "
+        strSQL = strSQL & "`dem_p_09` = " & Set_Double_MySql(Me.txtDem_p_09.Text) & ", "
+        strSQL = strSQL & "`dem_p_10` = " & Set_Double_MySql(Me.txtDem_p_10.Text) & ", "
+        strSQL = strSQL & "`dem_p_11` = " & Set_Double_MySql(Me.txtDem_p_11.Text) & ", "
+        strSQL = strSQL & "`dem_p_12` = " & Set_Double_MySql(Me.txtDem_p_12.Text) & ", "
+        strSQL = strSQL & "`dem_f_01` = " & Set_Double_MySql(Me.txtDem_f_01.Text) & ", "
+        strSQL = strSQL & "`dem_f_02` = " & Set_Double_MySql(Me.txtDem_f_02.Text) & ", "
+        strSQL = strSQL & "`dem_f_03` = " & Set_Double_MySql(Me.txtDem_f_03.Text) & ", "
+        strSQL = strSQL & "`dem_f_04` = " & Set_Double_MySql(Me.txtDem_f_04.Text) & ", "
+        strSQL = strSQL & "`dem_f_05` = " & Set_Double_MySql(Me.txtDem_f_05.Text) & ", "
+        strSQL = strSQL & "`dem_f_06` = " & Set_Double_MySql(Me.txtDem_f_06.Text) & ", "
+        strSQL = strSQL & "`dem_f_07` = " & Set_Double_MySql(Me.txtDem_f_07.Text) & ", "
+        strSQL = strSQL & "`dem_f_08` = " & Set_Double_MySql(Me.txtDem_f_08.Text) & ", "
+        strSQL = strSQL & "`dem_f_09` = " & Set_Double_MySql(Me.txtDem_f_09.Text) & ", "
+        strSQL = strSQL & "`dem_f_10` = " & Set_Double_MySql(Me.txtDem_f_10.Text) & ", "
+        strSQL = strSQL & "`dem_f_11` = " & Set_Double_MySql(Me.txtDem_f_11.Text) & ", "
+        strSQL = strSQL & "`dem_f_12` = " & Set_Double_MySql(Me.txtDem_f_12.Text) & ", "
+        strSQL = strSQL & "`ene_p_01` = " & Set_Double_MySql(Me.txtEne_p_01.Text) & ", "
+        strSQL = strSQL & "`ene_p_02` = " & Set_Double_MySql(Me.txtEne_p_02.Text) & ", "
+        strSQL = strSQL & "`ene_p_03` = " & Set_Double_MySql(Me.txtEne_p_03.Text) & ", "
+        strSQL = strSQL & "`ene_p_04` = " & Set_Double_MySql(Me.txtEne_p_04.Text) & ", "
+        strSQL = strSQL & "`ene_p_05` = " & Set_Double_MySql(Me.txtEne_p_05.Text) & ", "
+        strSQL = strSQL & "`ene_p_06` = " & Set_Double_MySql(Me.txtEne_p_06.Text) & ", "
+        strSQL = strSQL & "`ene_p_07` = " & Set_Double_MySql(Me.txtEne_p_07.Text) & ", "
+        strSQL = strSQL & "`ene_p_08` = " & Set_Double_MySql(Me.txtEne_p_08.Text) & ", "
+        strSQL = strSQL & "`ene_p_09` = " & Set_Double_MySql(Me.txtEne_p_09.Text) & ", "
+        strSQL = strSQL & "`ene_p_10` = " & Set_Double_MySql(Me.txtEne_p_10.Text) & ", "
+        strSQL = strSQL & "`ene_p_11` = " & Set_Double_MySql(Me.txtEne_p_11.Text) & ", "
+        strSQL = strSQL & "`ene_p_12` = " & Set_Double_MySql(Me.txtEne_p_12.Text) & ", "
+        strSQL = strSQL & "`ene_f_01` = " & Set_Double_MySql(Me.txtEne_f_01.Text) & ", "
+        strSQL = strSQL & "`ene_f_02` = " & Set_Double_MySql(Me.txtEne_f_02.Text) & ", "
+        strSQL = strSQL & "`ene_f_03` = " & Set_Double_MySql(Me.txtEne_f_03.Text) & ", "
+        strSQL = strSQL & "`ene_f_04` = " & Set_Double_MySql(Me.txtEne_f_04.Text) & ", "
+        strSQL = strSQL & "`ene_f_05` = " & Set_Double_MySql(Me.txtEne_f_05.Text) & ", "
+        strSQL = strSQL & "`ene_f_06` = " & Set_Double_MySql(Me.txtEne_f_06.Text) & ", "
+        strSQL = strSQL & "`ene_f_07` = " & Set_Double_MySql(Me.txtEne_f_07.Text) & ", "
+        strSQL = strSQL & "`ene_f_08` = " & Set_Double_MySql(Me.txtEne_f_08.Text) & ", "
+        strSQL = strSQL & "`ene_f_09` = " & Set_Double_MySql(Me.txtEne_f_09.Text) & ", "
+        strSQL = strSQL & "`ene_f_10` = " & Set_Double_MySql(Me.txtEne_f_10.Text) & ", "
+        strSQL = strSQL & "`ene_f_11` = " & Set_Double_MySql(Me.txtEne_f_11.Text) & ", "
+        strSQL = strSQL & "`ene_f_12` = " & Set_Double_MySql(Me.txtEne_f_12.Text) & ", "
+        strSQL = strSQL & "`dic` = " & Set_Double_MySql(Me.txtDic.Text) & ", "
+        strSQL = strSQL & "`fic` = " & Set_Double_MySql(Me.txtFic.Text) & ", "
+        strSQL = strSQL & "`descr` = '" & Set_String_MySql(Me.txtDescr.Text, True) & "' "
+
+        If Not bolNovo Then
+        strSQL = strSQL & "WHERE `id` = " & CLng(Val(Me.txtId.Text))
+        End If
+
+        If Clas_MySQL.Execute(strSQL, True, True, 0) Then
+            If bolNovo Then
+                Me.txtId.Text = VB.Format(Get_Last_Insert_ID(Me.tabela, ""), "00000")
+            End If
+
+            MsgBox("Registro salvo com sucesso.", MsgBoxStyle.Information)
         End If
 
     End Sub

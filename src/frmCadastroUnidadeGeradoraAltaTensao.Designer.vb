@@ -207,6 +207,6 @@ Partial Public Class frmCadastroUnidadeGeradoraAltaTensao
     Friend WithEvents Label35 As System.Windows.Forms.Label
     Friend WithEvents txtEne_f_06 As System.Windows.Forms.TextBox
     Friend WithEvents Label36 As System.Windows.Forms.Label
-    Dim tabela As String
+    Dim tabela As String = "ugat"
 
 End Class

@@ -291,4 +291,250 @@ Partial Public Class frmCadastroUnidadeGeradoraBaixaTensao
 
     End Sub
 
+    ' Lookups: the search button, F3 and Enter in the id box, and Limpar.
+    Private Sub btPesquisarPONNOT1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarPONNOT1.Click
+        Call modPesquisa.PesquisarPONNOT(Me, "LocalizarPONNOT", "")
+    End Sub
+
+    Private Sub btLimparPONNOT1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparPONNOT1.Click
+        txtId_ponnot.Clear()
+        txtPn_con.Clear()
+        txtId_ponnot.Select()
+    End Sub
+
+    Private Sub txtId_ponnot_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtId_ponnot.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            btPesquisarPONNOT1.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(txtId_ponnot.Text) Then
+            e.SuppressKeyPress = True
+            Call LocalizarPONNOT(CInt(txtId_ponnot.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarUNTRD_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarUNTRD.Click
+        Call modPesquisa.PesquisarUNTRD(Me, "LocalizarUNTRD", "")
+    End Sub
+
+    Private Sub btLimparUNTRD_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparUNTRD.Click
+        txtId_untrd.Clear()
+        txtUni_tr_d.Clear()
+        txtId_untrd.Select()
+    End Sub
+
+    Private Sub txtId_untrd_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtId_untrd.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            btPesquisarUNTRD.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(txtId_untrd.Text) Then
+            e.SuppressKeyPress = True
+            Call LocalizarUNTRD(CInt(txtId_untrd.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarCTMT_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarCTMT.Click
+        Call modPesquisa.PesquisarCTMT(Me, "LocalizarCTMT", "")
+    End Sub
+
+    Private Sub btLimparCTMT_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparCTMT.Click
+        txtId_ctmt.Clear()
+        txtCtmt.Clear()
+        txtDs_ctmt.Clear()
+        txtId_ctmt.Select()
+    End Sub
+
+    Private Sub txtId_ctmt_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtId_ctmt.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            btPesquisarCTMT.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(txtId_ctmt.Text) Then
+            e.SuppressKeyPress = True
+            Call LocalizarCTMT(CInt(txtId_ctmt.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarUNTRS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarUNTRS.Click
+        Call modPesquisa.PesquisarUNTRS(Me, "LocalizarUNTRS", "")
+    End Sub
+
+    Private Sub btLimparUNTRS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparUNTRS.Click
+        txtId_untrs.Clear()
+        txtUni_tr_s.Clear()
+        txtId_untrs.Select()
+    End Sub
+
+    Private Sub txtId_untrs_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtId_untrs.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            btPesquisarUNTRS.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(txtId_untrs.Text) Then
+            e.SuppressKeyPress = True
+            Call LocalizarUNTRS(CInt(txtId_untrs.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarSUB_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarSUB.Click
+        Call modPesquisa.PesquisarSUB(Me, "LocalizarSUB", "")
+    End Sub
+
+    Private Sub btLimparSUB_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparSUB.Click
+        txtId_sub.Clear()
+        txtSub.Clear()
+        txtDs_sub.Clear()
+        txtId_sub.Select()
+    End Sub
+
+    Private Sub txtId_sub_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtId_sub.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            btPesquisarSUB.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(txtId_sub.Text) Then
+            e.SuppressKeyPress = True
+            Call LocalizarSUB(CInt(txtId_sub.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarCONJ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarCONJ.Click
+        Call modPesquisa.PesquisarCONJ(Me, "LocalizarCONJ", "")
+    End Sub
+
+    Private Sub btLimparCONJ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparCONJ.Click
+        txtId_conj.Clear()
+        txtConj.Clear()
+        txtDs_conj.Clear()
+        txtId_conj.Select()
+    End Sub
+
+    Private Sub txtId_conj_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtId_conj.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            btPesquisarCONJ.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(txtId_conj.Text) Then
+            e.SuppressKeyPress = True
+            Call LocalizarCONJ(CInt(txtId_conj.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarCnae_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarCnae.Click
+        Call modPesquisa.PesquisarCnae(Me, "LocalizarCNAE", "")
+    End Sub
+
+    Private Sub btLimparCnae_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparCnae.Click
+        txtId_cnae.Clear()
+        txtCnae.Clear()
+        txtDs_cnae.Clear()
+        txtId_cnae.Select()
+    End Sub
+
+    Private Sub txtId_cnae_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtId_cnae.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            btPesquisarCnae.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(txtId_cnae.Text) Then
+            e.SuppressKeyPress = True
+            Call LocalizarCNAE(CInt(txtId_cnae.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarTFASCON_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarTFASCON.Click
+        Call modPesquisa.PesquisarTFASCON(Me, "LocalizarTFASCON", "")
+    End Sub
+
+    Private Sub btLimparTFASCON_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparTFASCON.Click
+        txtId_tfascon.Clear()
+        txtFas_con.Clear()
+        txtQuant_fios_tfascon.Clear()
+        txtFases_tfascon.Clear()
+        txtId_tfascon.Select()
+    End Sub
+
+    Private Sub txtId_tfascon_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtId_tfascon.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            btPesquisarTFASCON.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(txtId_tfascon.Text) Then
+            e.SuppressKeyPress = True
+            Call LocalizarTFASCON(CInt(txtId_tfascon.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarGrupoTensao_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarGrupoTensao.Click
+        Call modPesquisa.Pesquisar_DDA_Tabela_Padrao_1(Me, "LocalizarTGRUTEN", "tgruten")
+    End Sub
+
+    Private Sub btLimparGrupoTensao_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparGrupoTensao.Click
+        txtId_tgruten.Clear()
+        txtGru_ten.Clear()
+        txtDs_tgruten.Clear()
+        txtId_tgruten.Select()
+    End Sub
+
+    Private Sub txtId_tgruten_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtId_tgruten.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            btPesquisarGrupoTensao.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(txtId_tgruten.Text) Then
+            e.SuppressKeyPress = True
+            Call LocalizarTGRUTEN(CInt(txtId_tgruten.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarTensaoFornecimento_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarTensaoFornecimento.Click
+        Call modPesquisa.Pesquisar_DDA_Tabela_tten(Me, "LocalizarTTEN", "tten")
+    End Sub
+
+    Private Sub btLimparTensaoFornecimento_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparTensaoFornecimento.Click
+        txtId_tten.Clear()
+        txtTen_tten.Clear()
+        txtTen_forn.Clear()
+        txtDs_tten.Clear()
+        txtId_tten.Select()
+    End Sub
+
+    Private Sub txtId_tten_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtId_tten.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            btPesquisarTensaoFornecimento.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(txtId_tten.Text) Then
+            e.SuppressKeyPress = True
+            Call LocalizarTTEN(CInt(txtId_tten.Text))
+        End If
+    End Sub
+
+    Private Sub btPesquisarTSITATI_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarTSITATI.Click
+        Call modPesquisa.PesquisarTSITATI(Me, "LocalizarTSITATI", "")
+    End Sub
+
+    Private Sub btLimparTSITATI_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparTSITATI.Click
+        txtId_tsitati.Clear()
+        txtSit_ativ.Clear()
+        txtDs_tsitati.Clear()
+        txtId_tsitati.Select()
+    End Sub
+
+    Private Sub txtId_tsitati_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtId_tsitati.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            btPesquisarTSITATI.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(txtId_tsitati.Text) Then
+            e.SuppressKeyPress = True
+            Call LocalizarTSITATI(CInt(txtId_tsitati.Text))
+        End If
+    End Sub
+
+    Private Sub txtSomenteInteger_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtId_ponnot.KeyPress, txtId_untrd.KeyPress, txtId_ctmt.KeyPress, txtId_untrs.KeyPress,
+            txtId_sub.KeyPress, txtId_conj.KeyPress, txtId_tfascon.KeyPress
+        Call SomenteInteger(e.KeyChar, sender, False)
+    End Sub
+
+    Private Sub txtSomenteDouble_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtEne_01.KeyPress, txtEne_02.KeyPress, txtEne_03.KeyPress, txtEne_04.KeyPress,
+            txtEne_05.KeyPress, txtEne_06.KeyPress, txtEne_07.KeyPress, txtEne_08.KeyPress,
+            txtEne_09.KeyPress, txtEne_10.KeyPress, txtEne_11.KeyPress, txtEne_12.KeyPress
+        Call SomenteDouble(e.KeyChar, sender, False)
+    End Sub
+
+    Private Sub txtCod_id_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtCod_id.KeyPress, txtDist.KeyPress, txtPac.KeyPress
+        Clas_Main.TrataCampoCodIdModulo10(e.KeyChar, sender)
+    End Sub
+
 End Class

@@ -205,7 +205,7 @@ Partial Public Class frmCadastroUnidadeGeradoraBaixaTensao
 
             Else
 
-                MsgBox("Transformador de Distribuição não encontrado!",
+                MsgBox("Circuito de Média Tensão não encontrado!",
                        MsgBoxStyle.Exclamation)
 
             End If
@@ -456,7 +456,7 @@ Partial Public Class frmCadastroUnidadeGeradoraBaixaTensao
 
             Else
 
-                MsgBox("Grupo de Tensão não encontrado!",
+                MsgBox("Tensão de Fornecimento não encontrada!",
                        MsgBoxStyle.Exclamation)
 
             End If
@@ -539,6 +539,93 @@ Partial Public Class frmCadastroUnidadeGeradoraBaixaTensao
 
             End If
 
+        End If
+
+    End Sub
+
+    ''' <summary>
+    ''' Inserts a new unit when txtId is empty, otherwise updates the loaded one.
+    ''' </summary>
+    Private Sub Salvar()
+        Dim sql As String = ""
+        Dim novo As Boolean = (txtId.Text = "")
+
+        If novo Then
+            sql = "INSERT INTO " & Clas_Main.Integracao.BD_Bdgd & ".`" & tabela & "` SET "
+        Else
+            sql = "UPDATE " & Clas_Main.Integracao.BD_Bdgd & ".`" & tabela & "` SET "
+        End If
+
+        sql += "`cod_id` = '" & Set_String_MySql(txtCod_id.Text, True) & "', "
+        sql += "`id_ponnot_1` = " & Val(txtId_ponnot.Text) & ", "
+        sql += "`pn_con_1` = '" & Set_String_MySql(txtPn_con.Text, True) & "', "
+        sql += "`dist` = '" & Set_String_MySql(txtDist.Text, True) & "', "
+        sql += "`pac` = '" & Set_String_MySql(txtPac.Text, True) & "', "
+        sql += "`ceg` = '" & Set_String_MySql(txtCeg.Text, True) & "', "
+        sql += "`id_untrd` = " & Val(txtId_untrd.Text) & ", "
+        sql += "`uni_tr_d` = '" & Set_String_MySql(txtUni_tr_d.Text, True) & "', "
+        sql += "`id_ctmt` = " & Val(txtId_ctmt.Text) & ", "
+        sql += "`ctmt` = '" & Set_String_MySql(txtCtmt.Text, True) & "', "
+        sql += "`ds_ctmt` = '" & Set_String_MySql(txtDs_ctmt.Text, True) & "', "
+        sql += "`id_untrs` = " & Val(txtId_untrs.Text) & ", "
+        sql += "`uni_tr_s` = '" & Set_String_MySql(txtUni_tr_s.Text, True) & "', "
+        sql += "`id_sub` = " & Val(txtId_sub.Text) & ", "
+        sql += "`sub` = '" & Set_String_MySql(txtSub.Text, True) & "', "
+        sql += "`ds_sub` = '" & Set_String_MySql(txtDs_sub.Text, True) & "', "
+        sql += "`id_conj` = " & Val(txtId_conj.Text) & ", "
+        sql += "`conj` = '" & Set_String_MySql(txtConj.Text, True) & "', "
+        sql += "`ds_conj` = '" & Set_String_MySql(txtDs_conj.Text, True) & "', "
+        sql += "`mun` = " & Set_Double_MySql(txtMun.Text) & ", "
+        sql += "`lgrd` = '" & Set_String_MySql(txtLgrd.Text, True) & "', "
+        sql += "`brr` = '" & Set_String_MySql(txtBrr.Text, True) & "', "
+        sql += "`cep` = '" & Set_String_MySql(txtCep.Text, True) & "', "
+        sql += "`id_cnae` = " & Val(txtId_cnae.Text) & ", "
+        sql += "`cnae` = '" & Set_String_MySql(txtCnae.Text, True) & "', "
+        sql += "`ds_cnae` = '" & Set_String_MySql(txtDs_cnae.Text, True) & "', "
+        sql += "`id_tfascon` = " & Val(txtId_tfascon.Text) & ", "
+        sql += "`fas_con` = '" & Set_String_MySql(txtFas_con.Text, True) & "', "
+        sql += "`quant_fios_tfascon` = " & Set_Double_MySql(txtQuant_fios_tfascon.Text) & ", "
+        sql += "`fases_tfascon` = " & Set_Double_MySql(txtFases_tfascon.Text) & ", "
+        sql += "`id_tgruten` = " & Val(txtId_tgruten.Text) & ", "
+        sql += "`gru_ten` = '" & Set_String_MySql(txtGru_ten.Text, True) & "', "
+        sql += "`ds_tgruten` = '" & Set_String_MySql(txtDs_tgruten.Text, True) & "', "
+        sql += "`id_tten` = " & Val(txtId_tten.Text) & ", "
+        sql += "`ten_forn` = '" & Set_String_MySql(txtTen_tten.Text, True) & "', "
+        sql += "`ten_tten` = " & Set_Double_MySql(txtTen_forn.Text) & ", "
+        sql += "`ds_tten` = '" & Set_String_MySql(txtDs_tten.Text, True) & "', "
+        sql += "`id_tsitati` = " & Val(txtId_tsitati.Text) & ", "
+        sql += "`sit_ativ` = '" & Set_String_MySql(txtSit_ativ.Text, True) & "', "
+        sql += "`ds_tsitati` = '" & Set_String_MySql(txtDs_tsitati.Text, True) & "', "
+        ' btSalvar has rewritten the date box as dd/MM/yyyy.
+        sql += "`dat_con` = '" & Format(Date.ParseExact(txtDat_con.Text, "dd/MM/yyyy", Nothing), "yyyy-MM-dd") & "', "
+        sql += "`pot_inst` = " & Set_Double_MySql(txtPot_inst.Text) & ", "
+        sql += "`pot_cont` = " & Set_Double_MySql(txtPot_cont.Text) & ", "
+        sql += "`ene_01` = " & Set_Double_MySql(txtEne_01.Text) & ", "
+        sql += "`ene_02` = " & Set_Double_MySql(txtEne_02.Text) & ", "
+        sql += "`ene_03` = " & Set_Double_MySql(txtEne_03.Text) & ", "
+        sql += "`ene_04` = " & Set_Double_MySql(txtEne_04.Text) & ", "
+        sql += "`ene_05` = " & Set_Double_MySql(txtEne_05.Text) & ", "
+        sql += "`ene_06` = " & Set_Double_MySql(txtEne_06.Text) & ", "
+        sql += "`ene_07` = " & Set_Double_MySql(txtEne_07.Text) & ", "
+        sql += "`ene_08` = " & Set_Double_MySql(txtEne_08.Text) & ", "
+        sql += "`ene_09` = " & Set_Double_MySql(txtEne_09.Text) & ", "
+        sql += "`ene_10` = " & Set_Double_MySql(txtEne_10.Text) & ", "
+        sql += "`ene_11` = " & Set_Double_MySql(txtEne_11.Text) & ", "
+        sql += "`ene_12` = " & Set_Double_MySql(txtEne_12.Text) & ", "
+        sql += "`dic` = " & Set_Double_MySql(txtDic.Text) & ", "
+        sql += "`fic` = " & Set_Double_MySql(txtFic.Text) & ", "
+        sql += "`descr` = '" & Set_String_MySql(txtDescr.Text, True) & "' "
+
+        If Not novo Then
+        sql += "WHERE `id` = " & CLng(Val(txtId.Text))
+        End If
+
+        If Clas_MySQL.Execute(sql, True, True, 0) Then
+            If novo Then
+                txtId.Text = Format(Get_Last_Insert_ID(tabela, ""), "00000")
+            End If
+
+            MsgBox("Registro salvo com sucesso.", MsgBoxStyle.Information)
         End If
 
     End Sub

@@ -25,9 +25,8 @@ Partial Public Class frmCadastroUnidadeGeradoraBaixaTensao
     Friend WithEvents txtDat_con As TextBox
 
     ''' <summary>
-    ''' Dim at class level makes this field Private to the form. It is Nothing until assigned, so it
-    ''' has to be set before any code that relies on the table name runs.
+    ''' Dim at class level makes this field Private to the form.
     ''' </summary>
-    Dim tabela As String ' Nome da tabela a ser manipulada no formulario
+    Dim tabela As String = "ugbt" ' Nome da tabela a ser manipulada no formulario
 
 End Class

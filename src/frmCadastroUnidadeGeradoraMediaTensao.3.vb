@@ -177,7 +177,7 @@ Partial Public Class frmCadastroUnidadeGeradoraMediaTensao
                 txtCtmt.Text = resultados.Fields("cod_id").Value.ToString()
                 txtDs_ctmt.Text = resultados.Fields("nom").Value.ToString()
             Else
-                MsgBox("Transformador de Distribuição não encontrado!", MsgBoxStyle.Exclamation)
+                MsgBox("Circuito de Média Tensão não encontrado!", MsgBoxStyle.Exclamation)
             End If
         End If
 
@@ -427,7 +427,7 @@ Partial Public Class frmCadastroUnidadeGeradoraMediaTensao
                 txtTen_forn.Text = resultados.Fields("ten").Value.ToString()
                 txtDs_tten.Text = resultados.Fields("descr").Value.ToString()
             Else
-                MsgBox("Grupo de Tensão não encontrado!", MsgBoxStyle.Exclamation)
+                MsgBox("Tensão de Fornecimento não encontrada!", MsgBoxStyle.Exclamation)
             End If
         End If
 
@@ -492,6 +492,103 @@ Partial Public Class frmCadastroUnidadeGeradoraMediaTensao
                 txtDist.Select()
             End If
         End If
+    End Sub
+
+    ''' <summary>
+    ''' Inserts a new unit when txtId is empty, otherwise updates the loaded one.
+    ''' </summary>
+    Private Sub Salvar()
+        Dim sql As String = ""
+        Dim novo As Boolean = (txtId.Text = "")
+
+        If novo Then
+            sql = "INSERT INTO " & Clas_Main.Integracao.BD_Bdgd & ".`" & tabela & "` SET "
+        Else
+            sql = "UPDATE " & Clas_Main.Integracao.BD_Bdgd & ".`" & tabela & "` SET "
+        End If
+
+        sql = sql & "`cod_id` = '" & Set_String_MySql(txtCod_id.Text, True) & "', "
+        sql = sql & "`id_ponnot_1` = " & Val(txtId_ponnot.Text) & ", "
+        sql = sql & "`pn_con_1` = '" & Set_String_MySql(txtPn_con.Text, True) & "', "
+        sql = sql & "`dist` = '" & Set_String_MySql(txtDist.Text, True) & "', "
+        sql = sql & "`pac` = '" & Set_String_MySql(txtPac.Text, True) & "', "
+        sql = sql & "`ceg` = '" & Set_String_MySql(txtCeg.Text, True) & "', "
+        sql = sql & "`id_ctmt` = " & Val(txtId_ctmt.Text) & ", "
+        sql = sql & "`ctmt` = '" & Set_String_MySql(txtCtmt.Text, True) & "', "
+        sql = sql & "`ds_ctmt` = '" & Set_String_MySql(txtDs_ctmt.Text, True) & "', "
+        sql = sql & "`id_untrs` = " & Val(txtId_untrs.Text) & ", "
+        sql = sql & "`uni_tr_s` = '" & Set_String_MySql(txtUni_tr_s.Text, True) & "', "
+        sql = sql & "`id_sub` = " & Val(txtId_sub.Text) & ", "
+        sql = sql & "`sub` = '" & Set_String_MySql(txtSub.Text, True) & "', "
+        sql = sql & "`ds_sub` = '" & Set_String_MySql(txtDs_sub.Text, True) & "', "
+        sql = sql & "`id_conj` = " & Val(txtId_conj.Text) & ", "
+        sql = sql & "`conj` = '" & Set_String_MySql(txtConj.Text, True) & "', "
+        sql = sql & "`ds_conj` = '" & Set_String_MySql(txtDs_conj.Text, True) & "', "
+        sql = sql & "`mun` = " & Set_Double_MySql(txtMun.Text) & ", "
+        sql = sql & "`lgrd` = '" & Set_String_MySql(txtLgrd.Text, True) & "', "
+        sql = sql & "`brr` = '" & Set_String_MySql(txtBrr.Text, True) & "', "
+        sql = sql & "`cep` = '" & Set_String_MySql(txtCep.Text, True) & "', "
+        sql = sql & "`id_cnae` = " & Val(txtId_cnae.Text) & ", "
+        sql = sql & "`cnae` = '" & Set_String_MySql(txtCnae.Text, True) & "', "
+        sql = sql & "`ds_cnae` = '" & Set_String_MySql(txtDs_cnae.Text, True) & "', "
+        sql = sql & "`id_tfascon` = " & Val(txtId_tfascon.Text) & ", "
+        sql = sql & "`fas_con` = '" & Set_String_MySql(txtFas_con.Text, True) & "', "
+        sql = sql & "`quant_fios_tfascon` = " & Set_Double_MySql(txtQuant_fios_tfascon.Text) & ", "
+        sql = sql & "`fases_tfascon` = " & Set_Double_MySql(txtFases_tfascon.Text) & ", "
+        sql = sql & "`id_tgruten` = " & Val(txtId_tgruten.Text) & ", "
+        sql = sql & "`gru_ten` = '" & Set_String_MySql(txtGru_ten.Text, True) & "', "
+        sql = sql & "`ds_tgruten` = '" & Set_String_MySql(txtDs_tgruten.Text, True) & "', "
+        sql = sql & "`id_tten` = " & Val(txtId_tten.Text) & ", "
+        sql = sql & "`ten_forn` = '" & Set_String_MySql(txtTen_tten.Text, True) & "', "
+        sql = sql & "`ten_tten` = " & Set_Double_MySql(txtTen_forn.Text) & ", "
+        sql = sql & "`ds_tten` = '" & Set_String_MySql(txtDs_tten.Text, True) & "', "
+        sql = sql & "`id_tsitati` = " & Val(txtId_tsitati.Text) & ", "
+        sql = sql & "`sit_ativ` = '" & Set_String_MySql(txtSit_ativ.Text, True) & "', "
+        sql = sql & "`ds_tsitati` = '" & Set_String_MySql(txtDs_tsitati.Text, True) & "', "
+        ' btSalvar has rewritten the date box as dd/MM/yyyy.
+        sql = sql & "`dat_con` = '" & Format(Date.ParseExact(txtDat_con.Text, "dd/MM/yyyy", Nothing), "yyyy-MM-dd") & "', "
+        sql = sql & "`pot_inst` = " & Set_Double_MySql(txtPot_inst.Text) & ", "
+        sql = sql & "`pot_cont` = " & Set_Double_MySql(txtPot_cont.Text) & ", "
+        sql = sql & "`dem_01` = " & Set_Double_MySql(txtDem_01.Text) & ", "
+        sql = sql & "`dem_02` = " & Set_Double_MySql(txtDem_02.Text) & ", "
+        sql = sql & "`dem_03` = " & Set_Double_MySql(txtDem_03.Text) & ", "
+        sql = sql & "`dem_04` = " & Set_Double_MySql(txtDem_04.Text) & ", "
+        sql = sql & "`dem_05` = " & Set_Double_MySql(txtDem_05.Text) & ", "
+        sql = sql & "`dem_06` = " & Set_Double_MySql(txtDem_06.Text) & ", "
+        sql = sql & "`dem_07` = " & Set_Double_MySql(txtDem_07.Text) & ", "
+        sql = sql & "`dem_08` = " & Set_Double_MySql(txtDem_08.Text) & ", "
+        sql = sql & "`dem_09` = " & Set_Double_MySql(txtDem_09.Text) & ", "
+        sql = sql & "`dem_10` = " & Set_Double_MySql(txtDem_10.Text) & ", "
+        sql = sql & "`dem_11` = " & Set_Double_MySql(txtDem_11.Text) & ", "
+        sql = sql & "`dem_12` = " & Set_Double_MySql(txtDem_12.Text) & ", "
+        sql = sql & "`ene_01` = " & Set_Double_MySql(txtEne_01.Text) & ", "
+        sql = sql & "`ene_02` = " & Set_Double_MySql(txtEne_02.Text) & ", "
+        sql = sql & "`ene_03` = " & Set_Double_MySql(txtEne_03.Text) & ", "
+        sql = sql & "`ene_04` = " & Set_Double_MySql(txtEne_04.Text) & ", "
+        sql = sql & "`ene_05` = " & Set_Double_MySql(txtEne_05.Text) & ", "
+        sql = sql & "`ene_06` = " & Set_Double_MySql(txtEne_06.Text) & ", "
+        sql = sql & "`ene_07` = " & Set_Double_MySql(txtEne_07.Text) & ", "
+        sql = sql & "`ene_08` = " & Set_Double_MySql(txtEne_08.Text) & ", "
+        sql = sql & "`ene_09` = " & Set_Double_MySql(txtEne_09.Text) & ", "
+        sql = sql & "`ene_10` = " & Set_Double_MySql(txtEne_10.Text) & ", "
+        sql = sql & "`ene_11` = " & Set_Double_MySql(txtEne_11.Text) & ", "
+        sql = sql & "`ene_12` = " & Set_Double_MySql(txtEne_12.Text) & ", "
+        sql = sql & "`dic` = " & Set_Double_MySql(txtDic.Text) & ", "
+        sql = sql & "`fic` = " & Set_Double_MySql(txtFic.Text) & ", "
+        sql = sql & "`descr` = '" & Set_String_MySql(txtDescr.Text, True) & "' "
+
+        If Not novo Then
+        sql = sql & "WHERE `id` = " & CLng(Val(txtId.Text))
+        End If
+
+        If Clas_MySQL.Execute(sql, True, True, 0) Then
+            If novo Then
+                txtId.Text = Format(Get_Last_Insert_ID(tabela, ""), "00000")
+            End If
+
+            MsgBox("Registro salvo com sucesso.", MsgBoxStyle.Information)
+        End If
+
     End Sub
 
 End Class

@@ -159,5 +159,5 @@ Partial Class frmCadastroUnidadeGeradoraMediaTensao
     Friend WithEvents Label11 As Label
     Friend WithEvents txtDem_06 As TextBox
     Friend WithEvents Label12 As Label
-    Dim tabela As String
+    Dim tabela As String = "ugmt"
 End Class
