@@ -37,7 +37,7 @@ Public Class Telas11Tests
     <Fact>
     Public Sub Unidade_geradora_de_alta_tensao()
         Dim tela = Ui.Abrir(Of frmCadastroUnidadeGeradoraAltaTensao)("Unidade Geradora de Alta Tensão")
-        Consultar(tela.txtId_ctat, ids("ctat"))
+        Assert.Equal(1, Ui.Pesquisar("T11CTAT", Sub() Tecla(tela.txtId_ctat, Keys.F3)))
         Assert.Equal("Circuito AT T11", tela.txtDs_ctat.Text)
         Ciclo(tela, "ugat", "T11A")
         Ui.Fechar(tela)
@@ -46,7 +46,7 @@ Public Class Telas11Tests
     <Fact>
     Public Sub Unidade_geradora_de_baixa_tensao()
         Dim tela = Ui.Abrir(Of frmCadastroUnidadeGeradoraBaixaTensao)("Unidade Geradora de Baixa Tensão")
-        Consultar(tela.txtId_untrd, ids("untrd"))
+        Assert.Equal(1, Ui.Pesquisar("T11TD", Sub() Tecla(tela.txtId_untrd, Keys.F3)))
         Consultar(tela.txtId_ctmt, ids("ctmt"))
         Consultar(tela.txtId_untrs, ids("untrs"))
         Assert.Equal("T11TD", tela.txtUni_tr_d.Text)
@@ -57,7 +57,7 @@ Public Class Telas11Tests
     <Fact>
     Public Sub Unidade_geradora_de_media_tensao()
         Dim tela = Ui.Abrir(Of frmCadastroUnidadeGeradoraMediaTensao)("Unidade Geradora de Média Tensão")
-        Consultar(tela.txtId_ctmt, ids("ctmt"))
+        Assert.Equal(1, Ui.Pesquisar("T11CTMT", Sub() Tecla(tela.txtId_ctmt, Keys.F3)))
         Consultar(tela.txtId_untrs, ids("untrs"))
         Assert.Equal("Circuito MT T11", tela.txtDs_ctmt.Text)
         Ciclo(tela, "ugmt", "T11M")
@@ -107,7 +107,8 @@ Public Class Telas11Tests
 
         C(tela, "btNovo").PerformClick()
         Assert.Equal("", C(tela, "txtId").Text)
-        tela.Localizar(id)
+        Assert.Equal(1, Ui.Pesquisar(cod, Sub() C(tela, "btPesquisar").PerformClick()))
+        Assert.Equal(id, CInt(C(tela, "txtId").Text))
         Assert.Equal(salvos, Campos(tela))
         Assert.Equal(#3/5/2021#, CDate(C(tela, "txtDat_con").Text))
         Assert.Equal({"T1X", "13.8"}, {C(tela, "txtTen_tten").Text, C(tela, "txtTen_forn").Text})
@@ -143,7 +144,11 @@ Public Class Telas11Tests
     ''' <summary>Types the id into the lookup's id box and presses Enter there.</summary>
     Private Sub Consultar(caixa As TextBox, id As Long)
         caixa.Text = id.ToString()
-        GetType(TextBox).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(caixa, {New KeyEventArgs(Keys.Enter)})
+        Tecla(caixa, Keys.Enter)
+    End Sub
+
+    Private Sub Tecla(caixa As TextBox, tecla As Keys)
+        GetType(TextBox).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(caixa, {New KeyEventArgs(tecla)})
     End Sub
 
     ''' <summary>A box or button of the screen by name (Friend, out of late binding's reach).</summary>
