@@ -111,7 +111,7 @@ Public Class Telas11Tests
         Assert.Equal(id, CInt(C(tela, "txtId").Text))
         Assert.Equal(salvos, Campos(tela))
         Assert.Equal(#3/5/2021#, CDate(C(tela, "txtDat_con").Text))
-        Assert.Equal({"T1X", "13.8"}, {C(tela, "txtTen_tten").Text, C(tela, "txtTen_forn").Text})
+        Assert.Equal({"T1X", "13,8"}, {C(tela, "txtTen_tten").Text, C(tela, "txtTen_forn").Text})
 
         C(tela, "txtDescr").Text = "Alterada"
         C(tela, "btSalvar").PerformClick()
@@ -126,7 +126,7 @@ Public Class Telas11Tests
     Private Sub Preencher(tela As Object, cod As String)
         Dim valores = {"txtCod_id", cod, "txtDist", "T11", "txtPac", "PAC11", "txtCeg", "CEG11", "txtLgrd", "Rua Onze",
                        "txtCep", "01234567", "txtBrr", "Centro", "txtMun", "3550308", "txtDat_con", "2021-03-05",
-                       "txtPot_inst", "120.5", "txtPot_cont", "100", "txtDic", "1.25", "txtFic", "2", "txtDescr", "Unidade T11"}
+                       "txtPot_inst", "120,5", "txtPot_cont", "100", "txtDic", "1,25", "txtFic", "2", "txtDescr", "Unidade T11"}
         For i = 0 To valores.Length - 1 Step 2
             C(tela, valores(i)).Text = valores(i + 1)
         Next
@@ -137,7 +137,7 @@ Public Class Telas11Tests
         Dim n = 0
         For Each caixa In Caixas(tela).Where(Function(c) c.Name Like "txtDem_*" OrElse c.Name Like "txtEne_*")
             n += 1
-            caixa.Text = n & ".5"
+            caixa.Text = n & ",5"
         Next
     End Sub
 
