@@ -355,4 +355,157 @@ Partial Public Class frmCadastroRamalLigacao
 
         End If
     End Sub
+    ''' <summary>
+    ''' The same F3 and Enter handling for the other code boxes, each routed to its own lookup.
+    ''' </summary>
+    Private Sub txtCodIdConj_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdConj.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Call PesquisarConjunto1(Me, "LocalizarConjunto", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+
+            If txtCodIdConj.Text <> "" Then
+                Call LocalizarConjunto(txtCodIdConj.Text)
+            End If
+
+        End If
+    End Sub
+    Private Sub txtCodIdCtmt_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdCtmt.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Call PesquisarMediaTensao(Me, "LocalizarMediaTensao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+
+            If txtCodIdCtmt.Text <> "" Then
+                Call LocalizarMediaTensao(txtCodIdCtmt.Text)
+            End If
+
+        End If
+    End Sub
+    Private Sub txtCodIdSegcon_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdSegcon.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Call PesquisarSegmentoCondutor(Me, "LocalizarSegmentoCondutor", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+
+            If txtCodIdSegcon.Text <> "" Then
+                Call LocalizarSegmentoCondutor(txtCodIdSegcon.Text)
+            End If
+
+        End If
+    End Sub
+    Private Sub txtCodIdSub_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdSub.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Call PesquisarSubestacao(Me, "LocalizarSubestacao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+
+            If txtCodIdSub.Text <> "" Then
+                Call LocalizarSubestacao(txtCodIdSub.Text)
+            End If
+
+        End If
+    End Sub
+    Private Sub txtCodIdTare_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTare.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Call PesquisarAreaLocalizacao(Me, "LocalizarAreaLocalizacao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+
+            If txtCodIdTare.Text <> "" Then
+                Call LocalizarAreaLocalizacao(txtCodIdTare.Text)
+            End If
+
+        End If
+    End Sub
+    Private Sub txtCodIdTfascon_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTfascon.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Call PesquisarFasesConexao(Me, "LocalizarFasesConexao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+
+            If txtCodIdTfascon.Text <> "" Then
+                Call LocalizarFasesConexao(txtCodIdTfascon.Text)
+            End If
+
+        End If
+    End Sub
+    Private Sub txtCodIdTpos_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTpos.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Call PesquisarPosse(Me, "LocalizarPosse", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+
+            If txtCodIdTpos.Text <> "" Then
+                Call LocalizarPosse(txtCodIdTpos.Text)
+            End If
+
+        End If
+    End Sub
+    Private Sub txtCodIdTsitcont_fas_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTsitcont_fas.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Call PesquisarSituacaoContabil(Me, "LocalizarSituacaoContabil_fas", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+
+            If txtCodIdTsitcont_fas.Text <> "" Then
+                Call LocalizarSituacaoContabil_fas(txtCodIdTsitcont_fas.Text)
+            End If
+
+        End If
+    End Sub
+    Private Sub txtCodIdTsitcont_neu_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdTsitcont_neu.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Call PesquisarSituacaoContabil(Me, "LocalizarSituacaoContabil_neu", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+
+            If txtCodIdTsitcont_neu.Text <> "" Then
+                Call LocalizarSituacaoContabil_neu(txtCodIdTsitcont_neu.Text)
+            End If
+
+        End If
+    End Sub
+    Private Sub txtCodIdUntrs_KeyDown(sender As Object, e As KeyEventArgs) Handles txtCodIdUntrs.KeyDown
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Call PesquisarTransformadoraSubestacao(Me, "LocalizarTransformadoraSubestacao", "")
+        End If
+
+        If e.KeyCode = Keys.Enter Then
+            e.SuppressKeyPress = True
+
+            If txtCodIdUntrs.Text <> "" Then
+                Call LocalizarTransformadoraSubestacao(txtCodIdUntrs.Text)
+            End If
+
+        End If
+    End Sub
 End Class

@@ -9,9 +9,7 @@ Partial Class frmCadastroRamalLigacao
     Friend WithEvents txtIdTsitcont_neu As System.Windows.Forms.TextBox
 
     ''' <summary>
-    ''' This field is Nothing until some code assigns it. Because it is Private, only the parts of
-    ''' this partial class can read or set it, unlike the Friend controls above, which any code in
-    ''' the assembly can reach.
+    ''' The table this screen keeps. Private, so only the parts of this partial class can read it.
     ''' </summary>
-    Private tabela As String
+    Private tabela As String = "ramlig"
 End Class

@@ -542,9 +542,7 @@ Partial Public Class frmCadastroSegCondutor
     ''' updating those strings.
     ''' </summary>
     Public Sub LocalizarTipoIsolacaoNeutro(ByVal idcodigo As String)
-        ' Unlike Salvar, the table name has no BD_Bdgd prefix, so MySQL resolves it against the
-        ' connection's default database.
-        Dim Sql As String = "select * from `tcaboiso` where `cod_id` = '" & Clas_Main.Set_String_MySql(idcodigo, True) & "'"
+        Dim Sql As String = "select * from " & Clas_Main.Integracao.BD_Dda_Nss & ".`tcaboiso` where `cod_id` = '" & Clas_Main.Set_String_MySql(idcodigo, True) & "'"
 
         Dim RR As New ADODB.Recordset
 

@@ -65,9 +65,8 @@ Partial Class frmCadastroSegCondutor
     Friend WithEvents txtIdTcabomat_1 As System.Windows.Forms.TextBox
 
     ''' <summary>
-    ''' This is a plain field, not a control, so nothing in this declaration gives it a value. It is
-    ''' Nothing until code in this class assigns it, and any read before then must allow for that.
+    ''' The table this screen keeps.
     ''' </summary>
-    Private tabela As String
+    Private tabela As String = "segcon"
 
 End Class

@@ -441,4 +441,412 @@ Partial Public Class frmCadastroSegmentoSistemaDistribuicaoBaixaTensao
         txtId_tare.SelectAll()
     End Sub
 
+    ''' <summary>
+    ''' Phase-connection lookup, also from Integracao.BD_Dda_Nss. Besides the code it copies the
+    ''' wire count and the phases, so this group has four boxes.
+    ''' </summary>
+    Sub LocalizarTFASCON(ByVal pId As Integer)
+        Dim sql As String = ""
+        Dim rs As New Recordset
+
+        txtId_tfascon.Clear()
+        txtFas_con.Clear()
+        txtQuant_fios_tfascon.Clear()
+        txtFases_tfascon.Clear()
+
+        sql = "SELECT `cod_id`, `quant_fios`, `fases` "
+        sql += "FROM " & Integracao.BD_Dda_Nss & ".`tfascon` "
+        sql += "WHERE `id` = " & pId & " "
+
+        If Query_Consult(sql, rs, True, True) Then
+            If rs.RecordCount > 0 Then
+                txtId_tfascon.Text = Format(pId, "00000")
+                txtFas_con.Text = rs.Fields("cod_id").Value.ToString
+                txtQuant_fios_tfascon.Text = rs.Fields("quant_fios").Value.ToString
+                txtFases_tfascon.Text = rs.Fields("fases").Value.ToString
+            Else
+                MsgBox("Fase de Conexão não encontrada!", MsgBoxStyle.Exclamation)
+            End If
+        End If
+
+        txtId_tfascon.Select()
+        txtId_tfascon.SelectAll()
+    End Sub
+
+    ''' <summary>
+    ''' Segment-conductor lookup. Its code (from `segcon` in the Bdgd database) is kept as tip_cnd.
+    ''' </summary>
+    Sub LocalizarSEGCON(ByVal pId As Integer)
+        Dim sql As String = ""
+        Dim rs As New Recordset
+
+        txtId_segcon.Clear()
+        txtTip_cnd.Clear()
+
+        sql = "SELECT `cod_id` "
+        sql += "FROM " & Integracao.BD_Bdgd & ".`segcon` "
+        sql += "WHERE `id` = " & pId & " "
+
+        If Query_Consult(sql, rs, True, True) Then
+            If rs.RecordCount > 0 Then
+                txtId_segcon.Text = Format(pId, "00000")
+                txtTip_cnd.Text = rs.Fields("cod_id").Value.ToString
+            Else
+                MsgBox("Segmento Condutor não encontrado!", MsgBoxStyle.Exclamation)
+            End If
+        End If
+
+        txtId_segcon.Select()
+        txtId_segcon.SelectAll()
+    End Sub
+
+    ''' <summary>
+    ''' Ownership lookup, from `tpos` in Integracao.BD_Dda_Nss.
+    ''' </summary>
+    Sub LocalizarTPOS(ByVal pId As Integer)
+        Dim sql As String = ""
+        Dim rs As New Recordset
+
+        txtId_tpos.Clear()
+        txtPos.Clear()
+        txtDs_tpos.Clear()
+
+        sql = "SELECT `cod_id`, `descr` "
+        sql += "FROM " & Integracao.BD_Dda_Nss & ".`tpos` "
+        sql += "WHERE `id` = " & pId & " "
+
+        If Query_Consult(sql, rs, True, True) Then
+            If rs.RecordCount > 0 Then
+                txtId_tpos.Text = Format(pId, "00000")
+                txtPos.Text = rs.Fields("cod_id").Value.ToString
+                txtDs_tpos.Text = rs.Fields("descr").Value.ToString
+            Else
+                MsgBox("Posse não encontrada!", MsgBoxStyle.Exclamation)
+            End If
+        End If
+
+        txtId_tpos.Select()
+        txtId_tpos.SelectAll()
+    End Sub
+
+    Sub LocalizarTSITCONT_FAS(ByVal pId As Integer)
+        LocalizarTSITCONT(pId, txtId_tsitcont_fas, txtSitcont_fas, txtDs_tsitcont_fas)
+    End Sub
+
+    Sub LocalizarTSITCONT_NEU(ByVal pId As Integer)
+        LocalizarTSITCONT(pId, txtId_tsitcont_neu, txtSitcont_neu, txtDs_tsitcont_neu)
+    End Sub
+
+    ''' <summary>
+    ''' Accounting-status lookup, from `tsitcont` in Integracao.BD_Dda_Nss, into the phase's or the
+    ''' neutral's three boxes.
+    ''' </summary>
+    Private Sub LocalizarTSITCONT(ByVal pId As Integer, ByVal pId_tsitcont As TextBox, ByVal pSitcont As TextBox, ByVal pDs_tsitcont As TextBox)
+        Dim sql As String = ""
+        Dim rs As New Recordset
+
+        pId_tsitcont.Clear()
+        pSitcont.Clear()
+        pDs_tsitcont.Clear()
+
+        sql = "SELECT `cod_id`, `descr` "
+        sql += "FROM " & Integracao.BD_Dda_Nss & ".`tsitcont` "
+        sql += "WHERE `id` = " & pId & " "
+
+        If Query_Consult(sql, rs, True, True) Then
+            If rs.RecordCount > 0 Then
+                pId_tsitcont.Text = Format(pId, "00000")
+                pSitcont.Text = rs.Fields("cod_id").Value.ToString
+                pDs_tsitcont.Text = rs.Fields("descr").Value.ToString
+            Else
+                MsgBox("Situação Contábil não encontrada!", MsgBoxStyle.Exclamation)
+            End If
+        End If
+
+        pId_tsitcont.Select()
+        pId_tsitcont.SelectAll()
+    End Sub
+
+    ''' <summary>
+    ''' Writes every column Localizar reads: an insert when txtId is empty, otherwise an update of
+    ''' that id. btSalvar_Click has already refused empty required fields.
+    ''' </summary>
+    Private Sub Salvar()
+        Dim sql As String = ""
+        Dim novo As Boolean = (txtId.Text = "")
+
+        If novo Then
+            sql = "INSERT INTO " & Integracao.BD_Bdgd & ".`" & tabela & "` SET "
+        Else
+            sql = "UPDATE " & Integracao.BD_Bdgd & ".`" & tabela & "` SET "
+        End If
+
+        ' Ids go in as numbers (Val drops the padding: "00042" is 42); texts quoted and escaped.
+        sql += "`cod_id` = '" & Set_String_MySql(txtCod_id.Text, True) & "', "
+        sql += "`id_ponnot_1` = " & Val(txtId_ponnot_1.Text) & ", "
+        sql += "`pn_con_1` = '" & Set_String_MySql(txtPn_con_1.Text, True) & "', "
+        sql += "`id_ponnot_2` = " & Val(txtId_ponnot_2.Text) & ", "
+        sql += "`pn_con_2` = '" & Set_String_MySql(txtPn_con_2.Text, True) & "', "
+        sql += "`id_untrd` = " & Val(txtId_untrd.Text) & ", "
+        sql += "`uni_tr_d` = '" & Set_String_MySql(txtUni_tr_d.Text, True) & "', "
+        sql += "`id_ctmt` = " & Val(txtId_ctmt.Text) & ", "
+        sql += "`ctmt` = '" & Set_String_MySql(txtCtmt.Text, True) & "', "
+        sql += "`ds_ctmt` = '" & Set_String_MySql(txtDs_ctmt.Text, True) & "', "
+        sql += "`id_untrs` = " & Val(txtId_untrs.Text) & ", "
+        sql += "`uni_tr_s` = '" & Set_String_MySql(txtUni_tr_s.Text, True) & "', "
+        sql += "`id_sub` = " & Val(txtId_sub.Text) & ", "
+        sql += "`sub` = '" & Set_String_MySql(txtSub.Text, True) & "', "
+        sql += "`ds_sub` = '" & Set_String_MySql(txtDs_sub.Text, True) & "', "
+        sql += "`id_conj` = " & Val(txtId_conj.Text) & ", "
+        sql += "`conj` = '" & Set_String_MySql(txtConj.Text, True) & "', "
+        sql += "`ds_conj` = '" & Set_String_MySql(txtDs_conj.Text, True) & "', "
+        sql += "`id_tare` = " & Val(txtId_tare.Text) & ", "
+        sql += "`are_loc` = '" & Set_String_MySql(txtAre_loc.Text, True) & "', "
+        sql += "`ds_tare` = '" & Set_String_MySql(txtDs_tare.Text, True) & "', "
+        sql += "`id_tfascon` = " & Val(txtId_tfascon.Text) & ", "
+        sql += "`fas_con` = '" & Set_String_MySql(txtFas_con.Text, True) & "', "
+        sql += "`quant_fios_tfascon` = " & Set_Double_MySql(txtQuant_fios_tfascon.Text) & ", "
+        sql += "`fases_tfascon` = " & Set_Double_MySql(txtFases_tfascon.Text) & ", "
+        sql += "`dist` = '" & Set_String_MySql(txtDist.Text, True) & "', "
+        sql += "`pac_1` = '" & Set_String_MySql(txtPac_1.Text, True) & "', "
+        sql += "`pac_2` = '" & Set_String_MySql(txtPac_2.Text, True) & "', "
+        sql += "`id_segcon` = " & Val(txtId_segcon.Text) & ", "
+        sql += "`tip_cnd` = '" & Set_String_MySql(txtTip_cnd.Text, True) & "', "
+        sql += "`id_tpos` = " & Val(txtId_tpos.Text) & ", "
+        sql += "`pos` = '" & Set_String_MySql(txtPos.Text, True) & "', "
+        sql += "`ds_tpos` = '" & Set_String_MySql(txtDs_tpos.Text, True) & "', "
+        sql += "`odi_fas` = '" & Set_String_MySql(txtOdi_fas.Text, True) & "', "
+        sql += "`ti_fas` = '" & Set_String_MySql(txtTi_fas.Text, True) & "', "
+        sql += "`id_tsitcont_fas` = " & Val(txtId_tsitcont_fas.Text) & ", "
+        sql += "`sitcont_fas` = '" & Set_String_MySql(txtSitcont_fas.Text, True) & "', "
+        sql += "`ds_tsitcont_fas` = '" & Set_String_MySql(txtDs_tsitcont_fas.Text, True) & "', "
+        sql += "`odi_neu` = '" & Set_String_MySql(txtOdi_neu.Text, True) & "', "
+        sql += "`ti_neu` = '" & Set_String_MySql(txtTi_neu.Text, True) & "', "
+        sql += "`id_tsitcont_neu` = " & Val(txtId_tsitcont_neu.Text) & ", "
+        sql += "`sitcont_neu` = '" & Set_String_MySql(txtSitcont_neu.Text, True) & "', "
+        sql += "`ds_tsitcont_neu` = '" & Set_String_MySql(txtDs_tsitcont_neu.Text, True) & "', "
+        sql += "`comp` = " & Set_Double_MySql(txtComp.Text) & ", "
+        sql += "`descr` = '" & Set_String_MySql(txtDescr.Text, True) & "' "
+
+        If Not novo Then
+            sql += "WHERE `id` = " & Val(txtId.Text) & " "
+        End If
+
+        ' A failed statement leaves txtId as it was, so the next save tries the same again.
+        If Execute(sql, True, True, 0) Then
+            If novo Then
+                txtId.Text = Format(Get_Last_Insert_ID(tabela, ""), "00000")
+            End If
+            MsgBox("Registro salvo com sucesso.", MsgBoxStyle.Information)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Asks, then deletes the loaded record by id and clears the form. Does nothing with no record
+    ''' loaded.
+    ''' </summary>
+    Private Sub Excluir()
+        If txtId.Text.Length > 0 Then
+            If MsgBox("Deseja excluir o registro selecionado?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
+                Execute("DELETE FROM " & Integracao.BD_Bdgd & ".`" & tabela & "` WHERE `id` = " & Format(Val(txtId.Text), "0"), True, True, 0)
+                Form_Clear(Me)
+                txtCod_id.Select()
+            End If
+        End If
+    End Sub
+
+    ' Each group's button opens its search, which hands the chosen id to the named callback.
+    Private Sub btPesquisarPONNOT1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarPONNOT1.Click
+        PesquisarPONNOT(Me, "LocalizarPONNOT1", "")
+    End Sub
+
+    Private Sub btPesquisarPONNOT2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarPONNOT2.Click
+        PesquisarPONNOT(Me, "LocalizarPONNOT2", "")
+    End Sub
+
+    Private Sub btPesquisarUNTRD_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarUNTRD.Click
+        PesquisarUNTRD(Me, "LocalizarUNTRD", "")
+    End Sub
+
+    Private Sub btPesquisarCTMT_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarCTMT.Click
+        PesquisarCTMT(Me, "LocalizarCTMT", "")
+    End Sub
+
+    Private Sub btPesquisarUNTRS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarUNTRS.Click
+        PesquisarUNTRS(Me, "LocalizarUNTRS", "")
+    End Sub
+
+    Private Sub btPesquisarSUB_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarSUB.Click
+        PesquisarSUB(Me, "LocalizarSUB", "")
+    End Sub
+
+    Private Sub btPesquisarCONJ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarCONJ.Click
+        PesquisarCONJ(Me, "LocalizarCONJ", "")
+    End Sub
+
+    Private Sub btPesquisarTARE_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarTARE.Click
+        PesquisarTARE(Me, "LocalizarTARE", "")
+    End Sub
+
+    Private Sub btPesquisarTFASCON_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarTFASCON.Click
+        PesquisarTFASCON(Me, "LocalizarTFASCON", "")
+    End Sub
+
+    Private Sub btPesquisarTPOS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarTPOS.Click
+        PesquisarTPOS(Me, "LocalizarTPOS", "")
+    End Sub
+
+    Private Sub btPesquisarTSITCONT_FAS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarTSITCONT_FAS.Click
+        Pesquisar_DDA_Tabela_Padrao_1(Me, "LocalizarTSITCONT_FAS", "tsitcont")
+    End Sub
+
+    Private Sub btPesquisarTSITCONT_NEU_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarTSITCONT_NEU.Click
+        Pesquisar_DDA_Tabela_Padrao_1(Me, "LocalizarTSITCONT_NEU", "tsitcont")
+    End Sub
+
+    ' Each Limpar button empties its group's boxes and puts the cursor in the group's id box.
+    Private Sub btLimparPONNOT1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparPONNOT1.Click
+        txtId_ponnot_1.Clear()
+        txtPn_con_1.Clear()
+        txtId_ponnot_1.Select()
+    End Sub
+
+    Private Sub btLimparPONNOT2_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparPONNOT2.Click
+        txtId_ponnot_2.Clear()
+        txtPn_con_2.Clear()
+        txtId_ponnot_2.Select()
+    End Sub
+
+    Private Sub btLimparUNTRD_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparUNTRD.Click
+        txtId_untrd.Clear()
+        txtUni_tr_d.Clear()
+        txtId_untrd.Select()
+    End Sub
+
+    Private Sub btLimparCTMT_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparCTMT.Click
+        txtId_ctmt.Clear()
+        txtCtmt.Clear()
+        txtDs_ctmt.Clear()
+        txtId_ctmt.Select()
+    End Sub
+
+    Private Sub btLimparUNTRS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparUNTRS.Click
+        txtId_untrs.Clear()
+        txtUni_tr_s.Clear()
+        txtId_untrs.Select()
+    End Sub
+
+    Private Sub btLimparSUB_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparSUB.Click
+        txtId_sub.Clear()
+        txtSub.Clear()
+        txtDs_sub.Clear()
+        txtId_sub.Select()
+    End Sub
+
+    Private Sub btLimparCONJ_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparCONJ.Click
+        txtId_conj.Clear()
+        txtConj.Clear()
+        txtDs_conj.Clear()
+        txtId_conj.Select()
+    End Sub
+
+    Private Sub btLimparTARE_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparTARE.Click
+        txtId_tare.Clear()
+        txtAre_loc.Clear()
+        txtDs_tare.Clear()
+        txtId_tare.Select()
+    End Sub
+
+    Private Sub btLimparTFASCON_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparTFASCON.Click
+        txtId_tfascon.Clear()
+        txtFas_con.Clear()
+        txtQuant_fios_tfascon.Clear()
+        txtFases_tfascon.Clear()
+        txtId_tfascon.Select()
+    End Sub
+
+    Private Sub btLimparSEGCON_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparSEGCON.Click
+        txtId_segcon.Clear()
+        txtTip_cnd.Clear()
+        txtId_segcon.Select()
+    End Sub
+
+    Private Sub btLimparTPOS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparTPOS.Click
+        txtId_tpos.Clear()
+        txtPos.Clear()
+        txtDs_tpos.Clear()
+        txtId_tpos.Select()
+    End Sub
+
+    Private Sub btLimparTSITCONT_FAS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparTSITCONT_FAS.Click
+        txtId_tsitcont_fas.Clear()
+        txtSitcont_fas.Clear()
+        txtDs_tsitcont_fas.Clear()
+        txtId_tsitcont_fas.Select()
+    End Sub
+
+    Private Sub btLimparTSITCONT_NEU_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparTSITCONT_NEU.Click
+        txtId_tsitcont_neu.Clear()
+        txtSitcont_neu.Clear()
+        txtDs_tsitcont_neu.Clear()
+        txtId_tsitcont_neu.Select()
+    End Sub
+
+    ''' <summary>
+    ''' F3 in a group's id box does what the group's search button does; Enter on a number looks
+    ''' that id up. Box txtId_x pairs by name with btPesquisarX and LocalizarX (ponnot_1: PONNOT1).
+    ''' </summary>
+    Private Sub txtId_grupo_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles txtId_ponnot_1.KeyDown, txtId_ponnot_2.KeyDown, txtId_untrd.KeyDown, txtId_ctmt.KeyDown, txtId_untrs.KeyDown, txtId_sub.KeyDown, txtId_conj.KeyDown, txtId_tare.KeyDown, txtId_tfascon.KeyDown, txtId_segcon.KeyDown, txtId_tpos.KeyDown, txtId_tsitcont_fas.KeyDown, txtId_tsitcont_neu.KeyDown
+        Dim grupo As String = UCase(Replace(Mid(sender.Name, 7), "ponnot_", "ponnot"))
+        If e.KeyCode = Keys.F3 Then
+            e.SuppressKeyPress = True
+            Dim botao As Button = GroupBox1.Controls("btPesquisar" & grupo)
+            botao.PerformClick()
+        ElseIf e.KeyCode = Keys.Enter AndAlso IsNumeric(sender.Text) Then
+            e.SuppressKeyPress = True
+            CallByName(Me, "Localizar" & grupo, CallType.Method, CInt(sender.Text))
+        End If
+    End Sub
+
+    Private Sub txtId_grupo_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtId_ponnot_1.KeyPress, txtId_ponnot_2.KeyPress, txtId_untrd.KeyPress, txtId_ctmt.KeyPress, txtId_untrs.KeyPress, txtId_sub.KeyPress, txtId_conj.KeyPress, txtId_tare.KeyPress, txtId_tfascon.KeyPress, txtId_segcon.KeyPress, txtId_tpos.KeyPress, txtId_tsitcont_fas.KeyPress, txtId_tsitcont_neu.KeyPress
+        SomenteInteger(e.KeyChar, sender, False)
+    End Sub
+
+    ''' <summary>
+    ''' comp is written unquoted, so its box takes only a number.
+    ''' </summary>
+    Private Sub txtComp_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtComp.KeyPress
+        SomenteDouble(e.KeyChar, sender, False)
+    End Sub
+
+    Private Sub txtCod_id_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtCod_id.KeyPress, txtDist.KeyPress, txtPac_1.KeyPress, txtPac_2.KeyPress
+        TrataCampoCodIdModulo10(e.KeyChar, sender)
+    End Sub
+
+    ''' <summary>
+    ''' Ctrl+N, Ctrl+S, Ctrl+E and Ctrl+L press the toolbar's buttons and Esc closes; KeyPreview lets
+    ''' the form see the keys first.
+    ''' </summary>
+    Private Sub frmCadastroSegmentoSistemaDistribuicaoBaixaTensao_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
+        If e.Control Then
+            Select Case e.KeyCode
+                Case Keys.N
+                    e.SuppressKeyPress = True
+                    btNovo.PerformClick()
+                Case Keys.S
+                    e.SuppressKeyPress = True
+                    btSalvar.PerformClick()
+                Case Keys.E
+                    e.SuppressKeyPress = True
+                    btExcluir.PerformClick()
+                Case Keys.L
+                    e.SuppressKeyPress = True
+                    btPesquisar.PerformClick()
+            End Select
+        ElseIf e.KeyCode = Keys.Escape Then
+            e.SuppressKeyPress = True
+            btFechar.PerformClick()
+        End If
+    End Sub
+
 End Class
