@@ -692,6 +692,10 @@ Partial Public Class frmCadastroSegmentoSistemaDistribuicaoBaixaTensao
         PesquisarTFASCON(Me, "LocalizarTFASCON", "")
     End Sub
 
+    Private Sub btPesquisarSEGCON_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarSEGCON.Click
+        PesquisarSEGCON(Me, "LocalizarSEGCON", "")
+    End Sub
+
     Private Sub btPesquisarTPOS_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btPesquisarTPOS.Click
         PesquisarTPOS(Me, "LocalizarTPOS", "")
     End Sub

@@ -48,12 +48,12 @@ Public Class Telas9Tests
             Digitar(tela.txtCodIdUntrs, "9T-UTS")
             Digitar(tela.txtCodIdSub, "9T-SUB")
             Digitar(tela.txtCodIdConj, "9T")
-            Digitar(tela.txtCodIdSegcon, "9T-SEG")
+            Assert.Equal(1, Ui.Pesquisar("9T-SEG", Sub() Tecla(tela.txtCodIdSegcon, Keys.F3)))
             Digitar(tela.txtCodIdTare, "9T")
             Digitar(tela.txtCodIdTfascon, "9TFC")
             Digitar(tela.txtCodIdTpos, "9T")
             Digitar(tela.txtCodIdTsitcont_fas, "9TF")
-            Digitar(tela.txtCodIdTsitcont_neu, "9TN")
+            Assert.Equal(1, Ui.Pesquisar("Situação neutro 9T", Sub() tela.btLocalizaSituacaoContabil_neu.PerformClick()))
             tela.btSalvar.PerformClick()
             Assert.Equal({"Registro salvo com sucesso."}, Ui.Mensagens)
             Dim id = CInt(tela.txtId.Text)
@@ -62,7 +62,7 @@ Public Class Telas9Tests
             Assert.Equal(1L, CLng(Ui.Valor("select count(*) from bdgd.ramlig where cod_id = '9T-RAMAL' and descr = 'alterado'")))
 
             tela.btNovo.PerformClick()
-            tela.Localizar("9T-RAMAL")
+            Assert.Equal(1, Ui.Pesquisar("9T-RAMAL", Sub() tela.btPesquisar.PerformClick()))
             Assert.Equal(id, CInt(tela.txtId.Text))
             Assert.Equal(CStr(pn2), tela.txtIdPonnot_2.Text)
             Assert.Equal("Circuito 9T", tela.txtNomCtmt.Text)
@@ -129,7 +129,7 @@ Public Class Telas9Tests
             Assert.Equal(1L, CLng(Ui.Valor("select count(*) from bdgd.segcon where cod_id = '9T-SEGCON' and descr = 'alterado'")))
 
             tela.btNovo.PerformClick()
-            tela.Localizar("9T-SEGCON")
+            Assert.Equal(1, Ui.Pesquisar("9T-SEGCON", Sub() tela.btPesquisar.PerformClick()))
             Assert.Equal(id, CInt(tela.txtId.Text))
             Assert.Equal("tcabogeom 9T", tela.txtDescrTcabogeom.Text)
             Assert.Equal("tcabobit 9T", tela.txtDescrTcabobit_neu.Text)
@@ -166,8 +166,8 @@ Public Class Telas9Tests
     End Sub
 
     ''' <summary>
-    ''' Fills every lookup by typing its id and Enter, saves (Ctrl+S the second time, an update),
-    ''' loads the record back and deletes it (Ctrl+E).
+    ''' Fills the lookups by typing the id and Enter (one by its button, one by F3), saves (Ctrl+S
+    ''' the second time, an update), finds the record through its search and deletes it (Ctrl+E).
     ''' </summary>
     Private Sub SegmentoSalvaLocalizaEExclui(menu As String, tabela As String)
         Dim pn1 = Ui.Sql("insert into bdgd.ponnot (cod_id) values ('9T-PN1')")
@@ -201,10 +201,10 @@ Public Class Telas9Tests
             Digitar(tela.txtId_conj, CStr(cj))
             Digitar(tela.txtId_tare, CStr(ar))
             Digitar(tela.txtId_tfascon, CStr(fc))
-            Digitar(tela.txtId_segcon, CStr(sg))
+            Assert.Equal(1, Ui.Pesquisar("9T-SEG", Sub() tela.btPesquisarSEGCON.PerformClick()))
             Digitar(tela.txtId_tpos, CStr(ps))
             Digitar(tela.txtId_tsitcont_fas, CStr(sf))
-            Digitar(tela.txtId_tsitcont_neu, CStr(sn))
+            Assert.Equal(1, Ui.Pesquisar("Situação neutro 9T", Sub() Tecla(tela.txtId_tsitcont_neu, Keys.F3)))
             Assert.Empty(Ui.Mensagens)
             tela.btSalvar.PerformClick()
             Assert.Equal({"Registro salvo com sucesso."}, Ui.Mensagens)
@@ -214,7 +214,7 @@ Public Class Telas9Tests
             Assert.Equal(1L, CLng(Ui.Valor("select count(*) from bdgd." & tabela & " where cod_id = @p0 and descr = 'alterado'", "9T-" & tabela)))
 
             tela.btNovo.PerformClick()
-            tela.Localizar(id)
+            Assert.Equal(1, Ui.Pesquisar("9T-" & tabela, Sub() tela.btPesquisar.PerformClick()))
             Assert.Equal(id, CInt(tela.txtId.Text))
             Assert.Equal("9T-PN1", tela.txtPn_con_1.Text)
             Assert.Equal("9T-PN2", tela.txtPn_con_2.Text)
