@@ -126,5 +126,5 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
     Friend WithEvents txtDescr As System.Windows.Forms.TextBox
     Friend WithEvents lblDescr As System.Windows.Forms.Label
     Friend WithEvents Panel2 As System.Windows.Forms.Panel
-    Private tabela As String
+    Private tabela As String = "unsebt"
 End Class

@@ -170,7 +170,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
     ''' buttons. Escape is checked only when Ctrl is not held, so Ctrl+Escape does not close the
     ''' form.
     ''' </summary>
-    Private Sub frmCadastroUnidadeSeccionadoraMediaTensao_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub frmCadastroUnidadeSeccionadoraMediaTensao_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         If e.Control Then
             Select Case e.KeyCode
                 Case Keys.N 'Novo
@@ -195,7 +195,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
         End If
     End Sub
 
-    Private Sub frmCadastroUnidadeSeccionadoraMediaTensao_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub frmCadastroUnidadeSeccionadoraMediaTensao_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         ' Owner must be set before the form loads; if it is Nothing, this line throws a
         ' NullReferenceException.
         Me.Icon = Me.Owner.Icon

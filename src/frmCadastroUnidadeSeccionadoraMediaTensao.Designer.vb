@@ -122,6 +122,6 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
     Friend WithEvents txtCodIdTare As System.Windows.Forms.TextBox
     Friend WithEvents txtIdTare As System.Windows.Forms.TextBox
 
-    Private tabela As String
+    Private tabela As String = "unsemt"
 
 End Class

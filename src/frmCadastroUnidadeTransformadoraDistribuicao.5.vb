@@ -467,7 +467,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
     ''' Shortcuts go through PerformClick so each action runs the same click handler as its button.
     ''' A form receives keys typed into child controls only when KeyPreview is on.
     ''' </summary>
-    Private Sub frmCadastroUnidadeTransformadoraDistribuicao_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub frmCadastroUnidadeTransformadoraDistribuicao_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.Control Then
             Select Case e.KeyCode
                 Case Keys.N
@@ -500,7 +500,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
     ''' The form takes its icon from its owner, so it must be shown with an owner set. With no
     ''' owner, Owner is Nothing and this line throws.
     ''' </summary>
-    Private Sub frmCadastroUnidadeTransformadoraDistribuicao_Load(sender As Object, e As EventArgs)
+    Private Sub frmCadastroUnidadeTransformadoraDistribuicao_Load(sender As Object, e As EventArgs) Handles Me.Load
         Icon = Owner.Icon
     End Sub
 End Class

@@ -65,7 +65,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
 
     ''' <summary>
     ''' Dim at class level makes this field Private. It is shared by every partial part of this
-    ''' class and holds Nothing until one of them assigns it.
+    ''' class.
     ''' </summary>
-    Dim tabela As String
+    Dim tabela As String = "untrd"
 End Class

@@ -31,8 +31,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
         ' Every string column follows the same pattern.
         SQl &= "`cod_id`='" & Clas_Main.Set_String_MySql(Me.txtCod_id.Text, True) & "',"
         ' CDbl raises an exception on empty or non-numeric text, so every box read this way must
-        ' already hold a number when saving starts. CDbl parses with the current culture: under a
-        ' comma-decimal culture, "12,5" reads as 12.5.
+        ' already hold a number when saving starts. The optional boxes (third busbar, pot_f01,
+        ' pot_f02) go to Set_Double_MySql as text instead, and an empty one is saved as NULL. CDbl
+        ' parses with the current culture: under a comma-decimal culture, "12,5" reads as 12.5.
         SQl &= "`id_sub`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdSub.Text)) & ","
         SQl &= "`sub`='" & Clas_Main.Set_String_MySql(Me.txtCodIdSub.Text, True) & "',"
         SQl &= "`ds_sub`='" & Clas_Main.Set_String_MySql(Me.txtNomSub.Text, True) & "',"
@@ -40,7 +41,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
         SQl &= "`barr_1`='" & Clas_Main.Set_String_MySql(Me.txtCodIdBar_1.Text, True) & "',"
         SQl &= "`id_bar_2`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdBar_2.Text)) & ","
         SQl &= "`barr_2`='" & Clas_Main.Set_String_MySql(Me.txtCodIdBar_2.Text, True) & "',"
-        SQl &= "`id_bar_3`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdBar_3.Text)) & ","
+        SQl &= "`id_bar_3`=" & Clas_Main.Set_Double_MySql(Me.txtIdBar_3.Text) & ","
         SQl &= "`barr_3`='" & Clas_Main.Set_String_MySql(Me.txtCodIdBar_3.Text, True) & "',"
         SQl &= "`pac_1`='" & Clas_Main.Set_String_MySql(Me.txtPac_1.Text, True) & "',"
         SQl &= "`pac_2`='" & Clas_Main.Set_String_MySql(Me.txtPac_2.Text, True) & "',"
@@ -72,8 +73,8 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
         SQl &= "`are_loc`='" & Clas_Main.Set_String_MySql(Me.txtCodIdTare.Text, True) & "',"
         SQl &= "`ds_tare`='" & Clas_Main.Set_String_MySql(Me.txtDescrTare.Text, True) & "',"
         SQl &= "`pot_nom`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtPot_nom.Text)) & ","
-        SQl &= "`pot_f01`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtPot_f01.Text)) & ","
-        SQl &= "`pot_f02`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtPot_f02.Text)) & ","
+        SQl &= "`pot_f01`=" & Clas_Main.Set_Double_MySql(Me.txtPot_f01.Text) & ","
+        SQl &= "`pot_f02`=" & Clas_Main.Set_Double_MySql(Me.txtPot_f02.Text) & ","
         SQl &= "`per_fer`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtPer_fer.Text)) & ","
         SQl &= "`per_tot`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtPer_tot.Text)) & ","
         ' A Boolean concatenated into the string becomes True or False. MySQL reads these words as

@@ -13,7 +13,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
     ''' Ctrl+N, S, L and E trigger new, save, search and delete. Escape without Ctrl closes the
     ''' form, and Ctrl+Escape does nothing.
     ''' </summary>
-    Private Sub frmCadastroUnidadeTransformadoraSubestacao_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub frmCadastroUnidadeTransformadoraSubestacao_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
         If e.Control Then
             Select Case e.KeyCode
                 Case Keys.N
@@ -41,7 +41,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
         End If
     End Sub
 
-    Private Sub frmCadastroUnidadeTransformadoraSubestacao_Load(sender As Object, e As EventArgs)
+    Private Sub frmCadastroUnidadeTransformadoraSubestacao_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' The form must be shown with an owner; Owner is Nothing otherwise, and reading its Icon
         ' throws.
         Me.Icon = Me.Owner.Icon

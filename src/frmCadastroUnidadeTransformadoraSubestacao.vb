@@ -28,8 +28,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
     Friend WithEvents txtCodIdTfascon_t As System.Windows.Forms.TextBox
 
     ''' <summary>
-    ''' Unlike the fields above, this is plain form state, not a designer control. A String field
-    ''' starts as Nothing, so any code that reads it before it is assigned has to allow for Nothing.
+    ''' Unlike the fields above, this is plain form state, not a designer control.
     ''' </summary>
-    Private tabela As String
+    Private tabela As String = "untrs"
 End Class
