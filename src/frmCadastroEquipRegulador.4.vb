@@ -23,7 +23,7 @@ Partial Public Class frmCadastroEquipRegulador
         If Not resultado.Length > 0 Then
             ' MySQL accepts "insert ... set col=value" as well as "update ... set". Both
             ' statements can therefore share the single column list built below. The table name
-            ' comes from tabela, which must be set before Salvar runs.
+            ' comes from tabela.
             Dim sql As String = "insert into " & Clas_Main.Integracao.BD_Bdgd & ".`" & tabela & "` set "
             ' An id in txtId means the record already exists, so the statement switches to an
             ' update of that row.
@@ -291,10 +291,9 @@ Partial Public Class frmCadastroEquipRegulador
 
 #Region "ATALHOS DO FORM"
     ''' <summary>
-    ''' This sub has no Handles clause, so it runs only when attached to KeyDown elsewhere. For keys
-    ''' typed inside a child control it also needs the form's KeyPreview turned on.
+    ''' For keys typed inside a child control this needs the form's KeyPreview turned on.
     ''' </summary>
-    Private Sub frmCadastroEquipRegulador_KeyDown(sender As Object, e As KeyEventArgs)
+    Private Sub frmCadastroEquipRegulador_KeyDown(sender As Object, e As KeyEventArgs) Handles Me.KeyDown
 
         ' Only the Control flag is tested. Ctrl+Shift or Ctrl+Alt with the same letter triggers
         ' the same shortcut.
@@ -330,10 +329,7 @@ Partial Public Class frmCadastroEquipRegulador
 
 #Region "COMPONENTES DO FORM"
 
-    ''' <summary>
-    ''' Like the shortcut sub, this runs only when attached to the Load event.
-    ''' </summary>
-    Private Sub frmCadastroEquipRegulador_Load(sender As Object, e As EventArgs)
+    Private Sub frmCadastroEquipRegulador_Load(sender As Object, e As EventArgs) Handles Me.Load
         ' Owner must be set, for example by showing the form with an owner. With no owner, reading
         ' Owner.Icon raises a NullReferenceException.
         Icon = Owner.Icon

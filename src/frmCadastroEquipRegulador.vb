@@ -33,9 +33,9 @@ Partial Public Class frmCadastroEquipRegulador
     Friend WithEvents txtIdTsitcont As System.Windows.Forms.TextBox
 
     ''' <summary>
-    ''' Dim at class level declares a Private field shared by every method of this form instance. It
-    ''' holds Nothing until something assigns it.
+    ''' Dim at class level declares a Private field shared by every method of this form instance:
+    ''' the BDGD table of regulator equipment.
     ''' </summary>
-    Dim tabela As String
+    Dim tabela As String = "eqre"
 
 End Class

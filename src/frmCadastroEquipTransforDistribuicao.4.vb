@@ -399,7 +399,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     ''' shortcuts and clicks run the same Click handlers. The form only receives keys typed in its
     ''' text boxes when KeyPreview is on.
     ''' </summary>
-    Private Sub frmCadastroEquipTransforDistribuicao_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs)
+    Private Sub frmCadastroEquipTransforDistribuicao_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles Me.KeyDown
         If e.Control Then
             Select Case e.KeyCode
                 Case Keys.N
@@ -426,7 +426,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
             End Select
         End If
     End Sub
-    Private Sub frmCadastroEquipTransforDistribuicao_Load(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub frmCadastroEquipTransforDistribuicao_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
          ' Copies the owner's icon. The form must be shown with an owner, because a Nothing Owner
          ' makes this line throw.
          Me.Icon = Me.Owner.Icon

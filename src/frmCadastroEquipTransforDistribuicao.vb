@@ -47,9 +47,8 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
 
     ''' <summary>
     ''' Dim at class level makes this field private to the form, though it is shared by every
-    ''' partial file of the class. It stays Nothing until code in the form assigns it, so any reader
-    ''' must cope with that state.
+    ''' partial file of the class: the BDGD table of distribution transformer equipment.
     ''' </summary>
-    Dim tabela As String
+    Dim tabela As String = "eqtrd"
 
 End Class

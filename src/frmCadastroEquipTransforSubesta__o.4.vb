@@ -197,7 +197,7 @@ Partial Public Class frmCadastroEquipTransforSubestação
     ''' exactly the same Click handler as the button. A form-level KeyDown only sees keys typed into
     ''' a focused child control when the form's KeyPreview is True.
     ''' </summary>
-    Private Sub frmCadastroEquipTransforSubestação_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs)
+    Private Sub frmCadastroEquipTransforSubestação_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         If e.Control Then
             Select Case e.KeyCode
                 Case Keys.N
@@ -224,7 +224,7 @@ Partial Public Class frmCadastroEquipTransforSubestação
         End If
     End Sub
 
-    Private Sub frmCadastroEquipTransforSubestação_Load(sender As Object, e As System.EventArgs)
+    Private Sub frmCadastroEquipTransforSubestação_Load(sender As Object, e As System.EventArgs) Handles Me.Load
         ' Takes its icon from the owner, so this form must be shown with an owner set. Showing it
         ' without one makes Owner Nothing, and Load then throws a NullReferenceException.
         Me.Icon = Me.Owner.Icon

@@ -12,8 +12,8 @@ Partial Public Class frmCadastroEquipTransforSubestação
     Friend WithEvents txtIdTsitcont As TextBox
 
     ''' <summary>
-    ''' A class-level Dim is Private, so only this form, across all its partial files, can see it.
-    ''' It starts as Nothing rather than an empty string until assigned.
+    ''' A class-level Dim is Private, so only this form, across all its partial files, can see it:
+    ''' the BDGD table of substation transformer equipment.
     ''' </summary>
-    Dim tabela As String
+    Dim tabela As String = "eqtrs"
 End Class
