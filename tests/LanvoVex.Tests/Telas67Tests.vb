@@ -32,8 +32,10 @@ Public Class Telas67Tests
         Return tela.GetType().GetProperty(nome, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(tela)
     End Function
 
-    ''' <summary>The fields every equipment screen has.</summary>
+    ''' <summary>The fields every equipment screen has; its situação contábil chosen through the search.</summary>
     Private Sub Comuns(tela As Form, codigo As String)
+        Inserir("dda_nss.tsitcont", "cod_id", "X67", "descr", "Situação X67")
+        Assert.Equal(1, Ui.Pesquisar("Situação X67", Sub() C(tela, "btLocalizaSituacaoContabil").PerformClick()))
         C(tela, "txtCod_id").Text = codigo
         C(tela, "txtDist").Text = "Distribuidora 67"
         C(tela, "txtTi").Text = "T1"
@@ -64,7 +66,7 @@ Public Class Telas67Tests
         Assert.Equal("", C(tela, "txtCod_id").Text)
         Assert.Equal("", C(tela, "txtId").Text)
 
-        CallByName(tela, "Localizar", CallType.Method, codigo)
+        Assert.Equal(1, Ui.Pesquisar(codigo, Sub() C(tela, "btPesquisar").PerformClick()))
 
         Assert.Equal(CLng(id), CLng(C(tela, "txtId").Text))
         Assert.Equal(codigo, C(tela, "txtCod_id").Text)
@@ -85,19 +87,17 @@ Public Class Telas67Tests
     <Fact>
     Public Sub Compensador_de_reativo()
         Inserir("bdgd.sub", "cod_id", "X67SUB", "nom", "Subestação 67")
-        Inserir("dda_nss.tsitcont", "cod_id", "X67", "descr", "Situação 67")
         Dim tela = Ui.Abrir(Of frmCadastroEquipCompReativo)("Equip. Compensador de Reativo")
         Comuns(tela, "X67CR")
         tela.txtPac_1.Text = "PAC1"
         tela.txtPac_2.Text = "PAC2"
         tela.LocalizarSubestacao("X67SUB")
-        tela.LocalizarSituacaoContabil("X67")
         SalvarAcharExcluir(tela, "eqcr", "X67CR",
             Sub()
                 Assert.Equal("PAC2", tela.txtPac_2.Text)
                 Assert.Equal("X67SUB", tela.txtCodIdSub.Text)
                 Assert.Equal("Subestação 67", tela.txtNomSub.Text)
-                Assert.Equal("Situação 67", tela.txtDescrTsitcont.Text)
+                Assert.Equal("Situação X67", tela.txtDescrTsitcont.Text)
             End Sub)
     End Sub
 
@@ -105,21 +105,19 @@ Public Class Telas67Tests
     Public Sub Medidor()
         Inserir("dda_nss.tuni", "cod_id", "X67", "unidade", "kWh", "descr", "Unidade 67")
         Inserir("dda_nss.tfascon", "cod_id", "X67F", "quant_fios", 4, "fases", 3)
-        Inserir("dda_nss.tsitcont", "cod_id", "X67", "descr", "Situação 67")
         Dim tela = Ui.Abrir(Of frmCadastroEquipMedidor)("Equip. Medidor")
         Comuns(tela, "X67ME")
         tela.txtPac.Text = "PAC"
         tela.txtTipmed.Text = "2"
         tela.LocalizarTipoUnidade("X67")
         tela.LocalizarFasesConexao("X67F")
-        tela.LocalizarSituacaoContabil("X67")
         SalvarAcharExcluir(tela, "eqme", "X67ME",
             Sub()
                 Assert.Equal("2", tela.txtTipmed.Text)
                 Assert.Equal("kWh", tela.txtUnidadeTuni.Text)
                 Assert.Equal("X67F", tela.txtCodIdTfascon.Text)
                 Assert.Equal("3", tela.txtFasesTfascon.Text)
-                Assert.Equal("Situação 67", tela.txtDescrTsitcont.Text)
+                Assert.Equal("Situação X67", tela.txtDescrTsitcont.Text)
             End Sub)
     End Sub
 
@@ -132,7 +130,6 @@ Public Class Telas67Tests
         Inserir("dda_nss.tcor", "cod_id", "X67", "corr", "100", "descr", "Corrente 67")
         Inserir("dda_nss.treltp", "cod_id", "X67", "descr", "Relação TP 67")
         Inserir("dda_nss.treltc", "cod_id", "X67", "descr", "Relação TC 67")
-        Inserir("dda_nss.tsitcont", "cod_id", "X67", "descr", "Situação 67")
         Dim tela = Ui.Abrir(Of frmCadastroEquipRegulador)("Equip. Regulador")
         Comuns(tela, "X67RE")
         tela.txtPac_1.Text = "PAC1"
@@ -150,7 +147,6 @@ Public Class Telas67Tests
         tela.LocalizarCorrenteNominal("X67")
         tela.LocalizarTransformadorPotencial("X67")
         tela.LocalizarTransformadorCorrente("X67")
-        tela.LocalizarSituacaoContabil("X67")
         SalvarAcharExcluir(tela, "eqre", "X67RE",
             Sub()
                 Assert.Equal("75", tela.txtPotTpotaprt.Text)
@@ -162,7 +158,7 @@ Public Class Telas67Tests
                 Assert.Equal("Relação TP 67", tela.txtDescrTreltp.Text)
                 Assert.Equal("Relação TC 67", tela.txtDescrTreltc.Text)
                 Assert.Equal("12", tela.txtEne_12.Text)
-                Assert.Equal("Situação 67", tela.txtDescrTsitcont.Text)
+                Assert.Equal("Situação X67", tela.txtDescrTsitcont.Text)
             End Sub)
     End Sub
 
@@ -173,7 +169,6 @@ Public Class Telas67Tests
         Inserir("dda_nss.tmeiiso", "cod_id", "X6", "descr", "Isolante 67")
         Inserir("dda_nss.tfascon", "cod_id", "X67F", "quant_fios", 4, "fases", 3)
         Inserir("dda_nss.tcor", "cod_id", "X67", "corr", "200", "descr", "Corrente 67")
-        Inserir("dda_nss.tsitcont", "cod_id", "X67", "descr", "Situação 67")
         Dim tela = Ui.Abrir(Of frmCadastroEquipSeccionador)("Equip. Seccionador")
         Comuns(tela, "X67SE")
         tela.txtPac_1.Text = "PAC1"
@@ -184,7 +179,6 @@ Public Class Telas67Tests
         tela.LocalizarMeioIsolante("X6")
         tela.LocalizarFasesConexao("X67F")
         tela.LocalizarCorrenteNominal("X67")
-        tela.LocalizarSituacaoContabil("X67")
         SalvarAcharExcluir(tela, "eqse", "X67SE",
             Sub()
                 Assert.True(tela.chkAber_crg.Checked)
@@ -193,7 +187,7 @@ Public Class Telas67Tests
                 Assert.Equal("Isolante 67", tela.txtDescrTmeiiso.Text)
                 Assert.Equal("4", tela.txtQuant_fiosTfascon.Text)
                 Assert.Equal("200", tela.txtCorrTcor.Text)
-                Assert.Equal("Situação 67", tela.txtDescrTsitcont.Text)
+                Assert.Equal("Situação X67", tela.txtDescrTsitcont.Text)
             End Sub)
     End Sub
 
@@ -201,19 +195,17 @@ Public Class Telas67Tests
     Public Sub Sistema_de_aterramento()
         Inserir("bdgd.sub", "cod_id", "X67SUB", "nom", "Subestação 67")
         Inserir("dda_nss.tuni", "cod_id", "X67", "unidade", "m", "descr", "Unidade 67")
-        Inserir("dda_nss.tsitcont", "cod_id", "X67", "descr", "Situação 67")
         Dim tela = Ui.Abrir(Of frmCadastroEquipSistAterramento)("Equip. Sistema de Aterramento")
         Comuns(tela, "X67SIAT")
         tela.txtComp.Text = "12.5"
         tela.LocalizarSubestacao("X67SUB")
         tela.LocalizarTipoUnidade("X67")
-        tela.LocalizarSituacaoContabil("X67")
         SalvarAcharExcluir(tela, "eqsiat", "X67SIAT",
             Sub()
                 Assert.Equal(12.5, CDbl(Ui.Valor("select comp from bdgd.eqsiat where cod_id = 'X67SIAT'")))
                 Assert.Equal("Subestação 67", tela.txtNomSub.Text)
                 Assert.Equal("m", tela.txtUnidadeTuni.Text)
-                Assert.Equal("Situação 67", tela.txtDescrTsitcont.Text)
+                Assert.Equal("Situação X67", tela.txtDescrTsitcont.Text)
             End Sub)
     End Sub
 
@@ -226,7 +218,6 @@ Public Class Telas67Tests
         Inserir("dda_nss.tfascon", "cod_id", "X67P", "quant_fios", 3, "fases", 2)
         Inserir("dda_nss.tten", "cod_id", "X67", "ten", 13800, "descr", "Tensão 67")
         Inserir("dda_nss.tten", "cod_id", "X68", "ten", 380, "descr", "Tensão 68")
-        Inserir("dda_nss.tsitcont", "cod_id", "X67", "descr", "Situação 67")
         Dim tela = Ui.Abrir(Of frmCadastroEquipTransforDistribuicao)("Equip. Transformador de Distribuição")
         Comuns(tela, "X67TRD")
         tela.txtPac_1.Text = "PAC1"
@@ -246,7 +237,6 @@ Public Class Telas67Tests
         tela.LocalizarFasesPrim("X67P")
         tela.LocalizarFasesSec("X67F")
         tela.LocalizarFasesTer("X67F")
-        tela.LocalizarSituacaoContabil("X67")
         SalvarAcharExcluir(tela, "eqtrd", "X67TRD",
             Sub()
                 Assert.Equal("15", tela.txtTenTclaten.Text)
@@ -257,7 +247,7 @@ Public Class Telas67Tests
                 Assert.Equal("X67P", tela.txtCodIdTfascon_p.Text)
                 Assert.Equal("3", tela.txtFasesTfascon_t.Text)
                 Assert.Equal("4", tela.txtXhl.Text)
-                Assert.Equal("Situação 67", tela.txtDescrTsitcont.Text)
+                Assert.Equal("Situação X67", tela.txtDescrTsitcont.Text)
             End Sub)
     End Sub
 
@@ -265,19 +255,17 @@ Public Class Telas67Tests
     Public Sub Transformador_de_medida()
         Inserir("bdgd.sub", "cod_id", "X67SUB", "nom", "Subestação 67")
         Inserir("dda_nss.tuni", "cod_id", "X67", "unidade", "V", "descr", "Unidade 67")
-        Inserir("dda_nss.tsitcont", "cod_id", "X67", "descr", "Situação 67")
         Dim tela = Ui.Abrir(Of frmCadastroEquipTransforMedida)("Equip. Transformador de Medida")
         Comuns(tela, "X67TRM")
         tela.txtPac.Text = "PAC"
         tela.LocalizarSubestacao("X67SUB")
         tela.LocalizarTipoUnidade("X67")
-        tela.LocalizarSituacaoContabil("X67")
         SalvarAcharExcluir(tela, "eqtrm", "X67TRM",
             Sub()
                 Assert.Equal("PAC", tela.txtPac.Text)
                 Assert.Equal("Subestação 67", tela.txtNomSub.Text)
                 Assert.Equal("V", tela.txtUnidadeTuni.Text)
-                Assert.Equal("Situação 67", tela.txtDescrTsitcont.Text)
+                Assert.Equal("Situação X67", tela.txtDescrTsitcont.Text)
             End Sub)
     End Sub
 
@@ -285,17 +273,15 @@ Public Class Telas67Tests
     Public Sub Transformador_de_servico_auxiliar()
         Inserir("bdgd.sub", "cod_id", "X67SUB", "nom", "Subestação 67")
         Inserir("dda_nss.tuni", "cod_id", "X67", "unidade", "kVA", "descr", "Unidade 67")
-        Inserir("dda_nss.tsitcont", "cod_id", "X67", "descr", "Situação 67")
         Dim tela = Ui.Abrir(Of frmCadastroEquipTransforServiAux)("Equip. Transformador de Serviço Auxiliar")
         Comuns(tela, "X67TRSX")
         tela.LocalizarSubestacao("X67SUB")
         tela.LocalizarTipoUnidade("X67")
-        tela.LocalizarSituacaoContabil("X67")
         SalvarAcharExcluir(tela, "eqtrsx", "X67TRSX",
             Sub()
                 Assert.Equal("Subestação 67", tela.txtNomSub.Text)
                 Assert.Equal("kVA", tela.txtUnidadeTuni.Text)
-                Assert.Equal("Situação 67", tela.txtDescrTsitcont.Text)
+                Assert.Equal("Situação X67", tela.txtDescrTsitcont.Text)
             End Sub)
     End Sub
 
@@ -308,7 +294,6 @@ Public Class Telas67Tests
         Inserir("dda_nss.tfascon", "cod_id", "X67F", "quant_fios", 4, "fases", 3)
         Inserir("dda_nss.tten", "cod_id", "X67", "ten", 138000, "descr", "Tensão 67")
         Inserir("dda_nss.tten", "cod_id", "X68", "ten", 13800, "descr", "Tensão 68")
-        Inserir("dda_nss.tsitcont", "cod_id", "X67", "descr", "Situação 67")
         Dim tela = Ui.Abrir(Of frmCadastroEquipTransforSubestação)("Equip. Transformador de Subestação")
         Comuns(tela, "X67TRS")
         tela.txtPac_1.Text = "PAC1"
@@ -327,7 +312,6 @@ Public Class Telas67Tests
         tela.LocalizarTensaoPrim("X67")
         tela.LocalizarTensaoSec("X68")
         tela.LocalizarTensaoTer("X68")
-        tela.LocalizarSituacaoContabil("X67")
         SalvarAcharExcluir(tela, "eqtrs", "X67TRS",
             Sub()
                 Assert.True(tela.chkflx_inv.Checked)
@@ -337,7 +321,7 @@ Public Class Telas67Tests
                 Assert.Equal("Posse 67", tela.txtDescrTpos.Text)
                 Assert.Equal("13800", tela.txtTenTten_sec.Text)
                 Assert.Equal("25000", tela.txtPot_f02.Text)
-                Assert.Equal("Situação 67", tela.txtDescTsitcont.Text)
+                Assert.Equal("Situação X67", tela.txtDescTsitcont.Text)
             End Sub)
     End Sub
 
@@ -346,7 +330,7 @@ Public Class Telas67Tests
     ''' KeyDown runs the shortcuts (Ctrl+N clears, Esc closes) and Load takes the owner's icon.
     ''' </summary>
     <Fact>
-    Public Sub Atalhos_e_icone_das_telas_de_partes()
+    Public Sub Regulador_e_transformadores_de_distribuicao_e_subestacao_atendem_atalhos_e_tomam_o_icone()
         Dim telas As Form() = {Ui.Abrir(Of frmCadastroEquipRegulador)("Equip. Regulador"),
                                Ui.Abrir(Of frmCadastroEquipTransforDistribuicao)("Equip. Transformador de Distribuição"),
                                Ui.Abrir(Of frmCadastroEquipTransforSubestação)("Equip. Transformador de Subestação")}
@@ -372,7 +356,6 @@ Public Class Telas67Tests
         tela.txtPac.Text = "PAC"
         tela.txtCodIdTuni.Text = "X67"
         tela.txtCodIdTfascon.Text = "X67F"
-        tela.txtCodIdTsitcont.Text = "X67"
         tela.txtTipmed.Text = "3"
         tela.txtTi.Text = ""
         tela.btSalvar.PerformClick()
