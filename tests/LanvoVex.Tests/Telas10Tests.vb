@@ -50,10 +50,6 @@ Public Class Telas10Tests
         Next
     End Sub
 
-    Private Shared Function Caixas(f As Control) As IEnumerable(Of Control)
-        Return f.Controls.Cast(Of Control).SelectMany(Function(c) If(TypeOf c Is TextBoxBase, {c}, Caixas(c)))
-    End Function
-
     Private Shared Function Caixa(f As Control, nome As String) As Control
         Return f.Controls.Find(nome, True).Single()
     End Function
@@ -90,16 +86,6 @@ Public Class Telas10Tests
     Private Shared Sub Clicar(f As Form, nome As String)
         f.Controls.OfType(Of ToolStrip).SelectMany(Function(b) b.Items.OfType(Of ToolStripItem)).Single(Function(i) i.Name = nome).PerformClick()
     End Sub
-
-    Private Shared Sub Tecla(caixa As Control, k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(caixa, {New KeyEventArgs(k)})
-    End Sub
-
-    Private Shared Function Digitar(caixa As Control, c As Char) As Char
-        Dim e As New KeyPressEventArgs(c)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(caixa, {e})
-        Return e.KeyChar
-    End Function
 
     ''' <summary>New, Save (insert), Search and choose, Save (update), Delete.</summary>
     Private Sub Trabalho(Of T As Form)(menu As String, tabela As String)

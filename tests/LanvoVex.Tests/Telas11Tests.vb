@@ -85,8 +85,8 @@ Public Class Telas11Tests
                                Ui.Abrir(Of frmCadastroUnidadeGeradoraMediaTensao)("Unidade Geradora de Média Tensão")}
         Ui.Mensagens.Clear()
         For Each t As Object In telas
-            Consultar(C(t, "txtId_ctmt"), 99999)
-            Consultar(C(t, "txtId_tten"), 99999)
+            Consultar(Controle(t, "txtId_ctmt"), 99999)
+            Consultar(Controle(t, "txtId_tten"), 99999)
             Ui.Fechar(t)
         Next
         Assert.Equal({"Circuito de Média Tensão não encontrado!", "Tensão de Fornecimento não encontrada!",
@@ -100,24 +100,24 @@ Public Class Telas11Tests
     Private Sub Ciclo(tela As Object, tabela As String, cod As String)
         Dim valor = Function(coluna As String) Ui.Valor("select " & coluna & " from bdgd." & tabela & " where cod_id = @p0", cod)
         Preencher(tela, cod)
-        C(tela, "btSalvar").PerformClick()
-        Dim id = CInt(C(tela, "txtId").Text)
+        Controle(tela, "btSalvar").PerformClick()
+        Dim id = CInt(Controle(tela, "txtId").Text)
         Assert.Equal(#3/5/2021#, valor("dat_con"))
         Dim salvos = Campos(tela)
 
-        C(tela, "btNovo").PerformClick()
-        Assert.Equal("", C(tela, "txtId").Text)
-        Assert.Equal(1, Ui.Pesquisar(cod, Sub() C(tela, "btPesquisar").PerformClick()))
-        Assert.Equal(id, CInt(C(tela, "txtId").Text))
+        Controle(tela, "btNovo").PerformClick()
+        Assert.Equal("", Controle(tela, "txtId").Text)
+        Assert.Equal(1, Ui.Pesquisar(cod, Sub() Controle(tela, "btPesquisar").PerformClick()))
+        Assert.Equal(id, CInt(Controle(tela, "txtId").Text))
         Assert.Equal(salvos, Campos(tela))
-        Assert.Equal(#3/5/2021#, CDate(C(tela, "txtDat_con").Text))
-        Assert.Equal({"T1X", "13,8"}, {C(tela, "txtTen_tten").Text, C(tela, "txtTen_forn").Text})
+        Assert.Equal(#3/5/2021#, CDate(Controle(tela, "txtDat_con").Text))
+        Assert.Equal({"T1X", "13,8"}, {Controle(tela, "txtTen_tten").Text, Controle(tela, "txtTen_forn").Text})
 
-        C(tela, "txtDescr").Text = "Alterada"
-        C(tela, "btSalvar").PerformClick()
+        Controle(tela, "txtDescr").Text = "Alterada"
+        Controle(tela, "btSalvar").PerformClick()
         Assert.Equal({1L, "Alterada", #3/5/2021#}, {valor("count(*)"), valor("descr"), valor("dat_con")})
 
-        C(tela, "btExcluir").PerformClick()
+        Controle(tela, "btExcluir").PerformClick()
         Assert.Equal(0L, valor("count(*)"))
         Assert.Equal({"Registro salvo com sucesso.", "Registro salvo com sucesso.", "Deseja excluir o registro selecionado?"}, Ui.Mensagens)
     End Sub
@@ -128,10 +128,10 @@ Public Class Telas11Tests
                        "txtCep", "01234567", "txtBrr", "Centro", "txtMun", "3550308", "txtDat_con", "2021-03-05",
                        "txtPot_inst", "120,5", "txtPot_cont", "100", "txtDic", "1,25", "txtFic", "2", "txtDescr", "Unidade T11"}
         For i = 0 To valores.Length - 1 Step 2
-            C(tela, valores(i)).Text = valores(i + 1)
+            Controle(tela, valores(i)).Text = valores(i + 1)
         Next
         For Each t In {"ponnot", "sub", "conj", "cnae", "tfascon", "tgruten", "tten", "tsitati"}
-            Consultar(C(tela, "txtId_" & t), ids(t))
+            Consultar(Controle(tela, "txtId_" & t), ids(t))
         Next
         ' Each monthly box a value of its own, so a column saved from the wrong box shows.
         Dim n = 0
@@ -146,19 +146,6 @@ Public Class Telas11Tests
         caixa.Text = id.ToString()
         Tecla(caixa, Keys.Enter)
     End Sub
-
-    Private Sub Tecla(caixa As TextBox, tecla As Keys)
-        GetType(TextBox).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(caixa, {New KeyEventArgs(tecla)})
-    End Sub
-
-    ''' <summary>A box or button of the screen by name (Friend, out of late binding's reach).</summary>
-    Private Function C(tela As Object, nome As String) As Object
-        Return tela.GetType().GetProperty(nome, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(tela)
-    End Function
-
-    Private Function Caixas(c As Control) As IEnumerable(Of TextBox)
-        Return c.Controls.OfType(Of TextBox).Concat(c.Controls.Cast(Of Control).SelectMany(Function(f) Caixas(f)))
-    End Function
 
     ''' <summary>Every box's text but the date's (its shape follows the culture), by name.</summary>
     Private Function Campos(tela As Control) As String()

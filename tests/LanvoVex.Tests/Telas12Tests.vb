@@ -45,39 +45,29 @@ Public Class Telas12Tests
         Return CStr(Ui.Valor("select id from " & tabela & " where cod_id = @p0", cod))
     End Function
 
-    ''' <summary>Raises KeyDown on the control as a key press would.</summary>
-    Private Shared Sub Tecla(c As Control, k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(k)})
-    End Sub
-
-    ''' <summary>The screen's control of that name (Friend, so out of reach of late binding).</summary>
-    Private Shared Function Ctl(tela As Form, nome As String) As Object
-        Return tela.GetType().GetProperty(nome, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(tela)
-    End Function
-
     ''' <summary>Saves (insert), changes descr and saves again (update), clears, finds the record through the search.</summary>
     Private Shared Sub SalvarAlterarPesquisar(tela As Form, tabela As String, cod As String)
-        Ctl(tela, "btSalvar").PerformClick()
+        Controle(tela, "btSalvar").PerformClick()
         Assert.Equal("Registro salvo com sucesso.", Ui.Mensagens.Last())
         Dim idNovo = Id(tabela, cod)
-        Assert.Equal(CLng(idNovo), CLng(Ctl(tela, "txtId").Text))
-        Ctl(tela, "txtDescr").Text = "Alterada T12"
-        Ctl(tela, "btSalvar").PerformClick()
+        Assert.Equal(CLng(idNovo), CLng(Controle(tela, "txtId").Text))
+        Controle(tela, "txtDescr").Text = "Alterada T12"
+        Controle(tela, "btSalvar").PerformClick()
         Assert.Equal(1L, CLng(Ui.Valor("select count(*) from " & tabela & " where cod_id = @p0", cod)))
         Assert.Equal("Alterada T12", Ui.Valor("select descr from " & tabela & " where id = @p0", idNovo))
-        Ctl(tela, "btNovo").PerformClick()
-        Assert.Equal("", CStr(Ctl(tela, "txtCod_id").Text & Ctl(tela, "txtId").Text))
-        Assert.Equal(1, Ui.Pesquisar(cod, Sub() Ctl(tela, "btPesquisar").PerformClick()))
-        Assert.Equal(CLng(idNovo), CLng(Ctl(tela, "txtId").Text))
-        Assert.Equal(cod, CStr(Ctl(tela, "txtCod_id").Text))
-        Assert.Equal("Alterada T12", CStr(Ctl(tela, "txtDescr").Text))
+        Controle(tela, "btNovo").PerformClick()
+        Assert.Equal("", CStr(Controle(tela, "txtCod_id").Text & Controle(tela, "txtId").Text))
+        Assert.Equal(1, Ui.Pesquisar(cod, Sub() Controle(tela, "btPesquisar").PerformClick()))
+        Assert.Equal(CLng(idNovo), CLng(Controle(tela, "txtId").Text))
+        Assert.Equal(cod, CStr(Controle(tela, "txtCod_id").Text))
+        Assert.Equal("Alterada T12", CStr(Controle(tela, "txtDescr").Text))
     End Sub
 
     Private Shared Sub Excluir(tela As Form, tabela As String, cod As String)
-        Ctl(tela, "btExcluir").PerformClick()
+        Controle(tela, "btExcluir").PerformClick()
         Assert.Equal("Deseja excluir o registro selecionado?", Ui.Mensagens.Last())
         Assert.Null(Ui.Valor("select id from " & tabela & " where cod_id = @p0", cod))
-        Assert.Equal("", CStr(Ctl(tela, "txtId").Text))
+        Assert.Equal("", CStr(Controle(tela, "txtId").Text))
     End Sub
 
     <Fact>
@@ -239,9 +229,9 @@ Public Class Telas12Tests
                           "Unidade Transformadora de Distribuição", "Unidade Transformadora de Subestação"}
             Dim tela = Ui.Abrir(Of Form)(menu)
             Dim principal = tela.Owner
-            Ctl(tela, "txtCod_id").Text = "T12"
+            Controle(tela, "txtCod_id").Text = "T12"
             Tecla(tela, Keys.Control Or Keys.N)
-            Assert.Equal("", CStr(Ctl(tela, "txtCod_id").Text))
+            Assert.Equal("", CStr(Controle(tela, "txtCod_id").Text))
             Tecla(tela, Keys.Escape)
             Assert.True(tela.IsDisposed, menu)
             principal.Close()

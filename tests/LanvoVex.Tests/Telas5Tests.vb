@@ -275,15 +275,6 @@ Public Class Telas5Tests
         Ui.Fechar(tela)
     End Sub
 
-    ''' <summary>
-    ''' The key reaches the form's KeyDown as KeyPreview passes it on (no window manager under Xvfb
-    ''' makes the screen the active window that typed keys go to).
-    ''' </summary>
-    Private Sub Tecla(tela As Form, tecla As Keys)
-        tela.GetType().GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(tela, {New KeyEventArgs(tecla)})
-        Application.DoEvents()
-    End Sub
-
     <Fact>
     Public Sub CircuitoMediaTensao_atalhos_de_teclado()
         Dim tela = Ui.Abrir(Of frmCadastroCircuitoMediaTensao)("Circuito de Média Tensão")

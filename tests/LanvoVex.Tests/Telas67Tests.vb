@@ -27,25 +27,20 @@ Public Class Telas67Tests
         Next
     End Sub
 
-    ''' <summary>A control of the screen (Friend, so out of late binding's reach).</summary>
-    Private Shared Function C(tela As Form, nome As String) As Object
-        Return tela.GetType().GetProperty(nome, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(tela)
-    End Function
-
     ''' <summary>The fields every equipment screen has; its situação contábil chosen through the search.</summary>
     Private Sub Comuns(tela As Form, codigo As String)
         Inserir("dda_nss.tsitcont", "cod_id", "X67", "descr", "Situação X67")
-        Assert.Equal(1, Ui.Pesquisar("Situação X67", Sub() C(tela, "btLocalizaSituacaoContabil").PerformClick()))
-        C(tela, "txtCod_id").Text = codigo
-        C(tela, "txtDist").Text = "Distribuidora 67"
-        C(tela, "txtTi").Text = "T1"
-        C(tela, "txtCm").Text = "C01"
-        C(tela, "txtTuc").Text = "345"
-        C(tela, "txtA1").Text = "A1"
-        C(tela, "txtA2").Text = "A2"
-        C(tela, "txtOdi").Text = "ODI67"
-        C(tela, "dtpDat_imo").Value = dataImo
-        C(tela, "txtDescr").Text = "Primeira"
+        Assert.Equal(1, Ui.Pesquisar("Situação X67", Sub() Controle(tela, "btLocalizaSituacaoContabil").PerformClick()))
+        Controle(tela, "txtCod_id").Text = codigo
+        Controle(tela, "txtDist").Text = "Distribuidora 67"
+        Controle(tela, "txtTi").Text = "T1"
+        Controle(tela, "txtCm").Text = "C01"
+        Controle(tela, "txtTuc").Text = "345"
+        Controle(tela, "txtA1").Text = "A1"
+        Controle(tela, "txtA2").Text = "A2"
+        Controle(tela, "txtOdi").Text = "ODI67"
+        Controle(tela, "dtpDat_imo").Value = dataImo
+        Controle(tela, "txtDescr").Text = "Primeira"
     End Sub
 
     ''' <summary>
@@ -55,31 +50,31 @@ Public Class Telas67Tests
     ''' </summary>
     Private Sub SalvarAcharExcluir(tela As Form, tabela As String, codigo As String, conferir As Action)
         apagar.Add({"bdgd." & tabela, codigo})
-        C(tela, "btSalvar").PerformClick()
+        Controle(tela, "btSalvar").PerformClick()
         Dim id = Ui.Valor("select id from bdgd.`" & tabela & "` where cod_id = @p0", codigo)
         Assert.NotNull(id)
-        Assert.Equal(CLng(id), CLng(C(tela, "txtId").Text))
-        C(tela, "txtDescr").Text = "Alterada"
-        C(tela, "btSalvar").PerformClick()
+        Assert.Equal(CLng(id), CLng(Controle(tela, "txtId").Text))
+        Controle(tela, "txtDescr").Text = "Alterada"
+        Controle(tela, "btSalvar").PerformClick()
         Assert.Equal(1L, CLng(Ui.Valor("select count(*) from bdgd.`" & tabela & "` where cod_id = @p0", codigo)))
-        C(tela, "btNovo").PerformClick()
-        Assert.Equal("", C(tela, "txtCod_id").Text)
-        Assert.Equal("", C(tela, "txtId").Text)
+        Controle(tela, "btNovo").PerformClick()
+        Assert.Equal("", Controle(tela, "txtCod_id").Text)
+        Assert.Equal("", Controle(tela, "txtId").Text)
 
-        Assert.Equal(1, Ui.Pesquisar(codigo, Sub() C(tela, "btPesquisar").PerformClick()))
+        Assert.Equal(1, Ui.Pesquisar(codigo, Sub() Controle(tela, "btPesquisar").PerformClick()))
 
-        Assert.Equal(CLng(id), CLng(C(tela, "txtId").Text))
-        Assert.Equal(codigo, C(tela, "txtCod_id").Text)
-        Assert.Equal("Distribuidora 67", C(tela, "txtDist").Text)
-        Assert.Equal("A2", C(tela, "txtA2").Text)
-        Assert.Equal("ODI67", C(tela, "txtOdi").Text)
-        Assert.Equal(dataImo, C(tela, "dtpDat_imo").Value.Date)
-        Assert.Equal("Alterada", C(tela, "txtDescr").Text)
+        Assert.Equal(CLng(id), CLng(Controle(tela, "txtId").Text))
+        Assert.Equal(codigo, Controle(tela, "txtCod_id").Text)
+        Assert.Equal("Distribuidora 67", Controle(tela, "txtDist").Text)
+        Assert.Equal("A2", Controle(tela, "txtA2").Text)
+        Assert.Equal("ODI67", Controle(tela, "txtOdi").Text)
+        Assert.Equal(dataImo, Controle(tela, "dtpDat_imo").Value.Date)
+        Assert.Equal("Alterada", Controle(tela, "txtDescr").Text)
         conferir()
 
-        C(tela, "btExcluir").PerformClick()
+        Controle(tela, "btExcluir").PerformClick()
         Assert.Null(Ui.Valor("select id from bdgd.`" & tabela & "` where cod_id = @p0", codigo))
-        Assert.Equal("", C(tela, "txtId").Text)
+        Assert.Equal("", Controle(tela, "txtId").Text)
         Assert.Equal({Salvo, Salvo, Pergunta}, Ui.Mensagens.ToArray())
         Ui.Fechar(tela)
     End Sub
@@ -338,9 +333,9 @@ Public Class Telas67Tests
         For Each tela In telas
             Assert.Same(tela.Owner.Icon, tela.Icon)
             Dim principal = tela.Owner
-            C(tela, "txtCod_id").Text = "X67"
+            Controle(tela, "txtCod_id").Text = "X67"
             teclar.Invoke(tela, {New KeyEventArgs(Keys.Control Or Keys.N)})
-            Assert.Equal("", C(tela, "txtCod_id").Text)
+            Assert.Equal("", Controle(tela, "txtCod_id").Text)
             teclar.Invoke(tela, {New KeyEventArgs(Keys.Escape)})
             Assert.False(tela.Visible)
             principal.Close()

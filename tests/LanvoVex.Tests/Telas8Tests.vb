@@ -32,26 +32,11 @@ Public Class Telas8Tests
         Return Ui.Sql(sql, {CObj(codigo)}.Concat(mais.Where(Function(v, i) i Mod 2 = 1)).ToArray())
     End Function
 
-    Private Shared Sub Tecla(c As Control, k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {New KeyEventArgs(k)})
-    End Sub
-
-    ''' <summary>Types one character in the box; returns the character that gets through (Nul if none).</summary>
-    Private Shared Function Digitar(c As Control, ch As Char) As Char
-        Dim e As New KeyPressEventArgs(ch)
-        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
-        Return e.KeyChar
-    End Function
-
     ''' <summary>Types the code in the lookup's code box and presses Enter.</summary>
     Private Shared Sub Buscar(caixa As TextBox, codigo As String)
         caixa.Text = codigo
         Tecla(caixa, Keys.Enter)
     End Sub
-
-    Private Shared Function Caixas(c As Control) As IEnumerable(Of TextBox)
-        Return c.Controls.OfType(Of TextBox).Concat(c.Controls.Cast(Of Control).SelectMany(Function(f) Caixas(f)))
-    End Function
 
     Private Shared Function Quantos(tabela As String, codigo As String) As Long
         Return CLng(Ui.Valor("select count(*) from " & tabela & " where cod_id = @p0", codigo))

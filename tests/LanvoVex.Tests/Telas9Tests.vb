@@ -6,11 +6,6 @@ Imports System.Reflection
 ''' </summary>
 Public Class Telas9Tests
 
-    ''' <summary>Presses a key in a control (Keys.Control Or X for Ctrl+X), as the keyboard does.</summary>
-    Private Shared Sub Tecla(controle As Control, tecla As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(controle, {New KeyEventArgs(tecla)})
-    End Sub
-
     ''' <summary>Types the text in the box and presses Enter.</summary>
     Private Shared Sub Digitar(caixa As TextBox, texto As String)
         caixa.Text = texto

@@ -80,6 +80,29 @@ Friend Module Ui
         Return linhas
     End Function
 
+    ''' <summary>A control of the screen by name (Friend, so out of late binding's reach).</summary>
+    Public Function Controle(tela As Object, nome As String) As Object
+        Return tela.GetType().GetProperty(nome, BindingFlags.Instance Or BindingFlags.NonPublic).GetValue(tela)
+    End Function
+
+    ''' <summary>Every text box of the control and of its containers.</summary>
+    Public Function Caixas(recipiente As Control) As IEnumerable(Of TextBox)
+        Return recipiente.Controls.OfType(Of TextBox).Concat(recipiente.Controls.Cast(Of Control).SelectMany(Function(c) Caixas(c)))
+    End Function
+
+    ''' <summary>Raises the control's KeyDown with the key, as pressing it there would.</summary>
+    Public Sub Tecla(controle As Control, tecla As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(controle, {New KeyEventArgs(tecla)})
+        Application.DoEvents()
+    End Sub
+
+    ''' <summary>Types one character in the box; returns the character that gets through (Nul if none).</summary>
+    Public Function Digitar(caixa As Control, caractere As Char) As Char
+        Dim e As New KeyPressEventArgs(caractere)
+        GetType(Control).GetMethod("OnKeyPress", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(caixa, {e})
+        Return e.KeyChar
+    End Function
+
     Private Function Conexao() As MySqlConnection
         Dim cs As New MySqlConnectionStringBuilder With {
             .Server = ConfigurationManager.AppSettings("Servidor"),
