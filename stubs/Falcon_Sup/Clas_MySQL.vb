@@ -21,11 +21,11 @@ Public Class Clas_MySQL
         Return _conexao
     End Function
 
-    ''' <summary>Runs a query and fills the recordset with its rows; False (and the error shown, when asked) on failure.</summary>
-    Public Shared Function Query_Consult(SQL As String, ByRef Rs As ADODB.Recordset, Optional MostrarErro As Boolean = True, Optional Leitura As Boolean = True) As Boolean
+    ''' <summary>Runs a query (its @names bound to Valores) and fills the recordset with its rows; False (and the error shown, when asked) on failure.</summary>
+    Public Shared Function Query_Consult(SQL As String, ByRef Rs As ADODB.Recordset, Optional MostrarErro As Boolean = True, Optional Leitura As Boolean = True, Optional Valores As IDictionary(Of String, Object) = Nothing) As Boolean
         Try
             If Rs Is Nothing Then Rs = New ADODB.Recordset
-            Using cmd As New MySqlCommand(SQL, Conexao()), leitor = cmd.ExecuteReader()
+            Using cmd As New MySqlCommand(SQL, Conexao()), leitor = Parametros(cmd, Valores).ExecuteReader()
                 Rs.Open(leitor)
             End Using
             Return True
@@ -35,17 +35,27 @@ Public Class Clas_MySQL
         End Try
     End Function
 
-    ''' <summary>Runs a statement; False (and the error shown, when asked) on failure.</summary>
-    Public Shared Function Execute(SQL As String, Optional MostrarErro As Boolean = True, Optional Transacao As Boolean = True, Optional ByRef Afetados As Integer = 0) As Boolean
+    ''' <summary>Runs a statement (its @names bound to Valores); False (and the error shown, when asked) on failure.</summary>
+    Public Shared Function Execute(SQL As String, Optional MostrarErro As Boolean = True, Optional Transacao As Boolean = True, Optional ByRef Afetados As Integer = 0, Optional Valores As IDictionary(Of String, Object) = Nothing) As Boolean
         Try
             Using cmd As New MySqlCommand(SQL, Conexao())
-                Afetados = cmd.ExecuteNonQuery()
+                Afetados = Parametros(cmd, Valores).ExecuteNonQuery()
             End Using
             Return True
         Catch ex As Exception
             If MostrarErro Then MsgBox(ex.Message, MsgBoxStyle.Critical, "Erro")
             Return False
         End Try
+    End Function
+
+    ''' <summary>Binds each value to @name, its name in the SQL; Nothing is NULL.</summary>
+    Private Shared Function Parametros(cmd As MySqlCommand, Valores As IDictionary(Of String, Object)) As MySqlCommand
+        If Valores IsNot Nothing Then
+            For Each v In Valores
+                cmd.Parameters.AddWithValue("@" & v.Key, If(v.Value, DBNull.Value))
+            Next
+        End If
+        Return cmd
     End Function
 
     ''' <summary>A setting's value from the given settings table, or the default when it has none.</summary>
