@@ -324,6 +324,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
     End Sub
     Private Sub btLimparBarramento3_Click(sender As Object, e As EventArgs) Handles btLimparBarramento3.Click
         Me.txtCodIdBar_3.Clear()
+        Me.txtIdBar_3.Clear()
         Me.txtCodIdBar_3.Focus()
     End Sub
     Private Sub btLimparSituacaoAtivacao_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoAtivacao.Click

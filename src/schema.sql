@@ -2082,11 +2082,3 @@ CREATE TABLE IF NOT EXISTS dda_nss.`tuni` (
   `unidade` VARCHAR(255),
   `descr` VARCHAR(255)
 );
-
--- frmCadastroSegCondutor reads tcaboiso without a database name, i.e. from the
--- connection's default database (bdgd), so it exists there too.
-CREATE TABLE IF NOT EXISTS bdgd.`tcaboiso` (
-  `id` INT AUTO_INCREMENT PRIMARY KEY,
-  `cod_id` VARCHAR(2),
-  `descr` VARCHAR(255)
-);

@@ -50,11 +50,11 @@ Public Class Clas_Main
         Return valor.ToString("R", CultureInfo.InvariantCulture)
     End Function
 
-    ''' <summary>Names the controls left empty; an empty text when all are filled.</summary>
+    ''' <summary>Names the controls left empty by their captions (AccessibleDescription, else the name); an empty text when all are filled.</summary>
     Public Shared Function TestarCampos(Controles() As Control) As String
         Dim lista As String = ""
         For Each c As Control In Controles
-            If c.Text.Trim() = "" Then lista &= "  - " & If(c.AccessibleName, c.Name) & vbCrLf
+            If c.Text.Trim() = "" Then lista &= "  - " & If(String.IsNullOrEmpty(c.AccessibleDescription), c.Name, c.AccessibleDescription) & vbCrLf
         Next
         If lista.Length > 0 Then lista = "Preencha os campos obrigatórios:" & vbCrLf & lista
         Return lista

@@ -63,6 +63,19 @@ Public Class Telas5Tests
     End Sub
 
     <Fact>
+    Public Sub AreaAtuacao_sem_campo_obrigatorio_nomeia_a_legenda_da_caixa()
+        limpeza.Add("delete from bdgd.arat where cod_id='T5ARAT'")
+        Dim tela = Ui.Abrir(Of frmCadastroAreaAtuacao)("Área de Atuação")
+        tela.txtCod_ID.Text = "T5ARAT"
+        tela.txtDist.Text = "5555"
+        tela.txtFun_TE.Text = "3"
+        tela.txtDescr.Text = "Área T5"
+        tela.btSalvar.PerformClick()
+        Assert.Equal("Preencha os campos obrigatórios:" & vbCrLf & "  - Nr Empregados" & vbCrLf, Ui.Mensagens.Single())
+        Ui.Fechar(tela)
+    End Sub
+
+    <Fact>
     Public Sub BalancoEnergia()
         Dim subgrupo = Linha("dda_nss.tsubgrp", "cod_id,descr", "5Q", "Subgrupo T5")
         Dim origem = Linha("dda_nss.torgener", "cod_id,descr", "5Q", "Origem T5")
