@@ -160,93 +160,96 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
             ins = "update " & Integracao.BD_Bdgd & ".`" & tabela & "` set "
         End If
 
-        ins += "`cod_id`='" & Set_String_MySql(txtCod_id.Text, True) & "',"
-        ins += "`id_ponnot`=" & Set_Double_MySql(txtIdPonnot.Text) & ","
-        ins += "`pn_con`='" & Set_String_MySql(txtCodidPonnot.Text, True) & "',"
-        ins += "`dist`='" & Set_String_MySql(txtDist.Text, True) & "',"
-        ins += "`pac`='" & Set_String_MySql(txtPac.Text, True) & "',"
-        ins += "`ceg`='" & Set_String_MySql(txtCeg.Text, True) & "',"
-        ins += "`id_ctmt`=" & Set_Double_MySql(txtidCtmt.Text) & ","
-        ins += "`ctmt`='" & Set_String_MySql(txtCodIdCtmt.Text, True) & "',"
-        ins += "`ds_ctmt`='" & Set_String_MySql(txtNomCtmt.Text, True) & "',"
-        ins += "`id_untrs`=" & Set_Double_MySql(txtIdUntrs.Text) & ","
-        ins += "`uni_tr_s`='" & Set_String_MySql(txtCodIdUntrs.Text, True) & "',"
-        ins += "`id_sub`=" & Set_Double_MySql(txtIdSub.Text) & ","
-        ins += "`sub`='" & Set_String_MySql(txtCodIdSub.Text, True) & "',"
-        ins += "`ds_sub`='" & Set_String_MySql(txtNomSub.Text, True) & "',"
-        ins += "`id_conj`=" & Set_Double_MySql(txtIdConj.Text) & ","
-        ins += "`conj`='" & Set_String_MySql(txtCodIdConj.Text, True) & "',"
-        ins += "`ds_conj`='" & Set_String_MySql(txtNomConj.Text, True) & "',"
-        ins += "`sist_inte_conj` = " & chkSistInteConj.Checked & ", "
-        ins += "`sist_subt_conj` = " & chkSistSsubtConj.Checked & ", "
-        ins += "`mun`=" & Set_Double_MySql(txtMun.Text) & ","
-        ins += "`lgrd`='" & Set_String_MySql(txtLgrd.Text, True) & "',"
-        ins += "`brr`='" & Set_String_MySql(txtBrr.Text, True) & "',"
-        ins += "`cep`='" & Set_String_MySql(txtCep.Text, True) & "',"
-        ins += "`id_tclasubcla`=" & Set_Double_MySql(txtIdTclasubcla.Text) & ","
-        ins += "`clas_sub`='" & Set_String_MySql(txtCodIdTclasubcla.Text, True) & "',"
-        ins += "`ds_tclasubcla`='" & Set_String_MySql(txtDescrTclasubcla.Text, True) & "',"
-        ins += "`id_cnae`=" & Set_Double_MySql(txtIdCnae.Text) & ","
-        ins += "`cnae`='" & Set_String_MySql(txtCodigoCnae.Text, True) & "',"
-        ins += "`ds_cnae`='" & Set_String_MySql(txtDescricaoCnae.Text, True) & "',"
-        ins += "`tip_cc`='" & Set_String_MySql(txtTip_cc.Text, True) & "',"
-        ins += "`id_tfascon`=" & Set_Double_MySql(txtIdTfascon.Text) & ","
-        ins += "`fas_con`='" & Set_String_MySql(txtCodIdTfascon.Text, True) & "',"
-        ins += "`quant_fios_tfascon`=" & Set_Double_MySql(txtQuantFiosTfascon.Text) & ","
-        ins += "`fases_tfascon`=" & Set_Double_MySql(txtFasesTfascon.Text) & ","
-        ins += "`id_tgruten`=" & Set_Double_MySql(txtIdTgruten.Text) & ","
-        ins += "`gru_ten`='" & Set_String_MySql(txtCodIdTgruten.Text, True) & "',"
-        ins += "`ds_tgruten`='" & Set_String_MySql(txtDescrTgruten.Text, True) & "',"
-        ins += "`id_tten`=" & Set_Double_MySql(txtIdTten.Text) & ","
-        ins += "`ten_forn`='" & Set_String_MySql(txtCodIdTten.Text, True) & "',"
-        ins += "`ten_tten`=" & Set_Double_MySql(txtTenTten.Text) & ","
-        ins += "`ds_tten`='" & Set_String_MySql(txtDescrTten.Text, True) & "',"
-        ins += "`id_tgrutar`=" & Set_Double_MySql(txtIdTgrutar.Text) & ","
-        ins += "`gru_tar`='" & Set_String_MySql(txtCodIdTgrutar.Text, True) & "',"
-        ins += "`ds_tgrutar`='" & Set_String_MySql(txtDescrTgrutar.Text, True) & "',"
-        ins += "`id_tsitati`=" & Set_Double_MySql(txtIdTsitati.Text) & ","
-        ins += "`sit_ativ`='" & Set_String_MySql(txtCodIdTsitati.Text, True) & "',"
-        ins += "`ds_tsitati`='" & Set_String_MySql(txtDescrTsitati.Text, True) & "',"
-        ins += "`dat_con`='" & Format(dtpDat_con.Value, "yyyy-MM-dd") & "',"
-        ins += "`car_inst`=" & Set_Double_MySql(txtCar_inst.Text) & ","
-        ins += "`liv` = " & chkLiv.Checked & ", "
-        ins += "`id_tare`=" & Set_Double_MySql(txtIdTare.Text) & ","
-        ins += "`are_loc`='" & Set_String_MySql(txtCodIdTare.Text, True) & "',"
-        ins += "`ds_tare`='" & Set_String_MySql(txtDescrTare.Text, True) & "',"
-        ins += "`dem_01`=" & Set_Double_MySql(txtDem_01.Text) & ","
-        ins += "`dem_02`=" & Set_Double_MySql(txtDem_02.Text) & ","
-        ins += "`dem_03`=" & Set_Double_MySql(txtDem_03.Text) & ","
-        ins += "`dem_04`=" & Set_Double_MySql(txtDem_04.Text) & ","
-        ins += "`dem_05`=" & Set_Double_MySql(txtDem_05.Text) & ","
-        ins += "`dem_06`=" & Set_Double_MySql(txtDem_06.Text) & ","
-        ins += "`dem_07`=" & Set_Double_MySql(txtDem_07.Text) & ","
-        ins += "`dem_08`=" & Set_Double_MySql(txtDem_08.Text) & ","
-        ins += "`dem_09`=" & Set_Double_MySql(txtDem_09.Text) & ","
-        ins += "`dem_10`=" & Set_Double_MySql(txtDem_10.Text) & ","
-        ins += "`dem_11`=" & Set_Double_MySql(txtDem_11.Text) & ","
-        ins += "`dem_12`=" & Set_Double_MySql(txtDem_12.Text) & ","
-        ins += "`ene_01`=" & Set_Double_MySql(txtEne_01.Text) & ","
-        ins += "`ene_02`=" & Set_Double_MySql(txtEne_02.Text) & ","
-        ins += "`ene_03`=" & Set_Double_MySql(txtEne_03.Text) & ","
-        ins += "`ene_04`=" & Set_Double_MySql(txtEne_04.Text) & ","
-        ins += "`ene_05`=" & Set_Double_MySql(txtEne_05.Text) & ","
-        ins += "`ene_06`=" & Set_Double_MySql(txtEne_06.Text) & ","
-        ins += "`ene_07`=" & Set_Double_MySql(txtEne_07.Text) & ","
-        ins += "`ene_08`=" & Set_Double_MySql(txtEne_08.Text) & ","
-        ins += "`ene_09`=" & Set_Double_MySql(txtEne_09.Text) & ","
-        ins += "`ene_10`=" & Set_Double_MySql(txtEne_10.Text) & ","
-        ins += "`ene_11`=" & Set_Double_MySql(txtEne_11.Text) & ","
-        ins += "`ene_12`=" & Set_Double_MySql(txtEne_12.Text) & ","
-        ins += "`dic`=" & Set_Double_MySql(txtDic.Text) & ","
-        ins += "`fic`=" & Set_Double_MySql(txtFic.Text) & ","
-        ins += "`semred` = " & chkSemred.Checked & ", "
-        ins += "`descr`='" & Set_String_MySql(txtDescr.Text, True) & "'"
+        Dim valores As New Dictionary(Of String, Object) From {
+            {"cod_id", txtCod_id.Text},
+            {"id_ponnot", Numero(txtIdPonnot.Text)},
+            {"pn_con", txtCodidPonnot.Text},
+            {"dist", txtDist.Text},
+            {"pac", txtPac.Text},
+            {"ceg", txtCeg.Text},
+            {"id_ctmt", Numero(txtidCtmt.Text)},
+            {"ctmt", txtCodIdCtmt.Text},
+            {"ds_ctmt", txtNomCtmt.Text},
+            {"id_untrs", Numero(txtIdUntrs.Text)},
+            {"uni_tr_s", txtCodIdUntrs.Text},
+            {"id_sub", Numero(txtIdSub.Text)},
+            {"sub", txtCodIdSub.Text},
+            {"ds_sub", txtNomSub.Text},
+            {"id_conj", Numero(txtIdConj.Text)},
+            {"conj", txtCodIdConj.Text},
+            {"ds_conj", txtNomConj.Text},
+            {"sist_inte_conj", chkSistInteConj.Checked},
+            {"sist_subt_conj", chkSistSsubtConj.Checked},
+            {"mun", Numero(txtMun.Text)},
+            {"lgrd", txtLgrd.Text},
+            {"brr", txtBrr.Text},
+            {"cep", txtCep.Text},
+            {"id_tclasubcla", Numero(txtIdTclasubcla.Text)},
+            {"clas_sub", txtCodIdTclasubcla.Text},
+            {"ds_tclasubcla", txtDescrTclasubcla.Text},
+            {"id_cnae", Numero(txtIdCnae.Text)},
+            {"cnae", txtCodigoCnae.Text},
+            {"ds_cnae", txtDescricaoCnae.Text},
+            {"tip_cc", txtTip_cc.Text},
+            {"id_tfascon", Numero(txtIdTfascon.Text)},
+            {"fas_con", txtCodIdTfascon.Text},
+            {"quant_fios_tfascon", Numero(txtQuantFiosTfascon.Text)},
+            {"fases_tfascon", Numero(txtFasesTfascon.Text)},
+            {"id_tgruten", Numero(txtIdTgruten.Text)},
+            {"gru_ten", txtCodIdTgruten.Text},
+            {"ds_tgruten", txtDescrTgruten.Text},
+            {"id_tten", Numero(txtIdTten.Text)},
+            {"ten_forn", txtCodIdTten.Text},
+            {"ten_tten", Numero(txtTenTten.Text)},
+            {"ds_tten", txtDescrTten.Text},
+            {"id_tgrutar", Numero(txtIdTgrutar.Text)},
+            {"gru_tar", txtCodIdTgrutar.Text},
+            {"ds_tgrutar", txtDescrTgrutar.Text},
+            {"id_tsitati", Numero(txtIdTsitati.Text)},
+            {"sit_ativ", txtCodIdTsitati.Text},
+            {"ds_tsitati", txtDescrTsitati.Text},
+            {"dat_con", Format(dtpDat_con.Value, "yyyy-MM-dd")},
+            {"car_inst", Numero(txtCar_inst.Text)},
+            {"liv", chkLiv.Checked},
+            {"id_tare", Numero(txtIdTare.Text)},
+            {"are_loc", txtCodIdTare.Text},
+            {"ds_tare", txtDescrTare.Text},
+            {"dem_01", Numero(txtDem_01.Text)},
+            {"dem_02", Numero(txtDem_02.Text)},
+            {"dem_03", Numero(txtDem_03.Text)},
+            {"dem_04", Numero(txtDem_04.Text)},
+            {"dem_05", Numero(txtDem_05.Text)},
+            {"dem_06", Numero(txtDem_06.Text)},
+            {"dem_07", Numero(txtDem_07.Text)},
+            {"dem_08", Numero(txtDem_08.Text)},
+            {"dem_09", Numero(txtDem_09.Text)},
+            {"dem_10", Numero(txtDem_10.Text)},
+            {"dem_11", Numero(txtDem_11.Text)},
+            {"dem_12", Numero(txtDem_12.Text)},
+            {"ene_01", Numero(txtEne_01.Text)},
+            {"ene_02", Numero(txtEne_02.Text)},
+            {"ene_03", Numero(txtEne_03.Text)},
+            {"ene_04", Numero(txtEne_04.Text)},
+            {"ene_05", Numero(txtEne_05.Text)},
+            {"ene_06", Numero(txtEne_06.Text)},
+            {"ene_07", Numero(txtEne_07.Text)},
+            {"ene_08", Numero(txtEne_08.Text)},
+            {"ene_09", Numero(txtEne_09.Text)},
+            {"ene_10", Numero(txtEne_10.Text)},
+            {"ene_11", Numero(txtEne_11.Text)},
+            {"ene_12", Numero(txtEne_12.Text)},
+            {"dic", Numero(txtDic.Text)},
+            {"fic", Numero(txtFic.Text)},
+            {"semred", chkSemred.Checked},
+            {"descr", txtDescr.Text}}
+        ins += ListaSet(valores)
 
         If txtId.Text.Length > 0 Then
-            ins += " where `id` ='" & Set_String_MySql(txtId.Text, True) & "'"
+            ins += " where `id` = @id"
+            valores.Add("id", Val(txtId.Text))
         End If
 
-        If Clas_MySQL.Execute(ins, True, True, 0) Then
+        If Clas_MySQL.Execute(ins, True, True, 0, valores) Then
             If txtId.Text.Length = 0 Then
                 txtId.Text = Get_Last_Insert_ID(tabela, "")
             End If
