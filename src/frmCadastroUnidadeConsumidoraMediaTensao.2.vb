@@ -246,7 +246,7 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
 
         If txtId.Text.Length > 0 Then
             ins += " where `id` = @id"
-            valores.Add("id", Val(txtId.Text))
+            valores.Add("id", txtId.Text)
         End If
 
         If Clas_MySQL.Execute(ins, True, True, 0, valores) Then
