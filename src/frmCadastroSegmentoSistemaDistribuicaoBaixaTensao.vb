@@ -456,9 +456,9 @@ Partial Public Class frmCadastroSegmentoSistemaDistribuicaoBaixaTensao
 
         sql = "SELECT `cod_id`, `quant_fios`, `fases` "
         sql += "FROM " & Integracao.BD_Dda_Nss & ".`tfascon` "
-        sql += "WHERE `id` = " & pId & " "
+        sql += "WHERE `id` = @id "
 
-        If Query_Consult(sql, rs, True, True) Then
+        If Query_Consult(sql, rs, True, True, New Dictionary(Of String, Object) From {{"id", pId}}) Then
             If rs.RecordCount > 0 Then
                 txtId_tfascon.Text = Format(pId, "00000")
                 txtFas_con.Text = rs.Fields("cod_id").Value.ToString
@@ -485,9 +485,9 @@ Partial Public Class frmCadastroSegmentoSistemaDistribuicaoBaixaTensao
 
         sql = "SELECT `cod_id` "
         sql += "FROM " & Integracao.BD_Bdgd & ".`segcon` "
-        sql += "WHERE `id` = " & pId & " "
+        sql += "WHERE `id` = @id "
 
-        If Query_Consult(sql, rs, True, True) Then
+        If Query_Consult(sql, rs, True, True, New Dictionary(Of String, Object) From {{"id", pId}}) Then
             If rs.RecordCount > 0 Then
                 txtId_segcon.Text = Format(pId, "00000")
                 txtTip_cnd.Text = rs.Fields("cod_id").Value.ToString
@@ -513,9 +513,9 @@ Partial Public Class frmCadastroSegmentoSistemaDistribuicaoBaixaTensao
 
         sql = "SELECT `cod_id`, `descr` "
         sql += "FROM " & Integracao.BD_Dda_Nss & ".`tpos` "
-        sql += "WHERE `id` = " & pId & " "
+        sql += "WHERE `id` = @id "
 
-        If Query_Consult(sql, rs, True, True) Then
+        If Query_Consult(sql, rs, True, True, New Dictionary(Of String, Object) From {{"id", pId}}) Then
             If rs.RecordCount > 0 Then
                 txtId_tpos.Text = Format(pId, "00000")
                 txtPos.Text = rs.Fields("cod_id").Value.ToString
@@ -551,9 +551,9 @@ Partial Public Class frmCadastroSegmentoSistemaDistribuicaoBaixaTensao
 
         sql = "SELECT `cod_id`, `descr` "
         sql += "FROM " & Integracao.BD_Dda_Nss & ".`tsitcont` "
-        sql += "WHERE `id` = " & pId & " "
+        sql += "WHERE `id` = @id "
 
-        If Query_Consult(sql, rs, True, True) Then
+        If Query_Consult(sql, rs, True, True, New Dictionary(Of String, Object) From {{"id", pId}}) Then
             If rs.RecordCount > 0 Then
                 pId_tsitcont.Text = Format(pId, "00000")
                 pSitcont.Text = rs.Fields("cod_id").Value.ToString
@@ -581,59 +581,62 @@ Partial Public Class frmCadastroSegmentoSistemaDistribuicaoBaixaTensao
             sql = "UPDATE " & Integracao.BD_Bdgd & ".`" & tabela & "` SET "
         End If
 
-        ' Ids go in as numbers (Val drops the padding: "00042" is 42); texts quoted and escaped.
-        sql += "`cod_id` = '" & Set_String_MySql(txtCod_id.Text, True) & "', "
-        sql += "`id_ponnot_1` = " & Val(txtId_ponnot_1.Text) & ", "
-        sql += "`pn_con_1` = '" & Set_String_MySql(txtPn_con_1.Text, True) & "', "
-        sql += "`id_ponnot_2` = " & Val(txtId_ponnot_2.Text) & ", "
-        sql += "`pn_con_2` = '" & Set_String_MySql(txtPn_con_2.Text, True) & "', "
-        sql += "`id_untrd` = " & Val(txtId_untrd.Text) & ", "
-        sql += "`uni_tr_d` = '" & Set_String_MySql(txtUni_tr_d.Text, True) & "', "
-        sql += "`id_ctmt` = " & Val(txtId_ctmt.Text) & ", "
-        sql += "`ctmt` = '" & Set_String_MySql(txtCtmt.Text, True) & "', "
-        sql += "`ds_ctmt` = '" & Set_String_MySql(txtDs_ctmt.Text, True) & "', "
-        sql += "`id_untrs` = " & Val(txtId_untrs.Text) & ", "
-        sql += "`uni_tr_s` = '" & Set_String_MySql(txtUni_tr_s.Text, True) & "', "
-        sql += "`id_sub` = " & Val(txtId_sub.Text) & ", "
-        sql += "`sub` = '" & Set_String_MySql(txtSub.Text, True) & "', "
-        sql += "`ds_sub` = '" & Set_String_MySql(txtDs_sub.Text, True) & "', "
-        sql += "`id_conj` = " & Val(txtId_conj.Text) & ", "
-        sql += "`conj` = '" & Set_String_MySql(txtConj.Text, True) & "', "
-        sql += "`ds_conj` = '" & Set_String_MySql(txtDs_conj.Text, True) & "', "
-        sql += "`id_tare` = " & Val(txtId_tare.Text) & ", "
-        sql += "`are_loc` = '" & Set_String_MySql(txtAre_loc.Text, True) & "', "
-        sql += "`ds_tare` = '" & Set_String_MySql(txtDs_tare.Text, True) & "', "
-        sql += "`id_tfascon` = " & Val(txtId_tfascon.Text) & ", "
-        sql += "`fas_con` = '" & Set_String_MySql(txtFas_con.Text, True) & "', "
-        sql += "`quant_fios_tfascon` = " & Set_Double_MySql(txtQuant_fios_tfascon.Text) & ", "
-        sql += "`fases_tfascon` = " & Set_Double_MySql(txtFases_tfascon.Text) & ", "
-        sql += "`dist` = '" & Set_String_MySql(txtDist.Text, True) & "', "
-        sql += "`pac_1` = '" & Set_String_MySql(txtPac_1.Text, True) & "', "
-        sql += "`pac_2` = '" & Set_String_MySql(txtPac_2.Text, True) & "', "
-        sql += "`id_segcon` = " & Val(txtId_segcon.Text) & ", "
-        sql += "`tip_cnd` = '" & Set_String_MySql(txtTip_cnd.Text, True) & "', "
-        sql += "`id_tpos` = " & Val(txtId_tpos.Text) & ", "
-        sql += "`pos` = '" & Set_String_MySql(txtPos.Text, True) & "', "
-        sql += "`ds_tpos` = '" & Set_String_MySql(txtDs_tpos.Text, True) & "', "
-        sql += "`odi_fas` = '" & Set_String_MySql(txtOdi_fas.Text, True) & "', "
-        sql += "`ti_fas` = '" & Set_String_MySql(txtTi_fas.Text, True) & "', "
-        sql += "`id_tsitcont_fas` = " & Val(txtId_tsitcont_fas.Text) & ", "
-        sql += "`sitcont_fas` = '" & Set_String_MySql(txtSitcont_fas.Text, True) & "', "
-        sql += "`ds_tsitcont_fas` = '" & Set_String_MySql(txtDs_tsitcont_fas.Text, True) & "', "
-        sql += "`odi_neu` = '" & Set_String_MySql(txtOdi_neu.Text, True) & "', "
-        sql += "`ti_neu` = '" & Set_String_MySql(txtTi_neu.Text, True) & "', "
-        sql += "`id_tsitcont_neu` = " & Val(txtId_tsitcont_neu.Text) & ", "
-        sql += "`sitcont_neu` = '" & Set_String_MySql(txtSitcont_neu.Text, True) & "', "
-        sql += "`ds_tsitcont_neu` = '" & Set_String_MySql(txtDs_tsitcont_neu.Text, True) & "', "
-        sql += "`comp` = " & Set_Double_MySql(txtComp.Text) & ", "
-        sql += "`descr` = '" & Set_String_MySql(txtDescr.Text, True) & "' "
+        ' Ids go in as numbers (Val drops the padding: "00042" is 42); texts as typed.
+        Dim valores As New Dictionary(Of String, Object) From {
+            {"cod_id", txtCod_id.Text},
+            {"id_ponnot_1", Val(txtId_ponnot_1.Text)},
+            {"pn_con_1", txtPn_con_1.Text},
+            {"id_ponnot_2", Val(txtId_ponnot_2.Text)},
+            {"pn_con_2", txtPn_con_2.Text},
+            {"id_untrd", Val(txtId_untrd.Text)},
+            {"uni_tr_d", txtUni_tr_d.Text},
+            {"id_ctmt", Val(txtId_ctmt.Text)},
+            {"ctmt", txtCtmt.Text},
+            {"ds_ctmt", txtDs_ctmt.Text},
+            {"id_untrs", Val(txtId_untrs.Text)},
+            {"uni_tr_s", txtUni_tr_s.Text},
+            {"id_sub", Val(txtId_sub.Text)},
+            {"sub", txtSub.Text},
+            {"ds_sub", txtDs_sub.Text},
+            {"id_conj", Val(txtId_conj.Text)},
+            {"conj", txtConj.Text},
+            {"ds_conj", txtDs_conj.Text},
+            {"id_tare", Val(txtId_tare.Text)},
+            {"are_loc", txtAre_loc.Text},
+            {"ds_tare", txtDs_tare.Text},
+            {"id_tfascon", Val(txtId_tfascon.Text)},
+            {"fas_con", txtFas_con.Text},
+            {"quant_fios_tfascon", Numero(txtQuant_fios_tfascon.Text)},
+            {"fases_tfascon", Numero(txtFases_tfascon.Text)},
+            {"dist", txtDist.Text},
+            {"pac_1", txtPac_1.Text},
+            {"pac_2", txtPac_2.Text},
+            {"id_segcon", Val(txtId_segcon.Text)},
+            {"tip_cnd", txtTip_cnd.Text},
+            {"id_tpos", Val(txtId_tpos.Text)},
+            {"pos", txtPos.Text},
+            {"ds_tpos", txtDs_tpos.Text},
+            {"odi_fas", txtOdi_fas.Text},
+            {"ti_fas", txtTi_fas.Text},
+            {"id_tsitcont_fas", Val(txtId_tsitcont_fas.Text)},
+            {"sitcont_fas", txtSitcont_fas.Text},
+            {"ds_tsitcont_fas", txtDs_tsitcont_fas.Text},
+            {"odi_neu", txtOdi_neu.Text},
+            {"ti_neu", txtTi_neu.Text},
+            {"id_tsitcont_neu", Val(txtId_tsitcont_neu.Text)},
+            {"sitcont_neu", txtSitcont_neu.Text},
+            {"ds_tsitcont_neu", txtDs_tsitcont_neu.Text},
+            {"comp", Numero(txtComp.Text)},
+            {"descr", txtDescr.Text}}
+        sql += ListaSet(valores) & " "
 
         If Not novo Then
-            sql += "WHERE `id` = " & Val(txtId.Text) & " "
+            sql += "WHERE `id` = @id "
+            valores.Add("id", Val(txtId.Text))
         End If
 
         ' A failed statement leaves txtId as it was, so the next save tries the same again.
-        If Execute(sql, True, True, 0) Then
+        If Execute(sql, True, True, 0, valores) Then
             If novo Then
                 txtId.Text = Format(Get_Last_Insert_ID(tabela, ""), "00000")
             End If
@@ -648,7 +651,7 @@ Partial Public Class frmCadastroSegmentoSistemaDistribuicaoBaixaTensao
     Private Sub Excluir()
         If txtId.Text.Length > 0 Then
             If MsgBox("Deseja excluir o registro selecionado?", MsgBoxStyle.Question Or MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                Execute("DELETE FROM " & Integracao.BD_Bdgd & ".`" & tabela & "` WHERE `id` = " & Format(Val(txtId.Text), "0"), True, True, 0)
+                Execute("DELETE FROM " & Integracao.BD_Bdgd & ".`" & tabela & "` WHERE `id` = @id", True, True, 0, New Dictionary(Of String, Object) From {{"id", Val(txtId.Text)}})
                 Form_Clear(Me)
                 txtCod_id.Select()
             End If
@@ -817,7 +820,7 @@ Partial Public Class frmCadastroSegmentoSistemaDistribuicaoBaixaTensao
     End Sub
 
     ''' <summary>
-    ''' comp is written unquoted, so its box takes only a number.
+    ''' comp is a number column, so its box takes only a number.
     ''' </summary>
     Private Sub txtComp_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtComp.KeyPress
         SomenteDouble(e.KeyChar, sender, False)

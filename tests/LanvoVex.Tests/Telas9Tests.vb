@@ -288,4 +288,27 @@ Public Class Telas9Tests
             Ui.Sql("delete from bdgd.ssdmt where id = @p0", id)
         End Try
     End Sub
+
+    ''' <summary>A description with a quote and a backslash saves and comes back as typed.</summary>
+    <Fact>
+    Public Sub SSD_descricao_com_aspas_e_barra_volta_como_digitada()
+        Dim tela = Ui.Abrir(Of frmCadastroSegmentoSistemaDistribuicaoBaixaTensao)("Segmento do Sist. de Distribuição de Baixa Tensão")
+        Try
+            For Each caixa In {tela.txtDist, tela.txtComp, tela.txtId_ponnot_1, tela.txtId_ponnot_2, tela.txtId_untrd, tela.txtId_ctmt,
+                               tela.txtId_untrs, tela.txtId_sub, tela.txtId_conj, tela.txtId_tare, tela.txtId_tfascon, tela.txtQuant_fios_tfascon, tela.txtFases_tfascon,
+                               tela.txtPac_1, tela.txtPac_2, tela.txtId_segcon, tela.txtId_tpos, tela.txtTi_fas, tela.txtId_tsitcont_fas, tela.txtTi_neu, tela.txtId_tsitcont_neu}
+                caixa.Text = "1"
+            Next
+            tela.txtCod_id.Text = "9T-DESCR"
+            tela.txtDescr.Text = "O'Brien \ 1"
+            tela.btSalvar.PerformClick()
+            Assert.Equal({"Registro salvo com sucesso."}, Ui.Mensagens)
+            tela.btNovo.PerformClick()
+            Assert.Equal(1, Ui.Pesquisar("9T-DESCR", Sub() tela.btPesquisar.PerformClick()))
+            Assert.Equal("O'Brien \ 1", tela.txtDescr.Text)
+        Finally
+            Ui.Fechar(tela)
+            Ui.Sql("delete from bdgd.ssdbt where cod_id = '9T-DESCR'")
+        End Try
+    End Sub
 End Class
