@@ -1,13 +1,9 @@
 ' Pesquisas das tabelas relacionadas, exclusão e pesquisa do registro.
 Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
-    Private Function EscaparSql(ByVal valor As String) As String
-        Return Replace(Replace(valor, "\", "\\"), "'", "''")
-    End Function
-
     Public Sub LocalizarSituacaoAtivacao(ByVal idCodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tsitati` where `cod_id` = '" & EscaparSql(idCodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tsitati` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idCodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdTsitati.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTsitati.Text = ValidarCampo(Rst("cod_id"), "")
@@ -22,7 +18,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub LocalizarTipoUnidade(ByVal idcodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tuni` where `cod_id` = '" & EscaparSql(idcodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tuni` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idcodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdTuni.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTuni.Text = ValidarCampo(Rst("cod_id"), "")
@@ -38,7 +34,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub LocalizarPosicaoNormalOperacao(ByVal idcodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tnorope` where `cod_id` = '" & EscaparSql(idcodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tnorope` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idcodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdTnorope.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTnorope.Text = ValidarCampo(Rst("cod_id"), "")
@@ -53,7 +49,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub LocalizarEloFusivel(ByVal idcodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tcapelfu` where `cod_id` = '" & EscaparSql(idcodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tcapelfu` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idcodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdTcapelfu.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTcapelfu.Text = ValidarCampo(Rst("cod_id"), "")
@@ -68,7 +64,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub LocalizarCorrenteNominal(ByVal idcodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tcor` where `cod_id` = '" & EscaparSql(idcodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tcor` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idcodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdTcor.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTcor.Text = ValidarCampo(Rst("cod_id"), "")
@@ -84,7 +80,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub LocalizarPosse(ByVal idCodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tpos` where `cod_id` = '" & EscaparSql(idCodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tpos` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idCodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdTpos.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTpos.Text = ValidarCampo(Rst("cod_id"), "")
@@ -99,7 +95,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub LocalizarTransformadoraDistribuicao(ByVal idCodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Bdgd & ".`untrd` where `cod_id` = '" & EscaparSql(idCodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Bdgd & ".`untrd` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idCodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdUntrd.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdUntrd.Text = ValidarCampo(Rst("cod_id"), "")
@@ -113,7 +109,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub LocalizarTransformadoraSubestacao(ByVal idCodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Bdgd & ".`untrs` where `cod_id` = '" & EscaparSql(idCodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Bdgd & ".`untrs` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idCodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdUntrs.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdUntrs.Text = ValidarCampo(Rst("cod_id"), "")
@@ -127,7 +123,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub LocalizarMediaTensao(ByVal idCodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Bdgd & ".`ctmt` where `cod_id` = '" & EscaparSql(idCodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Bdgd & ".`ctmt` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idCodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdCtmt.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdCtmt.Text = ValidarCampo(Rst("cod_id"), "")
@@ -142,7 +138,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub LocalizarSubestacao(ByVal idCodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Bdgd & ".`sub` where `cod_id` = '" & EscaparSql(idCodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Bdgd & ".`sub` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idCodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdSub.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdSub.Text = ValidarCampo(Rst("cod_id"), "")
@@ -157,7 +153,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub LocalizarConjunto(ByVal idcodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Bdgd & ".`conj` where `cod_id` = '" & EscaparSql(idcodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Bdgd & ".`conj` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idcodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdConj.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdConj.Text = Set_String_MySql(CStr(Rst("cod_id").Value), False)
@@ -174,7 +170,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub LocalizarAreaLocalizacao(ByVal idCodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tare` where `cod_id` = '" & EscaparSql(idCodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tare` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idCodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdTare.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTare.Text = ValidarCampo(Rst("cod_id"), "")
@@ -190,7 +186,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
     Private Sub Excluir()
         If txtId.Text.Length > 0 Then
             If MsgBox("Deseja excluir o registro selecionado?", MsgBoxStyle.Question + MsgBoxStyle.YesNo, "Exclusão") = vbYes Then
-                Execute("DELETE FROM " & Integracao.BD_Bdgd & ".`" & tabela & "` WHERE `id` = '" & EscaparSql(txtId.Text) & "'", True, True, 0)
+                Execute("DELETE FROM " & Integracao.BD_Bdgd & ".`" & tabela & "` WHERE `id` = @id", True, True, 0, New Dictionary(Of String, Object) From {{"id", txtId.Text}})
                 Form_Clear(Me)
                 txtCod_id.Select()
             End If

@@ -3,9 +3,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub Localizar(ByVal idcodigo As String)
         Dim RSQuery As New ADODB.Recordset
-        Dim SQL As String = "select * from " & Integracao.BD_Bdgd & ".`" & tabela & "` where `cod_id`= '" & EscaparSql(idcodigo) & "'"
+        Dim SQL As String = "select * from " & Integracao.BD_Bdgd & ".`" & tabela & "` where `cod_id`= @cod_id"
         Form_Clear(Me)
-        If Query_Consult(SQL, RSQuery, True, True) Then
+        If Query_Consult(SQL, RSQuery, True, True, New Dictionary(Of String, Object) From {{"cod_id", idcodigo}}) Then
             With RSQuery
                 If .RecordCount > 0 Then
                     txtId.Text = Format(.Fields.Item("id").Value, "00000")
@@ -90,61 +90,64 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
         If txtId.Text.Length > 0 Then
             SQL = "update " & Integracao.BD_Bdgd & ".`" & tabela & "` set "
         End If
-        SQL = SQL & "`cod_id`='" & Set_String_MySql(txtCod_id.Text, True) & "',"
-        SQL = SQL & "`dist`='" & Set_String_MySql(txtDist.Text, True) & "',"
-        SQL = SQL & "`pac_1`='" & Set_String_MySql(txtPac_1.Text, True) & "',"
-        SQL = SQL & "`pac_2`='" & Set_String_MySql(txtPac_2.Text, True) & "',"
-        SQL = SQL & "`id_tfascon`=" & Set_Double_MySql(txtIdTfascon.Text) & ","
-        SQL = SQL & "`fas_con`='" & Set_String_MySql(txtCodIdTfascon.Text, True) & "',"
-        SQL = SQL & "`quant_fios_tfascon`=" & Set_Double_MySql(txtQuantFiosTfascon.Text) & ","
-        SQL = SQL & "`fases_tfascon`=" & Set_Double_MySql(txtFasesTfascon.Text) & ","
-        SQL = SQL & "`id_tsitati`=" & Set_Double_MySql(txtIdTsitati.Text) & ","
-        SQL = SQL & "`sit_ativ`='" & Set_String_MySql(txtCodIdTsitati.Text, True) & "',"
-        SQL = SQL & "`ds_tsitati`='" & Set_String_MySql(txtDescrTsitati.Text, True) & "',"
-        SQL = SQL & "`id_tuni`=" & Set_Double_MySql(txtIdTuni.Text) & ","
-        SQL = SQL & "`tip_unid`='" & Set_String_MySql(txtCodIdTuni.Text, True) & "',"
-        SQL = SQL & "`unidade_tuni`='" & Set_String_MySql(txtUnidadeTuni.Text, True) & "',"
-        SQL = SQL & "`ds_tuni`='" & Set_String_MySql(txtDescrTuni.Text, True) & "',"
-        SQL = SQL & "`id_tnorope`=" & Set_Double_MySql(txtIdTnorope.Text) & ","
-        SQL = SQL & "`p_n_ope`='" & Set_String_MySql(txtCodIdTnorope.Text, True) & "',"
-        SQL = SQL & "`ds_tnorope`='" & Set_String_MySql(txtDescrTnorope.Text, True) & "',"
-        SQL = SQL & "`id_tcapelfu`=" & Set_Double_MySql(txtIdTcapelfu.Text) & ","
-        SQL = SQL & "`cap_elo`='" & Set_String_MySql(txtCodIdTcapelfu.Text, True) & "',"
-        SQL = SQL & "`ds_tcapelfu`='" & Set_String_MySql(txtDescrTcapelfu.Text, True) & "',"
-        SQL = SQL & "`id_tcor`=" & Set_Double_MySql(txtIdTcor.Text) & ","
-        SQL = SQL & "`cor_nom`='" & Set_String_MySql(txtCodIdTcor.Text, True) & "',"
-        SQL = SQL & "`corr_tcor`='" & Set_String_MySql(txtCorrTcor.Text, True) & "',"
-        SQL = SQL & "`ds_tcor`='" & Set_String_MySql(txtDescrTcor.Text, True) & "',"
-        SQL = SQL & "`tlcd` = " & chkTlcd.Checked & ", "
-        SQL = SQL & "`dat_con`='" & Format(dtpDat_con.Value, "yyyy-MM-dd") & "',"
-        SQL = SQL & "`id_tpos`=" & Set_Double_MySql(txtIdTpos.Text) & ","
-        SQL = SQL & "`pos`='" & Set_String_MySql(txtCodIdTpos.Text, True) & "',"
-        SQL = SQL & "`ds_tpos`='" & Set_String_MySql(txtDescrTpos.Text, True) & "',"
-        SQL = SQL & "`id_untrd`=" & Set_Double_MySql(txtIdUntrd.Text) & ","
-        SQL = SQL & "`uni_tr_d`='" & Set_String_MySql(txtCodIdUntrd.Text, True) & "',"
-        SQL = SQL & "`id_ctmt`=" & Set_Double_MySql(txtIdCtmt.Text) & ","
-        SQL = SQL & "`ctmt`='" & Set_String_MySql(txtCodIdCtmt.Text, True) & "',"
-        SQL = SQL & "`ds_ctmt`='" & Set_String_MySql(txtNomCtmt.Text, True) & "',"
-        SQL = SQL & "`id_untrs`=" & Set_Double_MySql(txtIdUntrs.Text) & ","
-        SQL = SQL & "`uni_tr_s`='" & Set_String_MySql(txtCodIdUntrs.Text, True) & "',"
-        SQL = SQL & "`id_sub`=" & Set_Double_MySql(txtIdSub.Text) & ","
-        SQL = SQL & "`sub`='" & Set_String_MySql(txtCodIdSub.Text, True) & "',"
-        SQL = SQL & "`ds_sub`='" & Set_String_MySql(txtNomSub.Text, True) & "',"
-        SQL = SQL & "`id_conj`=" & Set_Double_MySql(txtIdConj.Text) & ","
-        SQL = SQL & "`conj`='" & Set_String_MySql(txtCodIdConj.Text, True) & "',"
-        SQL = SQL & "`ds_conj`='" & Set_String_MySql(txtNomConj.Text, True) & "',"
-        SQL = SQL & "`sist_inte_conj` = " & chkSistInteConj.Checked & ", "
-        SQL = SQL & "`sist_subt_conj` = " & chkSistSsubtConj.Checked & ", "
-        SQL = SQL & "`mun`=" & Set_Double_MySql(txtMun.Text) & ","
-        SQL = SQL & "`id_tare`=" & Set_Double_MySql(txtIdTare.Text) & ","
-        SQL = SQL & "`are_loc`='" & Set_String_MySql(txtCodIdTare.Text, True) & "',"
-        SQL = SQL & "`ds_tare`='" & Set_String_MySql(txtDescrTare.Text, True) & "',"
-        SQL = SQL & "`descr`='" & Set_String_MySql(txtDescr.Text, True) & "'"
+        Dim valores As New Dictionary(Of String, Object) From {
+            {"cod_id", txtCod_id.Text},
+            {"dist", txtDist.Text},
+            {"pac_1", txtPac_1.Text},
+            {"pac_2", txtPac_2.Text},
+            {"id_tfascon", Numero(txtIdTfascon.Text)},
+            {"fas_con", txtCodIdTfascon.Text},
+            {"quant_fios_tfascon", Numero(txtQuantFiosTfascon.Text)},
+            {"fases_tfascon", Numero(txtFasesTfascon.Text)},
+            {"id_tsitati", Numero(txtIdTsitati.Text)},
+            {"sit_ativ", txtCodIdTsitati.Text},
+            {"ds_tsitati", txtDescrTsitati.Text},
+            {"id_tuni", Numero(txtIdTuni.Text)},
+            {"tip_unid", txtCodIdTuni.Text},
+            {"unidade_tuni", txtUnidadeTuni.Text},
+            {"ds_tuni", txtDescrTuni.Text},
+            {"id_tnorope", Numero(txtIdTnorope.Text)},
+            {"p_n_ope", txtCodIdTnorope.Text},
+            {"ds_tnorope", txtDescrTnorope.Text},
+            {"id_tcapelfu", Numero(txtIdTcapelfu.Text)},
+            {"cap_elo", txtCodIdTcapelfu.Text},
+            {"ds_tcapelfu", txtDescrTcapelfu.Text},
+            {"id_tcor", Numero(txtIdTcor.Text)},
+            {"cor_nom", txtCodIdTcor.Text},
+            {"corr_tcor", txtCorrTcor.Text},
+            {"ds_tcor", txtDescrTcor.Text},
+            {"tlcd", chkTlcd.Checked},
+            {"dat_con", Format(dtpDat_con.Value, "yyyy-MM-dd")},
+            {"id_tpos", Numero(txtIdTpos.Text)},
+            {"pos", txtCodIdTpos.Text},
+            {"ds_tpos", txtDescrTpos.Text},
+            {"id_untrd", Numero(txtIdUntrd.Text)},
+            {"uni_tr_d", txtCodIdUntrd.Text},
+            {"id_ctmt", Numero(txtIdCtmt.Text)},
+            {"ctmt", txtCodIdCtmt.Text},
+            {"ds_ctmt", txtNomCtmt.Text},
+            {"id_untrs", Numero(txtIdUntrs.Text)},
+            {"uni_tr_s", txtCodIdUntrs.Text},
+            {"id_sub", Numero(txtIdSub.Text)},
+            {"sub", txtCodIdSub.Text},
+            {"ds_sub", txtNomSub.Text},
+            {"id_conj", Numero(txtIdConj.Text)},
+            {"conj", txtCodIdConj.Text},
+            {"ds_conj", txtNomConj.Text},
+            {"sist_inte_conj", chkSistInteConj.Checked},
+            {"sist_subt_conj", chkSistSsubtConj.Checked},
+            {"mun", Numero(txtMun.Text)},
+            {"id_tare", Numero(txtIdTare.Text)},
+            {"are_loc", txtCodIdTare.Text},
+            {"ds_tare", txtDescrTare.Text},
+            {"descr", txtDescr.Text}}
+        SQL = SQL & ListaSet(valores)
         If txtId.Text.Length > 0 Then
-            SQL = SQL & " where `id` =" & txtId.Text
+            SQL = SQL & " where `id` = @id"
+            valores.Add("id", Val(txtId.Text))
         End If
 
-        If Execute(SQL, True, True, 0) Then
+        If Execute(SQL, True, True, 0, valores) Then
             If txtId.Text.Length = 0 Then
                 txtId.Text = Get_Last_Insert_ID(tabela, "")
             End If

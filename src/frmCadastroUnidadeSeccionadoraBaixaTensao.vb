@@ -11,7 +11,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
 
     Public Sub LocalizarFasesConexao(ByVal idcodigo As String)
         Dim Rst As New ADODB.Recordset
-        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tfascon` where `cod_id` = '" & EscaparSql(idcodigo) & "'", Rst, True, True) Then
+        If Query_Consult("select * from " & Integracao.BD_Dda_Nss & ".`tfascon` where `cod_id` = @cod_id", Rst, True, True, New Dictionary(Of String, Object) From {{"cod_id", idcodigo}}) Then
             If Rst.RecordCount > 0 Then
                 txtIdTfascon.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTfascon.Text = ValidarCampo(Rst("cod_id"), "")

@@ -158,6 +158,27 @@ Public Class Telas12Tests
         End Try
     End Sub
 
+    ''' <summary>A description with a quote and a backslash is saved and found again (Enter in the code box) exactly as typed.</summary>
+    <Fact>
+    Public Sub Unidade_seccionadora_de_baixa_tensao_descricao_com_aspa_e_barra()
+        Dim tela = Ui.Abrir(Of frmCadastroUnidadeSeccionadoraBaixaTensao)("Unidade Seccionadora de Baixa Tensão")
+        Try
+            For Each c In Caixas(tela).Where(Function(x) x IsNot tela.txtId)
+                c.Text = "7"
+            Next
+            tela.txtCod_id.Text = "T12-BT" : tela.txtDescr.Text = "O'Brien \ 1"
+            tela.btSalvar.PerformClick()
+            Assert.Equal("Registro salvo com sucesso.", Ui.Mensagens.Last())
+            tela.btNovo.PerformClick()
+            tela.txtCod_id.Text = "T12-BT"
+            Tecla(tela.txtCod_id, Keys.Enter)
+            Assert.Equal("O'Brien \ 1", tela.txtDescr.Text)
+        Finally
+            Ui.Fechar(tela)
+            Apagar()
+        End Try
+    End Sub
+
     <Fact>
     Public Sub Unidade_transformadora_de_distribuicao()
         Dados()
