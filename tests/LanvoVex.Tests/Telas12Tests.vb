@@ -210,7 +210,7 @@ Public Class Telas12Tests
         End Try
     End Sub
 
-    ''' <summary>Leaves the optional third busbar, pot_f01 and pot_f02 empty: they are saved as NULL.</summary>
+    ''' <summary>Leaves the optional third busbar, pot_f01 and pot_f02 empty: they are saved as NULL; so is a third busbar cleared by its Limpar.</summary>
     <Fact>
     Public Sub Unidade_transformadora_de_subestacao()
         Dados()
@@ -236,6 +236,11 @@ Public Class Telas12Tests
             Assert.True(tela.chkBanc.Checked)
             Assert.Equal(#5/17/2020#, tela.dtpDat_con.Value.Date)
             Assert.Equal({"7A", "Alocação T12"}, {tela.txtCodIdTalcprd.Text, tela.txtDescrTalcprd.Text})
+            ' A third busbar saved, then cleared by its Limpar and saved again, leaves no id behind.
+            tela.LocalizarBarramento3("T12BAR2") : tela.btSalvar.PerformClick()
+            Assert.NotEqual(DBNull.Value, Ui.Valor("select id_bar_3 from bdgd.untrs where cod_id = 'T12-TS'"))
+            tela.btLimparBarramento3.PerformClick() : tela.btSalvar.PerformClick()
+            Assert.Equal(DBNull.Value, Ui.Valor("select id_bar_3 from bdgd.untrs where cod_id = 'T12-TS'"))
             Excluir(tela, "bdgd.untrs", "T12-TS")
         Finally
             Ui.Fechar(tela)
