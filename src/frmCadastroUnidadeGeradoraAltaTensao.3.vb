@@ -708,103 +708,105 @@ Partial Public Class frmCadastroUnidadeGeradoraAltaTensao
             strSQL = "UPDATE " & Clas_Main.Integracao.BD_Bdgd & ".`" & Me.tabela & "` SET "
         End If
 
-        strSQL = strSQL & "`cod_id` = '" & Set_String_MySql(Me.txtCod_id.Text, True) & "', "
-        strSQL = strSQL & "`id_ponnot_1` = " & Val(Me.txtId_ponnot.Text) & ", "
-        strSQL = strSQL & "`pn_con_1` = '" & Set_String_MySql(Me.txtPn_con.Text, True) & "', "
-        strSQL = strSQL & "`dist` = '" & Set_String_MySql(Me.txtDist.Text, True) & "', "
-        strSQL = strSQL & "`pac` = '" & Set_String_MySql(Me.txtPac.Text, True) & "', "
-        strSQL = strSQL & "`ceg` = '" & Set_String_MySql(Me.txtCeg.Text, True) & "', "
-        strSQL = strSQL & "`id_ctat` = " & Val(Me.txtId_ctat.Text) & ", "
-        strSQL = strSQL & "`ctat` = '" & Set_String_MySql(Me.txtCtat.Text, True) & "', "
-        strSQL = strSQL & "`ds_ctat` = '" & Set_String_MySql(Me.txtDs_ctat.Text, True) & "', "
-        strSQL = strSQL & "`id_sub` = " & Val(Me.txtId_sub.Text) & ", "
-        strSQL = strSQL & "`sub` = '" & Set_String_MySql(Me.txtSub.Text, True) & "', "
-        strSQL = strSQL & "`ds_sub` = '" & Set_String_MySql(Me.txtDs_sub.Text, True) & "', "
-        strSQL = strSQL & "`id_conj` = " & Val(Me.txtId_conj.Text) & ", "
-        strSQL = strSQL & "`conj` = '" & Set_String_MySql(Me.txtConj.Text, True) & "', "
-        strSQL = strSQL & "`ds_conj` = '" & Set_String_MySql(Me.txtDs_conj.Text, True) & "', "
-        strSQL = strSQL & "`mun` = " & Set_Double_MySql(Me.txtMun.Text) & ", "
-        strSQL = strSQL & "`lgrd` = '" & Set_String_MySql(Me.txtLgrd.Text, True) & "', "
-        strSQL = strSQL & "`brr` = '" & Set_String_MySql(Me.txtBrr.Text, True) & "', "
-        strSQL = strSQL & "`cep` = '" & Set_String_MySql(Me.txtCep.Text, True) & "', "
-        strSQL = strSQL & "`id_cnae` = " & Val(Me.txtId_cnae.Text) & ", "
-        strSQL = strSQL & "`cnae` = '" & Set_String_MySql(Me.txtCnae.Text, True) & "', "
-        strSQL = strSQL & "`ds_cnae` = '" & Set_String_MySql(Me.txtDs_cnae.Text, True) & "', "
-        strSQL = strSQL & "`id_tfascon` = " & Val(Me.txtId_tfascon.Text) & ", "
-        strSQL = strSQL & "`fas_con` = '" & Set_String_MySql(Me.txtFas_con.Text, True) & "', "
-        strSQL = strSQL & "`quant_fios_tfascon` = " & Set_Double_MySql(Me.txtQuant_fios_tfascon.Text) & ", "
-        strSQL = strSQL & "`fases_tfascon` = " & Set_Double_MySql(Me.txtFases_tfascon.Text) & ", "
-        strSQL = strSQL & "`id_tgruten` = " & Val(Me.txtId_tgruten.Text) & ", "
-        strSQL = strSQL & "`gru_ten` = '" & Set_String_MySql(Me.txtGru_ten.Text, True) & "', "
-        strSQL = strSQL & "`ds_tgruten` = '" & Set_String_MySql(Me.txtDs_tgruten.Text, True) & "', "
-        strSQL = strSQL & "`id_tten` = " & Val(Me.txtId_tten.Text) & ", "
-        strSQL = strSQL & "`ten_forn` = '" & Set_String_MySql(Me.txtTen_tten.Text, True) & "', "
-        strSQL = strSQL & "`ten_tten` = " & Set_Double_MySql(Me.txtTen_forn.Text) & ", "
-        strSQL = strSQL & "`ds_tten` = '" & Set_String_MySql(Me.txtDs_tten.Text, True) & "', "
-        strSQL = strSQL & "`id_tsitati` = " & Val(Me.txtId_tsitati.Text) & ", "
-        strSQL = strSQL & "`sit_ativ` = '" & Set_String_MySql(Me.txtSit_ativ.Text, True) & "', "
-        strSQL = strSQL & "`ds_tsitati` = '" & Set_String_MySql(Me.txtDs_tsitati.Text, True) & "', "
-        ' btSalvar has rewritten the date box as dd/MM/yyyy.
-        strSQL = strSQL & "`dat_con` = '" & VB.Format(Date.ParseExact(Me.txtDat_con.Text, "dd/MM/yyyy", Nothing), "yyyy-MM-dd") & "', "
-        strSQL = strSQL & "`pot_inst` = " & Set_Double_MySql(Me.txtPot_inst.Text) & ", "
-        strSQL = strSQL & "`pot_cont` = " & Set_Double_MySql(Me.txtPot_cont.Text) & ", "
-        strSQL = strSQL & "`dem_p_01` = " & Set_Double_MySql(Me.txtDem_p_01.Text) & ", "
-        strSQL = strSQL & "`dem_p_02` = " & Set_Double_MySql(Me.txtDem_p_02.Text) & ", "
-        strSQL = strSQL & "`dem_p_03` = " & Set_Double_MySql(Me.txtDem_p_03.Text) & ", "
-        strSQL = strSQL & "`dem_p_04` = " & Set_Double_MySql(Me.txtDem_p_04.Text) & ", "
-        strSQL = strSQL & "`dem_p_05` = " & Set_Double_MySql(Me.txtDem_p_05.Text) & ", "
-        strSQL = strSQL & "`dem_p_06` = " & Set_Double_MySql(Me.txtDem_p_06.Text) & ", "
-        strSQL = strSQL & "`dem_p_07` = " & Set_Double_MySql(Me.txtDem_p_07.Text) & ", "
-        strSQL = strSQL & "`dem_p_08` = " & Set_Double_MySql(Me.txtDem_p_08.Text) & ", "
-        strSQL = strSQL & "`dem_p_09` = " & Set_Double_MySql(Me.txtDem_p_09.Text) & ", "
-        strSQL = strSQL & "`dem_p_10` = " & Set_Double_MySql(Me.txtDem_p_10.Text) & ", "
-        strSQL = strSQL & "`dem_p_11` = " & Set_Double_MySql(Me.txtDem_p_11.Text) & ", "
-        strSQL = strSQL & "`dem_p_12` = " & Set_Double_MySql(Me.txtDem_p_12.Text) & ", "
-        strSQL = strSQL & "`dem_f_01` = " & Set_Double_MySql(Me.txtDem_f_01.Text) & ", "
-        strSQL = strSQL & "`dem_f_02` = " & Set_Double_MySql(Me.txtDem_f_02.Text) & ", "
-        strSQL = strSQL & "`dem_f_03` = " & Set_Double_MySql(Me.txtDem_f_03.Text) & ", "
-        strSQL = strSQL & "`dem_f_04` = " & Set_Double_MySql(Me.txtDem_f_04.Text) & ", "
-        strSQL = strSQL & "`dem_f_05` = " & Set_Double_MySql(Me.txtDem_f_05.Text) & ", "
-        strSQL = strSQL & "`dem_f_06` = " & Set_Double_MySql(Me.txtDem_f_06.Text) & ", "
-        strSQL = strSQL & "`dem_f_07` = " & Set_Double_MySql(Me.txtDem_f_07.Text) & ", "
-        strSQL = strSQL & "`dem_f_08` = " & Set_Double_MySql(Me.txtDem_f_08.Text) & ", "
-        strSQL = strSQL & "`dem_f_09` = " & Set_Double_MySql(Me.txtDem_f_09.Text) & ", "
-        strSQL = strSQL & "`dem_f_10` = " & Set_Double_MySql(Me.txtDem_f_10.Text) & ", "
-        strSQL = strSQL & "`dem_f_11` = " & Set_Double_MySql(Me.txtDem_f_11.Text) & ", "
-        strSQL = strSQL & "`dem_f_12` = " & Set_Double_MySql(Me.txtDem_f_12.Text) & ", "
-        strSQL = strSQL & "`ene_p_01` = " & Set_Double_MySql(Me.txtEne_p_01.Text) & ", "
-        strSQL = strSQL & "`ene_p_02` = " & Set_Double_MySql(Me.txtEne_p_02.Text) & ", "
-        strSQL = strSQL & "`ene_p_03` = " & Set_Double_MySql(Me.txtEne_p_03.Text) & ", "
-        strSQL = strSQL & "`ene_p_04` = " & Set_Double_MySql(Me.txtEne_p_04.Text) & ", "
-        strSQL = strSQL & "`ene_p_05` = " & Set_Double_MySql(Me.txtEne_p_05.Text) & ", "
-        strSQL = strSQL & "`ene_p_06` = " & Set_Double_MySql(Me.txtEne_p_06.Text) & ", "
-        strSQL = strSQL & "`ene_p_07` = " & Set_Double_MySql(Me.txtEne_p_07.Text) & ", "
-        strSQL = strSQL & "`ene_p_08` = " & Set_Double_MySql(Me.txtEne_p_08.Text) & ", "
-        strSQL = strSQL & "`ene_p_09` = " & Set_Double_MySql(Me.txtEne_p_09.Text) & ", "
-        strSQL = strSQL & "`ene_p_10` = " & Set_Double_MySql(Me.txtEne_p_10.Text) & ", "
-        strSQL = strSQL & "`ene_p_11` = " & Set_Double_MySql(Me.txtEne_p_11.Text) & ", "
-        strSQL = strSQL & "`ene_p_12` = " & Set_Double_MySql(Me.txtEne_p_12.Text) & ", "
-        strSQL = strSQL & "`ene_f_01` = " & Set_Double_MySql(Me.txtEne_f_01.Text) & ", "
-        strSQL = strSQL & "`ene_f_02` = " & Set_Double_MySql(Me.txtEne_f_02.Text) & ", "
-        strSQL = strSQL & "`ene_f_03` = " & Set_Double_MySql(Me.txtEne_f_03.Text) & ", "
-        strSQL = strSQL & "`ene_f_04` = " & Set_Double_MySql(Me.txtEne_f_04.Text) & ", "
-        strSQL = strSQL & "`ene_f_05` = " & Set_Double_MySql(Me.txtEne_f_05.Text) & ", "
-        strSQL = strSQL & "`ene_f_06` = " & Set_Double_MySql(Me.txtEne_f_06.Text) & ", "
-        strSQL = strSQL & "`ene_f_07` = " & Set_Double_MySql(Me.txtEne_f_07.Text) & ", "
-        strSQL = strSQL & "`ene_f_08` = " & Set_Double_MySql(Me.txtEne_f_08.Text) & ", "
-        strSQL = strSQL & "`ene_f_09` = " & Set_Double_MySql(Me.txtEne_f_09.Text) & ", "
-        strSQL = strSQL & "`ene_f_10` = " & Set_Double_MySql(Me.txtEne_f_10.Text) & ", "
-        strSQL = strSQL & "`ene_f_11` = " & Set_Double_MySql(Me.txtEne_f_11.Text) & ", "
-        strSQL = strSQL & "`ene_f_12` = " & Set_Double_MySql(Me.txtEne_f_12.Text) & ", "
-        strSQL = strSQL & "`dic` = " & Set_Double_MySql(Me.txtDic.Text) & ", "
-        strSQL = strSQL & "`fic` = " & Set_Double_MySql(Me.txtFic.Text) & ", "
-        strSQL = strSQL & "`descr` = '" & Set_String_MySql(Me.txtDescr.Text, True) & "' "
+        Dim valores As New Dictionary(Of String, Object) From {
+            {"cod_id", Me.txtCod_id.Text},
+            {"id_ponnot_1", Val(Me.txtId_ponnot.Text)},
+            {"pn_con_1", Me.txtPn_con.Text},
+            {"dist", Me.txtDist.Text},
+            {"pac", Me.txtPac.Text},
+            {"ceg", Me.txtCeg.Text},
+            {"id_ctat", Val(Me.txtId_ctat.Text)},
+            {"ctat", Me.txtCtat.Text},
+            {"ds_ctat", Me.txtDs_ctat.Text},
+            {"id_sub", Val(Me.txtId_sub.Text)},
+            {"sub", Me.txtSub.Text},
+            {"ds_sub", Me.txtDs_sub.Text},
+            {"id_conj", Val(Me.txtId_conj.Text)},
+            {"conj", Me.txtConj.Text},
+            {"ds_conj", Me.txtDs_conj.Text},
+            {"mun", Numero(Me.txtMun.Text)},
+            {"lgrd", Me.txtLgrd.Text},
+            {"brr", Me.txtBrr.Text},
+            {"cep", Me.txtCep.Text},
+            {"id_cnae", Val(Me.txtId_cnae.Text)},
+            {"cnae", Me.txtCnae.Text},
+            {"ds_cnae", Me.txtDs_cnae.Text},
+            {"id_tfascon", Val(Me.txtId_tfascon.Text)},
+            {"fas_con", Me.txtFas_con.Text},
+            {"quant_fios_tfascon", Numero(Me.txtQuant_fios_tfascon.Text)},
+            {"fases_tfascon", Numero(Me.txtFases_tfascon.Text)},
+            {"id_tgruten", Val(Me.txtId_tgruten.Text)},
+            {"gru_ten", Me.txtGru_ten.Text},
+            {"ds_tgruten", Me.txtDs_tgruten.Text},
+            {"id_tten", Val(Me.txtId_tten.Text)},
+            {"ten_forn", Me.txtTen_tten.Text},
+            {"ten_tten", Numero(Me.txtTen_forn.Text)},
+            {"ds_tten", Me.txtDs_tten.Text},
+            {"id_tsitati", Val(Me.txtId_tsitati.Text)},
+            {"sit_ativ", Me.txtSit_ativ.Text},
+            {"ds_tsitati", Me.txtDs_tsitati.Text},
+            {"dat_con", Date.ParseExact(Me.txtDat_con.Text, "dd/MM/yyyy", Nothing)}, ' btSalvar has rewritten the date box as dd/MM/yyyy.
+            {"pot_inst", Numero(Me.txtPot_inst.Text)},
+            {"pot_cont", Numero(Me.txtPot_cont.Text)},
+            {"dem_p_01", Numero(Me.txtDem_p_01.Text)},
+            {"dem_p_02", Numero(Me.txtDem_p_02.Text)},
+            {"dem_p_03", Numero(Me.txtDem_p_03.Text)},
+            {"dem_p_04", Numero(Me.txtDem_p_04.Text)},
+            {"dem_p_05", Numero(Me.txtDem_p_05.Text)},
+            {"dem_p_06", Numero(Me.txtDem_p_06.Text)},
+            {"dem_p_07", Numero(Me.txtDem_p_07.Text)},
+            {"dem_p_08", Numero(Me.txtDem_p_08.Text)},
+            {"dem_p_09", Numero(Me.txtDem_p_09.Text)},
+            {"dem_p_10", Numero(Me.txtDem_p_10.Text)},
+            {"dem_p_11", Numero(Me.txtDem_p_11.Text)},
+            {"dem_p_12", Numero(Me.txtDem_p_12.Text)},
+            {"dem_f_01", Numero(Me.txtDem_f_01.Text)},
+            {"dem_f_02", Numero(Me.txtDem_f_02.Text)},
+            {"dem_f_03", Numero(Me.txtDem_f_03.Text)},
+            {"dem_f_04", Numero(Me.txtDem_f_04.Text)},
+            {"dem_f_05", Numero(Me.txtDem_f_05.Text)},
+            {"dem_f_06", Numero(Me.txtDem_f_06.Text)},
+            {"dem_f_07", Numero(Me.txtDem_f_07.Text)},
+            {"dem_f_08", Numero(Me.txtDem_f_08.Text)},
+            {"dem_f_09", Numero(Me.txtDem_f_09.Text)},
+            {"dem_f_10", Numero(Me.txtDem_f_10.Text)},
+            {"dem_f_11", Numero(Me.txtDem_f_11.Text)},
+            {"dem_f_12", Numero(Me.txtDem_f_12.Text)},
+            {"ene_p_01", Numero(Me.txtEne_p_01.Text)},
+            {"ene_p_02", Numero(Me.txtEne_p_02.Text)},
+            {"ene_p_03", Numero(Me.txtEne_p_03.Text)},
+            {"ene_p_04", Numero(Me.txtEne_p_04.Text)},
+            {"ene_p_05", Numero(Me.txtEne_p_05.Text)},
+            {"ene_p_06", Numero(Me.txtEne_p_06.Text)},
+            {"ene_p_07", Numero(Me.txtEne_p_07.Text)},
+            {"ene_p_08", Numero(Me.txtEne_p_08.Text)},
+            {"ene_p_09", Numero(Me.txtEne_p_09.Text)},
+            {"ene_p_10", Numero(Me.txtEne_p_10.Text)},
+            {"ene_p_11", Numero(Me.txtEne_p_11.Text)},
+            {"ene_p_12", Numero(Me.txtEne_p_12.Text)},
+            {"ene_f_01", Numero(Me.txtEne_f_01.Text)},
+            {"ene_f_02", Numero(Me.txtEne_f_02.Text)},
+            {"ene_f_03", Numero(Me.txtEne_f_03.Text)},
+            {"ene_f_04", Numero(Me.txtEne_f_04.Text)},
+            {"ene_f_05", Numero(Me.txtEne_f_05.Text)},
+            {"ene_f_06", Numero(Me.txtEne_f_06.Text)},
+            {"ene_f_07", Numero(Me.txtEne_f_07.Text)},
+            {"ene_f_08", Numero(Me.txtEne_f_08.Text)},
+            {"ene_f_09", Numero(Me.txtEne_f_09.Text)},
+            {"ene_f_10", Numero(Me.txtEne_f_10.Text)},
+            {"ene_f_11", Numero(Me.txtEne_f_11.Text)},
+            {"ene_f_12", Numero(Me.txtEne_f_12.Text)},
+            {"dic", Numero(Me.txtDic.Text)},
+            {"fic", Numero(Me.txtFic.Text)},
+            {"descr", Me.txtDescr.Text}}
+        strSQL = strSQL & ListaSet(valores) & " "
 
         If Not bolNovo Then
-        strSQL = strSQL & "WHERE `id` = " & CLng(Val(Me.txtId.Text))
+        strSQL = strSQL & "WHERE `id` = @id"
+        valores.Add("id", CLng(Val(Me.txtId.Text)))
         End If
 
-        If Clas_MySQL.Execute(strSQL, True, True, 0) Then
+        If Clas_MySQL.Execute(strSQL, True, True, 0, valores) Then
             If bolNovo Then
                 Me.txtId.Text = VB.Format(Get_Last_Insert_ID(Me.tabela, ""), "00000")
             End If

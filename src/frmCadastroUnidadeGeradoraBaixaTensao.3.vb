@@ -556,71 +556,73 @@ Partial Public Class frmCadastroUnidadeGeradoraBaixaTensao
             sql = "UPDATE " & Clas_Main.Integracao.BD_Bdgd & ".`" & tabela & "` SET "
         End If
 
-        sql += "`cod_id` = '" & Set_String_MySql(txtCod_id.Text, True) & "', "
-        sql += "`id_ponnot_1` = " & Val(txtId_ponnot.Text) & ", "
-        sql += "`pn_con_1` = '" & Set_String_MySql(txtPn_con.Text, True) & "', "
-        sql += "`dist` = '" & Set_String_MySql(txtDist.Text, True) & "', "
-        sql += "`pac` = '" & Set_String_MySql(txtPac.Text, True) & "', "
-        sql += "`ceg` = '" & Set_String_MySql(txtCeg.Text, True) & "', "
-        sql += "`id_untrd` = " & Val(txtId_untrd.Text) & ", "
-        sql += "`uni_tr_d` = '" & Set_String_MySql(txtUni_tr_d.Text, True) & "', "
-        sql += "`id_ctmt` = " & Val(txtId_ctmt.Text) & ", "
-        sql += "`ctmt` = '" & Set_String_MySql(txtCtmt.Text, True) & "', "
-        sql += "`ds_ctmt` = '" & Set_String_MySql(txtDs_ctmt.Text, True) & "', "
-        sql += "`id_untrs` = " & Val(txtId_untrs.Text) & ", "
-        sql += "`uni_tr_s` = '" & Set_String_MySql(txtUni_tr_s.Text, True) & "', "
-        sql += "`id_sub` = " & Val(txtId_sub.Text) & ", "
-        sql += "`sub` = '" & Set_String_MySql(txtSub.Text, True) & "', "
-        sql += "`ds_sub` = '" & Set_String_MySql(txtDs_sub.Text, True) & "', "
-        sql += "`id_conj` = " & Val(txtId_conj.Text) & ", "
-        sql += "`conj` = '" & Set_String_MySql(txtConj.Text, True) & "', "
-        sql += "`ds_conj` = '" & Set_String_MySql(txtDs_conj.Text, True) & "', "
-        sql += "`mun` = " & Set_Double_MySql(txtMun.Text) & ", "
-        sql += "`lgrd` = '" & Set_String_MySql(txtLgrd.Text, True) & "', "
-        sql += "`brr` = '" & Set_String_MySql(txtBrr.Text, True) & "', "
-        sql += "`cep` = '" & Set_String_MySql(txtCep.Text, True) & "', "
-        sql += "`id_cnae` = " & Val(txtId_cnae.Text) & ", "
-        sql += "`cnae` = '" & Set_String_MySql(txtCnae.Text, True) & "', "
-        sql += "`ds_cnae` = '" & Set_String_MySql(txtDs_cnae.Text, True) & "', "
-        sql += "`id_tfascon` = " & Val(txtId_tfascon.Text) & ", "
-        sql += "`fas_con` = '" & Set_String_MySql(txtFas_con.Text, True) & "', "
-        sql += "`quant_fios_tfascon` = " & Set_Double_MySql(txtQuant_fios_tfascon.Text) & ", "
-        sql += "`fases_tfascon` = " & Set_Double_MySql(txtFases_tfascon.Text) & ", "
-        sql += "`id_tgruten` = " & Val(txtId_tgruten.Text) & ", "
-        sql += "`gru_ten` = '" & Set_String_MySql(txtGru_ten.Text, True) & "', "
-        sql += "`ds_tgruten` = '" & Set_String_MySql(txtDs_tgruten.Text, True) & "', "
-        sql += "`id_tten` = " & Val(txtId_tten.Text) & ", "
-        sql += "`ten_forn` = '" & Set_String_MySql(txtTen_tten.Text, True) & "', "
-        sql += "`ten_tten` = " & Set_Double_MySql(txtTen_forn.Text) & ", "
-        sql += "`ds_tten` = '" & Set_String_MySql(txtDs_tten.Text, True) & "', "
-        sql += "`id_tsitati` = " & Val(txtId_tsitati.Text) & ", "
-        sql += "`sit_ativ` = '" & Set_String_MySql(txtSit_ativ.Text, True) & "', "
-        sql += "`ds_tsitati` = '" & Set_String_MySql(txtDs_tsitati.Text, True) & "', "
-        ' btSalvar has rewritten the date box as dd/MM/yyyy.
-        sql += "`dat_con` = '" & Format(Date.ParseExact(txtDat_con.Text, "dd/MM/yyyy", Nothing), "yyyy-MM-dd") & "', "
-        sql += "`pot_inst` = " & Set_Double_MySql(txtPot_inst.Text) & ", "
-        sql += "`pot_cont` = " & Set_Double_MySql(txtPot_cont.Text) & ", "
-        sql += "`ene_01` = " & Set_Double_MySql(txtEne_01.Text) & ", "
-        sql += "`ene_02` = " & Set_Double_MySql(txtEne_02.Text) & ", "
-        sql += "`ene_03` = " & Set_Double_MySql(txtEne_03.Text) & ", "
-        sql += "`ene_04` = " & Set_Double_MySql(txtEne_04.Text) & ", "
-        sql += "`ene_05` = " & Set_Double_MySql(txtEne_05.Text) & ", "
-        sql += "`ene_06` = " & Set_Double_MySql(txtEne_06.Text) & ", "
-        sql += "`ene_07` = " & Set_Double_MySql(txtEne_07.Text) & ", "
-        sql += "`ene_08` = " & Set_Double_MySql(txtEne_08.Text) & ", "
-        sql += "`ene_09` = " & Set_Double_MySql(txtEne_09.Text) & ", "
-        sql += "`ene_10` = " & Set_Double_MySql(txtEne_10.Text) & ", "
-        sql += "`ene_11` = " & Set_Double_MySql(txtEne_11.Text) & ", "
-        sql += "`ene_12` = " & Set_Double_MySql(txtEne_12.Text) & ", "
-        sql += "`dic` = " & Set_Double_MySql(txtDic.Text) & ", "
-        sql += "`fic` = " & Set_Double_MySql(txtFic.Text) & ", "
-        sql += "`descr` = '" & Set_String_MySql(txtDescr.Text, True) & "' "
+        Dim valores As New Dictionary(Of String, Object) From {
+            {"cod_id", txtCod_id.Text},
+            {"id_ponnot_1", Val(txtId_ponnot.Text)},
+            {"pn_con_1", txtPn_con.Text},
+            {"dist", txtDist.Text},
+            {"pac", txtPac.Text},
+            {"ceg", txtCeg.Text},
+            {"id_untrd", Val(txtId_untrd.Text)},
+            {"uni_tr_d", txtUni_tr_d.Text},
+            {"id_ctmt", Val(txtId_ctmt.Text)},
+            {"ctmt", txtCtmt.Text},
+            {"ds_ctmt", txtDs_ctmt.Text},
+            {"id_untrs", Val(txtId_untrs.Text)},
+            {"uni_tr_s", txtUni_tr_s.Text},
+            {"id_sub", Val(txtId_sub.Text)},
+            {"sub", txtSub.Text},
+            {"ds_sub", txtDs_sub.Text},
+            {"id_conj", Val(txtId_conj.Text)},
+            {"conj", txtConj.Text},
+            {"ds_conj", txtDs_conj.Text},
+            {"mun", Numero(txtMun.Text)},
+            {"lgrd", txtLgrd.Text},
+            {"brr", txtBrr.Text},
+            {"cep", txtCep.Text},
+            {"id_cnae", Val(txtId_cnae.Text)},
+            {"cnae", txtCnae.Text},
+            {"ds_cnae", txtDs_cnae.Text},
+            {"id_tfascon", Val(txtId_tfascon.Text)},
+            {"fas_con", txtFas_con.Text},
+            {"quant_fios_tfascon", Numero(txtQuant_fios_tfascon.Text)},
+            {"fases_tfascon", Numero(txtFases_tfascon.Text)},
+            {"id_tgruten", Val(txtId_tgruten.Text)},
+            {"gru_ten", txtGru_ten.Text},
+            {"ds_tgruten", txtDs_tgruten.Text},
+            {"id_tten", Val(txtId_tten.Text)},
+            {"ten_forn", txtTen_tten.Text},
+            {"ten_tten", Numero(txtTen_forn.Text)},
+            {"ds_tten", txtDs_tten.Text},
+            {"id_tsitati", Val(txtId_tsitati.Text)},
+            {"sit_ativ", txtSit_ativ.Text},
+            {"ds_tsitati", txtDs_tsitati.Text},
+            {"dat_con", Date.ParseExact(txtDat_con.Text, "dd/MM/yyyy", Nothing)}, ' btSalvar has rewritten the date box as dd/MM/yyyy.
+            {"pot_inst", Numero(txtPot_inst.Text)},
+            {"pot_cont", Numero(txtPot_cont.Text)},
+            {"ene_01", Numero(txtEne_01.Text)},
+            {"ene_02", Numero(txtEne_02.Text)},
+            {"ene_03", Numero(txtEne_03.Text)},
+            {"ene_04", Numero(txtEne_04.Text)},
+            {"ene_05", Numero(txtEne_05.Text)},
+            {"ene_06", Numero(txtEne_06.Text)},
+            {"ene_07", Numero(txtEne_07.Text)},
+            {"ene_08", Numero(txtEne_08.Text)},
+            {"ene_09", Numero(txtEne_09.Text)},
+            {"ene_10", Numero(txtEne_10.Text)},
+            {"ene_11", Numero(txtEne_11.Text)},
+            {"ene_12", Numero(txtEne_12.Text)},
+            {"dic", Numero(txtDic.Text)},
+            {"fic", Numero(txtFic.Text)},
+            {"descr", txtDescr.Text}}
+        sql += ListaSet(valores) & " "
 
         If Not novo Then
-        sql += "WHERE `id` = " & CLng(Val(txtId.Text))
+        sql += "WHERE `id` = @id"
+        valores.Add("id", CLng(Val(txtId.Text)))
         End If
 
-        If Clas_MySQL.Execute(sql, True, True, 0) Then
+        If Clas_MySQL.Execute(sql, True, True, 0, valores) Then
             If novo Then
                 txtId.Text = Format(Get_Last_Insert_ID(tabela, ""), "00000")
             End If
