@@ -60,11 +60,12 @@ Public Class Clas_Main
         Return lista
     End Function
 
-    ''' <summary>KeyPress filter: digits, one decimal separator and, when allowed, a leading minus.</summary>
+    ''' <summary>KeyPress filter: digits, one decimal separator of the program's culture and, when allowed, a leading minus.</summary>
     Public Shared Sub SomenteDouble(ByRef Tecla As Char, Caixa As Object, Optional Negativo As Boolean = False)
         Dim texto As String = CStr(Caixa.Text)
         If Char.IsControl(Tecla) OrElse Char.IsDigit(Tecla) Then Return
-        If (Tecla = ","c OrElse Tecla = "."c) AndAlso texto.IndexOfAny({","c, "."c}) < 0 Then Return
+        Dim separador As String = System.Globalization.CultureInfo.CurrentCulture.NumberFormat.NumberDecimalSeparator
+        If Tecla = separador AndAlso Not texto.Contains(separador) Then Return
         If Negativo AndAlso Tecla = "-"c AndAlso Caixa.SelectionStart = 0 AndAlso Not texto.Contains("-") Then Return
         Tecla = Nothing
     End Sub

@@ -196,6 +196,9 @@ Public Class Telas10Tests
                 For Each c In Caixas(tela).Where(Function(x) x.Name Like "txt*_##" OrElse {"txtCar_inst", "txtDic", "txtFic"}.Contains(x.Name))
                     Assert.Equal(ChrW(0), Digitar(c, "a"c))
                     Assert.Equal("5"c, Digitar(c, "5"c))
+                    c.Text = ""
+                    Assert.Equal(ChrW(0), Digitar(c, "."c))
+                    Assert.Equal(","c, Digitar(c, ","c))
                 Next
                 Assert.Equal(ChrW(0), Digitar(Caixa(tela, "txtMun"), ","c))
             Finally
