@@ -16,7 +16,8 @@ Public Class frmCadastroBay
 
     ''' <summary>
     ''' The method name is passed as a string to PesquisarSubgrupo1, so a rename must be made in
-    ''' both places. When no row matches, the fields keep their current values.
+    ''' both places. When no row matches, the id and description are cleared and only the typed
+    ''' code remains.
     ''' </summary>
     Public Sub LocalizarSubgrupo(idCodigo As String)
         Dim SQL As String
@@ -32,6 +33,9 @@ Public Class frmCadastroBay
                 txtIdTsubgrp.Text = Clas_Main.Set_String_MySql(mrs.Fields("id").Value, False)
                 txtCodIdTsubgrp.Text = Clas_Main.ValidarCampo(mrs.Fields("cod_id"), "")
                 txtDescrTsubgrp.Text = Clas_Main.ValidarCampo(mrs.Fields("descr"), "")
+            Else
+                txtIdTsubgrp.Clear()
+                txtDescrTsubgrp.Clear()
             End If
         End If
     End Sub
@@ -51,6 +55,9 @@ Public Class frmCadastroBay
                 txtCodIdTpos.Text = Clas_Main.ValidarCampo(mrs.Fields("cod_id"), "")
                 txtDescrTpos.Text = Clas_Main.ValidarCampo(mrs.Fields("descr"), "")
 
+            Else
+                txtIdTpos.Clear()
+                txtDescrTpos.Clear()
             End If
         End If
     End Sub
@@ -69,6 +76,9 @@ Public Class frmCadastroBay
                 txtIdSub.Text = Clas_Main.Set_String_MySql(mrs.Fields("id").Value, False)
                 txtCodIdSub.Text = Clas_Main.ValidarCampo(mrs.Fields("cod_id"), "")
                 txtNomSub.Text = Clas_Main.ValidarCampo(mrs.Fields("nom"), "")
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
     End Sub
@@ -207,18 +217,21 @@ Public Class frmCadastroBay
     End Sub
 
     Private Sub btLimparSubgrupo_Click(sender As Object, e As EventArgs) Handles btLimparSubgrupo.Click
+        txtIdTsubgrp.Clear()
         txtCodIdTsubgrp.Clear()
         txtDescrTsubgrp.Clear()
         txtCodIdTsubgrp.Focus()
     End Sub
 
     Private Sub btLimparPosse_Click(sender As Object, e As EventArgs) Handles btLimparPosse.Click
+        txtIdTpos.Clear()
         txtCodIdTpos.Clear()
         txtDescrTpos.Clear()
         txtCodIdTpos.Focus()
     End Sub
 
     Private Sub btLimparSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparSubestacao.Click
+        txtIdSub.Clear()
         txtCodIdSub.Clear()
         txtNomSub.Clear()
         txtCodIdSub.Focus()
