@@ -94,10 +94,10 @@ Public Class frmCadastroCnae
         cSql &= "`descricao` = '" & Clas_Main.Set_String_MySql(txtDescricaoCnae.Text, True) & "', "
         cSql &= "`situacao` = '" & IIf(chkAtivo.Checked = True, "Ativo", "Inativo") & "', "
 
-        ' Pad to eight characters with zeros so every Mid call below always has characters to
-        ' read; for example "0111301" becomes "01113010", giving section "0", division "11", group
-        ' "1", class "30", subclass "10".
-        CodigoCnae = txtCodigoCnae.Text.PadRight(8, "0"c)
+        ' Pad to eight characters with leading zeros so every Mid call below always has characters
+        ' to read; for example "0111301" becomes "00111301", giving section "0", division "01",
+        ' group "1", class "13", subclass "01".
+        CodigoCnae = txtCodigoCnae.Text.PadLeft(8, "0"c)
 
         cSql &= "`secao` = '" & Clas_Main.Set_String_MySql(Microsoft.VisualBasic.Left(CodigoCnae, 1), True) & "', "
         cSql &= "`divisao` = '" & Clas_Main.Set_String_MySql(Mid(CodigoCnae, 2, 2), True) & "', "
