@@ -34,6 +34,9 @@ Public Class frmCadastroEquipCompReativo
                 txtIdSub.Text = Set_String_MySql(CStr(Db_Rst.Fields("id").Value), False)
                 txtCodIdSub.Text = CStr(ValidarCampo(Db_Rst.Fields("cod_id"), ""))
                 txtNomSub.Text = CStr(ValidarCampo(Db_Rst.Fields("nom"), ""))
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
 
@@ -56,6 +59,9 @@ Public Class frmCadastroEquipCompReativo
                 txtIdTsitcont.Text = Set_String_MySql(CStr(Db_Rst.Fields("id").Value), False)
                 txtCodIdTsitcont.Text = CStr(ValidarCampo(Db_Rst.Fields("cod_id"), ""))
                 txtDescrTsitcont.Text = CStr(ValidarCampo(Db_Rst.Fields("descr"), ""))
+            Else
+                txtIdTsitcont.Clear()
+                txtDescrTsitcont.Clear()
             End If
         End If
 
@@ -187,6 +193,14 @@ Public Class frmCadastroEquipCompReativo
 
         Else
 
+            'Buscar os ids quando o código foi digitado sem a pesquisa.
+            If txtIdSub.Text.Length = 0 Then LocalizarSubestacao(txtCodIdSub.Text)
+            If txtIdTsitcont.Text.Length = 0 Then LocalizarSituacaoContabil(txtCodIdTsitcont.Text)
+            If txtIdSub.Text.Length = 0 OrElse txtIdTsitcont.Text.Length = 0 Then
+                MsgBox("Subestação ou situação contábil não encontrada.", MsgBoxStyle.Exclamation, "Atenção")
+                Exit Sub
+            End If
+
             'Preparar o comando SQL
             Dim SQLString As String = "insert into " & Integracao.BD_Bdgd & ".`" & tabela & "` set "
 
@@ -245,12 +259,14 @@ Public Class frmCadastroEquipCompReativo
     End Sub 'Realizar a inclusão no banco.
 
     Private Sub btLimparSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparSubestacao.Click
+        txtIdSub.Clear()
         txtCodIdSub.Clear()
         txtNomSub.Clear()
         txtCodIdSub.Focus()
     End Sub
 
     Private Sub btLimparSituacaoContabil_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoContabil.Click
+        txtIdTsitcont.Clear()
         txtCodIdTsitcont.Clear()
         txtDescrTsitcont.Clear()
         txtCodIdTsitcont.Focus()
