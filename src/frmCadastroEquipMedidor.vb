@@ -27,7 +27,7 @@ Public Class frmCadastroEquipMedidor
         Dim Rst As New ADODB.Recordset
 
         If Query_Consult(Sql, Rst) Then
-            ' With no match the fields keep their previous values.
+            ' With no match the id and descriptive fields are cleared; the typed code stays.
             If Rst.RecordCount > 0 Then
                 ' The reference row id goes into a hidden box. Salvar writes it as id_tuni next to
                 ' the copied code and descriptions.
@@ -35,6 +35,10 @@ Public Class frmCadastroEquipMedidor
                 txtCodIdTuni.Text = ValidarCampo(Rst.Fields("cod_id"))
                 txtUnidadeTuni.Text = ValidarCampo(Rst.Fields("unidade"))
                 txtDescrTuni.Text = ValidarCampo(Rst.Fields("descr"))
+            Else
+                txtIdTuni.Clear()
+                txtUnidadeTuni.Clear()
+                txtDescrTuni.Clear()
             End If
         End If
     End Sub
@@ -53,6 +57,10 @@ Public Class frmCadastroEquipMedidor
                 txtCodIdTfascon.Text = ValidarCampo(Rst.Fields("cod_id"))
                 txtQuant_fiosTfascon.Text = ValidarCampo(Rst.Fields("quant_fios"))
                 txtFasesTfascon.Text = ValidarCampo(Rst.Fields("fases"))
+            Else
+                txtIdTfascon.Clear()
+                txtQuant_fiosTfascon.Clear()
+                txtFasesTfascon.Clear()
             End If
         End If
     End Sub
@@ -70,6 +78,9 @@ Public Class frmCadastroEquipMedidor
                 txtIdTsitcont.Text = Set_String_MySql(Rst.Fields("id").Value)
                 txtCodIdTsitcont.Text = ValidarCampo(Rst.Fields("cod_id"))
                 txtDescrTsitcont.Text = ValidarCampo(Rst.Fields("descr"))
+            Else
+                txtIdTsitcont.Clear()
+                txtDescrTsitcont.Clear()
             End If
         End If
     End Sub
@@ -238,6 +249,7 @@ Public Class frmCadastroEquipMedidor
     End Sub
 
     Private Sub btLimparTipoUnidade_Click(sender As Object, e As EventArgs) Handles btLimparTipoUnidade.Click
+        txtIdTuni.Clear()
         txtCodIdTuni.Clear()
         txtUnidadeTuni.Clear()
         txtDescrTuni.Clear()
@@ -245,6 +257,7 @@ Public Class frmCadastroEquipMedidor
     End Sub
 
     Private Sub btLimparFasesConexao_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao.Click
+        txtIdTfascon.Clear()
         txtCodIdTfascon.Clear()
         txtQuant_fiosTfascon.Clear()
         txtFasesTfascon.Clear()
@@ -252,6 +265,7 @@ Public Class frmCadastroEquipMedidor
     End Sub
 
     Private Sub btLimparSituacaoContabil_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoContabil.Click
+        txtIdTsitcont.Clear()
         txtCodIdTsitcont.Clear()
         txtDescrTsitcont.Clear()
         txtCodIdTsitcont.Focus()
