@@ -33,33 +33,34 @@ Partial Public Class frmCadastroEquipRegulador
             sql &= "`dist`='" & Clas_Main.Set_String_MySql(txtDist.Text, True) & "',"
             sql &= "`pac_1`='" & Clas_Main.Set_String_MySql(txtPac_1.Text, True) & "',"
             sql &= "`pac_2`='" & Clas_Main.Set_String_MySql(txtPac_2.Text, True) & "',"
-            ' CDbl raises an exception on empty or non-numeric text. The hidden id fields and the
-            ' other converted fields must already hold a number when Save is pressed. CDbl follows
-            ' the current culture, so under a comma-decimal culture "1,5" becomes 1.5.
-            sql &= "`id_tpotaprt`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTpotaprt.Text)) & ","
+            ' CDbl raises an exception on empty or non-numeric text, so the converted fields must
+            ' already hold a number when Save is pressed; the lookup-filled ids and details go to
+            ' Set_Double_MySql as text, and an empty one is saved as NULL. CDbl follows the current
+            ' culture, so under a comma-decimal culture "1,5" becomes 1.5.
+            sql &= "`id_tpotaprt`=" & Clas_Main.Set_Double_MySql(txtIdTpotaprt.Text) & ","
             sql &= "`pot_nom`='" & Clas_Main.Set_String_MySql(txtCodIdTpotaprt.Text, True) & "',"
-            sql &= "`pot_tpotaprt`=" & Clas_Main.Set_Double_MySql(CDbl(txtPotTpotaprt.Text)) & ","
+            sql &= "`pot_tpotaprt`=" & Clas_Main.Set_Double_MySql(txtPotTpotaprt.Text) & ","
             sql &= "`ds_tpotaprt`='" & Clas_Main.Set_String_MySql(txtDescrTpotaprt.Text, True) & "',"
-            sql &= "`id_tregu`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTregu.Text)) & ","
+            sql &= "`id_tregu`=" & Clas_Main.Set_Double_MySql(txtIdTregu.Text) & ","
             sql &= "`tip_regu`='" & Clas_Main.Set_String_MySql(txtCodIdTregu.Text, True) & "',"
             sql &= "`ds_tregu`='" & Clas_Main.Set_String_MySql(txtDescrTregu.Text, True) & "',"
             sql &= "`Ten_reg`=" & Clas_Main.Set_Double_MySql(CDbl(txtTen_reg.Text)) & ","
-            sql &= "`id_tfascon_p`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTfascon_p.Text)) & ","
+            sql &= "`id_tfascon_p`=" & Clas_Main.Set_Double_MySql(txtIdTfascon_p.Text) & ","
             sql &= "`lig_fas_p`='" & Clas_Main.Set_String_MySql(txtCodIdTfascon_p.Text, True) & "',"
-            sql &= "`quant_fios_tfascon_p`=" & Clas_Main.Set_Double_MySql(CDbl(txtQuant_fiosTfascon_p.Text)) & ","
-            sql &= "`fases_tfascon_p`=" & Clas_Main.Set_Double_MySql(CDbl(txtFasesTfascon_p.Text)) & ","
-            sql &= "`id_tfascon_s`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTfascon_s.Text)) & ","
+            sql &= "`quant_fios_tfascon_p`=" & Clas_Main.Set_Double_MySql(txtQuant_fiosTfascon_p.Text) & ","
+            sql &= "`fases_tfascon_p`=" & Clas_Main.Set_Double_MySql(txtFasesTfascon_p.Text) & ","
+            sql &= "`id_tfascon_s`=" & Clas_Main.Set_Double_MySql(txtIdTfascon_s.Text) & ","
             sql &= "`lig_fas_s`='" & Clas_Main.Set_String_MySql(txtCodIdTfascon_s.Text, True) & "',"
-            sql &= "`quant_fios_tfascon_s`=" & Clas_Main.Set_Double_MySql(CDbl(txtQuant_fiosTfascon_s.Text)) & ","
-            sql &= "`fases_tfascon_s`=" & Clas_Main.Set_Double_MySql(CDbl(txtFasesTfascon_s.Text)) & ","
-            sql &= "`id_tcor`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcor.Text)) & ","
+            sql &= "`quant_fios_tfascon_s`=" & Clas_Main.Set_Double_MySql(txtQuant_fiosTfascon_s.Text) & ","
+            sql &= "`fases_tfascon_s`=" & Clas_Main.Set_Double_MySql(txtFasesTfascon_s.Text) & ","
+            sql &= "`id_tcor`=" & Clas_Main.Set_Double_MySql(txtIdTcor.Text) & ","
             sql &= "`cor_nom`='" & Clas_Main.Set_String_MySql(txtCodIdTcor.Text, True) & "',"
             sql &= "`corr_tcor`='" & Clas_Main.Set_String_MySql(txtCorrTcor.Text, True) & "',"
             sql &= "`ds_tcor`='" & Clas_Main.Set_String_MySql(txtDescrTcor.Text, True) & "',"
-            sql &= "`id_treltp`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTreltp.Text)) & ","
+            sql &= "`id_treltp`=" & Clas_Main.Set_Double_MySql(txtIdTreltp.Text) & ","
             sql &= "`rel_tp`='" & Clas_Main.Set_String_MySql(txtCodIdTreltp.Text, True) & "',"
             sql &= "`ds_treltp`='" & Clas_Main.Set_String_MySql(txtDescrTreltp.Text, True) & "',"
-            sql &= "`id_treltc`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTreltc.Text)) & ","
+            sql &= "`id_treltc`=" & Clas_Main.Set_Double_MySql(txtIdTreltc.Text) & ","
             sql &= "`rel_tc`='" & Clas_Main.Set_String_MySql(txtCodIdTreltc.Text, True) & "',"
             sql &= "`ds_treltc`='" & Clas_Main.Set_String_MySql(txtDescrTreltc.Text, True) & "',"
             sql &= "`odi`='" & Clas_Main.Set_String_MySql(txtOdi.Text, True) & "',"
@@ -73,7 +74,7 @@ Partial Public Class frmCadastroEquipRegulador
             sql &= "`a5`='" & Clas_Main.Set_String_MySql(txtA5.Text, True) & "',"
             sql &= "`a6`='" & Clas_Main.Set_String_MySql(txtA6.Text, True) & "',"
             sql &= "`iduc`='" & Clas_Main.Set_String_MySql(txtIduc.Text, True) & "',"
-            sql &= "`id_tsitcont`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTsitcont.Text)) & ","
+            sql &= "`id_tsitcont`=" & Clas_Main.Set_Double_MySql(txtIdTsitcont.Text) & ","
             sql &= "`sitcont`='" & Clas_Main.Set_String_MySql(txtCodIdTsitcont.Text, True) & "',"
             sql &= "`ds_tsitcont`='" & Clas_Main.Set_String_MySql(txtDescrTsitcont.Text, True) & "',"
             ' yyyy-MM-dd matches MySQL's date literal: four-digit year, then two-digit month and
@@ -137,6 +138,7 @@ Partial Public Class frmCadastroEquipRegulador
     ''' group's code box, ready for F3 or Enter.
     ''' </summary>
     Private Sub btLimparPotenciaNominal_Click(sender As Object, e As EventArgs) Handles btLimparPotenciaNominal.Click
+        txtIdTpotaprt.Clear()
         txtCodIdTpotaprt.Clear()
         txtPotTpotaprt.Clear()
         txtDescrTpotaprt.Clear()
@@ -144,12 +146,14 @@ Partial Public Class frmCadastroEquipRegulador
     End Sub
 
     Private Sub btLimparTipoRegulador_Click(sender As Object, e As EventArgs) Handles btLimparTipoRegulador.Click
+        txtIdTregu.Clear()
         txtCodIdTregu.Clear()
         txtDescrTregu.Clear()
         txtCodIdTregu.Focus()
     End Sub
 
     Private Sub btLimparFasesPrim_Click(sender As Object, e As EventArgs) Handles btLimparFasesPrim.Click
+        txtIdTfascon_p.Clear()
         txtCodIdTfascon_p.Clear()
         txtQuant_fiosTfascon_p.Clear()
         txtFasesTfascon_p.Clear()
@@ -157,6 +161,7 @@ Partial Public Class frmCadastroEquipRegulador
     End Sub
 
     Private Sub btLimparCorrenteNominal_Click(sender As Object, e As EventArgs) Handles btLimparCorrenteNominal.Click
+        txtIdTcor.Clear()
         txtCodIdTcor.Clear()
         txtCorrTcor.Clear()
         txtDescrTcor.Clear()
@@ -164,18 +169,21 @@ Partial Public Class frmCadastroEquipRegulador
     End Sub
 
     Private Sub btLimparTransformadorPotencial_Click(sender As Object, e As EventArgs) Handles btLimparTransformadorPotencial.Click
+        txtIdTreltp.Clear()
         txtCodIdTreltp.Clear()
         txtDescrTreltp.Clear()
         txtCodIdTreltp.Focus()
     End Sub
 
     Private Sub btLimparTransformadorCorrente_Click(sender As Object, e As EventArgs) Handles btLimparTransformadorCorrente.Click
+        txtIdTreltc.Clear()
         txtCodIdTreltc.Clear()
         txtDescrTreltc.Clear()
         txtCodIdTreltc.Focus()
     End Sub
 
     Private Sub btLimparSituacaoContabil_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoContabil.Click
+        txtIdTsitcont.Clear()
         txtCodIdTsitcont.Clear()
         txtDescrTsitcont.Clear()
         txtCodIdTsitcont.Focus()
@@ -231,6 +239,7 @@ Partial Public Class frmCadastroEquipRegulador
     ''' phase group and refocuses its code box.
     ''' </summary>
     Private Sub btLimparFasesSec_Click(sender As Object, e As EventArgs) Handles btLimparFasesSec.Click
+        txtIdTfascon_s.Clear()
         txtCodIdTfascon_s.Clear()
         txtQuant_fiosTfascon_s.Clear()
         txtFasesTfascon_s.Clear()
