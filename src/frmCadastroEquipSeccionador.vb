@@ -51,14 +51,18 @@ Public Class frmCadastroEquipSeccionador
 
         If (Query_Consult(strSQL, rs, True, True)) Then
 
-            ' When no row matches, the fields keep whatever they held before. A code typed by hand
-            ' can then sit next to another code's id and description.
+            ' When no row matches, the id and descriptive fields are cleared and only the typed
+            ' code remains.
             If (rs.RecordCount > 0) Then
                 ' A NULL id becomes an empty string rather than an error.
                 txtIdTclaten.Text = Set_String_MySql(IIf(IsDBNull(rs("id").Value), "", rs("id").Value), False)
                 txtCodIdTclaten.Text = ValidarCampo(rs("cod_id"), "")
                 txtTenTclaten.Text = ValidarCampo(rs("ten"), "")
                 txtDescrTclaten.Text = ValidarCampo(rs("descr"), "")
+            Else
+                txtIdTclaten.Clear()
+                txtTenTclaten.Clear()
+                txtDescrTclaten.Clear()
             End If
 
         End If
@@ -84,6 +88,9 @@ Public Class frmCadastroEquipSeccionador
                 txtIdTcapelfu.Text = Set_String_MySql(IIf(IsDBNull(rs("id").Value), "", rs("id").Value), False)
                 txtCodIdTcapelfu.Text = ValidarCampo(rs("cod_id"), "")
                 txtDescrTcapelfu.Text = ValidarCampo(rs("descr"), "")
+            Else
+                txtIdTcapelfu.Clear()
+                txtDescrTcapelfu.Clear()
             End If
 
         End If
@@ -111,6 +118,9 @@ Public Class frmCadastroEquipSeccionador
                 txtCodIdTmeiiso.Text = ValidarCampo(rs("cod_id"), "")
                 txtDescrTmeiiso.Text = ValidarCampo(rs("descr"), "")
 
+            Else
+                txtIdTmeiiso.Clear()
+                txtDescrTmeiiso.Clear()
             End If
 
         End If
@@ -139,6 +149,10 @@ Public Class frmCadastroEquipSeccionador
                 txtQuant_fiosTfascon.Text = ValidarCampo(rs("quant_fios"), "")
                 txtFasesTfascon.Text = ValidarCampo(rs("fases"), "")
 
+            Else
+                txtIdTfascon.Clear()
+                txtQuant_fiosTfascon.Clear()
+                txtFasesTfascon.Clear()
             End If
 
         End If
@@ -167,6 +181,10 @@ Public Class frmCadastroEquipSeccionador
                 txtCorrTcor.Text = ValidarCampo(rs("corr"), "")
                 txtDescrTcor.Text = ValidarCampo(rs("descr"), "")
 
+            Else
+                txtIdTcor.Clear()
+                txtCorrTcor.Clear()
+                txtDescrTcor.Clear()
             End If
 
         End If
@@ -194,6 +212,9 @@ Public Class frmCadastroEquipSeccionador
                 txtCodIdTsitcont.Text = ValidarCampo(rs("cod_id"), "")
                 txtDescrTsitcont.Text = ValidarCampo(rs("descr"), "")
 
+            Else
+                txtIdTsitcont.Clear()
+                txtDescrTsitcont.Clear()
             End If
 
         End If
@@ -440,7 +461,8 @@ Public Class frmCadastroEquipSeccionador
 #Region "BOTAO LIMPAR"
 
     Private Sub btLimparClasseTensao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLimparClasseTensao.Click
-        ' Only the visible code and description fields are cleared here.
+        ' The hidden id is cleared together with the visible code and description fields.
+        txtIdTclaten.Clear()
         txtCodIdTclaten.Clear()
         txtTenTclaten.Clear()
         txtDescrTclaten.Clear()
@@ -448,18 +470,21 @@ Public Class frmCadastroEquipSeccionador
     End Sub
 
     Private Sub btLimparEloFusivel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLimparEloFusivel.Click
+        txtIdTcapelfu.Clear()
         txtCodIdTcapelfu.Clear()
         txtDescrTcapelfu.Clear()
         txtCodIdTcapelfu.Focus()
     End Sub
 
     Private Sub btLimparMeioIsolante_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLimparMeioIsolante.Click
+        txtIdTmeiiso.Clear()
         txtCodIdTmeiiso.Clear()
         txtDescrTmeiiso.Clear()
         txtCodIdTmeiiso.Focus()
     End Sub
 
     Private Sub btLimparFasesConexao_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLimparFasesConexao.Click
+        txtIdTfascon.Clear()
         txtCodIdTfascon.Clear()
         txtQuant_fiosTfascon.Clear()
         txtFasesTfascon.Clear()
@@ -467,6 +492,7 @@ Public Class frmCadastroEquipSeccionador
     End Sub
 
     Private Sub btLimparCorrenteNominal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLimparCorrenteNominal.Click
+        txtIdTcor.Clear()
         txtCodIdTcor.Clear()
         txtCorrTcor.Clear()
         txtDescrTcor.Clear()
@@ -474,6 +500,7 @@ Public Class frmCadastroEquipSeccionador
     End Sub
 
     Private Sub btLimparSituacaoContabil_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btLimparSituacaoContabil.Click
+        txtIdTsitcont.Clear()
         txtCodIdTsitcont.Clear()
         txtDescrTsitcont.Clear()
         txtCodIdTsitcont.Focus()
