@@ -10,8 +10,8 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
 
     ''' <summary>
     ''' Fills the tertiary phase-connection fields from tfascon by code. The form is not cleared
-    ''' first, so other fields stay as they are, and when nothing matches these four keep their old
-    ''' values.
+    ''' first, so other fields stay as they are, and when nothing matches these fields are cleared
+    ''' except the typed code.
     ''' </summary>
     Public Sub LocalizarFasesTer(ByVal idcodigo As String)
         Dim Sql As String
@@ -31,6 +31,10 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
                 ' copies of them under the _t suffix.
                 txtQuant_fiosTfascon_t.Text = Clas_Main.ValidarCampo(Rsc.Fields("quant_fios"), "")
                 txtFasesTfascon_t.Text = Clas_Main.ValidarCampo(Rsc.Fields("fases"), "")
+            Else
+                txtIdTfascon_t.Clear()
+                txtQuant_fiosTfascon_t.Clear()
+                txtFasesTfascon_t.Clear()
             End If
         End If
     End Sub
@@ -41,8 +45,8 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     End Sub
 
     ''' <summary>
-    ''' Fills the accounting status id, code and description from tsitcont. With no match the three
-    ''' fields keep their previous values.
+    ''' Fills the accounting status id, code and description from tsitcont. With no match the id
+    ''' and description are cleared and the typed code stays.
     ''' </summary>
     Public Sub LocalizarSituacaoContabil(ByVal idCodigo As String)
         Dim Sql As String
@@ -57,6 +61,9 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
                 txtIdTsitcont.Text = Clas_Main.Set_String_MySql(CStr(Rsc.Fields("id").Value), False)
                 txtCodIdTsitcont.Text = Clas_Main.ValidarCampo(Rsc.Fields("cod_id"), "")
                 txtDescrTsitcont.Text = Clas_Main.ValidarCampo(Rsc.Fields("descr"), "")
+            Else
+                txtIdTsitcont.Clear()
+                txtDescrTsitcont.Clear()
             End If
         End If
     End Sub
