@@ -26,8 +26,8 @@ Public Class frmCadastroEquipTransforMedida
         Call PesquisarSubestacao(Me, "LocalizarSubestacao", "")
     End Sub
     ''' <summary>
-    ''' Called with a substation code. If no row matches, nothing is changed and the previous values
-    ''' stay on screen.
+    ''' Called with a substation code. If no row matches, the hidden id and the name are cleared and
+    ''' the typed code stays.
     ''' </summary>
     Public Sub LocalizarSubestacao(idCodigo As String)
         Dim stSql As String = ""
@@ -41,6 +41,9 @@ Public Class frmCadastroEquipTransforMedida
                 txtIdSub.Text = Set_String_MySql(CStr(myRs.Fields("id").Value), False)
                 txtCodIdSub.Text = ValidarCampo(myRs.Fields("cod_id"), "")
                 txtNomSub.Text = ValidarCampo(myRs.Fields("nom"), "")
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
     End Sub
@@ -61,6 +64,10 @@ Public Class frmCadastroEquipTransforMedida
                 txtCodIdTuni.Text = ValidarCampo(myRs.Fields("cod_id"), "")
                 txtUnidadeTuni.Text = ValidarCampo(myRs.Fields("unidade"), "")
                 txtDescrTuni.Text = ValidarCampo(myRs.Fields("descr"), "")
+            Else
+                txtIdTuni.Clear()
+                txtUnidadeTuni.Clear()
+                txtDescrTuni.Clear()
             End If
         End If
     End Sub
@@ -78,6 +85,9 @@ Public Class frmCadastroEquipTransforMedida
                 txtIdTsitcont.Text = Set_String_MySql(CStr(myRs.Fields("id").Value), False)
                 txtCodIdTsitcont.Text = ValidarCampo(myRs.Fields("cod_id"), "")
                 txtDescrTsitcont.Text = ValidarCampo(myRs.Fields("descr"), "")
+            Else
+                txtIdTsitcont.Clear()
+                txtDescrTsitcont.Clear()
             End If
         End If
     End Sub
@@ -183,6 +193,9 @@ Public Class frmCadastroEquipTransforMedida
                                       txtCm, txtTuc, txtA1, txtCodIdTsitcont}
 
         sMsg = TestarCampos(aControle)
+        If sMsg.Length = 0 AndAlso (txtIdSub.Text.Length = 0 OrElse txtIdTuni.Text.Length = 0 OrElse txtIdTsitcont.Text.Length = 0) Then
+            sMsg = "Localize a subestação, o tipo de unidade e a situação contábil antes de salvar."
+        End If
         If sMsg.Length > 0 Then
             MsgBox(sMsg, MsgBoxStyle.Exclamation, "Atenção")
         Else
@@ -235,18 +248,21 @@ Public Class frmCadastroEquipTransforMedida
     End Sub
 
     Private Sub btLimparSubestacao_Click(sender As System.Object, e As System.EventArgs) Handles btLimparSubestacao.Click
+        txtIdSub.Clear()
         txtCodIdSub.Clear()
         txtNomSub.Clear()
         txtCodIdSub.Focus()
     End Sub
 
     Private Sub btLimparTipoUnidade_Click(sender As System.Object, e As System.EventArgs) Handles btLimparTipoUnidade.Click
+        txtIdTuni.Clear()
         txtCodIdTuni.Clear()
         txtUnidadeTuni.Clear()
         txtDescrTuni.Clear()
         txtCodIdTuni.Focus()
     End Sub
     Private Sub btLimparSituacaoContabil_Click(sender As System.Object, e As System.EventArgs) Handles btLimparSituacaoContabil.Click
+        txtIdTsitcont.Clear()
         txtCodIdTsitcont.Clear()
         txtDescrTsitcont.Clear()
         txtCodIdTsitcont.Focus()
