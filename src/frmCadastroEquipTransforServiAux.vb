@@ -31,11 +31,14 @@ Public Class frmCadastroEquipTransforServiAux
                "where `cod_id` = '" & Clas_Main.Set_String_MySql(idCodigo, True) & "'"
 
         If Clas_MySQL.Query_Consult(Vsql, rs, True, Param) = True Then
-            ' When no row matches, every box keeps its previous value, including the hidden id.
+            ' When no row matches, the hidden id and the name are cleared; the typed code stays.
             If rs.RecordCount > 0 Then
                 txtIdSub.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 txtCodIdSub.Text = Clas_Main.ValidarCampo(rs.Fields("cod_id"), "")
                 txtNomSub.Text = Clas_Main.ValidarCampo(rs.Fields("nom"), "")
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
     End Sub
@@ -60,6 +63,10 @@ Public Class frmCadastroEquipTransforServiAux
                 txtCodIdTuni.Text = Clas_Main.ValidarCampo(rs.Fields("cod_id"), "")
                 txtUnidadeTuni.Text = Clas_Main.ValidarCampo(rs.Fields("unidade"), "")
                 txtDescrTuni.Text = Clas_Main.ValidarCampo(rs.Fields("descr"), "")
+            Else
+                txtIdTuni.Clear()
+                txtUnidadeTuni.Clear()
+                txtDescrTuni.Clear()
             End If
         End If
     End Sub
@@ -83,6 +90,9 @@ Public Class frmCadastroEquipTransforServiAux
                 txtIdTsitcont.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 txtCodIdTsitcont.Text = Clas_Main.ValidarCampo(rs.Fields("cod_id"), "")
                 txtDescrTsitcont.Text = Clas_Main.ValidarCampo(rs.Fields("descr"), "")
+            Else
+                txtIdTsitcont.Clear()
+                txtDescrTsitcont.Clear()
             End If
         End If
     End Sub
@@ -280,20 +290,23 @@ Public Class frmCadastroEquipTransforServiAux
 
     '================================== Procedimentos ao Clicar em Limpar =========================================================
     Private Sub btLimparSubestacao_Click(sender As System.Object, e As System.EventArgs) Handles btLimparSubestacao.Click
-        ' Only the visible boxes are cleared here. The hidden txtIdSub is left unchanged.
+        ' The visible boxes and the hidden txtIdSub are cleared here.
+        txtIdSub.Clear()
         txtCodIdSub.Clear()
         txtNomSub.Clear()
         txtCodIdSub.Focus()
     End Sub
     Private Sub btLimparTipoUnidade_Click(sender As System.Object, e As System.EventArgs) Handles btLimparTipoUnidade.Click
-        ' Only the visible boxes are cleared here. The hidden txtIdTuni is left unchanged.
+        ' The visible boxes and the hidden txtIdTuni are cleared here.
+        txtIdTuni.Clear()
         txtCodIdTuni.Clear()
         txtUnidadeTuni.Clear()
         txtDescrTuni.Clear()
         txtCodIdTuni.Focus()
     End Sub
     Private Sub btLimparSituacaoContabil_Click(sender As System.Object, e As System.EventArgs) Handles btLimparSituacaoContabil.Click
-        ' Only the visible boxes are cleared here. The hidden txtIdTsitcont is left unchanged.
+        ' The visible boxes and the hidden txtIdTsitcont are cleared here.
+        txtIdTsitcont.Clear()
         txtCodIdTsitcont.Clear()
         txtDescrTsitcont.Clear()
         txtCodIdTsitcont.Focus()
