@@ -22,8 +22,8 @@ Public Class frmCadastroPerdaTecnica
     End Sub
 
     ''' <summary>
-    ''' Fills the category fields from `tcatpt` by code. If no row matches, the fields keep their
-    ''' current values.
+    ''' Fills the category fields from `tcatpt` by code. If no row matches, the id and description
+    ''' are cleared and the typed code stays.
     ''' </summary>
     Public Sub LocalizarCategoriaPerdaTecnica(idcodigo As String)
 
@@ -42,6 +42,9 @@ Public Class frmCadastroPerdaTecnica
                 txtCodIdTcatpt.Text = ValidarCampo(rs.Fields("cod_id"), "")
                 txtDescrTcatpt.Text = ValidarCampo(rs.Fields("descr"), "")
 
+            Else
+                txtIdTcatpt.Clear()
+                txtDescrTcatpt.Clear()
             End If
         End If
 
@@ -162,6 +165,14 @@ Public Class frmCadastroPerdaTecnica
         If obg_Msg.Length > 0 Then
             MsgBox(obg_Msg, MsgBoxStyle.Exclamation, "Atenção")
             Exit Sub
+        End If
+
+        If txtIdTcatpt.Text.Length = 0 Then
+            LocalizarCategoriaPerdaTecnica(txtCodIdTcatpt.Text)
+            If txtIdTcatpt.Text.Length = 0 Then
+                MsgBox("Categoria não encontrada.", MsgBoxStyle.Exclamation, "Atenção")
+                Exit Sub
+            End If
         End If
 
         ' Insert and update share one SET clause. A filled txtId selects the UPDATE, and only then
