@@ -30,8 +30,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
     End Function
 
     ''' <summary>
-    ''' Fills only the notable point id and code. If no row matches, or the query fails, the boxes
-    ''' keep whatever they held before. If several rows share the code, only the first is used.
+    ''' Fills only the notable point id and code. If no row matches, the id is cleared; if the
+    ''' query fails, the boxes keep what they held. If several rows share the code, only the first
+    ''' is used.
     ''' </summary>
     Public Sub LocalizarPontoNotavel(idcodigo As String)
         Dim strsql As String
@@ -46,6 +47,8 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtIdPonnot.Text = Clas_Main.Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodidPonnot.Text = Clas_Main.ValidarCampo(rst.Fields("cod_id"), "")
 
+            Else
+                txtIdPonnot.Clear()
             End If
         End If
     End Sub
@@ -58,8 +61,8 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
     End Sub
 
     ''' <summary>
-    ''' Looks up a feeder by cod_id in BD_Bdgd and fills its id, code and name. Fields are left
-    ''' untouched when nothing is found.
+    ''' Looks up a feeder by cod_id in BD_Bdgd and fills its id, code and name. The id and name are
+    ''' cleared when nothing is found.
     ''' </summary>
     Public Sub LocalizarMediaTensao(idCodigo As String)
         Dim strsql As String
@@ -73,6 +76,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtCodIdCtmt.Text = Clas_Main.ValidarCampo(rst.Fields("cod_id"), "")
                 txtNomCtmt.Text = Clas_Main.ValidarCampo(rst.Fields("nom"), "")
 
+            Else
+                txtidCtmt.Clear()
+                txtNomCtmt.Clear()
             End If
         End If
     End Sub
@@ -96,6 +102,8 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtIdUntrs.Text = Clas_Main.Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdUntrs.Text = Clas_Main.ValidarCampo(rst.Fields("cod_id"), "")
 
+            Else
+                txtIdUntrs.Clear()
             End If
         End If
     End Sub
@@ -106,8 +114,8 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
     End Sub
 
     ''' <summary>
-    ''' Looks up a substation by cod_id and fills its id, code and name. Fields stay unchanged on no
-    ''' match.
+    ''' Looks up a substation by cod_id and fills its id, code and name. The id and name are cleared on
+    ''' no match.
     ''' </summary>
     Public Sub LocalizarSubestacao(idCodigo As String)
         Dim strsql As String
@@ -121,6 +129,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtCodIdSub.Text = Clas_Main.ValidarCampo(rst.Fields("cod_id"), "")
                 txtNomSub.Text = Clas_Main.ValidarCampo(rst.Fields("nom"), "")
 
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
     End Sub
@@ -147,6 +158,11 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtNomConj.Text = rst.Fields("nom").Value.ToString
                 chkSistInteConj.Checked = rst.Fields("sist_inte").Value
                 chkSistSsubtConj.Checked = rst.Fields("sist_subt").Value
+            Else
+                txtIdConj.Clear()
+                txtNomConj.Clear()
+                chkSistInteConj.Checked = False
+                chkSistSsubtConj.Checked = False
             End If
         End If
     End Sub
@@ -171,6 +187,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtIdTclasubcla.Text = Clas_Main.Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdTclasubcla.Text = Clas_Main.ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTclasubcla.Text = Clas_Main.ValidarCampo(rst.Fields("descr"), "")
+            Else
+                txtIdTclasubcla.Clear()
+                txtDescrTclasubcla.Clear()
             End If
         End If
     End Sub
@@ -197,6 +216,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtCodigoCnae.Text = Clas_Main.ValidarCampo(rst.Fields("codigo"), "")
                 txtDescricaoCnae.Text = Clas_Main.ValidarCampo(rst.Fields("descricao"), "")
 
+            Else
+                txtIdCnae.Clear()
+                txtDescricaoCnae.Clear()
             End If
         End If
     End Sub
@@ -223,6 +245,10 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtQuantFiosTfascon.Text = Clas_Main.ValidarCampo(rst.Fields("quant_fios"), "")
                 txtFasesTfascon.Text = Clas_Main.ValidarCampo(rst.Fields("fases"), "")
 
+            Else
+                txtIdTfascon.Clear()
+                txtQuantFiosTfascon.Clear()
+                txtFasesTfascon.Clear()
             End If
         End If
     End Sub
@@ -246,6 +272,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtIdTgruten.Text = Clas_Main.Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdTgruten.Text = Clas_Main.ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTgruten.Text = Clas_Main.ValidarCampo(rst.Fields("descr"), "")
+            Else
+                txtIdTgruten.Clear()
+                txtDescrTgruten.Clear()
             End If
 
         End If
@@ -271,6 +300,10 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtTenTten.Text = Clas_Main.ValidarCampo(rst.Fields("ten"), "")
                 txtDescrTten.Text = Clas_Main.ValidarCampo(rst.Fields("descr"), "")
 
+            Else
+                txtIdTten.Clear()
+                txtTenTten.Clear()
+                txtDescrTten.Clear()
             End If
         End If
     End Sub
@@ -294,6 +327,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtCodIdTgrutar.Text = Clas_Main.ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTgrutar.Text = Clas_Main.ValidarCampo(rst.Fields("descr"), "")
 
+            Else
+                txtIdTgrutar.Clear()
+                txtDescrTgrutar.Clear()
             End If
         End If
     End Sub
@@ -317,6 +353,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtCodIdTsitati.Text = Clas_Main.ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTsitati.Text = Clas_Main.ValidarCampo(rst.Fields("descr"), "")
 
+            Else
+                txtIdTsitati.Clear()
+                txtDescrTsitati.Clear()
             End If
         End If
     End Sub
@@ -341,6 +380,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraMediaTensao
                 txtCodIdTare.Text = Clas_Main.ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTare.Text = Clas_Main.ValidarCampo(rst.Fields("descr"), "")
 
+            Else
+                txtIdTare.Clear()
+                txtDescrTare.Clear()
             End If
         End If
     End Sub
