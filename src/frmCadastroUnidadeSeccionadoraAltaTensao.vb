@@ -27,6 +27,10 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
                 txtCodIdTfascon.Text = ValidarCampo(RSet.Fields("cod_id"), "")
                 txtQuantFiosTfascon.Text = ValidarCampo(RSet.Fields("quant_fios"), "")
                 txtFasesTfascon.Text = ValidarCampo(RSet.Fields("fases"), "")
+            Else
+                txtIdTfascon.Clear()
+                txtQuantFiosTfascon.Clear()
+                txtFasesTfascon.Clear()
             End If
         End If
     End Sub
@@ -44,6 +48,9 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
                 txtIdTsitati.Text = Set_String_MySql(RSet.Fields("id").Value, False)
                 txtCodIdTsitati.Text = ValidarCampo(RSet.Fields("cod_id"), "")
                 txtDescrTsitati.Text = ValidarCampo(RSet.Fields("descr"), "")
+            Else
+                txtIdTsitati.Clear()
+                txtDescrTsitati.Clear()
             End If
         End If
     End Sub
@@ -62,6 +69,10 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
                 txtCodIdTuni.Text = ValidarCampo(RSet.Fields("cod_id"), "")
                 txtUnidadeTuni.Text = ValidarCampo(RSet.Fields("unidade"), "")
                 txtDescrTuni.Text = ValidarCampo(RSet.Fields("descr"), "")
+            Else
+                txtIdTuni.Clear()
+                txtUnidadeTuni.Clear()
+                txtDescrTuni.Clear()
             End If
         End If
     End Sub
@@ -80,6 +91,9 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
                 txtIdTnorope.Text = Set_String_MySql(RSet.Fields("id").Value, False)
                 txtCodIdTnorope.Text = ValidarCampo(RSet.Fields("cod_id"), "")
                 txtDescrTnorope.Text = ValidarCampo(RSet.Fields("descr"), "")
+            Else
+                txtIdTnorope.Clear()
+                txtDescrTnorope.Clear()
             End If
         End If
     End Sub
@@ -97,6 +111,9 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
                 txtIdTcapelfu.Text = Set_String_MySql(RSet.Fields("id").Value, False)
                 txtCodIdTcapelfu.Text = ValidarCampo(RSet.Fields("cod_id"), "")
                 txtDescrTcapelfu.Text = ValidarCampo(RSet.Fields("descr"), "")
+            Else
+                txtIdTcapelfu.Clear()
+                txtDescrTcapelfu.Clear()
             End If
         End If
     End Sub
@@ -115,6 +132,10 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
                 txtCodIdTcor.Text = ValidarCampo(RSet.Fields("cod_id"), "")
                 txtCorrTcor.Text = ValidarCampo(RSet.Fields("corr"), "")
                 txtDescrTcor.Text = ValidarCampo(RSet.Fields("descr"), "")
+            Else
+                txtIdTcor.Clear()
+                txtCorrTcor.Clear()
+                txtDescrTcor.Clear()
             End If
         End If
     End Sub
@@ -132,6 +153,9 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
                 txtIdSub.Text = Set_String_MySql(RSet.Fields("id").Value, False)
                 txtCodIdSub.Text = ValidarCampo(RSet.Fields("cod_id"), "")
                 txtNomSub.Text = ValidarCampo(RSet.Fields("nom"), "")
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
     End Sub
@@ -151,6 +175,11 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
                 txtNomConj.Text = rst.Fields("nom").Value.ToString
                 chkSistInteConj.Checked = rst.Fields("sist_inte").Value
                 chkSistSsubtConj.Checked = rst.Fields("sist_subt").Value
+            Else
+                txtIdConj.Clear()
+                txtNomConj.Clear()
+                chkSistInteConj.Checked = False
+                chkSistSsubtConj.Checked = False
             End If
         End If
     End Sub
@@ -168,6 +197,9 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
                 txtIdTpos.Text = Set_String_MySql(RSet.Fields("id").Value, False)
                 txtCodIdTpos.Text = ValidarCampo(RSet.Fields("cod_id"), "")
                 txtDescrTpos.Text = ValidarCampo(RSet.Fields("descr"), "")
+            Else
+                txtIdTpos.Clear()
+                txtDescrTpos.Clear()
             End If
         End If
     End Sub
@@ -471,6 +503,7 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
     End Sub
 
     Private Sub btLimparFasesConexao_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao.Click
+        txtIdTfascon.Clear()
         txtCodIdTfascon.Clear()
         txtQuantFiosTfascon.Clear()
         txtFasesTfascon.Clear()
@@ -478,12 +511,14 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
     End Sub
 
     Private Sub btLimparSituacaoAtivacao_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoAtivacao.Click
+        txtIdTsitati.Clear()
         txtCodIdTsitati.Clear()
         txtDescrTsitati.Clear()
         txtCodIdTsitati.Focus()
     End Sub
 
     Private Sub btLimparTipoUnidade_Click(sender As Object, e As EventArgs) Handles btLimparTipoUnidade.Click
+        txtIdTuni.Clear()
         txtCodIdTuni.Clear()
         txtUnidadeTuni.Clear()
         txtDescrTuni.Clear()
@@ -491,18 +526,21 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
     End Sub
 
     Private Sub btLimparPosicaoNormalOperacao_Click(sender As Object, e As EventArgs) Handles btLimparPosicaoNormalOperacao.Click
+        txtIdTnorope.Clear()
         txtCodIdTnorope.Clear()
         txtDescrTnorope.Clear()
         txtCodIdTnorope.Focus()
     End Sub
 
     Private Sub btLimparEloFusivel_Click(sender As Object, e As EventArgs) Handles btLimparEloFusivel.Click
+        txtIdTcapelfu.Clear()
         txtCodIdTcapelfu.Clear()
         txtDescrTcapelfu.Clear()
         txtCodIdTcapelfu.Focus()
     End Sub
 
     Private Sub btLimparCorrenteNominal_Click(sender As Object, e As EventArgs) Handles btLimparCorrenteNominal.Click
+        txtIdTcor.Clear()
         txtCodIdTcor.Clear()
         txtCorrTcor.Clear()
         txtDescrTcor.Clear()
@@ -510,12 +548,14 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
     End Sub
 
     Private Sub btLimparSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparSubestacao.Click
+        txtIdSub.Clear()
         txtCodIdSub.Clear()
         txtNomSub.Clear()
         txtCodIdSub.Focus()
     End Sub
 
     Private Sub btLimparConjunto_Click(sender As Object, e As EventArgs) Handles btLimparConjunto.Click
+        txtIdConj.Clear()
         txtCodIdConj.Clear()
         txtNomConj.Clear()
         chkSistInteConj.Checked = False
@@ -524,6 +564,7 @@ Public Class frmCadastroUnidadeSeccionadoraAltaTensao
     End Sub
 
     Private Sub btLimparPosse_Click(sender As Object, e As EventArgs) Handles btLimparPosse.Click
+        txtIdTpos.Clear()
         txtCodIdTpos.Clear()
         txtDescrTpos.Clear()
         txtCodIdTpos.Focus()
