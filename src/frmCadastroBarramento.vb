@@ -27,13 +27,16 @@ Public Class frmCadastroBarramento
         Dim SQL As String = "select * from " & Integracao.BD_Bdgd & ".`sub` where `cod_id` = '" & Replace(Replace(idCodigo, "\", "\\"), "'", "''") & "'"
         Dim Rst As New Recordset
         If Query_Consult(SQL, Rst, True, True) Then
-            ' When no row matches, the current selection is left as it was.
+            ' When no row matches, the id and name are cleared and only the typed code remains.
             If Rst.RecordCount > 0 Then
                 ' The hidden id is what Salvar writes to id_sub. The visible code and name are
                 ' only shown to the user.
                 txtIdSub.Text = Rst.Fields("id").Value
                 txtCodIdSub.Text = ValidarCampo(Rst.Fields("cod_id"), "")
                 txtNomSub.Text = ValidarCampo(Rst.Fields("nom"), "")
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
     End Sub
@@ -50,6 +53,9 @@ Public Class frmCadastroBarramento
                 txtIdTpos.Text = Rst.Fields("id").Value
                 txtCodIdTpos.Text = ValidarCampo(Rst.Fields("cod_id"), "")
                 txtDescrTpos.Text = ValidarCampo(Rst.Fields("descr"), "")
+            Else
+                txtIdTpos.Clear()
+                txtDescrTpos.Clear()
             End If
         End If
     End Sub
@@ -69,6 +75,10 @@ Public Class frmCadastroBarramento
                 txtCodIdTten.Text = ValidarCampo(Rst.Fields("cod_id"), "")
                 txtTen.Text = ValidarCampo(Rst.Fields("ten"), "")
                 txtDescrTten.Text = ValidarCampo(Rst.Fields("descr"), "")
+            Else
+                txtIdTten.Clear()
+                txtTen.Clear()
+                txtDescrTten.Clear()
             End If
         End If
     End Sub
@@ -85,6 +95,9 @@ Public Class frmCadastroBarramento
                 txtIdTsitcont.Text = Rst.Fields("id").Value
                 txtCodIdTsitcont.Text = ValidarCampo(Rst.Fields("cod_id"), "")
                 txtDescrTsitcont.Text = ValidarCampo(Rst.Fields("descr"), "")
+            Else
+                txtIdTsitcont.Clear()
+                txtDescrTsitcont.Clear()
             End If
         End If
     End Sub
