@@ -17,8 +17,8 @@ Partial Public Class frmCadastroCircuitoMediaTensao
     End Sub
 
     ''' <summary>
-    ''' Fills the busbar id and code from the row whose cod_id matches. If the query fails or finds
-    ''' no row, the fields keep their previous values.
+    ''' Fills the busbar id and code from the row whose cod_id matches. If the query finds no row,
+    ''' the id is cleared and only the typed code remains.
     ''' </summary>
     Public Sub LocalizarBarramento(ByVal idcodigo As String)
         Dim cSql As String
@@ -34,6 +34,8 @@ Partial Public Class frmCadastroCircuitoMediaTensao
             If tRs.RecordCount > 0 Then
                 txtIdBar.Text = Set_String_MySql(tRs!id.Value, False)
                 txtCodidBar.Text = ValidarCampo(tRs!cod_id, "")
+            Else
+                txtIdBar.Clear()
             End If
         End If
     End Sub
@@ -55,6 +57,9 @@ Partial Public Class frmCadastroCircuitoMediaTensao
                 txtIdSub.Text = Set_String_MySql(tRs!id.Value, False)
                 txtCodIdSub.Text = ValidarCampo(tRs!cod_id, "")
                 txtNomSub.Text = ValidarCampo(tRs!nom, "")
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
     End Sub
@@ -78,6 +83,10 @@ Partial Public Class frmCadastroCircuitoMediaTensao
                 txtCodIdTten.Text = ValidarCampo(tRs!cod_id, "")
                 txtTenTten.Text = ValidarCampo(tRs!ten, "")
                 txtDescrTten.Text = ValidarCampo(tRs!descr, "")
+            Else
+                txtIdTten.Clear()
+                txtTenTten.Clear()
+                txtDescrTten.Clear()
             End If
         End If
     End Sub
@@ -99,6 +108,8 @@ Partial Public Class frmCadastroCircuitoMediaTensao
             If tRs.RecordCount > 0 Then
                 txtIdUntrs.Text = Set_String_MySql(tRs!id.Value, False)
                 txtCodIdUntrs.Text = ValidarCampo(tRs!cod_id, "")
+            Else
+                txtIdUntrs.Clear()
             End If
         End If
     End Sub
