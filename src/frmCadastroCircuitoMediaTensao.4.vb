@@ -208,10 +208,11 @@ Partial Public Class frmCadastroCircuitoMediaTensao
 
 #Region "Click"
     ''' <summary>
-    ''' Clears only the visible busbar code, then returns focus so the user can type or press F3
-    ''' again.
+    ''' Clears the busbar code and its hidden id, then returns focus so the user can type or press
+    ''' F3 again.
     ''' </summary>
     Private Sub btLimparBarramento_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btLimparBarramento.Click
+        txtIdBar.Clear()
         txtCodidBar.Clear()
         txtCodidBar.Focus()
     End Sub
@@ -221,6 +222,7 @@ Partial Public Class frmCadastroCircuitoMediaTensao
     ''' box.
     ''' </summary>
     Private Sub btLimparSubestacao_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btLimparSubestacao.Click
+        txtIdSub.Clear()
         txtCodIdSub.Clear()
         txtNomSub.Clear()
         txtCodIdSub.Focus()
@@ -231,6 +233,7 @@ Partial Public Class frmCadastroCircuitoMediaTensao
     ''' to the code box.
     ''' </summary>
     Private Sub btLimparTensao_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btLimparTensao.Click
+        txtIdTten.Clear()
         txtCodIdTten.Clear()
         txtTenTten.Clear()
         txtDescrTten.Clear()
