@@ -321,6 +321,13 @@ Public Class Telas5Tests
 
         tela.btExcluir.PerformClick()
         Assert.Equal(0L, Contar("bdgd.cnae", id))
+
+        ' A plain seven-digit code splits into divisao 01, grupo 1, classe 13, subclasse 01.
+        tela.txtCodigoCnae.Text = "0111301"
+        tela.txtDescricaoCnae.Text = "CNAE T5"
+        tela.btSalvar.PerformClick()
+        limpeza.Add("delete from bdgd.cnae where id=" & CLng(tela.txtId.Text))
+        Assert.Equal("01|1|13|01", Ui.Valor("select concat_ws('|', divisao, grupo, classe, subclasse) from bdgd.cnae where id=@p0", CLng(tela.txtId.Text)))
         Ui.Fechar(tela)
     End Sub
 
