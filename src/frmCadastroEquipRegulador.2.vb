@@ -27,8 +27,8 @@ Partial Public Class frmCadastroEquipRegulador
         Dim sql As String = "select * from " & Clas_Main.Integracao.BD_Dda_Nss & ".`tpotaprt` where `cod_id` = '" & Replace(Replace(idcodigo, "\", "\\"), "'", "''") & "'"
         Dim rs As New ADODB.Recordset
 
-        ' If the query fails or finds no row, nothing is written, so the boxes keep whatever a
-        ' previous lookup put there.
+        ' If the query fails, nothing is written. If it finds no row, the id and descriptive
+        ' boxes are cleared and the typed code stays.
         If Clas_MySQL.Query_Consult(sql, rs, True, True) Then
             If rs.RecordCount > 0 Then
                 ' The id is read with Set_String_MySql on the raw value, while the other columns
@@ -37,6 +37,10 @@ Partial Public Class frmCadastroEquipRegulador
                 txtCodIdTpotaprt.Text = Clas_Main.ValidarCampo(rs.Fields("cod_id"), "")
                 txtPotTpotaprt.Text = Clas_Main.ValidarCampo(rs.Fields("pot"), "")
                 txtDescrTpotaprt.Text = Clas_Main.ValidarCampo(rs.Fields("descr"), "")
+            Else
+                txtIdTpotaprt.Clear()
+                txtPotTpotaprt.Clear()
+                txtDescrTpotaprt.Clear()
             End If
         End If
     End Sub
@@ -55,6 +59,9 @@ Partial Public Class frmCadastroEquipRegulador
                 txtIdTregu.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 txtCodIdTregu.Text = Clas_Main.ValidarCampo(rs.Fields("cod_id"), "")
                 txtDescrTregu.Text = Clas_Main.ValidarCampo(rs.Fields("descr"), "")
+            Else
+                txtIdTregu.Clear()
+                txtDescrTregu.Clear()
             End If
         End If
     End Sub
@@ -79,6 +86,10 @@ Partial Public Class frmCadastroEquipRegulador
                 txtCodIdTfascon_p.Text = Clas_Main.ValidarCampo(rs.Fields("cod_id"), "")
                 txtQuant_fiosTfascon_p.Text = Clas_Main.ValidarCampo(rs.Fields("quant_fios"), "")
                 txtFasesTfascon_p.Text = Clas_Main.ValidarCampo(rs.Fields("fases"), "")
+            Else
+                txtIdTfascon_p.Clear()
+                txtQuant_fiosTfascon_p.Clear()
+                txtFasesTfascon_p.Clear()
             End If
         End If
     End Sub
@@ -101,6 +112,10 @@ Partial Public Class frmCadastroEquipRegulador
                 txtCodIdTfascon_s.Text = Clas_Main.ValidarCampo(rs.Fields("cod_id"), "")
                 txtQuant_fiosTfascon_s.Text = Clas_Main.ValidarCampo(rs.Fields("quant_fios"), "")
                 txtFasesTfascon_s.Text = Clas_Main.ValidarCampo(rs.Fields("fases"), "")
+            Else
+                txtIdTfascon_s.Clear()
+                txtQuant_fiosTfascon_s.Clear()
+                txtFasesTfascon_s.Clear()
             End If
         End If
     End Sub
@@ -119,6 +134,10 @@ Partial Public Class frmCadastroEquipRegulador
                 txtCodIdTcor.Text = Clas_Main.ValidarCampo(rs.Fields("cod_id"), "")
                 txtCorrTcor.Text = Clas_Main.ValidarCampo(rs.Fields("corr"), "")
                 txtDescrTcor.Text = Clas_Main.ValidarCampo(rs.Fields("descr"), "")
+            Else
+                txtIdTcor.Clear()
+                txtCorrTcor.Clear()
+                txtDescrTcor.Clear()
             End If
         End If
     End Sub
@@ -136,6 +155,9 @@ Partial Public Class frmCadastroEquipRegulador
                 txtIdTreltp.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 txtCodIdTreltp.Text = Clas_Main.ValidarCampo(rs.Fields("cod_id"), "")
                 txtDescrTreltp.Text = Clas_Main.ValidarCampo(rs.Fields("descr"), "")
+            Else
+                txtIdTreltp.Clear()
+                txtDescrTreltp.Clear()
             End If
         End If
     End Sub
@@ -153,6 +175,9 @@ Partial Public Class frmCadastroEquipRegulador
                 txtIdTreltc.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 txtCodIdTreltc.Text = Clas_Main.ValidarCampo(rs.Fields("cod_id"), "")
                 txtDescrTreltc.Text = Clas_Main.ValidarCampo(rs.Fields("descr"), "")
+            Else
+                txtIdTreltc.Clear()
+                txtDescrTreltc.Clear()
             End If
         End If
     End Sub
@@ -170,6 +195,9 @@ Partial Public Class frmCadastroEquipRegulador
                 txtIdTsitcont.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 txtCodIdTsitcont.Text = Clas_Main.ValidarCampo(rs.Fields("cod_id"), "")
                 txtDescrTsitcont.Text = Clas_Main.ValidarCampo(rs.Fields("descr"), "")
+            Else
+                txtIdTsitcont.Clear()
+                txtDescrTsitcont.Clear()
             End If
         End If
     End Sub
