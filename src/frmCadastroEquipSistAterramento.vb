@@ -30,12 +30,15 @@ Public Class frmCadastroEquipSistAterramento
         Dim sql As String = "select * from " & Clas_Main.Integracao.BD_Bdgd & ".`sub` where `cod_id` = '" & Replace(Replace(idCodigo, "\", "\\"), "'", "''") & "'"
         Dim rs As New Recordset
         If Query_Consult(sql, rs, True, True) Then
-            ' When no row matches, the fields keep their earlier values.
+            ' When no row matches, the id and descriptive fields are cleared; the typed code stays.
             If rs.RecordCount > 0 Then
                 ' The hidden id is saved into id_sub by Salvar next to the visible code and name.
                 txtIdSub.Text = Set_String_MySql(rs!id.Value, False)
                 txtCodIdSub.Text = ValidarCampo(rs!cod_id, "")
                 txtNomSub.Text = ValidarCampo(rs!nom, "")
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
     End Sub
@@ -57,6 +60,10 @@ Public Class frmCadastroEquipSistAterramento
                 txtCodIdTuni.Text = ValidarCampo(rs!cod_id, "")
                 txtUnidadeTuni.Text = ValidarCampo(rs!unidade, "")
                 txtDescrTuni.Text = ValidarCampo(rs!descr, "")
+            Else
+                txtIdTuni.Clear()
+                txtUnidadeTuni.Clear()
+                txtDescrTuni.Clear()
             End If
         End If
     End Sub
@@ -77,6 +84,9 @@ Public Class frmCadastroEquipSistAterramento
                 txtIdTsitcont.Text = Set_String_MySql(rs!id.Value, False)
                 txtCodIdTsitcont.Text = ValidarCampo(rs!cod_id, "")
                 txtDescrTsitcont.Text = ValidarCampo(rs!descr, "")
+            Else
+                txtIdTsitcont.Clear()
+                txtDescrTsitcont.Clear()
             End If
         End If
     End Sub
@@ -230,12 +240,14 @@ Public Class frmCadastroEquipSistAterramento
     End Sub
 
     Private Sub btLimparSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparSubestacao.Click
+        txtIdSub.Clear()
         txtCodIdSub.Clear()
         txtNomSub.Clear()
         txtCodIdSub.Focus()
     End Sub
 
     Private Sub btLimparTipoUnidade_Click(sender As Object, e As EventArgs) Handles btLimparTipoUnidade.Click
+        txtIdTuni.Clear()
         txtCodIdTuni.Clear()
         txtUnidadeTuni.Clear()
         txtDescrTuni.Clear()
@@ -243,6 +255,7 @@ Public Class frmCadastroEquipSistAterramento
     End Sub
 
     Private Sub btLimparSituacaoContabil_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoContabil.Click
+        txtIdTsitcont.Clear()
         txtCodIdTsitcont.Clear()
         txtDescrTsitcont.Clear()
         txtCodIdTsitcont.Focus()
