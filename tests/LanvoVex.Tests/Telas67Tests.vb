@@ -81,7 +81,7 @@ Public Class Telas67Tests
 
     <Fact>
     Public Sub Compensador_de_reativo()
-        Inserir("bdgd.sub", "cod_id", "X67SUB", "nom", "Subestação 67")
+        Dim idSub = Inserir("bdgd.sub", "cod_id", "X67SUB", "nom", "Subestação 67")
         Dim tela = Ui.Abrir(Of frmCadastroEquipCompReativo)("Equip. Compensador de Reativo")
         Comuns(tela, "X67CR")
         tela.txtPac_1.Text = "PAC1"
@@ -94,6 +94,23 @@ Public Class Telas67Tests
                 Assert.Equal("Subestação 67", tela.txtNomSub.Text)
                 Assert.Equal("Situação X67", tela.txtDescrTsitcont.Text)
             End Sub)
+
+        ' A new record with the substation and situação contábil codes typed, without Enter or F3.
+        tela = Ui.Abrir(Of frmCadastroEquipCompReativo)("Equip. Compensador de Reativo")
+        apagar.Add({"bdgd.eqcr", "X67CR2"})
+        tela.txtCod_id.Text = "X67CR2"
+        tela.txtDist.Text = "Distribuidora 67"
+        tela.txtPac_1.Text = "PAC1"
+        tela.txtTi.Text = "T1"
+        tela.txtCm.Text = "C01"
+        tela.txtTuc.Text = "345"
+        tela.txtA1.Text = "A1"
+        tela.txtCodIdSub.Text = "X67SUB"
+        tela.txtCodIdTsitcont.Text = "X67"
+        tela.btSalvar.PerformClick()
+        Assert.Equal({Salvo}, Ui.Mensagens.ToArray())
+        Assert.Equal(idSub, CLng(Ui.Valor("select id_sub from bdgd.eqcr where cod_id = 'X67CR2'")))
+        Ui.Fechar(tela)
     End Sub
 
     <Fact>
