@@ -18,8 +18,8 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     End Sub
 
     ''' <summary>
-    ''' Loads one voltage-class row by cod_id into the four Tclaten boxes. If the query fails or
-    ''' finds nothing, the method returns and the boxes keep whatever they held before.
+    ''' Loads one voltage-class row by cod_id into the four Tclaten boxes. If the query fails, the
+    ''' boxes keep what they held; if it finds nothing, all but the typed code are cleared.
     ''' </summary>
     Public Sub LocalizarClasseTensao(idcodigo As String)
         Dim rst As New ADODB.Recordset
@@ -39,6 +39,10 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
             txtCodIdTclaten.Text = Clas_Main.ValidarCampo(rst("cod_id"), "")
             txtTenTclaten.Text = Clas_Main.ValidarCampo(rst("ten"), "")
             txtDescrTclaten.Text = Clas_Main.ValidarCampo(rst("descr"), "")
+        Else
+            txtIdTclaten.Clear()
+            txtTenTclaten.Clear()
+            txtDescrTclaten.Clear()
         End If
     End Sub
 
@@ -63,6 +67,10 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
             txtCodIdTpotaprt.Text = Clas_Main.ValidarCampo(rst("cod_id"), "")
             txtPotTpotaprt.Text = Clas_Main.ValidarCampo(rst("pot"), "")
             txtDescrTpotaprt.Text = Clas_Main.ValidarCampo(rst("descr"), "")
+        Else
+            txtIdTpotaprt.Clear()
+            txtPotTpotaprt.Clear()
+            txtDescrTpotaprt.Clear()
         End If
     End Sub
 
@@ -89,6 +97,9 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
             txtIdTlig.Text = Clas_Main.Set_String_MySql(CStr(rst("id").Value), False)
             txtCodIdTlig.Text = Clas_Main.ValidarCampo(rst("cod_id"), "")
             txtDescrTlig.Text = Clas_Main.ValidarCampo(rst("descr"), "")
+        Else
+            txtIdTlig.Clear()
+            txtDescrTlig.Clear()
         End If
     End Sub
 
@@ -119,6 +130,10 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
             txtCodIdTfascon.Text = Clas_Main.ValidarCampo(rst("cod_id"), "")
             txtQuant_fiosTfascon.Text = Clas_Main.ValidarCampo(rst("quant_fios"), "")
             txtFasesTfascon.Text = Clas_Main.ValidarCampo(rst("fases"), "")
+        Else
+            txtIdTfascon.Clear()
+            txtQuant_fiosTfascon.Clear()
+            txtFasesTfascon.Clear()
         End If
     End Sub
 
@@ -148,6 +163,10 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
             txtCodIdTten_pri.Text = Clas_Main.ValidarCampo(rst("cod_id"), "")
             txtTenTten_pri.Text = Clas_Main.ValidarCampo(rst("ten"), "")
             txtDescrTten_pri.Text = Clas_Main.ValidarCampo(rst("descr"), "")
+        Else
+            txtIdTten_pri.Clear()
+            txtTenTten_pri.Clear()
+            txtDescrTten_pri.Clear()
         End If
     End Sub
 
@@ -171,6 +190,10 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
             txtCodIdTten_sec.Text = Clas_Main.ValidarCampo(rst("cod_id"), "")
             txtTenTten_sec.Text = Clas_Main.ValidarCampo(rst("ten"), "")
             txtDescrTten_sec.Text = Clas_Main.ValidarCampo(rst("descr"), "")
+        Else
+            txtIdTten_sec.Clear()
+            txtTenTten_sec.Clear()
+            txtDescrTten_sec.Clear()
         End If
     End Sub
 
@@ -196,6 +219,10 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
             txtCodIdTten_ter.Text = Clas_Main.ValidarCampo(rst("cod_id"), "")
             txtTenTten_ter.Text = Clas_Main.ValidarCampo(rst("ten"), "")
             txtDescrTten_ter.Text = Clas_Main.ValidarCampo(rst("descr"), "")
+        Else
+            txtIdTten_ter.Clear()
+            txtTenTten_ter.Clear()
+            txtDescrTten_ter.Clear()
         End If
     End Sub
 
@@ -223,6 +250,10 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
             txtCodIdTfascon_p.Text = Clas_Main.ValidarCampo(rst("cod_id"), "")
             txtQuant_fiosTfascon_p.Text = Clas_Main.ValidarCampo(rst("quant_fios"), "")
             txtFasesTfascon_p.Text = Clas_Main.ValidarCampo(rst("fases"), "")
+        Else
+            txtIdTfascon_p.Clear()
+            txtQuant_fiosTfascon_p.Clear()
+            txtFasesTfascon_p.Clear()
         End If
     End Sub
 
@@ -249,6 +280,10 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
             txtCodIdTfascon_s.Text = Clas_Main.ValidarCampo(rst("cod_id"), "")
             txtQuant_fiosTfascon_s.Text = Clas_Main.ValidarCampo(rst("quant_fios"), "")
             txtFasesTfascon_s.Text = Clas_Main.ValidarCampo(rst("fases"), "")
+        Else
+            txtIdTfascon_s.Clear()
+            txtQuant_fiosTfascon_s.Clear()
+            txtFasesTfascon_s.Clear()
         End If
     End Sub
 
