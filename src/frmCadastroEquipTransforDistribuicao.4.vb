@@ -134,6 +134,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     ''' code with old details. Focus returns to the code box, ready for typing or F3.
     ''' </summary>
     Private Sub btLimparClasseTensao_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparClasseTensao.Click
+        txtIdTclaten.Clear()
         txtCodIdTclaten.Clear()
         txtTenTclaten.Clear()
         txtDescrTclaten.Clear()
@@ -143,6 +144,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     ''' Clears the code together with its power and description, then returns focus to the code box.
     ''' </summary>
     Private Sub btLimparPotenciaNominal_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparPotenciaNominal.Click
+        txtIdTpotaprt.Clear()
         txtCodIdTpotaprt.Clear()
         txtPotTpotaprt.Clear()
         txtDescrTpotaprt.Clear()
@@ -152,6 +154,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     ''' Clears the code and description, then returns focus to the code box.
     ''' </summary>
     Private Sub btLimparEsquemaLigacao_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparEsquemaLigacao.Click
+        txtIdTlig.Clear()
         txtCodIdTlig.Clear()
         txtDescrTlig.Clear()
         txtCodIdTlig.Focus()
@@ -160,6 +163,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     ''' Clears the code with its wire count and phases, then returns focus to the code box.
     ''' </summary>
     Private Sub btLimparFasesConexao_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparFasesConexao.Click
+        txtIdTfascon.Clear()
         txtCodIdTfascon.Clear()
         txtQuant_fiosTfascon.Clear()
         txtFasesTfascon.Clear()
@@ -169,6 +173,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     ''' Clears the primary voltage code, value and description together.
     ''' </summary>
     Private Sub btLimparTensaoPrim_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparTensaoPrim.Click
+        txtIdTten_pri.Clear()
         txtCodIdTten_pri.Clear()
         txtTenTten_pri.Clear()
         txtDescrTten_pri.Clear()
@@ -178,6 +183,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     ''' Clears the secondary voltage code, value and description together.
     ''' </summary>
     Private Sub btLimparTensaoSec_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparTensaoSec.Click
+        txtIdTten_sec.Clear()
         txtCodIdTten_sec.Clear()
         txtTenTten_sec.Clear()
         txtDescrTten_sec.Clear()
@@ -187,6 +193,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     ''' Clears the tertiary voltage code, value and description together.
     ''' </summary>
     Private Sub btLimparTensaoTerc_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparTensaoTerc.Click
+        txtIdTten_ter.Clear()
         txtCodIdTten_ter.Clear()
         txtTenTten_ter.Clear()
         txtDescrTten_ter.Clear()
@@ -196,6 +203,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     ''' Clears the primary connection code, wire count and phases together.
     ''' </summary>
     Private Sub btLimparFasesPrim_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparFasesPrim.Click
+        txtIdTfascon_p.Clear()
         txtCodIdTfascon_p.Clear()
         txtQuant_fiosTfascon_p.Clear()
         txtFasesTfascon_p.Clear()
@@ -205,6 +213,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     ''' Clears the secondary connection code, wire count and phases together.
     ''' </summary>
     Private Sub btLimparFasesSec_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparFasesSec.Click
+        txtIdTfascon_s.Clear()
         txtCodIdTfascon_s.Clear()
         txtQuant_fiosTfascon_s.Clear()
         txtFasesTfascon_s.Clear()
@@ -214,6 +223,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     ''' Clears the tertiary connection code, wire count and phases together.
     ''' </summary>
     Private Sub btLimparFasesTer_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparFasesTer.Click
+        txtIdTfascon_t.Clear()
         txtCodIdTfascon_t.Clear()
         txtQuant_fiosTfascon_t.Clear()
         txtFasesTfascon_t.Clear()
@@ -223,6 +233,7 @@ Partial Public Class frmCadastroEquipTransforDistribuicao
     ''' Clears the accounting status code and description together.
     ''' </summary>
     Private Sub btLimparSituacaoContabil_Click(ByVal sender As Object, ByVal e As EventArgs) Handles btLimparSituacaoContabil.Click
+        txtIdTsitcont.Clear()
         txtCodIdTsitcont.Clear()
         txtDescrTsitcont.Clear()
         txtCodIdTsitcont.Focus()
