@@ -19,7 +19,7 @@ Partial Public Class frmCadastroEquipTransforSubestação
     End Sub
     ''' <summary>
     ''' Fills the voltage class fields from the tclaten row whose cod_id matches. If the query fails
-    ''' or finds no row, every field keeps its previous value.
+    ''' every field keeps its previous value; if it finds no row, all but the typed code are cleared.
     ''' </summary>
     Public Sub LocalizarClasseTensao(idcodigo As String)
         Dim Tclaten As New Recordset
@@ -29,8 +29,8 @@ Partial Public Class frmCadastroEquipTransforSubestação
         Dim strSQL As String = "select * from " & Integracao.BD_Dda_Nss & ".`tclaten` where `cod_id` = '" & Replace(Replace(idcodigo, "\", "\\"), "'", "''") & "'"
 
         If Query_Consult(strSQL, Tclaten, True, True) Then
-            ' With no matching row, the form is left untouched rather than cleared. Stale values
-            ' from an earlier lookup can therefore remain.
+            ' When no row matches, the id and descriptive fields are cleared and only the typed
+            ' code remains.
             If Tclaten.RecordCount > 0 Then
                 ' The id is read through Set_String_MySql, while the other fields go through
                 ' ValidarCampo.
@@ -38,6 +38,10 @@ Partial Public Class frmCadastroEquipTransforSubestação
                 txtCodIdTclaten.Text = ValidarCampo(Tclaten.Fields("cod_id"), "")
                 txtTenTclaten.Text = ValidarCampo(Tclaten.Fields("ten"), "")
                 txtDescrTclaten.Text = ValidarCampo(Tclaten.Fields("descr"), "")
+            Else
+                txtIdTclaten.Clear()
+                txtTenTclaten.Clear()
+                txtDescrTclaten.Clear()
             End If
         End If
     End Sub
@@ -66,6 +70,10 @@ Partial Public Class frmCadastroEquipTransforSubestação
                 txtPotTpotaprt.Text = ValidarCampo(Tpotaprt.Fields("pot"), "")
                 txtDescrTpotaprt.Text = ValidarCampo(Tpotaprt.Fields("descr"), "")
 
+            Else
+                txtIdTpotaprt.Clear()
+                txtPotTpotaprt.Clear()
+                txtDescrTpotaprt.Clear()
             End If
         End If
     End Sub
@@ -89,6 +97,9 @@ Partial Public Class frmCadastroEquipTransforSubestação
                 txtCodIdTlig.Text = ValidarCampo(Tlig.Fields("cod_id"), "")
                 txtDescrTlig.Text = ValidarCampo(Tlig.Fields("descr"), "")
 
+            Else
+                txtIdTlig.Clear()
+                txtDescrTlig.Clear()
             End If
         End If
     End Sub
@@ -112,6 +123,9 @@ Partial Public Class frmCadastroEquipTransforSubestação
                 txtCodIdTpos.Text = ValidarCampo(Tpos.Fields("cod_id"), "")
                 txtDescrTpos.Text = ValidarCampo(Tpos.Fields("descr"), "")
 
+            Else
+                txtIdTpos.Clear()
+                txtDescrTpos.Clear()
             End If
         End If
 
@@ -137,6 +151,10 @@ Partial Public Class frmCadastroEquipTransforSubestação
                 txtQuant_fiosTfascon.Text = ValidarCampo(Tfascon.Fields("quant_fios"), "")
                 txtFasesTfascon.Text = ValidarCampo(Tfascon.Fields("fases"), "")
 
+            Else
+                txtIdTfascon.Clear()
+                txtQuant_fiosTfascon.Clear()
+                txtFasesTfascon.Clear()
             End If
         End If
     End Sub
@@ -173,6 +191,10 @@ Partial Public Class frmCadastroEquipTransforSubestação
                 txtCodIdTten_pri.Text = ValidarCampo(Tten.Fields("cod_id"), "")
                 txtTenTten_pri.Text = ValidarCampo(Tten.Fields("ten"), "")
                 txtDescrTten_pri.Text = ValidarCampo(Tten.Fields("descr"), "")
+            Else
+                txtIdTten_pri.Clear()
+                txtTenTten_pri.Clear()
+                txtDescrTten_pri.Clear()
             End If
         End If
     End Sub
@@ -188,6 +210,10 @@ Partial Public Class frmCadastroEquipTransforSubestação
                 txtTenTten_sec.Text = ValidarCampo(Tten.Fields("ten"), "")
                 txtDescrTten_sec.Text = ValidarCampo(Tten.Fields("descr"), "")
 
+            Else
+                txtIdTten_sec.Clear()
+                txtTenTten_sec.Clear()
+                txtDescrTten_sec.Clear()
             End If
         End If
     End Sub
@@ -204,6 +230,10 @@ Partial Public Class frmCadastroEquipTransforSubestação
                 txtTenTten_ter.Text = ValidarCampo(Tten.Fields("ten"), "")
                 txtDescrTten_ter.Text = ValidarCampo(Tten.Fields("descr"), "")
 
+            Else
+                txtIdTten_ter.Clear()
+                txtTenTten_ter.Clear()
+                txtDescrTten_ter.Clear()
             End If
         End If
     End Sub
@@ -227,6 +257,9 @@ Partial Public Class frmCadastroEquipTransforSubestação
                 txtIdTsitcont.Text = Falcon_Sup.Clas_Main.Set_String_MySql(Tsitcont.Fields("id").Value, False)
                 txtCodIdTsitcont.Text = ValidarCampo(Tsitcont.Fields("cod_id"), "")
                 txtDescTsitcont.Text = ValidarCampo(Tsitcont.Fields("descr"), "")
+            Else
+                txtIdTsitcont.Clear()
+                txtDescTsitcont.Clear()
             End If
         End If
 
