@@ -6,6 +6,7 @@ Partial Public Class frmCadastroEquipTransforSubestação
     ''' keeps a stale power or description from staying next to an empty code.
     ''' </summary>
     Private Sub btLimparPotenciaNominal_Click(sender As System.Object, e As System.EventArgs) Handles btLimparPotenciaNominal.Click
+        txtIdTpotaprt.Clear()
         txtCodIdTpotaprt.Clear()
         txtPotTpotaprt.Clear()
         txtDescrTpotaprt.Clear()
@@ -15,18 +16,21 @@ Partial Public Class frmCadastroEquipTransforSubestação
     End Sub
 
     Private Sub btLimparEsquemaLigacao_Click(sender As System.Object, e As System.EventArgs) Handles btLimparEsquemaLigacao.Click
+        txtIdTlig.Clear()
         txtCodIdTlig.Clear()
         txtDescrTlig.Clear()
         txtCodIdTlig.Focus()
     End Sub
 
     Private Sub btLimparPosse_Click(sender As System.Object, e As System.EventArgs) Handles btLimparPosse.Click
+        txtIdTpos.Clear()
         txtCodIdTpos.Clear()
         txtDescrTpos.Clear()
         txtCodIdTpos.Focus()
     End Sub
 
     Private Sub btLimparFasesConexao_Click(sender As System.Object, e As System.EventArgs) Handles btLimparFasesConexao.Click
+        txtIdTfascon.Clear()
         ' Phases-of-connection has two looked-up fields, wire count and phases, and both are
         ' cleared with the code.
         txtCodIdTfascon.Clear()
@@ -36,6 +40,7 @@ Partial Public Class frmCadastroEquipTransforSubestação
     End Sub
 
     Private Sub btLimparTensaoPrim_Click(sender As System.Object, e As System.EventArgs) Handles btLimparTensaoPrim.Click
+        txtIdTten_pri.Clear()
         ' The voltage clear buttons also empty the voltage value, not just the description,
         ' because the lookup fills all three fields.
         txtCodIdTten_pri.Clear()
@@ -45,6 +50,7 @@ Partial Public Class frmCadastroEquipTransforSubestação
     End Sub
 
     Private Sub btLimparTensaoSec_Click(sender As System.Object, e As System.EventArgs) Handles btLimparTensaoSec.Click
+        txtIdTten_sec.Clear()
         txtCodIdTten_sec.Clear()
         txtTenTten_sec.Clear()
         txtDescrTten_sec.Clear()
@@ -52,6 +58,7 @@ Partial Public Class frmCadastroEquipTransforSubestação
     End Sub
 
     Private Sub btLimparTensaoTerc_Click(sender As System.Object, e As System.EventArgs) Handles btLimparTensaoTerc.Click
+        txtIdTten_ter.Clear()
         txtCodIdTten_ter.Clear()
         txtTenTten_ter.Clear()
         txtDescrTten_ter.Clear()
@@ -59,6 +66,7 @@ Partial Public Class frmCadastroEquipTransforSubestação
     End Sub
 
     Private Sub btLimparSituacaoContabil_Click(sender As System.Object, e As System.EventArgs) Handles btLimparSituacaoContabil.Click
+        txtIdTsitcont.Clear()
         txtCodIdTsitcont.Clear()
         txtDescTsitcont.Clear()
         txtCodIdTsitcont.Focus()
