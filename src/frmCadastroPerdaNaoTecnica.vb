@@ -29,13 +29,17 @@ Public Class frmCadastroPerdaNaoTecnica
                                        "where `cod_id` = '" & Replace(Replace(idcodigo, "\", "\\"), "'", "''") & "'"
         Dim rs As New ADODB.Recordset
         If Clas_MySQL.Query_Consult(sql, rs) Then
-            ' When no row matches, the subgroup boxes keep whatever they held before.
+            ' When no row matches, the subgroup id and description are cleared and the typed code
+            ' stays.
             If rs.RecordCount > 0 Then
                 ' The numeric id goes to the hidden txtIdTsubgrp, which Salvar writes as
                 ' id_tsubgrp.
                 txtIdTsubgrp.Text = Set_String_MySql(rs!id.Value, False)
                 txtCodIdTsubgrp.Text = ValidarCampo(rs!cod_id)
                 txtDescrTsubgrp.Text = ValidarCampo(rs!descr)
+            Else
+                txtIdTsubgrp.Clear()
+                txtDescrTsubgrp.Clear()
             End If
         End If
     End Sub
