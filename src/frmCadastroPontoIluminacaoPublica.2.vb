@@ -30,7 +30,7 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
         rst = New Recordset
 
         If Query_Consult(sSQL, rst, True, True) Then
-            ' When no row matches, nothing is cleared, so the fields keep the previous selection.
+            ' When no row matches, the id, name and flags are cleared and the typed code stays.
             ' When several rows match, only the current (first) row is read.
             If rst.RecordCount > 0 Then
                 ' The row id is stored alongside the code, so both must come from the same row.
@@ -40,6 +40,11 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
                 ' CBool maps any nonzero value to True, so 1 gives True and 0 gives False.
                 chkSistInteConj.Checked = CBool(rst.Fields("sist_inte").Value)
                 chkSistSsubtConj.Checked = CBool(rst.Fields("sist_subt").Value)
+            Else
+                txtIdConj.Clear()
+                txtNomConj.Clear()
+                chkSistInteConj.Checked = False
+                chkSistSsubtConj.Checked = False
             End If
         End If
     End Sub
@@ -62,6 +67,9 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
                 txtIdSub.Text = Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdSub.Text = ValidarCampo(rst.Fields("cod_id"), "")
                 txtNomSub.Text = ValidarCampo(rst.Fields("nom"), "")
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
     End Sub
@@ -84,6 +92,9 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
                 txtIdCtmt.Text = Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdCtmt.Text = ValidarCampo(rst.Fields("cod_id"), "")
                 txtNomCtmt.Text = ValidarCampo(rst.Fields("nom"), "")
+            Else
+                txtIdCtmt.Clear()
+                txtNomCtmt.Clear()
             End If
         End If
     End Sub
@@ -106,6 +117,8 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
             If rst.RecordCount > 0 Then
                 txtIdPonnot.Text = Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdPonnot.Text = ValidarCampo(rst.Fields("cod_id"), "")
+            Else
+                txtIdPonnot.Clear()
             End If
         End If
     End Sub
@@ -131,6 +144,10 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
                 txtCodIdTfascon.Text = ValidarCampo(rst.Fields("cod_id"), "")
                 txtQuantFiosTfascon.Text = ValidarCampo(rst.Fields("quant_fios"), "")
                 txtFasesTfascon.Text = ValidarCampo(rst.Fields("fases"), "")
+            Else
+                txtIdTfascon.Clear()
+                txtQuantFiosTfascon.Clear()
+                txtFasesTfascon.Clear()
             End If
         End If
     End Sub
@@ -152,6 +169,8 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
             If rst.RecordCount > 0 Then
                 txtIdUntrs.Text = Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdUntrs.Text = ValidarCampo(rst.Fields("cod_id"), "")
+            Else
+                txtIdUntrs.Clear()
             End If
         End If
     End Sub
@@ -173,6 +192,8 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
             If rst.RecordCount > 0 Then
                 txtIdUntrd.Text = Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdUntrd.Text = ValidarCampo(rst.Fields("cod_id"), "")
+            Else
+                txtIdUntrd.Clear()
             End If
         End If
     End Sub
@@ -195,6 +216,9 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
                 txtIdTclasubcla.Text = Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdTclasubcla.Text = ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTclasubcla.Text = ValidarCampo(rst.Fields("descr"), "")
+            Else
+                txtIdTclasubcla.Clear()
+                txtDescrTclasubcla.Clear()
             End If
         End If
     End Sub
@@ -217,6 +241,9 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
                 txtIdTgruten.Text = Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdTgruten.Text = ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTgruten.Text = ValidarCampo(rst.Fields("descr"), "")
+            Else
+                txtIdTgruten.Clear()
+                txtDescrTgruten.Clear()
             End If
         End If
     End Sub
