@@ -7,8 +7,8 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
 
     Public Sub LocalizarTensao(ByVal idCodigo As String)
         ' Fills the voltage fields from the lookup table in BD_Dda_Nss by code; the point table
-        ' itself lives in BD_Bdgd. On a miss or a failed query nothing is written, so the fields
-        ' keep their earlier values.
+        ' itself lives in BD_Bdgd. On a miss the id, value and description are cleared and the typed
+        ' code stays; on a failed query nothing is written.
         Dim sSQL As String = "select * from " & Integracao.BD_Dda_Nss & ".`tten` where `cod_id` = '" & Replace(Replace(idCodigo, "\", "\\"), "'", "''") & "'"
         Dim rsDados As New ADODB.Recordset
 
@@ -21,6 +21,10 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
                 txtCodIdTten.Text = ValidarCampo(rsDados.Fields("cod_id"), "")
                 txtTenTten.Text = ValidarCampo(rsDados.Fields("ten"), "")
                 txtDescrTten.Text = ValidarCampo(rsDados.Fields("descr"), "")
+            Else
+                txtIdTten.Clear()
+                txtTenTten.Clear()
+                txtDescrTten.Clear()
             End If
         End If
     End Sub
@@ -40,6 +44,9 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
                 txtIdTgrutar.Text = Set_String_MySql(rsDados.Fields("id").Value, False)
                 txtCodIdTgrutar.Text = ValidarCampo(rsDados.Fields("cod_id"), "")
                 txtDescrTgrutar.Text = ValidarCampo(rsDados.Fields("descr"), "")
+            Else
+                txtIdTgrutar.Clear()
+                txtDescrTgrutar.Clear()
             End If
         End If
     End Sub
@@ -56,6 +63,9 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
                 txtIdTsitati.Text = Set_String_MySql(rsDados.Fields("id").Value, False)
                 txtCodIdTsitati.Text = ValidarCampo(rsDados.Fields("cod_id"), "")
                 txtDescrTsitati.Text = ValidarCampo(rsDados.Fields("descr"), "")
+            Else
+                txtIdTsitati.Clear()
+                txtDescrTsitati.Clear()
             End If
         End If
     End Sub
@@ -71,6 +81,9 @@ Partial Public Class frmCadastroPontoIluminacaoPublica
                 txtIdTare.Text = Set_String_MySql(rsDados.Fields("id").Value, False)
                 txtCodIdTare.Text = ValidarCampo(rsDados.Fields("cod_id"), "")
                 txtDescrTare.Text = ValidarCampo(rsDados.Fields("descr"), "")
+            Else
+                txtIdTare.Clear()
+                txtDescrTare.Clear()
             End If
         End If
     End Sub
