@@ -40,8 +40,8 @@ Partial Public Class frmCadastroPontoNotavel
 
         If Query_Consult(SQL, rs, True, True) Then
             With rs
-                ' When no row matches, nothing is cleared, so the id, code and description boxes
-                ' keep whatever they held before.
+                ' When no row matches, the id and description boxes are cleared and the typed code
+                ' stays.
                 If .RecordCount > 0 Then
                     ' Only the current row is read. If several rows share this cod_id, the rest
                     ' are ignored.
@@ -50,6 +50,9 @@ Partial Public Class frmCadastroPontoNotavel
                     txtDescrTponnot.Text = ValidarCampo(.Fields("descr"), "")
 
 
+                Else
+                    txtIdTponnot.Clear()
+                    txtDescrTponnot.Clear()
                 End If
             End With
         End If
@@ -82,6 +85,9 @@ Partial Public Class frmCadastroPontoNotavel
                     txtCodIdTpos.Text = ValidarCampo(.Fields("cod_id"), "")
                     txtDescrTpos.Text = ValidarCampo(.Fields("descr"), "")
 
+                Else
+                    txtIdTpos.Clear()
+                    txtDescrTpos.Clear()
                 End If
             End With
         End If
@@ -115,6 +121,9 @@ Partial Public Class frmCadastroPontoNotavel
                     txCodIdTestr.Text = ValidarCampo(.Fields("cod_id"), "")
                     txtDescrTestr.Text = ValidarCampo(.Fields("descr"), "")
 
+                Else
+                    txtIdTestr.Clear()
+                    txtDescrTestr.Clear()
                 End If
             End With
         End If
@@ -144,6 +153,9 @@ Partial Public Class frmCadastroPontoNotavel
                     txtCodIdTestmat.Text = ValidarCampo(.Fields("cod_id"), "")
                     txtDescrTestmat.Text = ValidarCampo(.Fields("descr"), "")
 
+                Else
+                    txtIdTestmat.Clear()
+                    txtDescrTestmat.Clear()
                 End If
             End With
         End If
@@ -179,6 +191,10 @@ Partial Public Class frmCadastroPontoNotavel
                     txtEsfTestesf.Text = Set_String_MySql(.Fields("esf").Value, False)
                     txtDescrTestesf.Text = ValidarCampo(.Fields("descr"), "")
 
+                Else
+                    txtIdTestesf.Clear()
+                    txtEsfTestesf.Clear()
+                    txtDescrTestesf.Clear()
                 End If
             End With
         End If
