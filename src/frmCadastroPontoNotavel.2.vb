@@ -21,13 +21,17 @@ Partial Public Class frmCadastroPontoNotavel
         sql = "select * from " & Clas_Main.Integracao.BD_Dda_Nss & ".`testalt` where `cod_id` = '" & EscaparTexto(idcodigo) & "'"
         Dim rst As New ADODB.Recordset
         If Clas_MySQL.Query_Consult(sql, rst, True, True) Then
-            ' If no row matches, the height fields keep whatever they held. If cod_id is
+            ' If no row matches, the height fields except the typed code are cleared. If cod_id is
             ' duplicated, only the first row returned is shown.
             If rst.RecordCount > 0 Then
                 txtIdTestalt.Text = Clas_Main.Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdTestalt.Text = Clas_Main.ValidarCampo(rst.Fields("cod_id"), "")
                 txtAltTestalt.Text = Clas_Main.Set_String_MySql(rst.Fields("alt").Value, False)
                 txtDescrTestalt.Text = Clas_Main.ValidarCampo(rst.Fields("descr"), "")
+            Else
+                txtIdTestalt.Clear()
+                txtAltTestalt.Clear()
+                txtDescrTestalt.Clear()
             End If
         End If
     End Sub
@@ -48,6 +52,9 @@ Partial Public Class frmCadastroPontoNotavel
                 txtIdTare.Text = Clas_Main.Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdTare.Text = Clas_Main.ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTare.Text = Clas_Main.ValidarCampo(rst.Fields("descr"), "")
+            Else
+                txtIdTare.Clear()
+                txtDescrTare.Clear()
             End If
         End If
     End Sub
@@ -70,6 +77,11 @@ Partial Public Class frmCadastroPontoNotavel
                 ' for the lookup to finish.
                 chkSistInteConj.Checked = rst.Fields("sist_inte").Value
                 chkSistSubtConj.Checked = rst.Fields("sist_subt").Value
+            Else
+                txtIdConj.Clear()
+                txtNomConj.Clear()
+                chkSistInteConj.Checked = False
+                chkSistSubtConj.Checked = False
             End If
         End If
     End Sub
@@ -86,6 +98,9 @@ Partial Public Class frmCadastroPontoNotavel
                 txtIdTsitcont.Text = Clas_Main.Set_String_MySql(rst.Fields("id").Value, False)
                 txtCodIdTsitcont.Text = Clas_Main.ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTsitcont.Text = Clas_Main.ValidarCampo(rst.Fields("descr"), "")
+            Else
+                txtIdTsitcont.Clear()
+                txtDescrTsitcont.Clear()
             End If
         End If
     End Sub
