@@ -29,11 +29,13 @@ Partial Public Class frmCadastroRamalLigacao
 
         If Query_Consult(sSQL, oRst, True, True) Then
             With oRst
-                ' With no match, the form keeps whatever id and code were there before. With
+                ' With no match, the id is cleared and the typed code stays. With
                 ' several matches, only the first row is shown.
                 If oRst.RecordCount > 0 Then
                     txtIdPonnot_1.Text = Set_String_MySql(.Fields("id").Value, False)
                     txtCodIdPonnot_1.Text = ValidarCampo(.Fields("cod_id"), "")
+                Else
+                    txtIdPonnot_1.Clear()
                 End If
             End With
         End If
@@ -58,6 +60,8 @@ Partial Public Class frmCadastroRamalLigacao
                 If oRst.RecordCount > 0 Then
                     txtIdPonnot_2.Text = Set_String_MySql(.Fields("id").Value, False)
                     txtCodIdPonnot_2.Text = ValidarCampo(.Fields("cod_id"), "")
+                Else
+                    txtIdPonnot_2.Clear()
                 End If
             End With
         End If
@@ -78,6 +82,8 @@ Partial Public Class frmCadastroRamalLigacao
                 If oRst.RecordCount > 0 Then
                     txtIdUntrd.Text = Set_String_MySql(.Fields("id").Value, False)
                     txtCodIdUntrd.Text = ValidarCampo(.Fields("cod_id"), "")
+                Else
+                    txtIdUntrd.Clear()
                 End If
             End With
         End If
@@ -98,6 +104,8 @@ Partial Public Class frmCadastroRamalLigacao
                 If oRst.RecordCount > 0 Then
                     txtIdUntrs.Text = Set_String_MySql(.Fields("id").Value, False)
                     txtCodIdUntrs.Text = ValidarCampo(.Fields("cod_id"), "")
+                Else
+                    txtIdUntrs.Clear()
                 End If
             End With
         End If
@@ -121,6 +129,9 @@ Partial Public Class frmCadastroRamalLigacao
                     ' The feeder's name is shown beside its code so the user can confirm the
                     ' match.
                     txtNomCtmt.Text = ValidarCampo(.Fields("nom"), "")
+                Else
+                    txtIdCtmt.Clear()
+                    txtNomCtmt.Clear()
                 End If
             End With
         End If
@@ -148,6 +159,10 @@ Partial Public Class frmCadastroRamalLigacao
                     ' phase type.
                     txtQuant_fiosTfascon.Text = ValidarCampo(.Fields("quant_fios"), "")
                     txtFasesTfascon.Text = ValidarCampo(.Fields("fases"), "")
+                Else
+                    txtIdTfascon.Clear()
+                    txtQuant_fiosTfascon.Clear()
+                    txtFasesTfascon.Clear()
                 End If
             End With
         End If
@@ -169,6 +184,9 @@ Partial Public Class frmCadastroRamalLigacao
                     txtIdSub.Text = Set_String_MySql(.Fields("id").Value, False)
                     txtCodIdSub.Text = ValidarCampo(.Fields("cod_id"), "")
                     txtNomSub.Text = ValidarCampo(.Fields("nom"), "")
+                Else
+                    txtIdSub.Clear()
+                    txtNomSub.Clear()
                 End If
             End With
         End If
@@ -196,6 +214,11 @@ Partial Public Class frmCadastroRamalLigacao
                     ' to Boolean.
                     chkSist_inteConj.Checked = .Fields("sist_inte").Value
                     chkSist_subtConj.Checked = .Fields("sist_subt").Value
+                Else
+                    txtIdConj.Clear()
+                    txtNomConj.Clear()
+                    chkSist_inteConj.Checked = False
+                    chkSist_subtConj.Checked = False
                 End If
             End With
         End If
@@ -218,6 +241,9 @@ Partial Public Class frmCadastroRamalLigacao
                     txtIdTare.Text = Set_String_MySql(.Fields("id").Value, False)
                     txtCodIdTare.Text = ValidarCampo(.Fields("cod_id"), "")
                     txtDescrTare.Text = ValidarCampo(.Fields("descr"), "")
+                Else
+                    txtIdTare.Clear()
+                    txtDescrTare.Clear()
                 End If
             End With
         End If
@@ -239,6 +265,9 @@ Partial Public Class frmCadastroRamalLigacao
                     txtIdTpos.Text = Set_String_MySql(.Fields("id").Value, False)
                     txtCodIdTpos.Text = ValidarCampo(.Fields("cod_id"), "")
                     txtDescrTpos.Text = ValidarCampo(.Fields("descr"), "")
+                Else
+                    txtIdTpos.Clear()
+                    txtDescrTpos.Clear()
                 End If
             End With
         End If
@@ -259,6 +288,8 @@ Partial Public Class frmCadastroRamalLigacao
                 If oRst.RecordCount > 0 Then
                     txtIdSegcon.Text = Set_String_MySql(.Fields("id").Value, False)
                     txtCodIdSegcon.Text = ValidarCampo(.Fields("cod_id"), "")
+                Else
+                    txtIdSegcon.Clear()
                 End If
             End With
         End If
@@ -284,6 +315,9 @@ Partial Public Class frmCadastroRamalLigacao
                     txtIdTsitcont_fas.Text = Set_String_MySql(.Fields("id").Value, False)
                     txtCodIdTsitcont_fas.Text = ValidarCampo(.Fields("cod_id"), "")
                     txtDescrTsitcont_fas.Text = ValidarCampo(.Fields("descr"), "")
+                Else
+                    txtIdTsitcont_fas.Clear()
+                    txtDescrTsitcont_fas.Clear()
                 End If
             End With
         End If
@@ -307,6 +341,9 @@ Partial Public Class frmCadastroRamalLigacao
                     txtIdTsitcont_neu.Text = Set_String_MySql(.Fields("id").Value, False)
                     txtCodIdTsitcont_neu.Text = ValidarCampo(.Fields("cod_id"), "")
                     txtDescrTsitcont_neu.Text = ValidarCampo(.Fields("descr"), "")
+                Else
+                    txtIdTsitcont_neu.Clear()
+                    txtDescrTsitcont_neu.Clear()
                 End If
             End With
         End If
