@@ -221,33 +221,39 @@ Partial Public Class frmCadastroRamalLigacao
     End Sub
     Private Sub btLimparPontoNotavel1_Click(sender As Object, e As EventArgs) Handles btLimparPontoNotavel1.Click
 
+        Call txtIdPonnot_1.Clear()
         Call txtCodIdPonnot_1.Clear()
         Call txtCodIdPonnot_1.Focus()
     End Sub
     Private Sub btLimparPontoNotavel2_Click(sender As Object, e As EventArgs) Handles btLimparPontoNotavel2.Click
 
+        Call txtIdPonnot_2.Clear()
         Call txtCodIdPonnot_2.Clear()
         Call txtCodIdPonnot_2.Focus()
     End Sub
     Private Sub btLimparTransformadoraDistribuicao_Click(sender As Object, e As EventArgs) Handles btLimparTransformadoraDistribuicao.Click
 
+        Call txtIdUntrd.Clear()
         Call txtCodIdUntrd.Clear()
         Call txtCodIdUntrd.Focus()
     End Sub
     Private Sub btLimparTransformadoraSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparTransformadoraSubestacao.Click
 
+        Call txtIdUntrs.Clear()
         Call txtCodIdUntrs.Clear()
         Call txtCodIdUntrs.Focus()
     End Sub
     Private Sub btLimparMediaTensao_Click(sender As Object, e As EventArgs) Handles btLimparMediaTensao.Click
 
         ' The code and its name are cleared together so a stale name is not saved with a new code.
+        Call txtIdCtmt.Clear()
         Call txtCodIdCtmt.Clear()
         Call txtNomCtmt.Clear()
         Call txtCodIdCtmt.Focus()
     End Sub
     Private Sub btLimparFasesConexao_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao.Click
 
+        Call txtIdTfascon.Clear()
         Call txtCodIdTfascon.Clear()
         Call txtQuant_fiosTfascon.Clear()
         Call txtFasesTfascon.Clear()
@@ -255,12 +261,14 @@ Partial Public Class frmCadastroRamalLigacao
     End Sub
     Private Sub btLimparSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparSubestacao.Click
 
+        Call txtIdSub.Clear()
         Call txtCodIdSub.Clear()
         Call txtNomSub.Clear()
         Call txtCodIdSub.Focus()
     End Sub
     Private Sub btLimparConjunto_Click(sender As Object, e As EventArgs) Handles btLimparConjunto.Click
 
+        Call txtIdConj.Clear()
         Call txtCodIdConj.Clear()
         Call txtNomConj.Clear()
         ' Both flags belong to the conjunto, so they are reset along with its code and name.
@@ -270,29 +278,34 @@ Partial Public Class frmCadastroRamalLigacao
     End Sub
     Private Sub btLimparAreaLocalizacao_Click(sender As Object, e As EventArgs) Handles btLimparAreaLocalizacao.Click
 
+        Call txtIdTare.Clear()
         Call txtCodIdTare.Clear()
         Call txtDescrTare.Clear()
         Call txtCodIdTare.Focus()
     End Sub
     Private Sub btLimparSegmentoCondutor_Click(sender As Object, e As EventArgs) Handles btLimparSegmentoCondutor.Click
 
+        Call txtIdSegcon.Clear()
         Call txtCodIdSegcon.Clear()
         Call txtCodIdSegcon.Focus()
     End Sub
     Private Sub btLimparPosse_Click(sender As Object, e As EventArgs) Handles btLimparPosse.Click
 
+        Call txtIdTpos.Clear()
         Call txtCodIdTpos.Clear()
         Call txtDescrTpos.Clear()
         Call txtCodIdTpos.Focus()
     End Sub
     Private Sub btLimparSituacaoContabil_fas_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoContabil_fas.Click
 
+        Call txtIdTsitcont_fas.Clear()
         Call txtCodIdTsitcont_fas.Clear()
         Call txtDescrTsitcont_fas.Clear()
         Call txtCodIdTsitcont_fas.Focus()
     End Sub
     Private Sub btLimparSituacaoContabil_neu_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoContabil_neu.Click
 
+        Call txtIdTsitcont_neu.Clear()
         Call txtCodIdTsitcont_neu.Clear()
         Call txtDescrTsitcont_neu.Clear()
         Call txtCodIdTsitcont_neu.Focus()
