@@ -26,7 +26,7 @@ Partial Public Class frmCadastroSegCondutor
 
     ''' <summary>
     ''' Fills the geometry id, code and description from the row whose cod_id equals the given code.
-    ''' If the query fails or finds no row, the previous selection stays in the boxes.
+    ''' If no row is found, the id and description are cleared and the typed code stays.
     ''' </summary>
     Public Sub LocalizarTipoGeometriaCabo(idcodigo As String)
         Dim sSql As String
@@ -43,6 +43,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtIdTcabogeom.Text = Set_String_MySql(Rst.Fields("id").Value, False)
                 txtCodIdTcabogeom.Text = ValidarCampo(Rst.Fields("cod_id"), "")
                 txtDescrTcabogeom.Text = ValidarCampo(Rst.Fields("descr"), "")
+            Else
+                txtIdTcabogeom.Clear()
+                txtDescrTcabogeom.Clear()
             End If
         End If
     End Sub
@@ -54,8 +57,7 @@ Partial Public Class frmCadastroSegCondutor
     End Sub
 
     ''' <summary>
-    ''' Same pattern as the geometry lookup, against tcabofor. On no match the boxes keep their old
-    ''' values.
+    ''' Same pattern as the geometry lookup, against tcabofor.
     ''' </summary>
     Public Sub LocalizarTipoFormacaoCabo(idcodigo As String)
         Dim sSql As String
@@ -68,6 +70,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtIdTcabofor.Text = Set_String_MySql(Rst.Fields("id").Value, False)
                 txtCodIdTcabofor.Text = ValidarCampo(Rst.Fields("cod_id"), "")
                 txtDescrTcabofor.Text = ValidarCampo(Rst.Fields("descr"), "")
+            Else
+                txtIdTcabofor.Clear()
+                txtDescrTcabofor.Clear()
             End If
         End If
     End Sub
@@ -92,6 +97,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtIdTcabobit_1.Text = Set_String_MySql(Rst.Fields("id").Value, False)
                 txtCodIdTcabobit_1.Text = ValidarCampo(Rst.Fields("cod_id"), "")
                 txtDescrTcabobit_1.Text = ValidarCampo(Rst.Fields("descr"), "")
+            Else
+                txtIdTcabobit_1.Clear()
+                txtDescrTcabobit_1.Clear()
             End If
         End If
     End Sub
@@ -112,6 +120,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtIdTcabobit_2.Text = Set_String_MySql(Rst.Fields("id").Value, False)
                 txtCodIdTcabobit_2.Text = ValidarCampo(Rst.Fields("cod_id"), "")
                 txtDescrTcabobit_2.Text = ValidarCampo(Rst.Fields("descr"), "")
+            Else
+                txtIdTcabobit_2.Clear()
+                txtDescrTcabobit_2.Clear()
             End If
         End If
     End Sub
@@ -133,6 +144,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtIdTcabobit_3.Text = Set_String_MySql(Rst.Fields("id").Value, False)
                 txtCodIdTcabobit_3.Text = ValidarCampo(Rst.Fields("cod_id"), "")
                 txtDescrTcabobit_3.Text = ValidarCampo(Rst.Fields("descr"), "")
+            Else
+                txtIdTcabobit_3.Clear()
+                txtDescrTcabobit_3.Clear()
             End If
         End If
     End Sub
@@ -146,7 +160,7 @@ Partial Public Class frmCadastroSegCondutor
     End Sub
 
     ''' <summary>
-    ''' Fills the neutral gauge boxes. If the query fails or finds no row, nothing is changed.
+    ''' Fills the neutral gauge boxes. If no row is found, the id and description are cleared.
     ''' </summary>
     Public Sub LocalizarTipoBitolaNeutro(idcodigo As String)
         Dim sSql As String
@@ -159,6 +173,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtIdTcabobit_neu.Text = Set_String_MySql(Rst.Fields("id").Value, False)
                 txtCodIdTcabobit_neu.Text = ValidarCampo(Rst.Fields("cod_id"), "")
                 txtDescrTcabobit_neu.Text = ValidarCampo(Rst.Fields("descr"), "")
+            Else
+                txtIdTcabobit_neu.Clear()
+                txtDescrTcabobit_neu.Clear()
             End If
         End If
     End Sub
@@ -182,6 +199,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtIdTcabomat_1.Text = Set_String_MySql(Rst.Fields("id").Value, False)
                 txtCodIdTcabomat_1.Text = ValidarCampo(Rst.Fields("cod_id"), "")
                 txtDescrTcabomat_1.Text = ValidarCampo(Rst.Fields("descr"), "")
+            Else
+                txtIdTcabomat_1.Clear()
+                txtDescrTcabomat_1.Clear()
             End If
         End If
     End Sub
@@ -205,6 +225,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtIdTcabomat_2.Text = Set_String_MySql(Rst.Fields("id").Value, False)
                 txtCodIdTcabomat_2.Text = ValidarCampo(Rst.Fields("cod_id"), "")
                 txtDescrTcabomat_2.Text = ValidarCampo(Rst.Fields("descr"), "")
+            Else
+                txtIdTcabomat_2.Clear()
+                txtDescrTcabomat_2.Clear()
             End If
         End If
     End Sub
