@@ -19,8 +19,8 @@ Partial Public Class frmCadastroSegCondutor
         strConsulta = "select * from " & Clas_Main.Integracao.BD_Dda_Nss & ".`tcabomat` where `cod_id` = '" & Replace(Replace(idcodigo, "\", "\\"), "'", "''") & "'"
 
         If Query_Consult(strConsulta, rst, True, True) Then
-            ' When no row matches, the three fields keep whatever they held before, because
-            ' nothing is cleared first.
+            ' When no row matches, the id and description are cleared and the typed code
+            ' stays.
             If rst.RecordCount > 0 Then
 
                 ' If several rows share the code, only the current row is used.
@@ -28,6 +28,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtCodIdTcabomat_3.Text = ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTcabomat_3.Text = ValidarCampo(rst.Fields("descr"), "")
 
+            Else
+                txtIdTcabomat_3.Clear()
+                txtDescrTcabomat_3.Clear()
             End If
         End If
 
@@ -54,6 +57,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtCodIdTcabomat_neu.Text = ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTcabomat_neu.Text = ValidarCampo(rst.Fields("descr"), "")
 
+            Else
+                txtIdTcabomat_neu.Clear()
+                txtDescrTcabomat_neu.Clear()
             End If
         End If
 
@@ -81,6 +87,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtCodIdTcaboiso_1.Text = ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTcaboiso_1.Text = ValidarCampo(rst.Fields("descr"), "")
 
+            Else
+                txtIdTcaboiso_1.Clear()
+                txtDescrTcaboiso_1.Clear()
             End If
         End If
 
@@ -105,6 +114,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtCodIdTcaboiso_2.Text = ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTcaboiso_2.Text = ValidarCampo(rst.Fields("descr"), "")
 
+            Else
+                txtIdTcaboiso_2.Clear()
+                txtDescrTcaboiso_2.Clear()
             End If
         End If
 
@@ -129,6 +141,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtCodIdTcaboiso_3.Text = ValidarCampo(rst.Fields("cod_id"), "")
                 txtDescrTcaboiso_3.Text = ValidarCampo(rst.Fields("descr"), "")
 
+            Else
+                txtIdTcaboiso_3.Clear()
+                txtDescrTcaboiso_3.Clear()
             End If
         End If
 
