@@ -63,59 +63,59 @@ Partial Public Class frmCadastroSegCondutor
 
             ' Each reference is written as three columns: the numeric id from the hidden txtId box
             ' filled by the lookup, the code the user typed, and its description.
-            Sql &= "`id_tcabogeom`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcabogeom.Text)) & ","
+            Sql &= "`id_tcabogeom`=" & Clas_Main.Set_Double_MySql(txtIdTcabogeom.Text) & ","
             Sql &= "`geom_cab`='" & Clas_Main.Set_String_MySql(txtCodIdTcabogeom.Text, True) & "',"
             Sql &= "`ds_tcabogeom`='" & Clas_Main.Set_String_MySql(txtDescrTcabogeom.Text, True) & "',"
 
-            Sql &= "`id_tcabofor`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcabofor.Text)) & ","
+            Sql &= "`id_tcabofor`=" & Clas_Main.Set_Double_MySql(txtIdTcabofor.Text) & ","
             Sql &= "`form_cab`='" & Clas_Main.Set_String_MySql(txtCodIdTcabofor.Text, True) & "',"
             Sql &= "`ds_tcabofor`='" & Clas_Main.Set_String_MySql(txtDescrTcabofor.Text, True) & "',"
 
-            Sql &= "`id_tcabobit_1`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcabobit_1.Text)) & ","
+            Sql &= "`id_tcabobit_1`=" & Clas_Main.Set_Double_MySql(txtIdTcabobit_1.Text) & ","
             Sql &= "`bit_fas_1`='" & Clas_Main.Set_String_MySql(txtCodIdTcabobit_1.Text, True) & "',"
             Sql &= "`ds_tcabobit_1`='" & Clas_Main.Set_String_MySql(txtDescrTcabobit_1.Text, True) & "',"
 
-            Sql &= "`id_tcabobit_2`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcabobit_2.Text)) & ","
+            Sql &= "`id_tcabobit_2`=" & Clas_Main.Set_Double_MySql(txtIdTcabobit_2.Text) & ","
             Sql &= "`bit_fas_2`='" & Clas_Main.Set_String_MySql(txtCodIdTcabobit_2.Text, True) & "',"
             Sql &= "`ds_tcabobit_2`='" & Clas_Main.Set_String_MySql(txtDescrTcabobit_2.Text, True) & "',"
 
-            Sql &= "`id_tcabobit_3`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcabobit_3.Text)) & ","
+            Sql &= "`id_tcabobit_3`=" & Clas_Main.Set_Double_MySql(txtIdTcabobit_3.Text) & ","
             Sql &= "`bit_fas_3`='" & Clas_Main.Set_String_MySql(txtCodIdTcabobit_3.Text, True) & "',"
             Sql &= "`ds_tcabobit_3`='" & Clas_Main.Set_String_MySql(txtDescrTcabobit_3.Text, True) & "',"
 
-            Sql &= "`id_tcabobit_neu`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcabobit_neu.Text)) & ","
+            Sql &= "`id_tcabobit_neu`=" & Clas_Main.Set_Double_MySql(txtIdTcabobit_neu.Text) & ","
             Sql &= "`bit_neu`='" & Clas_Main.Set_String_MySql(txtCodIdTcabobit_neu.Text, True) & "',"
             Sql &= "`ds_tcabobit_neu`='" & Clas_Main.Set_String_MySql(txtDescrTcabobit_neu.Text, True) & "',"
 
-            Sql &= "`id_tcabomat_1`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcabomat_1.Text)) & ","
+            Sql &= "`id_tcabomat_1`=" & Clas_Main.Set_Double_MySql(txtIdTcabomat_1.Text) & ","
             Sql &= "`mat_fas_1`='" & Clas_Main.Set_String_MySql(txtCodIdTcabomat_1.Text, True) & "',"
             Sql &= "`ds_tcabomat_1`='" & Clas_Main.Set_String_MySql(txtDescrTcabomat_1.Text, True) & "',"
 
-            Sql &= "`id_tcabomat_2`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcabomat_2.Text)) & ","
+            Sql &= "`id_tcabomat_2`=" & Clas_Main.Set_Double_MySql(txtIdTcabomat_2.Text) & ","
             Sql &= "`mat_fas_2`='" & Clas_Main.Set_String_MySql(txtCodIdTcabomat_2.Text, True) & "',"
             Sql &= "`ds_tcabomat_2`='" & Clas_Main.Set_String_MySql(txtDescrTcabomat_2.Text, True) & "',"
 
-            Sql &= "`id_tcabomat_3`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcabomat_3.Text)) & ","
+            Sql &= "`id_tcabomat_3`=" & Clas_Main.Set_Double_MySql(txtIdTcabomat_3.Text) & ","
             Sql &= "`mat_fas_3`='" & Clas_Main.Set_String_MySql(txtCodIdTcabomat_3.Text, True) & "',"
             Sql &= "`ds_tcabomat_3`='" & Clas_Main.Set_String_MySql(txtDescrTcabomat_3.Text, True) & "',"
 
-            Sql &= "`id_tcabomat_neu`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcabomat_neu.Text)) & ","
+            Sql &= "`id_tcabomat_neu`=" & Clas_Main.Set_Double_MySql(txtIdTcabomat_neu.Text) & ","
             Sql &= "`mat_neu`='" & Clas_Main.Set_String_MySql(txtCodIdTcabomat_neu.Text, True) & "',"
             Sql &= "`ds_tcabomat_neu`='" & Clas_Main.Set_String_MySql(txtDescrTcabomat_neu.Text, True) & "',"
 
-            Sql &= "`id_tcaboiso_1`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcaboiso_1.Text)) & ","
+            Sql &= "`id_tcaboiso_1`=" & Clas_Main.Set_Double_MySql(txtIdTcaboiso_1.Text) & ","
             Sql &= "`iso_fas_1`='" & Clas_Main.Set_String_MySql(txtCodIdTcaboiso_1.Text, True) & "',"
             Sql &= "`ds_tcaboiso_1`='" & Clas_Main.Set_String_MySql(txtDescrTcaboiso_1.Text, True) & "',"
 
-            Sql &= "`id_tcaboiso_2`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcaboiso_2.Text)) & ","
+            Sql &= "`id_tcaboiso_2`=" & Clas_Main.Set_Double_MySql(txtIdTcaboiso_2.Text) & ","
             Sql &= "`iso_fas_2`='" & Clas_Main.Set_String_MySql(txtCodIdTcaboiso_2.Text, True) & "',"
             Sql &= "`ds_tcaboiso_2`='" & Clas_Main.Set_String_MySql(txtDescrTcaboiso_2.Text, True) & "',"
 
-            Sql &= "`id_tcaboiso_3`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcaboiso_3.Text)) & ","
+            Sql &= "`id_tcaboiso_3`=" & Clas_Main.Set_Double_MySql(txtIdTcaboiso_3.Text) & ","
             Sql &= "`iso_fas_3`='" & Clas_Main.Set_String_MySql(txtCodIdTcaboiso_3.Text, True) & "',"
             Sql &= "`ds_tcaboiso_3`='" & Clas_Main.Set_String_MySql(txtDescrTcaboiso_3.Text, True) & "',"
 
-            Sql &= "`id_tcaboiso_neu`=" & Clas_Main.Set_Double_MySql(CDbl(txtIdTcaboiso_neu.Text)) & ","
+            Sql &= "`id_tcaboiso_neu`=" & Clas_Main.Set_Double_MySql(txtIdTcaboiso_neu.Text) & ","
             Sql &= "`iso_neu`='" & Clas_Main.Set_String_MySql(txtCodIdTcaboiso_neu.Text, True) & "',"
             Sql &= "`ds_tcaboiso_neu`='" & Clas_Main.Set_String_MySql(txtDescrTcaboiso_neu.Text, True) & "',"
 
@@ -182,86 +182,100 @@ Partial Public Class frmCadastroSegCondutor
     End Sub
 
     Private Sub btLimparTipoGeometriaCabo_Click(sender As Object, e As EventArgs) Handles btLimparTipoGeometriaCabo.Click
-        ' Only the typed code and its description are cleared. Focus returns so a new code can be
-        ' entered or searched with F3.
+        ' The hidden id, the typed code and its description are cleared. Focus returns so a new
+        ' code can be entered or searched with F3.
+        txtIdTcabogeom.Clear()
         txtCodIdTcabogeom.Clear()
         txtDescrTcabogeom.Clear()
         txtCodIdTcabogeom.Focus()
     End Sub
 
     Private Sub btLimparTipoFormacaoCabo_Click(sender As Object, e As EventArgs) Handles btLimparTipoFormacaoCabo.Click
+        txtIdTcabofor.Clear()
         txtCodIdTcabofor.Clear()
         txtDescrTcabofor.Clear()
         txtCodIdTcabofor.Focus()
     End Sub
 
     Private Sub btLimparTipoBitolaFase1_Click(sender As Object, e As EventArgs) Handles btLimparTipoBitolaFase1.Click
+        txtIdTcabobit_1.Clear()
         txtCodIdTcabobit_1.Clear()
         txtDescrTcabobit_1.Clear()
         txtCodIdTcabobit_1.Focus()
     End Sub
 
     Private Sub btLimparTipoBitolaFase2_Click(sender As Object, e As EventArgs) Handles btLimparTipoBitolaFase2.Click
+        txtIdTcabobit_2.Clear()
         txtCodIdTcabobit_2.Clear()
         txtDescrTcabobit_2.Clear()
         txtCodIdTcabobit_2.Focus()
     End Sub
 
     Private Sub btLimparTipoBitolaFase3_Click(sender As Object, e As EventArgs) Handles btLimparTipoBitolaFase3.Click
+        txtIdTcabobit_3.Clear()
         txtCodIdTcabobit_3.Clear()
         txtDescrTcabobit_3.Clear()
         txtCodIdTcabobit_3.Focus()
     End Sub
 
     Private Sub btLimparTipoBitolaNeutro_Click(sender As Object, e As EventArgs) Handles btLimparTipoBitolaNeutro.Click
+        txtIdTcabobit_neu.Clear()
         txtCodIdTcabobit_neu.Clear()
         txtDescrTcabobit_neu.Clear()
         txtCodIdTcabobit_neu.Focus()
     End Sub
 
     Private Sub btLimparTipoMaterialFase1_Click(sender As Object, e As EventArgs) Handles btLimparTipoMaterialFase1.Click
+        txtIdTcabomat_1.Clear()
         txtCodIdTcabomat_1.Clear()
         txtDescrTcabomat_1.Clear()
         txtCodIdTcabomat_1.Focus()
     End Sub
 
     Private Sub btLimparTipoMaterialFase2_Click(sender As Object, e As EventArgs) Handles btLimparTipoMaterialFase2.Click
+        txtIdTcabomat_2.Clear()
         txtCodIdTcabomat_2.Clear()
         txtDescrTcabomat_2.Clear()
         txtCodIdTcabomat_2.Focus()
     End Sub
 
     Private Sub btLimparTipoMaterialFase3_Click(sender As Object, e As EventArgs) Handles btLimparTipoMaterialFase3.Click
+        txtIdTcabomat_3.Clear()
         txtCodIdTcabomat_3.Clear()
         txtDescrTcabomat_3.Clear()
         txtCodIdTcabomat_3.Focus()
     End Sub
 
     Private Sub btLimparTipoMaterialNeutro_Click(sender As Object, e As EventArgs) Handles btLimparTipoMaterialNeutro.Click
+        txtIdTcabomat_neu.Clear()
         txtCodIdTcabomat_neu.Clear()
         txtDescrTcabomat_neu.Clear()
         txtCodIdTcabomat_neu.Focus()
     End Sub
 
     Private Sub btLimparTipoIsolacaoFase1_Click(sender As Object, e As EventArgs) Handles btLimparTipoIsolacaoFase1.Click
+        txtIdTcaboiso_1.Clear()
         txtCodIdTcaboiso_1.Clear()
         txtDescrTcaboiso_1.Clear()
         txtCodIdTcaboiso_1.Focus()
     End Sub
 
     Private Sub btLimparTipoIsolacaoFase2_Click(sender As Object, e As EventArgs) Handles btLimparTipoIsolacaoFase2.Click
+        txtIdTcaboiso_2.Clear()
         txtCodIdTcaboiso_2.Clear()
         txtDescrTcaboiso_2.Clear()
         txtCodIdTcaboiso_2.Focus()
     End Sub
 
     Private Sub btLimparTipoIsolacaoFase3_Click(sender As Object, e As EventArgs) Handles btLimparTipoIsolacaoFase3.Click
+        txtIdTcaboiso_3.Clear()
         txtCodIdTcaboiso_3.Clear()
         txtDescrTcaboiso_3.Clear()
         txtCodIdTcaboiso_3.Focus()
     End Sub
 
     Private Sub btLimparTipoIsolacaoNeutro_Click(sender As Object, e As EventArgs) Handles btLimparTipoIsolacaoNeutro.Click
+        txtIdTcaboiso_neu.Clear()
         txtCodIdTcaboiso_neu.Clear()
         txtDescrTcaboiso_neu.Clear()
         txtCodIdTcaboiso_neu.Focus()
@@ -547,8 +561,8 @@ Partial Public Class frmCadastroSegCondutor
         Dim RR As New ADODB.Recordset
 
         If Clas_MySQL.Query_Consult(Sql, RR, True, True) Then
-            ' When nothing matches, all three boxes keep their previous values and no message is
-            ' shown.
+            ' When nothing matches, the id and description are cleared, the typed code stays and
+            ' no message is shown.
             If RR.RecordCount > 0 Then
                 ' This hidden id is the value Salvar writes to id_tcaboiso_neu. It must be set
                 ' together with the code and description, or the saved row mixes two references.
@@ -559,6 +573,9 @@ Partial Public Class frmCadastroSegCondutor
                 txtCodIdTcaboiso_neu.Text = Clas_Main.ValidarCampo(RR.Fields("cod_id"), "")
 
                 txtDescrTcaboiso_neu.Text = Clas_Main.ValidarCampo(RR.Fields("descr"), "")
+            Else
+                txtIdTcaboiso_neu.Clear()
+                txtDescrTcaboiso_neu.Clear()
             End If
         End If
     End Sub
