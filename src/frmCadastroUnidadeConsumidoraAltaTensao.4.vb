@@ -18,8 +18,8 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
     '-----------------------------------------------------------------------------------------------------
 
     Sub LocalizarPontoNotavel(ByVal idcodigo As String)
-        ' Every Localizar method follows the same pattern. When nothing matches, the fields are
-        ' left untouched, so the form keeps whatever it showed before. When several rows share the
+        ' Every Localizar method follows the same pattern. When nothing matches, the id and
+        ' descriptive fields are cleared and only the typed code remains. When several rows share the
         ' key, only the first row read is used.
         Dim sql As String = "select * from " & Integracao.BD_Bdgd & ".`ponnot` where `cod_id` = '" & EscaparSql(idcodigo) & "'"
         Dim rs As New ADODB.Recordset
@@ -27,6 +27,8 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
             If rs.RecordCount > 0 Then
                 Me.txtIdPonnot.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 Me.txtCodidPonnot.Text = ValidarCampo(rs.Fields("cod_id"), "")
+            Else
+                Me.txtIdPonnot.Clear()
             End If
         End If
     End Sub
@@ -48,6 +50,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
                 Me.txtIdSub.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 Me.txtCodIdSub.Text = ValidarCampo(rs.Fields("cod_id"), "")
                 Me.txtNomSub.Text = ValidarCampo(rs.Fields("nom"), "")
+            Else
+                Me.txtIdSub.Clear()
+                Me.txtNomSub.Clear()
             End If
         End If
     End Sub
@@ -73,6 +78,11 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
                 ' sist_subt must hold values that convert to Boolean.
                 Me.chkSistInteConj.Checked = rs.Fields("sist_inte").Value
                 Me.chkSistSsubtConj.Checked = rs.Fields("sist_subt").Value
+            Else
+                Me.txtIdConj.Clear()
+                Me.txtNomConj.Clear()
+                Me.chkSistInteConj.Checked = False
+                Me.chkSistSsubtConj.Checked = False
             End If
         End If
     End Sub
@@ -93,6 +103,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
                 Me.txtIdTclasubcla.Text = Clas_Main.Set_String_MySql(rsClaSubCla_.Fields("id").Value, False)
                 Me.txtCodIdTclasubcla.Text = ValidarCampo(rsClaSubCla_.Fields("cod_id"), "")
                 Me.txtDescrTclasubcla.Text = ValidarCampo(rsClaSubCla_.Fields("descr"), "")
+            Else
+                Me.txtIdTclasubcla.Clear()
+                Me.txtDescrTclasubcla.Clear()
             End If
         End If
     End Sub
@@ -112,6 +125,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
                 Me.txtIdCnae.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 Me.txtCodigoCnae.Text = ValidarCampo(rs.Fields("codigo"), "")
                 Me.txtDescricaoCnae.Text = ValidarCampo(rs.Fields("descricao"), "")
+            Else
+                Me.txtIdCnae.Clear()
+                Me.txtDescricaoCnae.Clear()
             End If
         End If
     End Sub
@@ -132,6 +148,10 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
                 ' agrees with the phase string.
                 Me.txtQuantFiosTfascon.Text = ValidarCampo(rs.Fields("quant_fios"), "")
                 Me.txtFasesTfascon.Text = ValidarCampo(rs.Fields("fases"), "")
+            Else
+                Me.txtIdTfascon.Clear()
+                Me.txtQuantFiosTfascon.Clear()
+                Me.txtFasesTfascon.Clear()
             End If
         End If
     End Sub
@@ -148,6 +168,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
                 Me.txtIdTgruten.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 Me.txtCodIdTgruten.Text = ValidarCampo(rs.Fields("cod_id"), "")
                 Me.txtDescrTgruten.Text = ValidarCampo(rs.Fields("descr"), "")
+            Else
+                Me.txtIdTgruten.Clear()
+                Me.txtDescrTgruten.Clear()
             End If
         End If
     End Sub
@@ -170,6 +193,10 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
                 Me.txtCodIdTten.Text = ValidarCampo(rs.Fields("cod_id"), "")
                 Me.txtTenTten.Text = ValidarCampo(rs.Fields("ten"), "")
                 Me.txtDescrTten.Text = ValidarCampo(rs.Fields("descr"), "")
+            Else
+                Me.txtIdTten.Clear()
+                Me.txtTenTten.Clear()
+                Me.txtDescrTten.Clear()
             End If
         End If
     End Sub
@@ -186,6 +213,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
                 Me.txtIdTgrutar.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 Me.txtCodIdTgrutar.Text = ValidarCampo(rs.Fields("cod_id"), "")
                 Me.txtDescrTgrutar.Text = ValidarCampo(rs.Fields("descr"), "")
+            Else
+                Me.txtIdTgrutar.Clear()
+                Me.txtDescrTgrutar.Clear()
             End If
         End If
     End Sub
@@ -203,6 +233,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
                 Me.txtIdTsitati.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 Me.txtCodIdTsitati.Text = ValidarCampo(rs.Fields("cod_id"), "")
                 Me.txtDescrTsitati.Text = ValidarCampo(rs.Fields("descr"), "")
+            Else
+                Me.txtIdTsitati.Clear()
+                Me.txtDescrTsitati.Clear()
             End If
         End If
     End Sub
@@ -221,6 +254,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
                 Me.txtIdTare.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 Me.txtCodIdTare.Text = ValidarCampo(rs.Fields("cod_id"), "")
                 Me.txtDescrTare.Text = ValidarCampo(rs.Fields("descr"), "")
+            Else
+                Me.txtIdTare.Clear()
+                Me.txtDescrTare.Clear()
             End If
         End If
     End Sub
@@ -238,6 +274,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraAltaTensao
                 Me.txtIdCtat.Text = Clas_Main.Set_String_MySql(rs.Fields("id").Value, False)
                 Me.txtCodIdCtat.Text = ValidarCampo(rs.Fields("cod_id"), "")
                 Me.txtNomCtat.Text = ValidarCampo(rs.Fields("nom"), "")
+            Else
+                Me.txtIdCtat.Clear()
+                Me.txtNomCtat.Clear()
             End If
         End If
     End Sub
