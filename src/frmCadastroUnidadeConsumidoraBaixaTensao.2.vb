@@ -19,7 +19,7 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
 
     ''' <summary>
     ''' Fills the service point's id and code from the first row whose cod_id equals idcodigo. If no
-    ''' row matches or the query fails, the text boxes keep whatever they held before.
+    ''' row matches, the id box is cleared; if the query fails, the boxes keep what they held.
     ''' </summary>
     Public Sub LocalizarPontoNotavel(idcodigo As String)
         Dim vRs As New Recordset
@@ -35,6 +35,8 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
             If vRs.RecordCount > 0 Then
                 txtIdPonnot.Text = Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodidPonnot.Text = ValidarCampo(vRs.Fields("cod_id"), "")
+            Else
+                txtIdPonnot.Clear()
             End If
         End If
     End Sub
@@ -48,8 +50,8 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
     End Sub
 
     ''' <summary>
-    ''' Same lookup as for the service point, against untrd. The boxes are left untouched when
-    ''' nothing matches.
+    ''' Same lookup as for the service point, against untrd. The id box is cleared when nothing
+    ''' matches.
     ''' </summary>
     Public Sub LocalizarTransformadoraDistribuicao(idcodigo As String)
         Dim vRs As New Recordset
@@ -61,6 +63,8 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
             If vRs.RecordCount > 0 Then
                 txtIdUntrd.Text = Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodIdUntrd.Text = ValidarCampo(vRs.Fields("cod_id"), "")
+            Else
+                txtIdUntrd.Clear()
             End If
         End If
     End Sub
@@ -73,7 +77,7 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
     End Sub
 
     ''' <summary>
-    ''' Same lookup against untrs. The boxes are left untouched when nothing matches.
+    ''' Same lookup against untrs. The id box is cleared when nothing matches.
     ''' </summary>
     Public Sub LocalizarTransformadoraSubestacao(idcodigo As String)
         Dim vRs As New Recordset
@@ -84,6 +88,8 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
             If vRs.RecordCount > 0 Then
                 txtIdUntrs.Text = Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodIdUntrs.Text = ValidarCampo(vRs.Fields("cod_id"), "")
+            Else
+                txtIdUntrs.Clear()
             End If
         End If
     End Sub
@@ -109,6 +115,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
                 txtIdCtmt.Text = Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodIdCtmt.Text = ValidarCampo(vRs.Fields("cod_id"), "")
                 txtNomCtmt.Text = ValidarCampo(vRs.Fields("nom"), "")
+            Else
+                txtIdCtmt.Clear()
+                txtNomCtmt.Clear()
             End If
         End If
 
