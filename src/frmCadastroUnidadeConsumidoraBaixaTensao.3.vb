@@ -13,8 +13,8 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
     End Function
 
     ''' <summary>
-    ''' Fills the substation fields from the row whose cod_id matches. If the query fails or finds
-    ''' no row, the fields keep their previous values and are not cleared.
+    ''' Fills the substation fields from the row whose cod_id matches. If it finds no row, the id
+    ''' and name are cleared; if the query fails, the fields keep their previous values.
     ''' </summary>
     Public Sub LocalizarSubestacao(ByVal idCodigo As String)
         Dim SQLComand As String = "select * from " & Clas_Main.Integracao.BD_Bdgd & ".`sub` where `cod_id` = '" & EscaparSql(idCodigo) & "'"
@@ -24,6 +24,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
                 txtIdSub.Text = Clas_Main.Set_String_MySql(rsQuery.Fields("id").Value, False)
                 txtCodIdSub.Text = Clas_Main.ValidarCampo(rsQuery.Fields("cod_id"), "")
                 txtNomSub.Text = Clas_Main.ValidarCampo(rsQuery.Fields("nom"), "")
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
     End Sub
@@ -37,8 +40,8 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
     End Sub
 
     ''' <summary>
-    ''' Same pattern as LocalizarSubestacao, but against the conj table. A miss leaves the fields
-    ''' untouched.
+    ''' Same pattern as LocalizarSubestacao, but against the conj table. A miss clears the id, name
+    ''' and flags.
     ''' </summary>
     Public Sub LocalizarConjunto(ByVal idcodigo As String)
 
@@ -54,6 +57,11 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
                 ' conversion, so both columns must hold non-null values that convert to Boolean.
                 chkSistInteConj.Checked = rsQuery.Fields("sist_inte").Value
                 chkSistSsubtConj.Checked = rsQuery.Fields("sist_subt").Value
+            Else
+                txtIdConj.Clear()
+                txtNomConj.Clear()
+                chkSistInteConj.Checked = False
+                chkSistSsubtConj.Checked = False
             End If
         End If
     End Sub
@@ -77,6 +85,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
                 txtIdTclasubcla.Text = Clas_Main.Set_String_MySql(rsQuery.Fields("id").Value, False)
                 txtCodIdTclasubcla.Text = Clas_Main.ValidarCampo(rsQuery.Fields("cod_id"), "")
                 txtDescrTclasubcla.Text = Clas_Main.ValidarCampo(rsQuery.Fields("descr"), "")
+            Else
+                txtIdTclasubcla.Clear()
+                txtDescrTclasubcla.Clear()
             End If
         End If
     End Sub
@@ -98,6 +109,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
                 txtIdCnae.Text = Clas_Main.Set_String_MySql(rsQuery.Fields("id").Value, False)
                 txtCodigoCnae.Text = Clas_Main.ValidarCampo(rsQuery.Fields("codigo"), "")
                 txtDescricaoCnae.Text = Clas_Main.ValidarCampo(rsQuery.Fields("descricao"), "")
+            Else
+                txtIdCnae.Clear()
+                txtDescricaoCnae.Clear()
             End If
         End If
     End Sub
@@ -120,6 +134,10 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
                 txtCodIdTfascon.Text = Clas_Main.ValidarCampo(rsQuery.Fields("cod_id"), "")
                 txtQuantFiosTfascon.Text = Clas_Main.ValidarCampo(rsQuery.Fields("quant_fios"), "")
                 txtFasesTfascon.Text = Clas_Main.ValidarCampo(rsQuery.Fields("fases"), "")
+            Else
+                txtIdTfascon.Clear()
+                txtQuantFiosTfascon.Clear()
+                txtFasesTfascon.Clear()
             End If
         End If
     End Sub
@@ -137,6 +155,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
                 txtIdTgruten.Text = Clas_Main.Set_String_MySql(rsQuery.Fields("id").Value, False)
                 txtCodIdTgruten.Text = Clas_Main.ValidarCampo(rsQuery.Fields("cod_id"), "")
                 txtDescrTgruten.Text = Clas_Main.ValidarCampo(rsQuery.Fields("descr"), "")
+            Else
+                txtIdTgruten.Clear()
+                txtDescrTgruten.Clear()
             End If
         End If
     End Sub
@@ -158,6 +179,10 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
                 txtCodIdTten.Text = Clas_Main.ValidarCampo(rsQuery.Fields("cod_id"), "")
                 txtTenTten.Text = Clas_Main.ValidarCampo(rsQuery.Fields("ten"), "")
                 txtDescrTten.Text = Clas_Main.ValidarCampo(rsQuery.Fields("descr"), "")
+            Else
+                txtIdTten.Clear()
+                txtTenTten.Clear()
+                txtDescrTten.Clear()
             End If
         End If
     End Sub
@@ -174,6 +199,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
                 txtIdTgrutar.Text = Clas_Main.Set_String_MySql(rsQuery.Fields("id").Value, False)
                 txtCodIdTgrutar.Text = Clas_Main.ValidarCampo(rsQuery.Fields("cod_id"), "")
                 txtDescrTgrutar.Text = Clas_Main.ValidarCampo(rsQuery.Fields("descr"), "")
+            Else
+                txtIdTgrutar.Clear()
+                txtDescrTgrutar.Clear()
             End If
         End If
     End Sub
@@ -190,6 +218,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
                 txtIdTsitati.Text = Clas_Main.Set_String_MySql(rsQuery.Fields("id").Value, False)
                 txtCodIdTsitati.Text = Clas_Main.ValidarCampo(rsQuery.Fields("cod_id"), "")
                 txtDescrTsitati.Text = Clas_Main.ValidarCampo(rsQuery.Fields("descr"), "")
+            Else
+                txtIdTsitati.Clear()
+                txtDescrTsitati.Clear()
             End If
         End If
     End Sub
@@ -207,6 +238,9 @@ Partial Public Class frmCadastroUnidadeConsumidoraBaixaTensao
                 txtIdTare.Text = Clas_Main.Set_String_MySql(rsQuery.Fields("id").Value, False)
                 txtCodIdTare.Text = Clas_Main.ValidarCampo(rsQuery.Fields("cod_id"), "")
                 txtDescrTare.Text = Clas_Main.ValidarCampo(rsQuery.Fields("descr"), "")
+            Else
+                txtIdTare.Clear()
+                txtDescrTare.Clear()
             End If
         End If
     End Sub
