@@ -17,6 +17,10 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
                 txtCodIdTfascon.Text = ValidarCampo(Rst("cod_id"), "")
                 txtQuantFiosTfascon.Text = ValidarCampo(Rst("quant_fios"), "")
                 txtFasesTfascon.Text = ValidarCampo(Rst("fases"), "")
+            Else
+                txtIdTfascon.Clear()
+                txtQuantFiosTfascon.Clear()
+                txtFasesTfascon.Clear()
             End If
         End If
     End Sub
