@@ -8,6 +8,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
                 txtIdTsitati.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTsitati.Text = ValidarCampo(Rst("cod_id"), "")
                 txtDescrTsitati.Text = ValidarCampo(Rst("descr"), "")
+            Else
+                txtIdTsitati.Clear()
+                txtDescrTsitati.Clear()
             End If
         End If
     End Sub
@@ -24,6 +27,10 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
                 txtCodIdTuni.Text = ValidarCampo(Rst("cod_id"), "")
                 txtUnidadeTuni.Text = ValidarCampo(Rst("unidade"), "")
                 txtDescrTuni.Text = ValidarCampo(Rst("descr"), "")
+            Else
+                txtIdTuni.Clear()
+                txtUnidadeTuni.Clear()
+                txtDescrTuni.Clear()
             End If
         End If
     End Sub
@@ -39,6 +46,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
                 txtIdTnorope.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTnorope.Text = ValidarCampo(Rst("cod_id"), "")
                 txtDescrTnorope.Text = ValidarCampo(Rst("descr"), "")
+            Else
+                txtIdTnorope.Clear()
+                txtDescrTnorope.Clear()
             End If
         End If
     End Sub
@@ -54,6 +64,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
                 txtIdTcapelfu.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTcapelfu.Text = ValidarCampo(Rst("cod_id"), "")
                 txtDescrTcapelfu.Text = ValidarCampo(Rst("descr"), "")
+            Else
+                txtIdTcapelfu.Clear()
+                txtDescrTcapelfu.Clear()
             End If
         End If
     End Sub
@@ -70,6 +83,10 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
                 txtCodIdTcor.Text = ValidarCampo(Rst("cod_id"), "")
                 txtCorrTcor.Text = ValidarCampo(Rst("corr"), "")
                 txtDescrTcor.Text = ValidarCampo(Rst("descr"), "")
+            Else
+                txtIdTcor.Clear()
+                txtCorrTcor.Clear()
+                txtDescrTcor.Clear()
             End If
         End If
     End Sub
@@ -85,6 +102,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
                 txtIdTpos.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTpos.Text = ValidarCampo(Rst("cod_id"), "")
                 txtDescrTpos.Text = ValidarCampo(Rst("descr"), "")
+            Else
+                txtIdTpos.Clear()
+                txtDescrTpos.Clear()
             End If
         End If
     End Sub
@@ -99,6 +119,8 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
             If Rst.RecordCount > 0 Then
                 txtIdUntrd.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdUntrd.Text = ValidarCampo(Rst("cod_id"), "")
+            Else
+                txtIdUntrd.Clear()
             End If
         End If
     End Sub
@@ -113,6 +135,8 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
             If Rst.RecordCount > 0 Then
                 txtIdUntrs.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdUntrs.Text = ValidarCampo(Rst("cod_id"), "")
+            Else
+                txtIdUntrs.Clear()
             End If
         End If
     End Sub
@@ -128,6 +152,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
                 txtIdCtmt.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdCtmt.Text = ValidarCampo(Rst("cod_id"), "")
                 txtNomCtmt.Text = ValidarCampo(Rst("nom"), "")
+            Else
+                txtIdCtmt.Clear()
+                txtNomCtmt.Clear()
             End If
         End If
     End Sub
@@ -143,6 +170,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
                 txtIdSub.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdSub.Text = ValidarCampo(Rst("cod_id"), "")
                 txtNomSub.Text = ValidarCampo(Rst("nom"), "")
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
     End Sub
@@ -160,6 +190,11 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
                 txtNomConj.Text = Rst("nom").Value.ToString
                 chkSistInteConj.Checked = CBool(Rst("sist_inte").Value)
                 chkSistSsubtConj.Checked = CBool(Rst("sist_subt").Value)
+            Else
+                txtIdConj.Clear()
+                txtNomConj.Clear()
+                chkSistInteConj.Checked = False
+                chkSistSsubtConj.Checked = False
             End If
         End If
     End Sub
@@ -175,6 +210,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
                 txtIdTare.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 txtCodIdTare.Text = ValidarCampo(Rst("cod_id"), "")
                 txtDescrTare.Text = ValidarCampo(Rst("descr"), "")
+            Else
+                txtIdTare.Clear()
+                txtDescrTare.Clear()
             End If
         End If
     End Sub
