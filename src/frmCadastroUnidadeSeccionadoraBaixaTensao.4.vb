@@ -46,6 +46,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
     End Sub
 
     Private Sub btLimparFasesConexao_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao.Click
+        txtIdTfascon.Clear()
         txtCodIdTfascon.Clear()
         txtQuantFiosTfascon.Clear()
         txtFasesTfascon.Clear()
@@ -53,12 +54,14 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
     End Sub
 
     Private Sub btLimparSituacaoAtivacao_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoAtivacao.Click
+        txtIdTsitati.Clear()
         txtCodIdTsitati.Clear()
         txtDescrTsitati.Clear()
         txtCodIdTsitati.Focus()
     End Sub
 
     Private Sub btLimparTipoUnidade_Click(sender As Object, e As EventArgs) Handles btLimparTipoUnidade.Click
+        txtIdTuni.Clear()
         txtCodIdTuni.Clear()
         txtUnidadeTuni.Clear()
         txtDescrTuni.Clear()
@@ -66,18 +69,21 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
     End Sub
 
     Private Sub btLimparPosicaoNormalOperacao_Click(sender As Object, e As EventArgs) Handles btLimparPosicaoNormalOperacao.Click
+        txtIdTnorope.Clear()
         txtCodIdTnorope.Clear()
         txtDescrTnorope.Clear()
         txtCodIdTnorope.Focus()
     End Sub
 
     Private Sub btLimparEloFusivel_Click(sender As Object, e As EventArgs) Handles btLimparEloFusivel.Click
+        txtIdTcapelfu.Clear()
         txtCodIdTcapelfu.Clear()
         txtDescrTcapelfu.Clear()
         txtCodIdTcapelfu.Focus()
     End Sub
 
     Private Sub btLimparCorrenteNominal_Click(sender As Object, e As EventArgs) Handles btLimparCorrenteNominal.Click
+        txtIdTcor.Clear()
         txtCodIdTcor.Clear()
         txtCorrTcor.Clear()
         txtDescrTcor.Clear()
@@ -85,34 +91,40 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
     End Sub
 
     Private Sub btLimparPosse_Click(sender As Object, e As EventArgs) Handles btLimparPosse.Click
+        txtIdTpos.Clear()
         txtCodIdTpos.Clear()
         txtDescrTpos.Clear()
         txtCodIdTpos.Focus()
     End Sub
 
     Private Sub btLimparTransformadoraDistribuicao_Click(sender As Object, e As EventArgs) Handles btLimparTransformadoraDistribuicao.Click
+        txtIdUntrd.Clear()
         txtCodIdUntrd.Clear()
         txtCodIdUntrd.Focus()
     End Sub
 
     Private Sub btLimparTransformadoraSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparTransformadoraSubestacao.Click
+        txtIdUntrs.Clear()
         txtCodIdUntrs.Clear()
         txtCodIdUntrs.Focus()
     End Sub
 
     Private Sub btLimparMediaTensao_Click(sender As Object, e As EventArgs) Handles btLimparMediaTensao.Click
+        txtIdCtmt.Clear()
         txtCodIdCtmt.Clear()
         txtNomCtmt.Clear()
         txtCodIdCtmt.Focus()
     End Sub
 
     Private Sub btLimparSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparSubestacao.Click
+        txtIdSub.Clear()
         txtCodIdSub.Clear()
         txtNomSub.Clear()
         txtCodIdSub.Focus()
     End Sub
 
     Private Sub btLimparConjunto_Click(sender As Object, e As EventArgs) Handles btLimparConjunto.Click
+        txtIdConj.Clear()
         txtCodIdConj.Clear()
         txtNomConj.Clear()
         chkSistInteConj.Checked = False
@@ -121,6 +133,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraBaixaTensao
     End Sub
 
     Private Sub btLimparAreaLocalizacao_Click(sender As Object, e As EventArgs) Handles btLimparAreaLocalizacao.Click
+        txtIdTare.Clear()
         txtCodIdTare.Clear()
         txtDescrTare.Clear()
         txtCodIdTare.Focus()
