@@ -26,8 +26,8 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
         Dim tSql As String = "select * from " & Clas_Main.Integracao.BD_Dda_Nss & ".`tfascon` where `cod_id` = '" & Replace(Replace(idcodigo, "\", "\\"), "'", "''") & "'"
         Dim rsFascon As New ADODB.Recordset
         If Clas_MySQL.Query_Consult(tSql, rsFascon, True, True) Then
-            ' When the query fails or no row matches, the fields keep their previous values rather
-            ' than being cleared.
+            ' When no row matches, the id and the copied details are cleared and only the typed code
+            ' remains. When the query fails, the fields keep their previous values.
             If rsFascon.RecordCount > 0 Then
                 ' Only the id column is read without ValidarCampo, so this line relies on a
                 ' non-null id in every matching row.
@@ -37,6 +37,10 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
                 Me.txtCodIdTfascon.Text = CStr(Clas_Main.ValidarCampo(rsFascon.Fields("cod_id"), ""))
                 Me.txtQuantFiosTfascon.Text = CStr(Clas_Main.ValidarCampo(rsFascon.Fields("quant_fios"), ""))
                 Me.txtFasesTfascon.Text = CStr(Clas_Main.ValidarCampo(rsFascon.Fields("fases"), ""))
+            Else
+                Me.txtIdTfascon.Clear()
+                Me.txtQuantFiosTfascon.Clear()
+                Me.txtFasesTfascon.Clear()
             End If
         End If
     End Sub
