@@ -53,11 +53,14 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
                 ' ***Abastece os campos com resultado da instrução SQL
                 txtIdTsitati.Text = Set_String_MySql(CStr(Rst("id").Value), False)
                 ' The id above goes through CStr, which throws on a NULL value, so this lookup
-                ' relies on id always being set. If the query fails or no row matches, none of
-                ' these assignments run and the fields keep their previous values.
+                ' relies on id always being set. If no row matches, the id and description are
+                ' cleared below; if the query fails, the fields keep their previous values.
                 txtCodIdTsitati.Text = ValidarCampo(Rst(strCampoCod), "")
                 txtDescrTsitati.Text = ValidarCampo(Rst("descr"), "")
 
+            Else
+                txtIdTsitati.Clear()
+                txtDescrTsitati.Clear()
             End If
 
         End If
@@ -81,8 +84,8 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
     End Sub
 
     ''' <summary>
-    ''' Fills the unit-type fields from the tuni row whose cod_id equals idcodigo. With no match or
-    ''' a failed query, the fields are left as they were.
+    ''' Fills the unit-type fields from the tuni row whose cod_id equals idcodigo. With no match, the
+    ''' id and descriptions are cleared; with a failed query, the fields are left as they were.
     ''' </summary>
     Public Sub LocalizarTipoUnidade(ByVal idcodigo As String)
 
@@ -114,6 +117,10 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
                 txtUnidadeTuni.Text = ValidarCampo(Rst("unidade"), "")
                 txtDescrTuni.Text = ValidarCampo(Rst("descr"), "")
 
+            Else
+                txtIdTuni.Clear()
+                txtUnidadeTuni.Clear()
+                txtDescrTuni.Clear()
             End If
 
         End If
@@ -137,8 +144,8 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
     End Sub
 
     ''' <summary>
-    ''' Fills the normal-position fields from the tnorope row with this cod_id. With no match or a
-    ''' failed query, nothing changes.
+    ''' Fills the normal-position fields from the tnorope row with this cod_id. With no match, the
+    ''' id and descriptions are cleared; with a failed query, nothing changes.
     ''' </summary>
     Public Sub LocalizarPosicaoNormalOperacao(ByVal idcodigo As String)
 
@@ -168,6 +175,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
                 txtCodIdTnorope.Text = ValidarCampo(Rst(strCampoCod), "")
                 txtDescrTnorope.Text = ValidarCampo(Rst("descr"), "")
 
+            Else
+                txtIdTnorope.Clear()
+                txtDescrTnorope.Clear()
             End If
 
         End If
@@ -189,8 +199,8 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
     End Sub
 
     ''' <summary>
-    ''' Fills the fuse-link fields from the tcapelfu row with this cod_id. With no match or a failed
-    ''' query, nothing changes.
+    ''' Fills the fuse-link fields from the tcapelfu row with this cod_id. With no match, the id
+    ''' and descriptions are cleared; with a failed query, nothing changes.
     ''' </summary>
     Public Sub LocalizarEloFusivel(ByVal idcodigo As String)
 
@@ -220,6 +230,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
                 txtCodIdTcapelfu.Text = ValidarCampo(Rst(strCampoCod), "")
                 txtDescrTcapelfu.Text = ValidarCampo(Rst("descr"), "")
 
+            Else
+                txtIdTcapelfu.Clear()
+                txtDescrTcapelfu.Clear()
             End If
 
         End If
@@ -241,8 +254,8 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
     End Sub
 
     ''' <summary>
-    ''' Fills the rated-current fields from the tcor row with this cod_id. With no match or a failed
-    ''' query, nothing changes.
+    ''' Fills the rated-current fields from the tcor row with this cod_id. With no match, the id
+    ''' and descriptions are cleared; with a failed query, nothing changes.
     ''' </summary>
     Public Sub LocalizarCorrenteNominal(ByVal idcodigo As String)
 
@@ -275,6 +288,10 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
                 txtCorrTcor.Text = ValidarCampo(Rst("corr"), "")
                 txtDescrTcor.Text = ValidarCampo(Rst("descr"), "")
 
+            Else
+                txtIdTcor.Clear()
+                txtCorrTcor.Clear()
+                txtDescrTcor.Clear()
             End If
 
         End If
@@ -327,6 +344,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
                 txtCodIdTpos.Text = ValidarCampo(Rst(strCampoCod), "")
                 txtDescrTpos.Text = ValidarCampo(Rst("descr"), "")
 
+            Else
+                txtIdTpos.Clear()
+                txtDescrTpos.Clear()
             End If
 
         End If
@@ -382,6 +402,8 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
                 ' this form.
                 txtCodIdUntrs.Text = ValidarCampo(Rst(strCampoCod), "")
 
+            Else
+                txtIdUntrs.Clear()
             End If
 
         End If
@@ -435,6 +457,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
                 ' ctmt and sub expose their name in nom rather than descr.
                 txtNomCtmt.Text = ValidarCampo(Rst("nom"), "")
 
+            Else
+                txtIdCtmt.Clear()
+                txtNomCtmt.Clear()
             End If
 
         End If
@@ -487,6 +512,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
                 txtCodIdSub.Text = ValidarCampo(Rst(strCampoCod), "")
                 txtNomSub.Text = ValidarCampo(Rst("nom"), "")
 
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
 
         End If
@@ -510,8 +538,8 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
     End Sub
 
     ''' <summary>
-    ''' Fills the set fields from the conj row with this cod_id. With no match or a failed query,
-    ''' nothing changes.
+    ''' Fills the set fields from the conj row with this cod_id. With no match, the id,
+    ''' name and flags are cleared; with a failed query, nothing changes.
     ''' </summary>
     Public Sub LocalizarConjunto(ByVal idcodigo As String)
 
@@ -547,6 +575,11 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
                 chkSistInteConj.Checked = CBool(Rst("sist_inte").Value)
                 chkSistSsubtConj.Checked = CBool(Rst("sist_subt").Value)
 
+            Else
+                txtIdConj.Clear()
+                txtNomConj.Clear()
+                chkSistInteConj.Checked = False
+                chkSistSsubtConj.Checked = False
             End If
 
         End If
@@ -601,6 +634,9 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
                 txtCodIdTare.Text = ValidarCampo(Rst(strCampoCod), "")
                 txtDescrTare.Text = ValidarCampo(Rst("descr"), "")
 
+            Else
+                txtIdTare.Clear()
+                txtDescrTare.Clear()
             End If
 
         End If
