@@ -75,6 +75,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
     ''' new code can be typed or searched at once.
     ''' </summary>
     Private Sub btLimparFasesConexao_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao.Click
+        txtIdTfascon.Clear()
         txtCodIdTfascon.Clear()
         txtQuantFiosTfascon.Clear()
         txtFasesTfascon.Clear()
@@ -83,6 +84,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
 
 
     Private Sub btLimparSituacaoAtivacao_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoAtivacao.Click
+        txtIdTsitati.Clear()
         txtCodIdTsitati.Clear()
         txtDescrTsitati.Clear()
         txtCodIdTsitati.Focus()
@@ -90,6 +92,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
 
 
     Private Sub btLimparTipoUnidade_Click(sender As Object, e As EventArgs) Handles btLimparTipoUnidade.Click
+        txtIdTuni.Clear()
         txtCodIdTuni.Clear()
         txtUnidadeTuni.Clear()
         txtDescrTuni.Clear()
@@ -98,18 +101,21 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
 
 
     Private Sub btLimparPosicaoNormalOperacao_Click(sender As Object, e As EventArgs) Handles btLimparPosicaoNormalOperacao.Click
+        txtIdTnorope.Clear()
         txtCodIdTnorope.Clear()
         txtDescrTnorope.Clear()
         txtCodIdTnorope.Focus()
     End Sub
 
     Private Sub btLimparEloFusivel_Click(sender As Object, e As EventArgs) Handles btLimparEloFusivel.Click
+        txtIdTcapelfu.Clear()
         txtCodIdTcapelfu.Clear()
         txtDescrTcapelfu.Clear()
         txtCodIdTcapelfu.Focus()
     End Sub
 
     Private Sub btLimparCorrenteNominal_Click(sender As Object, e As EventArgs) Handles btLimparCorrenteNominal.Click
+        txtIdTcor.Clear()
         txtCodIdTcor.Clear()
         txtCorrTcor.Clear()
         txtDescrTcor.Clear()
@@ -117,26 +123,30 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
     End Sub
 
     Private Sub btLimparPosse_Click(sender As Object, e As EventArgs) Handles btLimparPosse.Click
+        txtIdTpos.Clear()
         txtCodIdTpos.Clear()
         txtDescrTpos.Clear()
         txtCodIdTpos.Focus()
     End Sub
 
     ''' <summary>
-    ''' This group has only the code field, so there is nothing else to clear.
+    ''' This group shows only the code field; its hidden id is cleared with it.
     ''' </summary>
     Private Sub btLimparTransformadoraSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparTransformadoraSubestacao.Click
+        txtIdUntrs.Clear()
         txtCodIdUntrs.Clear()
         txtCodIdUntrs.Focus()
     End Sub
 
     Private Sub btLimparMediaTensao_Click(sender As Object, e As EventArgs) Handles btLimparMediaTensao.Click
+        txtIdCtmt.Clear()
         txtCodIdCtmt.Clear()
         txtNomCtmt.Clear()
         txtCodIdCtmt.Focus()
     End Sub
 
     Private Sub btLimparSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparSubestacao.Click
+        txtIdSub.Clear()
         txtCodIdSub.Clear()
         txtNomSub.Clear()
         txtCodIdSub.Focus()
@@ -147,6 +157,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
     ''' code and name.
     ''' </summary>
     Private Sub btLimparConjunto_Click(sender As Object, e As EventArgs) Handles btLimparConjunto.Click
+        txtIdConj.Clear()
         txtCodIdConj.Clear()
         txtNomConj.Clear()
         chkSistInteConj.Checked = False
@@ -155,6 +166,7 @@ Partial Public Class frmCadastroUnidadeSeccionadoraMediaTensao
     End Sub
 
     Private Sub btLimparAreaLocalizacao_Click(sender As Object, e As EventArgs) Handles btLimparAreaLocalizacao.Click
+        txtIdTare.Clear()
         txtCodIdTare.Clear()
         txtDescrTare.Clear()
         txtCodIdTare.Focus()
