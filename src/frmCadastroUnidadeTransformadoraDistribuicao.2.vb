@@ -32,8 +32,8 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         Dim Result As New ADODB.Recordset
 
         If Query_Consult(sSQL, Result, True, True) Then
-            ' When no row matches, or the query fails, the fields keep whatever they held before.
-            ' Nothing is cleared, and no message is shown here.
+            ' When no row matches, the id and the copied details are cleared and only the typed
+            ' code remains; when the query fails, they keep what they held. No message is shown here.
             If Result.RecordCount > 0 Then
                 ' Only the first row is read. If cod_id is repeated in tfascon, the other rows are
                 ' ignored.
@@ -41,6 +41,10 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 Me.txtCodIdTfascon_p.Text = ValidarCampo(Result.Fields("cod_id"), "")
                 Me.txtQuantFiosTfascon_p.Text = ValidarCampo(Result.Fields("quant_fios"), "")
                 Me.txtFasesTfascon_p.Text = ValidarCampo(Result.Fields("fases"), "")
+            Else
+                Me.txtIdTfascon_p.Clear()
+                Me.txtQuantFiosTfascon_p.Clear()
+                Me.txtFasesTfascon_p.Clear()
             End If
         End If
 
@@ -65,6 +69,10 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 Me.txtCodIdTfascon_s.Text = ValidarCampo(Result.Fields("cod_id"), "")
                 Me.txtQuantFiosTfascon_s.Text = ValidarCampo(Result.Fields("quant_fios"), "")
                 Me.txtFasesTfascon_s.Text = ValidarCampo(Result.Fields("fases"), "")
+            Else
+                Me.txtIdTfascon_s.Clear()
+                Me.txtQuantFiosTfascon_s.Clear()
+                Me.txtFasesTfascon_s.Clear()
             End If
         End If
 
@@ -88,6 +96,10 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 Me.txtCodIdTfascon_t.Text = ValidarCampo(Result.Fields("cod_id"), "")
                 Me.txtQuantFiosTfascon_t.Text = ValidarCampo(Result.Fields("quant_fios"), "")
                 Me.txtFasesTfascon_t.Text = ValidarCampo(Result.Fields("fases"), "")
+            Else
+                Me.txtIdTfascon_t.Clear()
+                Me.txtQuantFiosTfascon_t.Clear()
+                Me.txtFasesTfascon_t.Clear()
             End If
         End If
 
@@ -111,6 +123,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 Me.txtIdTsitati.Text = Set_String_MySql(Result.Fields("id").Value, False)
                 Me.txtCodIdTsitati.Text = ValidarCampo(Result.Fields("cod_id"), "")
                 Me.txtDescrTsitati.Text = ValidarCampo(Result.Fields("descr"), "")
+            Else
+                Me.txtIdTsitati.Clear()
+                Me.txtDescrTsitati.Clear()
             End If
         End If
 
@@ -135,6 +150,10 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 Me.txtCodIdTuni.Text = ValidarCampo(Result.Fields("cod_id"), "")
                 Me.txtUnidadeTuni.Text = ValidarCampo(Result.Fields("unidade"), "")
                 Me.txtDescrTuni.Text = ValidarCampo(Result.Fields("descr"), "")
+            Else
+                Me.txtIdTuni.Clear()
+                Me.txtUnidadeTuni.Clear()
+                Me.txtDescrTuni.Clear()
             End If
         End If
 
