@@ -27,8 +27,8 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         Dim rss As New ADODB.Recordset
 
         If Clas_MySQL.Query_Consult(strsql, rss, True, True) Then
-            ' When no row matches, the fields keep whatever they held before; they are not
-            ' cleared.
+            ' When no row matches, the id and description are cleared and only the typed code
+            ' remains.
             If rss.RecordCount > 0 Then
 
                 ' The id goes through Set_String_MySql while the text columns go through
@@ -38,6 +38,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 txtCodIdTpos.Text = Clas_Main.ValidarCampo(rss.Fields("cod_id"), "")
                 txtDescrTpos.Text = Clas_Main.ValidarCampo(rss.Fields("descr"), "")
 
+            Else
+                txtIdTpos.Clear()
+                txtDescrTpos.Clear()
             End If
         End If
 
@@ -68,6 +71,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 txtCodIdTcapelfu.Text = Clas_Main.ValidarCampo(rss.Fields("cod_id"), "")
                 txtDescrTcapelfu.Text = Clas_Main.ValidarCampo(rss.Fields("descr"), "")
 
+            Else
+                txtIdTcapelfu.Clear()
+                txtDescrTcapelfu.Clear()
             End If
         End If
 
@@ -95,6 +101,10 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 txtCorrTcor.Text = Clas_Main.ValidarCampo(rss.Fields("corr"), "")
                 txtDescrTcor.Text = Clas_Main.ValidarCampo(rss.Fields("descr"), "")
 
+            Else
+                txtIdTcor.Clear()
+                txtCorrTcor.Clear()
+                txtDescrTcor.Clear()
             End If
         End If
 
@@ -122,6 +132,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 txtCodIdTare.Text = Clas_Main.ValidarCampo(rss.Fields("cod_id"), "")
                 txtDescrTare.Text = Clas_Main.ValidarCampo(rss.Fields("descr"), "")
 
+            Else
+                txtIdTare.Clear()
+                txtDescrTare.Clear()
             End If
         End If
 
@@ -149,6 +162,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 txtCodIdTconfig.Text = Clas_Main.ValidarCampo(rss.Fields("cod_id"), "")
                 txtDescrTconfig.Text = Clas_Main.ValidarCampo(rss.Fields("descr"), "")
 
+            Else
+                txtIdTconfig.Clear()
+                txtDescrTconfig.Clear()
             End If
         End If
 
@@ -177,6 +193,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 txtCodIdTpostotran.Text = Clas_Main.ValidarCampo(rss.Fields("cod_id"), "")
                 txtDescrTpostotran.Text = Clas_Main.ValidarCampo(rss.Fields("descr"), "")
 
+            Else
+                txtIdTpostotran.Clear()
+                txtDescrTpostotran.Clear()
             End If
         End If
 
@@ -206,6 +225,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 txtCodIdSub.Text = Clas_Main.ValidarCampo(rss.Fields("cod_id"), "")
                 txtNomSub.Text = Clas_Main.ValidarCampo(rss.Fields("nom"), "")
 
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
         End If
 
@@ -238,6 +260,11 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 chkSistInteConj.Checked = rss.Fields("sist_inte").Value
                 chkSistSsubtConj.Checked = rss.Fields("sist_subt").Value
 
+            Else
+                txtIdConj.Clear()
+                txtNomConj.Clear()
+                chkSistInteConj.Checked = False
+                chkSistSsubtConj.Checked = False
             End If
         End If
 
@@ -266,6 +293,8 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
 
                 txtCodIdUntrs.Text = Clas_Main.ValidarCampo(rss.Fields("cod_id"), "")
 
+            Else
+                txtIdUntrs.Clear()
             End If
         End If
 
@@ -293,6 +322,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
                 txtCodIdTtranf.Text = Clas_Main.ValidarCampo(rss.Fields("cod_id"), "")
                 txtDescrTtranf.Text = Clas_Main.ValidarCampo(rss.Fields("descr"), "")
 
+            Else
+                txtIdTtranf.Clear()
+                txtDescrTtranf.Clear()
             End If
         End If
 
