@@ -170,6 +170,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
     ''' stay beside an empty code.
     ''' </summary>
     Private Sub btLimparFasesConexao_p_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao_p.Click
+        txtIdTfascon_p.Clear()
         txtCodIdTfascon_p.Clear()
         txtQuantFiosTfascon_p.Clear()
         txtFasesTfascon_p.Clear()
@@ -190,6 +191,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         End If
     End Sub
     Private Sub btLimparFasesConexao_s_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao_s.Click
+        txtIdTfascon_s.Clear()
         txtCodIdTfascon_s.Clear()
         txtQuantFiosTfascon_s.Clear()
         txtFasesTfascon_s.Clear()
@@ -210,6 +212,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         End If
     End Sub
     Private Sub btLimparFasesConexao_t_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao_t.Click
+        txtIdTfascon_t.Clear()
         txtCodIdTfascon_t.Clear()
         txtQuantFiosTfascon_t.Clear()
         txtFasesTfascon_t.Clear()
@@ -230,6 +233,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         End If
     End Sub
     Private Sub btLimparSituacaoAtivacao_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoAtivacao.Click
+        txtIdTsitati.Clear()
         txtCodIdTsitati.Clear()
         txtDescrTsitati.Clear()
         txtCodIdTsitati.Focus()
@@ -253,6 +257,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
     ''' tip_unid.
     ''' </summary>
     Private Sub btLimparTipoUnidade_Click(sender As Object, e As EventArgs) Handles btLimparTipoUnidade.Click
+        txtIdTuni.Clear()
         txtCodIdTuni.Clear()
         txtUnidadeTuni.Clear()
         txtDescrTuni.Clear()
@@ -273,6 +278,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         End If
     End Sub
     Private Sub btLimparPosse_Click(sender As Object, e As EventArgs) Handles btLimparPosse.Click
+        txtIdTpos.Clear()
         txtCodIdTpos.Clear()
         txtDescrTpos.Clear()
         txtCodIdTpos.Focus()
@@ -292,6 +298,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         End If
     End Sub
     Private Sub btLimparEloFusivel_Click(sender As Object, e As EventArgs) Handles btLimparEloFusivel.Click
+        txtIdTcapelfu.Clear()
         txtCodIdTcapelfu.Clear()
         txtDescrTcapelfu.Clear()
         txtCodIdTcapelfu.Focus()
@@ -315,6 +322,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
     ''' cap_cha.
     ''' </summary>
     Private Sub btLimparCorrenteNominal_Click(sender As Object, e As EventArgs) Handles btLimparCorrenteNominal.Click
+        txtIdTcor.Clear()
         txtCodIdTcor.Clear()
         txtCorrTcor.Clear()
         txtDescrTcor.Clear()
@@ -334,6 +342,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         End If
     End Sub
     Private Sub btLimparAreaLocalizacao_Click(sender As Object, e As EventArgs) Handles btLimparAreaLocalizacao.Click
+        txtIdTare.Clear()
         txtCodIdTare.Clear()
         txtDescrTare.Clear()
         txtCodIdTare.Focus()
@@ -353,6 +362,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         End If
     End Sub
     Private Sub btLimparConfiguracaoCircuito_Click(sender As Object, e As EventArgs) Handles btLimparConfiguracaoCircuito.Click
+        txtIdTconfig.Clear()
         txtCodIdTconfig.Clear()
         txtDescrTconfig.Clear()
         txtCodIdTconfig.Focus()
@@ -372,6 +382,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         End If
     End Sub
     Private Sub btLimparPostoTransformacao_Click(sender As Object, e As EventArgs) Handles btLimparPostoTransformacao.Click
+        txtIdTpostotran.Clear()
         txtCodIdTpostotran.Clear()
         txtDescrTpostotran.Clear()
         txtCodIdTpostotran.Focus()
@@ -391,6 +402,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         End If
     End Sub
     Private Sub btLimparSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparSubestacao.Click
+        txtIdSub.Clear()
         txtCodIdSub.Clear()
         txtNomSub.Clear()
         txtCodIdSub.Focus()
@@ -413,6 +425,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
     ''' group (sist_inte_conj, sist_subt_conj).
     ''' </summary>
     Private Sub btLimparConjunto_Click(sender As Object, e As EventArgs) Handles btLimparConjunto.Click
+        txtIdConj.Clear()
         txtCodIdConj.Clear()
         txtNomConj.Clear()
         chkSistInteConj.Checked = False
@@ -434,6 +447,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         End If
     End Sub
     Private Sub btLimparTipoTransformador_Click(sender As Object, e As EventArgs) Handles btLimparTipoTransformador.Click
+        txtIdTtranf.Clear()
         txtCodIdTtranf.Clear()
         txtDescrTtranf.Clear()
         txtCodIdTtranf.Focus()
@@ -455,9 +469,10 @@ Partial Public Class frmCadastroUnidadeTransformadoraDistribuicao
         End If
     End Sub
     ''' <summary>
-    ''' Only the code box is cleared. No description box belongs to this group in Salvar.
+    ''' The code box and its hidden id are cleared. No description box belongs to this group in Salvar.
     ''' </summary>
     Private Sub btLimparTransfSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparTransfSubestacao.Click
+        txtIdUntrs.Clear()
         txtCodIdUntrs.Clear()
         txtCodIdUntrs.Focus()
     End Sub
