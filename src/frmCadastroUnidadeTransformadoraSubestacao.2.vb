@@ -38,14 +38,17 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
         '# SE DER CERTO A QUERY DE PESQUISAR A TABELA [sub] NO BANCO DE DADOS, POSSA PREENCHER OS OBJETOS:
         If Clas_MySQL.Query_Consult(vSQL, vRs, True, True) = True Then
 
-            ' Only the first matching row is read. When no row matches cod_id, or the query does
-            ' not succeed, nothing is written. The text boxes then keep whatever they held before,
-            ' including an earlier selection.
+            ' Only the first matching row is read. When no row matches cod_id, the id and name are
+            ' cleared and only the typed code remains. When the query does not succeed, nothing is
+            ' written and the text boxes keep whatever they held before.
             If vRs.RecordCount > 0 Then
                 '# PREENCHER OS OBJETOS 
                 txtIdSub.Text = Clas_Main.Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodIdSub.Text = Clas_Main.ValidarCampo(vRs.Fields("cod_id"), "")
                 txtNomSub.Text = Clas_Main.ValidarCampo(vRs.Fields("nom"), "")
+            Else
+                txtIdSub.Clear()
+                txtNomSub.Clear()
             End If
 
         End If
@@ -82,6 +85,8 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
                 '# PREENCHER OS OBJETOS 
                 txtIdBar_1.Text = Clas_Main.Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodIdBar_1.Text = Clas_Main.ValidarCampo(vRs.Fields("cod_id"), "")
+            Else
+                txtIdBar_1.Clear()
             End If
 
         End If
@@ -111,6 +116,8 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
                 '# PREENCHER OS OBJETOS 
                 txtIdBar_2.Text = Clas_Main.Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodIdBar_2.Text = Clas_Main.ValidarCampo(vRs.Fields("cod_id"), "")
+            Else
+                txtIdBar_2.Clear()
             End If
 
         End If
@@ -139,6 +146,8 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
                 '# PREENCHER OS OBJETOS 
                 txtIdBar_3.Text = Clas_Main.Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodIdBar_3.Text = Clas_Main.ValidarCampo(vRs.Fields("cod_id"), "")
+            Else
+                txtIdBar_3.Clear()
             End If
 
         End If
@@ -171,6 +180,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
                 txtIdTsitati.Text = Clas_Main.Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodIdTsitati.Text = Clas_Main.ValidarCampo(vRs.Fields("cod_id"), "")
                 txtDescrTsitati.Text = Clas_Main.ValidarCampo(vRs.Fields("descr"), "")
+            Else
+                txtIdTsitati.Clear()
+                txtDescrTsitati.Clear()
             End If
 
         End If
@@ -203,6 +215,10 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
                 txtUnidadeTuni.Text = Clas_Main.ValidarCampo(vRs.Fields("unidade"), "")
                 txtDescrTuni.Text = Clas_Main.ValidarCampo(vRs.Fields("descr"), "")
 
+            Else
+                txtIdTuni.Clear()
+                txtUnidadeTuni.Clear()
+                txtDescrTuni.Clear()
             End If
 
         End If
@@ -232,6 +248,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
                 txtIdTpos.Text = Clas_Main.Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodIdTpos.Text = Clas_Main.ValidarCampo(vRs.Fields("cod_id"), "")
                 txtDescrTpos.Text = Clas_Main.ValidarCampo(vRs.Fields("descr"), "")
+            Else
+                txtIdTpos.Clear()
+                txtDescrTpos.Clear()
             End If
 
         End If
@@ -261,6 +280,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
                 txtIdTare.Text = Clas_Main.Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodIdTare.Text = Clas_Main.ValidarCampo(vRs.Fields("cod_id"), "")
                 txtDescrTare.Text = Clas_Main.ValidarCampo(vRs.Fields("descr"), "")
+            Else
+                txtIdTare.Clear()
+                txtDescrTare.Clear()
             End If
 
         End If
@@ -305,6 +327,11 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
                 ' an exception here. The same applies to sist_subt on the next line.
                 chkSistInteConj.Checked = vRs.Fields("sist_inte").Value
                 chkSistSsubtConj.Checked = vRs.Fields("sist_subt").Value
+            Else
+                txtIdConj.Clear()
+                txtNomConj.Clear()
+                chkSistInteConj.Checked = False
+                chkSistSsubtConj.Checked = False
             End If
 
         End If
@@ -337,6 +364,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
                 txtCodIdTtranf.Text = Clas_Main.Set_String_MySql(vRs.Fields("cod_id").Value, False)
                 txtDescrTtranf.Text = vRs.Fields("descr").Value.ToString
 
+            Else
+                txtIdTtranf.Clear()
+                txtDescrTtranf.Clear()
             End If
 
         End If
@@ -368,6 +398,9 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
                 txtIdTalcprd.Text = Clas_Main.Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodIdTalcprd.Text = Clas_Main.Set_String_MySql(vRs.Fields("cod_id").Value, False)
                 txtDescrTalcprd.Text = vRs.Fields("descr").Value.ToString
+            Else
+                txtIdTalcprd.Clear()
+                txtDescrTalcprd.Clear()
             End If
 
         End If
@@ -398,14 +431,18 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
         '# SE DER CERTO A QUERY DE PESQUISAR A TABELA [tfascon] NO BANCO DE DADOS, POSSA PREENCHER OS OBJETOS:
         If Clas_MySQL.Query_Consult(vSQL, vRs, True, True) = True Then
 
-            ' The quant_fios and fases boxes are overwritten only when a row is found. A failed
-            ' lookup leaves the previous phase selection on this tab.
+            ' The quant_fios and fases boxes are overwritten when a row is found and cleared, with
+            ' the id, when none is. A failed query leaves the previous phase selection on this tab.
             If vRs.RecordCount > 0 Then
                 '# PREENCHER OS OBJETOS 
                 txtIdTfascon_p.Text = Clas_Main.Set_String_MySql(vRs.Fields("id").Value, False)
                 txtCodIdTfascon_p.Text = Clas_Main.ValidarCampo(vRs.Fields("cod_id"), "")
                 txtQuantFiosTfascon_p.Text = Clas_Main.ValidarCampo(vRs.Fields("quant_fios"), "")
                 txtFasesTfascon_p.Text = Clas_Main.ValidarCampo(vRs.Fields("fases"), "")
+            Else
+                txtIdTfascon_p.Clear()
+                txtQuantFiosTfascon_p.Clear()
+                txtFasesTfascon_p.Clear()
             End If
 
         End If
@@ -436,6 +473,10 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
                 txtCodIdTfascon_s.Text = Clas_Main.ValidarCampo(vRs.Fields("cod_id"), "")
                 txtQuantFiosTfascon_s.Text = Clas_Main.ValidarCampo(vRs.Fields("quant_fios"), "")
                 txtFasesTfascon_s.Text = Clas_Main.ValidarCampo(vRs.Fields("fases"), "")
+            Else
+                txtIdTfascon_s.Clear()
+                txtQuantFiosTfascon_s.Clear()
+                txtFasesTfascon_s.Clear()
             End If
 
         End If
