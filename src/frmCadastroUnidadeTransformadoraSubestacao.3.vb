@@ -18,13 +18,17 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
         Dim Rst As Recordset = New Recordset
 
         If Clas_MySQL.Query_Consult(SQL, Rst, True, True) Then
-            ' Only the first row is read. If no row matches, the _t fields keep whatever they
-            ' held, because nothing here clears them.
+            ' Only the first row is read. If no row matches, the _t id and details are cleared and
+            ' only the typed code remains.
             If Rst.RecordCount > 0 Then
                 Me.txtIdTfascon_t.Text = Clas_Main.Set_String_MySql(CStr(Rst.Fields("id").Value), False)
                 Me.txtCodIdTfascon_t.Text = Clas_Main.ValidarCampo(Rst.Fields("cod_id"), "")
                 Me.txtQuantFiosTfascon_t.Text = Clas_Main.ValidarCampo(Rst.Fields("quant_fios"), "")
                 Me.txtFasesTfascon_t.Text = Clas_Main.ValidarCampo(Rst.Fields("fases"), "")
+            Else
+                Me.txtIdTfascon_t.Clear()
+                Me.txtQuantFiosTfascon_t.Clear()
+                Me.txtFasesTfascon_t.Clear()
             End If
         End If
     End Sub
