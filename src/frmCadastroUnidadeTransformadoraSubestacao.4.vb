@@ -31,15 +31,16 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
         ' Every string column follows the same pattern.
         SQl &= "`cod_id`='" & Clas_Main.Set_String_MySql(Me.txtCod_id.Text, True) & "',"
         ' CDbl raises an exception on empty or non-numeric text, so every box read this way must
-        ' already hold a number when saving starts. The optional boxes (third busbar, pot_f01,
-        ' pot_f02) go to Set_Double_MySql as text instead, and an empty one is saved as NULL. CDbl
-        ' parses with the current culture: under a comma-decimal culture, "12,5" reads as 12.5.
-        SQl &= "`id_sub`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdSub.Text)) & ","
+        ' already hold a number when saving starts. The hidden ids, the details a lookup fills and
+        ' the optional boxes (pot_f01, pot_f02) go to Set_Double_MySql as text instead, and an
+        ' empty one is saved as NULL. CDbl parses with the current culture: under a comma-decimal
+        ' culture, "12,5" reads as 12.5.
+        SQl &= "`id_sub`=" & Clas_Main.Set_Double_MySql(Me.txtIdSub.Text) & ","
         SQl &= "`sub`='" & Clas_Main.Set_String_MySql(Me.txtCodIdSub.Text, True) & "',"
         SQl &= "`ds_sub`='" & Clas_Main.Set_String_MySql(Me.txtNomSub.Text, True) & "',"
-        SQl &= "`id_bar_1`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdBar_1.Text)) & ","
+        SQl &= "`id_bar_1`=" & Clas_Main.Set_Double_MySql(Me.txtIdBar_1.Text) & ","
         SQl &= "`barr_1`='" & Clas_Main.Set_String_MySql(Me.txtCodIdBar_1.Text, True) & "',"
-        SQl &= "`id_bar_2`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdBar_2.Text)) & ","
+        SQl &= "`id_bar_2`=" & Clas_Main.Set_Double_MySql(Me.txtIdBar_2.Text) & ","
         SQl &= "`barr_2`='" & Clas_Main.Set_String_MySql(Me.txtCodIdBar_2.Text, True) & "',"
         SQl &= "`id_bar_3`=" & Clas_Main.Set_Double_MySql(Me.txtIdBar_3.Text) & ","
         SQl &= "`barr_3`='" & Clas_Main.Set_String_MySql(Me.txtCodIdBar_3.Text, True) & "',"
@@ -47,29 +48,29 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
         SQl &= "`pac_2`='" & Clas_Main.Set_String_MySql(Me.txtPac_2.Text, True) & "',"
         SQl &= "`pac_3`='" & Clas_Main.Set_String_MySql(Me.txtPac_3.Text, True) & "',"
         SQl &= "`dist`='" & Clas_Main.Set_String_MySql(Me.txtDist.Text, True) & "',"
-        SQl &= "`id_tfascon_p`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdTfascon_p.Text)) & ","
+        SQl &= "`id_tfascon_p`=" & Clas_Main.Set_Double_MySql(Me.txtIdTfascon_p.Text) & ","
         SQl &= "`fas_con_p`='" & Clas_Main.Set_String_MySql(Me.txtCodIdTfascon_p.Text, True) & "',"
-        SQl &= "`quant_fios_tfascon_p`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtQuantFiosTfascon_p.Text)) & ","
-        SQl &= "`fases_tfascon_p`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtFasesTfascon_p.Text)) & ","
-        SQl &= "`id_tfascon_s`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdTfascon_s.Text)) & ","
+        SQl &= "`quant_fios_tfascon_p`=" & Clas_Main.Set_Double_MySql(Me.txtQuantFiosTfascon_p.Text) & ","
+        SQl &= "`fases_tfascon_p`=" & Clas_Main.Set_Double_MySql(Me.txtFasesTfascon_p.Text) & ","
+        SQl &= "`id_tfascon_s`=" & Clas_Main.Set_Double_MySql(Me.txtIdTfascon_s.Text) & ","
         SQl &= "`fas_con_s`='" & Clas_Main.Set_String_MySql(Me.txtCodIdTfascon_s.Text, True) & "',"
-        SQl &= "`quant_fios_tfascon_s`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtQuantFiosTfascon_s.Text)) & ","
-        SQl &= "`fases_tfascon_s`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtFasesTfascon_s.Text)) & ","
-        SQl &= "`id_tfascon_t`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdTfascon_t.Text)) & ","
+        SQl &= "`quant_fios_tfascon_s`=" & Clas_Main.Set_Double_MySql(Me.txtQuantFiosTfascon_s.Text) & ","
+        SQl &= "`fases_tfascon_s`=" & Clas_Main.Set_Double_MySql(Me.txtFasesTfascon_s.Text) & ","
+        SQl &= "`id_tfascon_t`=" & Clas_Main.Set_Double_MySql(Me.txtIdTfascon_t.Text) & ","
         SQl &= "`fas_con_t`='" & Clas_Main.Set_String_MySql(Me.txtCodIdTfascon_t.Text, True) & "',"
-        SQl &= "`quant_fios_tfascon_t`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtQuantFiosTfascon_t.Text)) & ","
-        SQl &= "`fases_tfascon_t`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtFasesTfascon_t.Text)) & ","
-        SQl &= "`id_tsitati`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdTsitati.Text)) & ","
+        SQl &= "`quant_fios_tfascon_t`=" & Clas_Main.Set_Double_MySql(Me.txtQuantFiosTfascon_t.Text) & ","
+        SQl &= "`fases_tfascon_t`=" & Clas_Main.Set_Double_MySql(Me.txtFasesTfascon_t.Text) & ","
+        SQl &= "`id_tsitati`=" & Clas_Main.Set_Double_MySql(Me.txtIdTsitati.Text) & ","
         SQl &= "`sit_ativ`='" & Clas_Main.Set_String_MySql(Me.txtCodIdTsitati.Text, True) & "',"
         SQl &= "`ds_tsitati`='" & Clas_Main.Set_String_MySql(Me.txtDescrTsitati.Text, True) & "',"
-        SQl &= "`id_tuni`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdTuni.Text)) & ","
+        SQl &= "`id_tuni`=" & Clas_Main.Set_Double_MySql(Me.txtIdTuni.Text) & ","
         SQl &= "`tip_unid`='" & Clas_Main.Set_String_MySql(Me.txtCodIdTuni.Text, True) & "',"
         SQl &= "`unidade_tuni`='" & Clas_Main.Set_String_MySql(Me.txtUnidadeTuni.Text, True) & "',"
         SQl &= "`ds_tuni`='" & Clas_Main.Set_String_MySql(Me.txtDescrTuni.Text, True) & "',"
-        SQl &= "`id_tpos`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdTpos.Text)) & ","
+        SQl &= "`id_tpos`=" & Clas_Main.Set_Double_MySql(Me.txtIdTpos.Text) & ","
         SQl &= "`pos`='" & Clas_Main.Set_String_MySql(Me.txtCodIdTpos.Text, True) & "',"
         SQl &= "`ds_tpos`='" & Clas_Main.Set_String_MySql(Me.txtDescrTpos.Text, True) & "',"
-        SQl &= "`id_tare`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdTare.Text)) & ","
+        SQl &= "`id_tare`=" & Clas_Main.Set_Double_MySql(Me.txtIdTare.Text) & ","
         SQl &= "`are_loc`='" & Clas_Main.Set_String_MySql(Me.txtCodIdTare.Text, True) & "',"
         SQl &= "`ds_tare`='" & Clas_Main.Set_String_MySql(Me.txtDescrTare.Text, True) & "',"
         SQl &= "`pot_nom`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtPot_nom.Text)) & ","
@@ -83,16 +84,16 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
         ' The date picker's value is cut to its date part in MySQL's yyyy-MM-dd literal form, so
         ' any time of day is dropped.
         SQl &= "`dat_con`='" & Format(Me.dtpDat_con.Value, "yyyy-MM-dd") & "',"
-        SQl &= "`id_conj`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdConj.Text)) & ","
+        SQl &= "`id_conj`=" & Clas_Main.Set_Double_MySql(Me.txtIdConj.Text) & ","
         SQl &= "`conj`='" & Clas_Main.Set_String_MySql(Me.txtCodIdConj.Text, True) & "',"
         SQl &= "`ds_conj`='" & Clas_Main.Set_String_MySql(Me.txtNomConj.Text, True) & "',"
         SQl &= "`sist_inte_conj` = " & Me.chkSistInteConj.Checked & ", "
         SQl &= "`sist_subt_conj` = " & Me.chkSistSsubtConj.Checked & ", "
         SQl &= "`mun`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtMun.Text)) & ","
-        SQl &= "`id_ttranf`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdTtranf.Text)) & ","
+        SQl &= "`id_ttranf`=" & Clas_Main.Set_Double_MySql(Me.txtIdTtranf.Text) & ","
         SQl &= "`tip_trafo`='" & Clas_Main.Set_String_MySql(Me.txtCodIdTtranf.Text, True) & "',"
         SQl &= "`ds_ttranf`='" & Clas_Main.Set_String_MySql(Me.txtDescrTtranf.Text, True) & "',"
-        SQl &= "`id_talcprd`=" & Clas_Main.Set_Double_MySql(CDbl(Me.txtIdTalcprd.Text)) & ","
+        SQl &= "`id_talcprd`=" & Clas_Main.Set_Double_MySql(Me.txtIdTalcprd.Text) & ","
         SQl &= "`aloc_perd`='" & Clas_Main.Set_String_MySql(Me.txtCodIdTalcprd.Text, True) & "',"
         SQl &= "`ds_talcprd`='" & Clas_Main.Set_String_MySql(Me.txtDescrTalcprd.Text, True) & "',"
         ' enes_01 to enes_12 and enet_01 to enet_12 hold one value per month. All 24 are in the
@@ -310,15 +311,18 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
     ''' can type a new code or press F3.
     ''' </summary>
     Private Sub btLimparSubestacao_Click(sender As Object, e As EventArgs) Handles btLimparSubestacao.Click
+        Me.txtIdSub.Clear()
         Me.txtCodIdSub.Clear()
         Me.txtNomSub.Clear()
         Me.txtCodIdSub.Focus()
     End Sub
     Private Sub btLimparBarramento1_Click(sender As Object, e As EventArgs) Handles btLimparBarramento1.Click
+        Me.txtIdBar_1.Clear()
         Me.txtCodIdBar_1.Clear()
         Me.txtCodIdBar_1.Focus()
     End Sub
     Private Sub btLimparBarramento2_Click(sender As Object, e As EventArgs) Handles btLimparBarramento2.Click
+        Me.txtIdBar_2.Clear()
         Me.txtCodIdBar_2.Clear()
         Me.txtCodIdBar_2.Focus()
     End Sub
@@ -328,11 +332,13 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
         Me.txtCodIdBar_3.Focus()
     End Sub
     Private Sub btLimparSituacaoAtivacao_Click(sender As Object, e As EventArgs) Handles btLimparSituacaoAtivacao.Click
+        Me.txtIdTsitati.Clear()
         Me.txtCodIdTsitati.Clear()
         Me.txtDescrTsitati.Clear()
         Me.txtCodIdTsitati.Focus()
     End Sub
     Private Sub btLimparTipoUnidade_Click(sender As Object, e As EventArgs) Handles btLimparTipoUnidade.Click
+        Me.txtIdTuni.Clear()
         Me.txtCodIdTuni.Clear()
         Me.txtUnidadeTuni.Clear()
         Me.txtDescrTuni.Clear()
@@ -340,12 +346,14 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
     End Sub
 
     Private Sub btLimparPosse_Click(sender As Object, e As EventArgs) Handles btLimparPosse.Click
+        Me.txtIdTpos.Clear()
         Me.txtCodIdTpos.Clear()
         Me.txtDescrTpos.Clear()
         Me.txtCodIdTpos.Focus()
     End Sub
 
     Private Sub btLimparAreaLocalizacao_Click(sender As Object, e As EventArgs) Handles btLimparAreaLocalizacao.Click
+        Me.txtIdTare.Clear()
         Me.txtCodIdTare.Clear()
         Me.txtDescrTare.Clear()
         Me.txtCodIdTare.Focus()
@@ -356,6 +364,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
     ''' code and name.
     ''' </summary>
     Private Sub btLimparConjunto_Click(sender As Object, e As EventArgs) Handles btLimparConjunto.Click
+        Me.txtIdConj.Clear()
         Me.txtCodIdConj.Clear()
         Me.txtNomConj.Clear()
         Me.chkSistInteConj.Checked = False
@@ -363,26 +372,30 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
         Me.txtCodIdConj.Focus()
     End Sub
     Private Sub btLimparTipoTransformador_Click(sender As Object, e As EventArgs) Handles btLimparTipoTransformador.Click
+        Me.txtIdTtranf.Clear()
         Me.txtCodIdTtranf.Clear()
         Me.txtDescrTtranf.Clear()
         Me.txtCodIdTtranf.Focus()
     End Sub
     Private Sub btLimparNivelAlocacaoPerdas_Click(sender As Object, e As EventArgs) Handles btLimparNivelAlocacaoPerdas.Click
+        Me.txtIdTalcprd.Clear()
         Me.txtCodIdTalcprd.Clear()
         Me.txtDescrTalcprd.Clear()
         Me.txtCodIdTalcprd.Focus()
     End Sub
     ''' <summary>
-    ''' Clears the connection code with its wire count and phase count. Those two boxes are read
-    ''' with CDbl on save, so they need a value again, normally from a new lookup, before saving.
+    ''' Clears the connection code with its hidden id, wire count and phase count. Saved empty,
+    ''' they are stored as NULL until a new lookup fills them.
     ''' </summary>
     Private Sub btLimparFasesConexao_p_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao_p.Click
+        Me.txtIdTfascon_p.Clear()
         Me.txtCodIdTfascon_p.Clear()
         Me.txtQuantFiosTfascon_p.Clear()
         Me.txtFasesTfascon_p.Clear()
         Me.txtCodIdTfascon_p.Focus()
     End Sub
     Private Sub btLimparFasesConexao_s_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao_s.Click
+        Me.txtIdTfascon_s.Clear()
         Me.txtCodIdTfascon_s.Clear()
         Me.txtQuantFiosTfascon_s.Clear()
         Me.txtFasesTfascon_s.Clear()
