@@ -2,6 +2,7 @@ Partial Public Class frmCadastroUnidadeTransformadoraSubestacao
     Inherits System.Windows.Forms.Form
 
     Private Sub btLimparFasesConexao_t_Click(sender As Object, e As EventArgs) Handles btLimparFasesConexao_t.Click
+        Me.txtIdTfascon_t.Clear()
         Me.txtCodIdTfascon_t.Clear()
         Me.txtQuantFiosTfascon_t.Clear()
         Me.txtFasesTfascon_t.Clear()
