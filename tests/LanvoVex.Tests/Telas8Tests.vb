@@ -279,8 +279,8 @@ Public Class Telas8Tests
     End Sub
 
     ''' <summary>
-    ''' Each Limpar empties its lookup's code and hidden id (Conjunto also its two check boxes), so
-    ''' a save after it cannot write the old id beside a new code.
+    ''' Each Limpar empties its lookup's code and hidden id (Conjunto also its two check boxes), and
+    ''' a code that finds nothing empties the id, so a save cannot write the old id beside a new code.
     ''' </summary>
     <Fact>
     Public Sub Limpar_apaga_o_codigo_e_o_id_escondido()
@@ -288,19 +288,24 @@ Public Class Telas8Tests
         Dim pip = Ui.Abrir(Of frmCadastroPontoIluminacaoPublica)("Ponto de Iluminação Pública")
         Dim pnt = Ui.Abrir(Of frmCadastroPerdaNaoTecnica)("Perda Não Técnica")
         Dim pt = Ui.Abrir(Of frmCadastroPerdaTecnica)("Perda Técnica")
+        Dim bay = Ui.Abrir(Of frmCadastroBay)("Bay")
         Dim buscas = Ponto_notavel_buscas(pn).Concat(Pip_buscas(pip)).ToList()
         Linha("dda_nss.tsubgrp", "Q8S")
         buscas.Add(New Busca With {.Codigo = pnt.txtCodIdTsubgrp, .Id = pnt.txtIdTsubgrp, .Limpar = pnt.btLimparSubgrupo, .Cod = "Q8S"})
+        buscas.Add(New Busca With {.Codigo = bay.txtCodIdTsubgrp, .Id = bay.txtIdTsubgrp, .Limpar = bay.btLimparSubgrupo, .Cod = "Q8S"})
         Linha("dda_nss.tcatpt", "Q8CAT")
         buscas.Add(New Busca With {.Codigo = pt.txtCodIdTcatpt, .Id = pt.txtIdTcatpt, .Limpar = pt.btLimparCategoria, .Cod = "Q8CAT"})
         For Each b In buscas
             Buscar(b.Codigo, b.Cod)
             Assert.NotEqual("", b.Id.Text)
+            Buscar(b.Codigo, "Q8NADA")
+            Assert.Equal("", b.Id.Text)
+            Buscar(b.Codigo, b.Cod)
             b.Limpar.PerformClick()
             Assert.Equal("/", b.Codigo.Text & "/" & b.Id.Text)
         Next
         Assert.False(pn.chkSistInteConj.Checked OrElse pn.chkSistSubtConj.Checked)
-        For Each tela As Form In {pn, pip, pnt, pt}
+        For Each tela As Form In {pn, pip, pnt, pt, bay}
             Ui.Fechar(tela)
         Next
     End Sub

@@ -134,6 +134,14 @@ Public Class Telas9Tests
             Assert.Equal("400", tela.txtCmax.Text)
             Assert.Equal("alterado", tela.txtDescr.Text)
 
+            ' A cable cleared with Limpar and typed again without its lookup saves without the old id.
+            tela.btLimparTipoGeometriaCabo.PerformClick()
+            tela.txtCodIdTcabogeom.Text = "9T"
+            Ui.Mensagens.Clear()
+            tela.btSalvar.PerformClick()
+            Assert.Equal({"Registro salvo com sucesso."}, Ui.Mensagens)
+            Assert.Equal(1L, CLng(Ui.Valor("select count(*) from bdgd.segcon where id = @p0 and id_tcabogeom is null", id)))
+
             tela.btExcluir.PerformClick()
             Assert.Equal(0L, CLng(Ui.Valor("select count(*) from bdgd.segcon where id = @p0", id)))
         Finally
