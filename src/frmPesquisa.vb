@@ -1,9 +1,9 @@
 Imports ADODB
 
 ''' <summary>
-''' Janela de pesquisa aberta pelos Pesquisar* de modPesquisa: lista os campos p7 da tabela sob os
-''' títulos p6 e estreita a lista enquanto se digita (texto procurado nos campos p8). Valor guarda o
-''' primeiro campo da linha escolhida.
+''' Janela de pesquisa aberta pelos Pesquisar* de modPesquisa: lista os campos pCampos da tabela
+''' sob os títulos pTitulos e estreita a lista enquanto se digita (texto procurado nos campos
+''' pCamposFiltro). Valor guarda o primeiro campo da linha escolhida.
 ''' </summary>
 Public Class frmPesquisa
     Inherits Form
@@ -16,7 +16,7 @@ Public Class frmPesquisa
     Private ReadOnly linhas As New List(Of Object())
     Private ReadOnly camposFiltro As New List(Of Integer)
 
-    Public Sub New(pTitulo As String, pBanco As String, pTabela As String, pCriterioOpcional As String, p6(,) As String, p7() As String, p8() As String)
+    Public Sub New(pTitulo As String, pBanco As String, pTabela As String, pCriterioOpcional As String, pTitulos(,) As String, pCampos() As String, pCamposFiltro() As String)
         Text = pTitulo
         ClientSize = New Size(800, 480)
         StartPosition = FormStartPosition.CenterParent
@@ -38,23 +38,23 @@ Public Class frmPesquisa
         AcceptButton = btOk
         CancelButton = btCancelar
 
-        For i As Integer = 0 To p7.Length - 1
-            Dim titulo As String = If(i < p6.GetLength(0), p6(i, 0), p7(i).Replace("`", ""))
-            Dim flag As String = If(i < p6.GetLength(0), p6(i, 1), "E")
+        For i As Integer = 0 To pCampos.Length - 1
+            Dim titulo As String = If(i < pTitulos.GetLength(0), pTitulos(i, 0), pCampos(i).Replace("`", ""))
+            Dim flag As String = If(i < pTitulos.GetLength(0), pTitulos(i, 1), "E")
             lvResultado.Columns.Add(titulo, 120, If(flag = "D", HorizontalAlignment.Right, If(flag = "C", HorizontalAlignment.Center, HorizontalAlignment.Left)))
         Next
-        For Each campo As String In p8
-            Dim indice As Integer = Array.FindIndex(p7, Function(c) c.Replace("`", "") = campo.Replace("`", ""))
+        For Each campo As String In pCamposFiltro
+            Dim indice As Integer = Array.FindIndex(pCampos, Function(c) c.Replace("`", "") = campo.Replace("`", ""))
             If indice >= 0 Then camposFiltro.Add(indice)
         Next
 
-        Dim sql As String = "SELECT " & String.Join(", ", p7) & " FROM " & pBanco & ".`" & pTabela & "`"
+        Dim sql As String = "SELECT " & String.Join(", ", pCampos) & " FROM " & pBanco & ".`" & pTabela & "`"
         If pCriterioOpcional <> "" Then sql &= " WHERE " & pCriterioOpcional
         Dim rs As New Recordset
         If Clas_MySQL.Query_Consult(sql, rs, True, True) Then
             While Not rs.EOF
-                Dim valores(p7.Length - 1) As Object
-                For i As Integer = 0 To p7.Length - 1
+                Dim valores(pCampos.Length - 1) As Object
+                For i As Integer = 0 To pCampos.Length - 1
                     valores(i) = rs.Fields(i).Value
                 Next
                 linhas.Add(valores)
@@ -64,7 +64,7 @@ Public Class frmPesquisa
         Filtrar()
     End Sub
 
-    ' Mostra as linhas cujos campos p8 contêm o texto digitado
+    ' Mostra as linhas cujos campos pCamposFiltro contêm o texto digitado
     Private Sub Filtrar()
         Dim texto As String = txtPesquisa.Text.Trim
         lvResultado.BeginUpdate()

@@ -4426,8 +4426,8 @@ Module modPesquisa
 #Region "Modulos da Pesquisa"
 
     '-- Abre a janela de pesquisa e entrega ao formulario de origem o primeiro campo da linha escolhida
-    Private Sub AbrirPesquisa(pFormOrigem As Form, pMetodoOrigem As String, pTitulo As String, pBanco As String, pTabela As String, pCriterioOpcional As String, p6(,) As String, p7() As String, p8() As String)
-        Using frm As New frmPesquisa(pTitulo, pBanco, pTabela, pCriterioOpcional, p6, p7, p8)
+    Private Sub AbrirPesquisa(pFormOrigem As Form, pMetodoOrigem As String, pTitulo As String, pBanco As String, pTabela As String, pCriterioOpcional As String, pTitulos(,) As String, pCampos() As String, pCamposFiltro() As String)
+        Using frm As New frmPesquisa(pTitulo, pBanco, pTabela, pCriterioOpcional, pTitulos, pCampos, pCamposFiltro)
             If frm.ShowDialog(pFormOrigem) = DialogResult.OK Then CallByName(pFormOrigem, pMetodoOrigem, CallType.Method, frm.Valor)
         End Using
     End Sub
