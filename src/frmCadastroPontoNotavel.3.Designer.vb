@@ -1,4 +1,0 @@
-Partial Class frmCadastroPontoNotavel
-    Inherits System.Windows.Forms.Form
-
-End Class
