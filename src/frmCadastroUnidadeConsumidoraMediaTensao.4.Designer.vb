@@ -1,4 +1,0 @@
-Partial Class frmCadastroUnidadeConsumidoraMediaTensao
-    Inherits System.Windows.Forms.Form
-
-End Class
