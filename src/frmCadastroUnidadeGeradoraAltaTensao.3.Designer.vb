@@ -1,4 +1,0 @@
-Partial Class frmCadastroUnidadeGeradoraAltaTensao
-    Inherits System.Windows.Forms.Form
-
-End Class
