@@ -1,4 +1,0 @@
-Partial Class frmCadastroUnidadeGeradoraMediaTensao
-    Inherits System.Windows.Forms.Form
-
-End Class
