@@ -1,4 +1,0 @@
-Partial Class frmCadastroUnidadeSeccionadoraBaixaTensao
-    Inherits System.Windows.Forms.Form
-
-End Class
