@@ -1,4 +1,0 @@
-Partial Class frmCadastroUnidadeSeccionadoraMediaTensao
-    Inherits System.Windows.Forms.Form
-
-End Class
